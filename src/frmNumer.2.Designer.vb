@@ -1,0 +1,56 @@
+Partial Class frmNumer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cboNumer As System.Windows.Forms.ComboBox
+    Public WithEvents txtOsoba2 As System.Windows.Forms.Label
+    Public WithEvents txtOsoba1 As System.Windows.Forms.Label
+    Public WithEvents txtInfo As System.Windows.Forms.Label
+    Public WithEvents optOsobaB As System.Windows.Forms.RadioButton
+    Public WithEvents optOsobaA As System.Windows.Forms.RadioButton
+    Public WithEvents cmdWprowadzDane As System.Windows.Forms.Button
+    Public WithEvents cboSpisy As System.Windows.Forms.ComboBox
+    Public WithEvents cmdWykreślKartęNum As System.Windows.Forms.Button
+    Public WithEvents cmdNowaOsoba As System.Windows.Forms.Button
+    Public WithEvents cmdZapiszDane As System.Windows.Forms.Button
+    Public WithEvents cmdUsuńDane As System.Windows.Forms.Button
+    Friend WithEvents optKartaIndywidualna As System.Windows.Forms.RadioButton
+    Friend WithEvents optOptimum As System.Windows.Forms.RadioButton
+    Friend WithEvents optKartaPartnerska As System.Windows.Forms.RadioButton
+    Friend WithEvents optPrognozaIndywidualna As System.Windows.Forms.RadioButton
+    Friend WithEvents optProgramZycia As System.Windows.Forms.RadioButton
+    Friend WithEvents optWybórImion As System.Windows.Forms.RadioButton
+    Friend WithEvents optBierzmowanie As System.Windows.Forms.RadioButton
+    Public WithEvents cmdZamknij As System.Windows.Forms.Button
+    Friend WithEvents fraLiczbyImion As System.Windows.Forms.GroupBox
+    Friend WithEvents lblŻywioł As System.Windows.Forms.Label
+    Friend WithEvents lblLiczbaImienia As System.Windows.Forms.Label
+    Friend WithEvents lblLiteraImienia As System.Windows.Forms.Label
+    Friend WithEvents lblLiczbaDnia As System.Windows.Forms.Label
+    Friend WithEvents lblDrogaŻyciaM As System.Windows.Forms.Label
+    Friend WithEvents txtŻywioł As System.Windows.Forms.TextBox
+    Friend WithEvents txtLiteraImienia As System.Windows.Forms.TextBox
+    Friend WithEvents txtLiczbaImienia As System.Windows.Forms.TextBox
+    Friend WithEvents txtLiczbaDnia As System.Windows.Forms.TextBox
+    Friend WithEvents fraPamięć As System.Windows.Forms.Panel
+    Friend WithEvents chkZawartość As System.Windows.Forms.CheckBox
+    Friend WithEvents fraPrognoza As System.Windows.Forms.GroupBox
+    Friend WithEvents lblWibracjeUniwersalne As System.Windows.Forms.Label
+    Friend WithEvents lblWibracjeOsobiste As System.Windows.Forms.Label
+    Friend WithEvents txtDO As System.Windows.Forms.TextBox
+    Friend WithEvents txtMO As System.Windows.Forms.TextBox
+    Friend WithEvents txtRO As System.Windows.Forms.TextBox
+    Friend WithEvents txtRU As System.Windows.Forms.TextBox
+    Friend WithEvents txtMU As System.Windows.Forms.TextBox
+    Friend WithEvents txtDU As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrognoza As System.Windows.Forms.TextBox
+    Friend WithEvents lblPrognoza As System.Windows.Forms.Label
+    Friend WithEvents lblRO As System.Windows.Forms.Label
+    Friend WithEvents lblMO As System.Windows.Forms.Label
+    Friend WithEvents lblDO As System.Windows.Forms.Label
+    Friend WithEvents lblRU As System.Windows.Forms.Label
+    Friend WithEvents lblMU As System.Windows.Forms.Label
+    Friend WithEvents lblDU As System.Windows.Forms.Label
+    Friend WithEvents DataUniwersalna As DateTimePicker
+    Friend WithEvents cmdDataZegarowa As RadioButton
+    Friend WithEvents CzasUniwersalny As DateTimePicker
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmNumer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblData As System.Windows.Forms.Label
+    Friend WithEvents txtPłeć As System.Windows.Forms.TextBox
+    Friend WithEvents Data As System.Windows.Forms.DateTimePicker
+    Friend WithEvents chkAkt6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAkt5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAkt4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAkt3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAkt2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAkt1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkUży6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkUży5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkUży4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkUży3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkUży1 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblNazwisko2 As System.Windows.Forms.Label
+    Friend WithEvents chkPseudo1 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblNazwisko3 As System.Windows.Forms.Label
+    Friend WithEvents lblDataZm2 As System.Windows.Forms.Label
+    Public WithEvents cmdPodpis As System.Windows.Forms.Button
+    Friend WithEvents DzienTygodnia As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DataZm2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtNazwisko As System.Windows.Forms.TextBox
+    Friend WithEvents lblImię1 As System.Windows.Forms.Label
+    Friend WithEvents lblImię2 As System.Windows.Forms.Label
+    Friend WithEvents lblImię3 As System.Windows.Forms.Label
+    Friend WithEvents txtPodpis As System.Windows.Forms.TextBox
+    Friend WithEvents txtImię1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtImię2 As System.Windows.Forms.TextBox
+    Friend WithEvents chkPseudo2 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtImię3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblPodpis As System.Windows.Forms.Label
+    Friend WithEvents fraDaneOsob As System.Windows.Forms.GroupBox
+    Friend WithEvents lblUżywane As System.Windows.Forms.Label
+    Friend WithEvents lblUrzędowe As System.Windows.Forms.Label
+    Friend WithEvents lblCyfra0 As System.Windows.Forms.Label
+    Friend WithEvents fraMetoda As System.Windows.Forms.Panel
+    Friend WithEvents chkUży2 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtDrogaŻyciaM As System.Windows.Forms.TextBox
+    Friend WithEvents txtDrogaŻycia As System.Windows.Forms.TextBox
+    Friend WithEvents lblCyfra8I As System.Windows.Forms.Label
+    Friend WithEvents cboImię3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblZawartośćI As System.Windows.Forms.Label
+    Friend WithEvents lblPłećI As System.Windows.Forms.Label
+    Friend WithEvents txtWibra8I As System.Windows.Forms.TextBox
+    Friend WithEvents txtWibra7I As System.Windows.Forms.TextBox
+    Friend WithEvents lblDataI As System.Windows.Forms.Label
+End Class

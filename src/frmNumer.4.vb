@@ -1,0 +1,229 @@
+Partial Public Class frmNumer
+    Inherits System.Windows.Forms.Form
+
+    ' Numer strony, na której człony mają informacje
+
+
+
+    Public Sub DobierzImie()
+
+        If cboImię1.Text <> vbNullString Then
+            ' Runs only when the first name ends in a digit 1 to 9 (Asc 49 to 57; "0" is rejected)
+            ' and seksus is "m" or "k". Otherwise the method returns before the list or the
+            ' message is touched.
+            If Not (Asc(Microsoft.VisualBasic.Right(cboImię1.Text, 1)) > 48 And Asc(Microsoft.VisualBasic.Right(cboImię1.Text, 1)) < 58 And (seksus = "m" Or seksus = "k")) Then Exit Sub
+            num1 = 0
+
+            'Końcówkę imienia trzeba wyczyścić,
+            'żeby każde nowe imię nie dopisywało się do poprzedniego
+            cboImię2.Items.Clear()
+
+            CurrentRecord = 1
+
+            ' Loop bound. If LastRecord is 0 the loop never runs, ik stays 0 and the message
+            ' reports "Dobrano 0".
+            k = LastRecord
+
+            ' Mianowniki do porównania z wyrazem1,
+            ' Obie osoby czyli rodzic i dziecko mają imię w tym samym mianowniku
+            ' W Polsce narazie mogą mieć ten sam kraj pochodzenia, czyli ten sam alfabet w tym samym języku
+            wyraz = cboImię1.Text
+
+            ' Imię bez pierwszej małej litery - mianownik
+            lewuj()
+
+            ' wyraz1 keeps the first name after lewuj() for comparison with each record. wyraz4
+            ' keeps the same text for the final message, because wyraz is overwritten inside the
+            ' loop.
+            wyraz1 = wyraz
+
+            wyraz4 = wyraz
+
+
+            ij = 0  'Pierwszy element listy porównywalny z ima == ij jest liczony od 1
+            ik = 0  ' ik liczba doskonałych GlownaLiczbaŻycia osób
+
+            For rekord As Short = 1 To k
+
+                'Sprawdź, czy znaleziono już taką kombinację
+                If seksus = "m" Then
+                    FileGet(Imiona_mNum, objYM, rekord)
+
+                    Imiona_m = objYM
+
+                    'Zastępuję polem rekordu Imiona dla płci "m"
+                    wyraz = Trim((CType(Imiona_m, ImionaInfo)).imie) + "  " + Trim((CType(Imiona_m, ImionaInfo)).liczba)
+
+                ElseIf seksus = "k" Then
+                    FileGet(Imiona_kNum, objYK, rekord)
+
+                    Imiona_k = objYK
+
+                    'Zastępuję polem rekordu Imiona dla płci "k"
+                    wyraz = Trim((CType(Imiona_k, ImionaInfo)).imie) + "  " + Trim((CType(Imiona_k, ImionaInfo)).liczba)
+                End If
+
+                ' The raw record text is kept before lewuj() changes wyraz. This is the text added
+                ' to the list and compared with cboImię1.Text.
+                wyraz0 = wyraz
+
+                lewuj()
+
+                ' A record that matches the first name after lewuj() is not offered as the second
+                ' name.
+                If wyraz <> wyraz1 Then
+
+                    'Sąsiadujący mianownik - wyraz jedno- lub kilkusłowny
+                    wyraz2 = wyraz
+
+                    ' wyraz3 is assigned only here. It holds the processed surname for the final
+                    ' message only if at least one record differed from the first name.
+                    wyraz = txtNazwiskoM.Text
+
+                    lewuj()
+
+                    wyraz3 = wyraz
+
+                    ' łączę wyraz1 + wyraz2 + wyraz3
+                    wyraz = wyraz1 + wyraz2 + wyraz3 ' Imię1 +Imię2 + Nazwisko, By Command1_Click
+
+                    ' The sums restart for every candidate so one name's letters never count
+                    ' toward the next.
+                    l1 = 0 : l2 = 0 ' By Command1_Click
+
+                    ' Each pass reads zn and n0 as left by ObliczNumerBis(d).
+                    For d As Short = 1 To CShort(Len(wyraz))
+
+                        ObliczNumerBis(d)
+
+                        'Ilość samogłosek i spółgłosek z tablicy iDruk(d)
+                        'Po przecinku mogą być małe litery
+                        If zn = "A" Or zn = "E" Or zn = "I" Or zn = "O" Or zn = "U" Or _
+                        zn = "Ą" Or zn = "Ę" Or zn = "Ó" Or zn = "Y" And iDruk(1) = "T" Then
+                            l1 += n0
+                        Else
+                            l2 += n0
+                        End If
+
+                    Next d
+
+                    ' n1 carries the value into and out of numereczek().
+                    n1 = l1 : numereczek() : l1 = n1 ' l1 - druk (suma samogłosek)
+
+                    n1 = l2 : numereczek() : l2 = n1 ' l2 - druk (suma spółgłosek)
+
+                    ' Beta triangle
+                    zn = Microsoft.VisualBasic.Right(Str(l1), 1) + Microsoft.VisualBasic.Right(Str(l2), 1)
+
+                    ' ok restarts for every candidate. A DrogaŻycia value not listed below leaves
+                    ' ok at 0, so no name is accepted.
+                    ok = 0
+                    If DrogaŻycia = 1 Or DrogaŻycia = 55 Then
+                        If optDoskonale.Checked = True And (zn = "73" Or zn = "29" Or zn = "83" Or _
+                        zn = "21" Or zn = "43" Or zn = "79" Or zn = "71" Or zn = "81" Or zn = "72" Or zn = "63" _
+                            ) Then ok = 1
+                        If optEwentualnie.Checked = True And (zn = "84" Or zn = "48" Or zn = "89" Or _
+                        zn = "27") Then ok = 1
+                    ElseIf DrogaŻycia = 2 Or DrogaŻycia = 11 Then
+                        If optDoskonale.Checked = True And (zn = "19" Or zn = "91" Or zn = "12" Or _
+                        zn = "13") Then ok = 1
+                        If optEwentualnie.Checked = True And (zn = "37" Or zn = "92" Or zn = "38" Or _
+                        zn = "39" Or zn = "93" Or zn = "31" Or zn = "97" Or _
+                        zn = "17" Or zn = "98" Or zn = "18" Or zn = "99") Then ok = 1
+                    ElseIf DrogaŻycia = 3 Or DrogaŻycia = 66 Then
+                        If optDoskonale.Checked = True And (zn = "29" Or zn = "83" Or zn = "21" Or _
+                        zn = "73" Or zn = "81" Or zn = "72") Then ok = 1
+                        If optEwentualnie.Checked = True And (zn = "71" Or zn = "66" Or zn = "43" Or _
+                        zn = "79" Or zn = "88" Or zn = "89" Or zn = "27") Then ok = 1
+                    ElseIf DrogaŻycia = 4 Or DrogaŻycia = 22 Then
+                        If optDoskonale.Checked = True And (zn = "19" Or zn = "63" Or zn = "12" Or _
+                        zn = "13") Then ok = 1
+                        If optEwentualnie.Checked = True And (zn = "91" Or zn = "92" Or zn = "21" Or _
+                        zn = "39" Or zn = "93" Or zn = "31" Or zn = "18" Or zn = "36" Or _
+                        zn = "99") Then ok = 1
+                    ElseIf DrogaŻycia = 5 Or DrogaŻycia = 77 Then
+                        If optDoskonale.Checked = True And (zn = "73" Or zn = "29" Or zn = "21" Or _
+                        zn = "43" Or zn = "79" Or zn = "71" Or zn = "72") Then ok = 1
+                        If optEwentualnie.Checked = True And (zn = "63" Or zn = "83" Or zn = "89" Or _
+                        zn = "81" Or zn = "27") Then ok = 1
+                    ElseIf DrogaŻycia = 6 Or DrogaŻycia = 33 Then
+                        If optDoskonale.Checked = True And (zn = "19" Or zn = "12") Then ok = 1
+                        If optEwentualnie.Checked = True And (zn = "91" Or zn = "92" Or zn = "13" Or _
+                        zn = "98" Or zn = "18" Or zn = "36" Or zn = "99") Then ok = 1
+                    ElseIf DrogaŻycia = 7 Or DrogaŻycia = 88 Then
+                        If optDoskonale.Checked = True And (zn = "19" Or zn = "12" Or zn = "93" Or _
+                        zn = "13") Then ok = 1
+                        If optEwentualnie.Checked = True And (zn = "91" Or zn = "37" Or zn = "92" Or _
+                        zn = "39" Or zn = "31" Or zn = "97" Or zn = "17" Or zn = "18" Or _
+                        zn = "72" Or zn = "99") Then ok = 1
+                    ElseIf DrogaŻycia = 8 Or DrogaŻycia = 44 Then
+                        If optDoskonale.Checked = True And (zn = "19" Or zn = "13" Or zn = "18") Then ok = 1
+                        If optEwentualnie.Checked = True And (zn = "91" Or zn = "92" Or zn = "12" Or _
+                        zn = "31" Or zn = "17" Or zn = "36" Or zn = "99") Then ok = 1
+                    ElseIf DrogaŻycia = 9 Or DrogaŻycia = 99 Then
+                        If optDoskonale.Checked = True And (zn = "73" Or zn = "29" Or zn = "83" Or _
+                        zn = "21" Or zn = "71" Or zn = "72") Then ok = 1
+                        If optEwentualnie.Checked = True And (zn = "63" Or zn = "48" Or zn = "43" Or _
+                        zn = "79" Or zn = "81" Or zn = "27") Then ok = 1
+                    End If
+
+                    ' The raw record text must also differ from what is typed in the first name
+                    ' box.
+                    If ok = 1 And wyraz0 <> cboImię1.Text Then
+
+                        ' Both options add 1, so ik counts accepted names whichever option is
+                        ' checked.
+                        If optDoskonale.Checked = True Then ' Imiona doskonale
+                            ik += 1
+                        ElseIf optEwentualnie.Checked = True Then
+                            ik += 1
+                        End If
+                        ' ij keeps the first accepted record number and is tested only to choose
+                        ' Items(0) below.
+                        If ij = 0 Then ij = rekord
+                        cboImię2.Items.Add(wyraz0)
+
+                    End If
+
+                End If
+
+            Next
+
+            'Imię drugie = pierwsze na liście:
+            If ij > 0 Then cboImię2.Text = cboImię2.Items(0).ToString
+
+            ObliczZawartość()
+
+            ' The message is rebuilt from scratch on every call.
+            txtInfo.Text = "Dobrano " + ik.ToString()
+            If ik = 1 Then
+                If optEwentualnie.Checked = True Then
+                    txtInfo.Text += " ewentualne"
+                Else
+                    txtInfo.Text += " doskonałe"
+                End If
+                txtInfo.Text += " drugie imię"
+            ElseIf Microsoft.VisualBasic.Right(Str(ik), 1) = "2" Or Microsoft.VisualBasic.Right(Str(ik), 1) = "3" Or Microsoft.VisualBasic.Right(Str(ik), 1) = "4" Then
+                If optEwentualnie.Checked = True Then
+                    txtInfo.Text += " ewentualne"
+                Else
+                    txtInfo.Text += " doskonałe"
+                End If
+                txtInfo.Text += " drugie imiona"
+            Else
+                If optEwentualnie.Checked = True Then
+                    txtInfo.Text += " ewentualnych"
+                Else
+                    txtInfo.Text += " doskonałych"
+                End If
+                txtInfo.Text += " drugich imion"
+            End If
+
+            txtInfo.Text += " do imienia " + wyraz4 + " i nazwiska " + wyraz3
+
+        End If
+
+    End Sub
+
+
+End Class

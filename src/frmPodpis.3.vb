@@ -1,0 +1,4 @@
+Partial Class frmPodpis
+    Inherits System.Windows.Forms.Form
+
+End Class

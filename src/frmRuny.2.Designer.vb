@@ -1,0 +1,50 @@
+Partial Class frmRuny
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents imgRuna40 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna41 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna42 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna43 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna44 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna45 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna46 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna47 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna48 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna49 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna50 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna51 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna52 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna53 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna54 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna55 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna58 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna56 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna57 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna59 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna60 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna61 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna62 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna63 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna64 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna65 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna66 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna67 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna68 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna69 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna70 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna71 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna72 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna73 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna74 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna75 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna76 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna77 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna78 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna79 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna80 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna81 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna82 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna83 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPytanie As System.Windows.Forms.Label
+    Friend WithEvents lblInfo As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmRuny
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmdRozloz As System.Windows.Forms.Button
+    Public WithEvents cmdWyjscie As System.Windows.Forms.Button
+    Public WithEvents txtUwagi As System.Windows.Forms.Label
+    Friend WithEvents txtPytanie As System.Windows.Forms.TextBox
+    Friend WithEvents cboUkłady As System.Windows.Forms.ComboBox
+    Friend WithEvents imgRuna0 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna1 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna2 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna3 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna4 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna5 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna6 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna7 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna8 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna9 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna10 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna11 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna12 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna13 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna14 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna15 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna16 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna17 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna18 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna19 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna20 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna21 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna22 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna23 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna24 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna25 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna26 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna27 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna28 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna29 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna30 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna31 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna32 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna33 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna34 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna35 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna36 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna37 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna38 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgRuna39 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmSpisImion
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents dgvImionaM As System.Windows.Forms.DataGridView
+    Friend WithEvents fraSpis As System.Windows.Forms.GroupBox
+    Friend WithEvents optAnalizaM As System.Windows.Forms.RadioButton
+    Friend WithEvents optAnalizaK As System.Windows.Forms.RadioButton
+    Public WithEvents cmdPowrót As System.Windows.Forms.Button
+    Public WithEvents cmdUsuń As System.Windows.Forms.Button
+    Public WithEvents cmdDodaj As System.Windows.Forms.Button
+    Public WithEvents cmdAnaliza As System.Windows.Forms.Button
+    Friend WithEvents dgvImionaK As System.Windows.Forms.DataGridView
+    Friend WithEvents txtRecord As System.Windows.Forms.TextBox
+    Friend WithEvents lblRecord As System.Windows.Forms.Label
+    Friend WithEvents cboImiona As System.Windows.Forms.ComboBox
+    Friend WithEvents chkBłogosławieni As System.Windows.Forms.CheckBox
+    Friend WithEvents chkŚwięci As System.Windows.Forms.CheckBox
+    Friend WithEvents lblImię As System.Windows.Forms.Label
+    Friend WithEvents optBierzmowanie As System.Windows.Forms.RadioButton
+    Friend WithEvents optUrodzenie As System.Windows.Forms.RadioButton
+    Public WithEvents cmdSort As System.Windows.Forms.Button
+    Public WithEvents cmdLista As System.Windows.Forms.Button
+    Friend WithEvents lblWibracja As System.Windows.Forms.Label
+    Friend WithEvents txtWibracja As System.Windows.Forms.TextBox
+    Friend WithEvents dgvBierzmoM As System.Windows.Forms.DataGridView
+    Friend WithEvents dgvBierzmoK As System.Windows.Forms.DataGridView
+    Public WithEvents cmdKoryguj As System.Windows.Forms.Button
+    Friend WithEvents fraImiona As System.Windows.Forms.GroupBox
+    Public WithEvents cmdAnuluj As System.Windows.Forms.Button
+    Friend WithEvents chkWord As System.Windows.Forms.CheckBox
+    Friend WithEvents chkTabele As System.Windows.Forms.CheckBox
+    Friend WithEvents chkKsiazka As System.Windows.Forms.CheckBox
+    Friend WithEvents IdK As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents ImieK As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents WibraK As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IdM As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents imieM As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents WibraM As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents idBM As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents ImieBM As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents WibraBM As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SBM As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveFirstIndex As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousIndex As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCurrentIndex As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingnavigatorLastIndex As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextIndex As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastIndex As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorAddNewIndex As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+End Class
