@@ -431,4 +431,107 @@ Partial Public Class frmNumer
     Private Sub cboImię2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboImię2.GotFocus
         txtInfo.Text = "Dobierz drugie imię dziecka" + wyrnum(l0)
     End Sub
+
+    Private Sub txtImię1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtImię1.GotFocus
+        txtInfo.Text = "Wpisz pierwsze imię" + wyrnum(l0)
+    End Sub
+
+    Private Sub txtImię1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtImię1.KeyPress
+        Dim KeyAscii As Short = Asc(e.KeyChar)
+
+        If Not (KeyAscii = 8 Or KeyAscii = 13 Or KeyAscii = 32 Or KeyAscii = 38 Or KeyAscii = 45 Or KeyAscii = 46 Or
+        KeyAscii > 47 And KeyAscii < 58 Or KeyAscii > 64 And KeyAscii < 91 Or KeyAscii > 96 And KeyAscii < 123 Or
+        UCase(Chr(KeyAscii)) = "Ą" Or UCase(Chr(KeyAscii)) = "Ć" Or UCase(Chr(KeyAscii)) = "Ę" Or
+        UCase(Chr(KeyAscii)) = "Ł" Or UCase(Chr(KeyAscii)) = "Ń" Or UCase(Chr(KeyAscii)) = "Ó" Or
+        UCase(Chr(KeyAscii)) = "Ś" Or UCase(Chr(KeyAscii)) = "Ź" Or UCase(Chr(KeyAscii)) = "Ż") Then
+
+            MsgBox("Użyte zostać mogą jedynie litery, cyfry, myślnik, znak &, kropka i spacja",
+                MsgBoxStyle.Exclamation, "Wprowadzanie imienia do formularza danych")
+            KeyAscii = 0
+            e.Handled = True
+            Exit Sub
+
+        End If
+
+        ' Enter, or a key typed when the field already holds 25 characters, moves focus on to the
+        ' second first name.
+        If KeyAscii = 13 Or Len(txtImię1.Text) = 25 And KeyAscii <> 8 Then
+            KeyAscii = 0
+            txtImię2.Focus()
+        End If
+    End Sub
+
+    Private Sub txtImię1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtImię1.LostFocus
+        WyświetlNumer()
+        If txtImię1.Text <> Nothing Then
+            txtImię2.Focus()
+        End If
+    End Sub
+
+    Private Sub txtImię1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtImię1.TextChanged
+        WyświetlNumer()
+    End Sub
+
+    Private Sub txtImię2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtImię2.GotFocus
+        txtInfo.Text = "Wpisz drugie imię" + wyrnum(l0)
+    End Sub
+
+    Private Sub Data_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Data.GotFocus
+        txtInfo.Text = "Wpisz datę urodzenia" + wyrnum(l0)
+    End Sub
+
+    Private Sub Data_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Data.LostFocus
+        ' After the birth date comes the first name, unless only the date is used.
+        If txtImię1.Text = Nothing And Not ksymena Then txtImię1.Focus()
+    End Sub
+
+    Private Sub Data_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Data.ValueChanged
+        ' DzienTygodnia shows the weekday of the birth date, except on the partner card by dates only,
+        ' where it holds the second person's birth date.
+        If Not (ksymena And l0 = 2) Then DzienTygodnia.Value = Data.Value
+        WyświetlNumer()
+        If l0 = 3 Then ro()
+    End Sub
+
+    Private Sub DzienTygodnia_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DzienTygodnia.GotFocus
+        If ksymena And l0 = 2 Then
+            txtInfo.Text = "Wpisz datę urodzenia drugiej osoby"
+        Else
+            txtInfo.Text = "Wybierz z kalendarza datę urodzenia" + wyrnum(l0)
+        End If
+    End Sub
+
+    Private Sub DzienTygodnia_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DzienTygodnia.LostFocus
+        If txtImię1.Text = Nothing And Not ksymena Then txtImię1.Focus()
+    End Sub
+
+    Private Sub DzienTygodnia_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DzienTygodnia.ValueChanged
+        ' A date picked from the weekday calendar becomes the birth date.
+        If Not (ksymena And l0 = 2) Then Data.Value = DzienTygodnia.Value
+    End Sub
+
+    Private Sub DataZm1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataZm1.GotFocus
+        txtInfo.Text = "Wpisz datę zmiany nazwiska na drugie nazwisko (pseudonim)"
+    End Sub
+
+    Private Sub DataZm1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataZm1.LostFocus
+        txtNazwisko3.Focus()
+    End Sub
+
+    Private Sub DataZm1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataZm1.ValueChanged
+        WyświetlNumer()
+    End Sub
+
+    Private Sub DataZm2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataZm2.GotFocus
+        txtInfo.Text = "Wpisz datę zmiany nazwiska na trzecie nazwisko (drugi pseudonim)"
+    End Sub
+
+    Private Sub DataZm2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataZm2.LostFocus
+        txtPodpis.Focus()
+    End Sub
+
+    Private Sub DataZm2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataZm2.ValueChanged
+        WyświetlNumer()
+    End Sub
+
 End Class

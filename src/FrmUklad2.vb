@@ -30,14 +30,14 @@ Public Class FrmUklad2
                     ' Right(Str(n), 2) keeps the last two characters of Str's output, which has a
                     ' leading space for non-negative numbers. For tarup 13 this gives "12", so the
                     ' file is Arkan12.jpg.
-                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".jpg")
+                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".jpg")
                 Else
                     frmArkan.imgArkan.Image = bitmapR(tarup(k) - 1)
                 End If
                 frmArkan.Text = " " & Str(tarup(k) - 1) & "  " & ark(tarup(k) - 1)
             ElseIf tarup(k) < 0 Then
                 If taliaTarota = "P" Then
-                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.jpg")
+                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.jpg")
                 Else
                     frmArkan.imgArkan.Image = bitmapRo(Math.Abs(tarup(k)) - 1)
                 End If
@@ -96,11 +96,11 @@ Public Class FrmUklad2
                 ' fixed-width fields of that width, and the last two characters are dropped. When
                 ' sygk <> 0, the count grows by one and field 2 is skipped. czKrupa = 1 then
                 ' shifts every later tas index down by one.
-                For l As Short = 1 To CShort(Left(ku(lj, li), 2 + ls)) - CShort(sygk <> 0)
+                For l As Short = 1 To CShort(Strings.Left(ku(lj, li), 2 + ls)) - CShort(sygk <> 0)
                     If sygk <> 0 And l = 2 Then
                         czKrupa = 1
                     Else
-                        If CShort(Mid(Left(ku(lj, li), Len(ku(lj, li)) - 2), (2 + ls) * l + 1, 2 + ls)) = index Then
+                        If CShort(Mid(Strings.Left(ku(lj, li), Len(ku(lj, li)) - 2), (2 + ls) * l + 1, 2 + ls)) = index Then
                             tas(l - czKrupa) = Math.Abs(frmWłasny.vscTalia.Value)
                             tarwla(tas(l - czKrupa)) = True
                             If frmWłasny.chkOdwrót.Checked Then
@@ -116,7 +116,7 @@ Public Class FrmUklad2
                 If odwrócenie Then
                     wyrObr(index) = ark(Math.Abs(tarup(index)) - 1) & " (odwr.) [" & Str(nrkolurozkl) & " ] - " & alch(lj, li, nrkolurozkl)
                     If taliaTarota = "P" Then
-                        sciezkaTarot(nrkolurozkl + lz) = Application.StartupPath & "\Tarot\Arkan" & Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.jpg"
+                        sciezkaTarot(nrkolurozkl + lz) = Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.jpg"
                     Else
                         sciezkaTarot(nrkolurozkl + lz) = (Math.Abs(tarup(index)) - 1).ToString & "o"
                     End If
@@ -124,7 +124,7 @@ Public Class FrmUklad2
                 Else
                     wyrObr(index) = ark(Math.Abs(tarup(index)) - 1) & " [" & Str(nrkolurozkl) & " ] - " & alch(lj, li, nrkolurozkl)
                     If taliaTarota = "P" Then
-                        sciezkaTarot(nrkolurozkl + lz) = Application.StartupPath & "\Tarot\Arkan" & Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".jpg"
+                        sciezkaTarot(nrkolurozkl + lz) = Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".jpg"
                     Else
                         sciezkaTarot(nrkolurozkl + lz) = (Math.Abs(tarup(index)) - 1).ToString
                     End If
@@ -135,7 +135,7 @@ Public Class FrmUklad2
                 ' the spread that has one.
                 If Trim(alch(lj, li, nrkolurozkl)) = vbNullString Then
 
-                    For psk As Short = nrkolurozkl To Left(ku(lj, li), 2 + ls)
+                    For psk As Short = nrkolurozkl To Strings.Left(ku(lj, li), 2 + ls)
                         If Trim(alch(lj, li, psk)) <> vbNullString Then
                             wyrObr(index) = wyrObr(index) + "znaczenie w rozkładzie jak [" & psk.ToString & "]"
                             ToolTip1.SetToolTip(ImgTarot(index), wyrObr(index))
@@ -158,21 +158,21 @@ Public Class FrmUklad2
             Else
                 ' The removal matches tas against tarup including the sign. The card goes back to
                 ' the right panel only when that panel is empty.
-                For pk As Short = 1 + lz To Left(ku(lj, li), 2 + ls)
+                For pk As Short = 1 + lz To Strings.Left(ku(lj, li), 2 + ls)
                     If tas(pk) = tarup(index) And tas(pk) <> 0 Then
                         ImgTarot(index).Image = Nothing
                         ToolTip1.SetToolTip(ImgTarot(index), "Wstaw wybraną w prawym panelu kartę Tarota klikając" & vbCrLf & "pustą kartę Układu, powtórne kliknięcie usunie kartę")
                         If frmWłasny.imgKarta.Image Is Nothing Then
                             If tas(pk) > 0 Then
                                 If taliaTarota = "P" Then
-                                    frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Right(Str(Math.Abs(tas(pk)) - 1), 2) & ".jpg")
+                                    frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tas(pk)) - 1), 2) & ".jpg")
                                 Else
                                     frmWłasny.imgKarta.Image = bitmapR(tas(pk) - 1)
                                 End If
                                 frmWłasny.chkOdwrót.Checked = False
                             Else
                                 If taliaTarota = "P" Then
-                                    frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Right(Str(Math.Abs(tas(pk)) - 1), 2) & "o.jpg")
+                                    frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tas(pk)) - 1), 2) & "o.jpg")
                                 Else
                                     frmWłasny.imgKarta.Image = bitmapRo(Math.Abs(tas(pk)) - 1)
                                 End If
@@ -193,8 +193,8 @@ Public Class FrmUklad2
             End If
             ' The spread is complete when the placed cards plus lz reach the position count. Only
             ' then are save, print and the next-step items enabled.
-            If CShort(ile) + lz = CShort(Left(ku(lj, li), ls + 2)) Then
-                For k As Short = 1 + lz To Left(ku(lj, li), ls + 2)
+            If CShort(ile) + lz = CShort(Strings.Left(ku(lj, li), ls + 2)) Then
+                For k As Short = 1 + lz To Strings.Left(ku(lj, li), ls + 2)
                     ' Each tas value is right-aligned in three characters, so -5 becomes " -5" and
                     ' 12 becomes " 12". kartki is appended to here and is not cleared first.
                     kartki = kartki + Space(3 - Len(tas(k).ToString)) + tas(k).ToString

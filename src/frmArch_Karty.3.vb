@@ -135,6 +135,74 @@ Partial Public Class frmArch_Karty
         End If
     End Sub
 
+    ''' <summary>
+    ''' Shows the reading in grid row ij: its date, question, spread, choice of cards and the cards
+    ''' themselves. Up to 12 cards are shown as pictures in Panel12, up to 24 smaller in Panel24,
+    ''' more only by name in Panel32.
+    ''' </summary>
+    Public Sub WyswietlKarty()
+        Dim obrazki() As PictureBox = {ImgTarot0, ImgTarot1, ImgTarot2, ImgTarot3, ImgTarot4, ImgTarot5, ImgTarot6, ImgTarot7, ImgTarot8, ImgTarot9, ImgTarot10, ImgTarot11}
+        Dim etykiety() As Label = {lblTarot0, lblTarot1, lblTarot2, lblTarot3, lblTarot4, lblTarot5, lblTarot6, lblTarot7, lblTarot8, lblTarot9, lblTarot10, lblTarot11}
+        Dim imgTar As PictureBox() = {imgTar0, imgTar1, imgTar2, imgTar3, imgTar4, imgTar5, imgTar6, imgTar7, imgTar8, imgTar9, imgTar10, imgTar11, imgTar12, imgTar13, imgTar14, imgTar15, imgTar16, imgTar17, imgTar18, imgTar19, imgTar20, imgTar21, imgTar22, imgTar23}
+        Dim lblTar As Label() = {lblTar0, lblTar1, lblTar2, lblTar3, lblTar4, lblTar5, lblTar6, lblTar7, lblTar8, lblTar9, lblTar10, lblTar11, lblTar12, lblTar13, lblTar14, lblTar15, lblTar16, lblTar17, lblTar18, lblTar19, lblTar20, lblTar21, lblTar22, lblTar23}
+        Dim plKarta As Label() = {lblKarta0, lblKarta1, lblKarta2, lblKarta3, lblKarta4, lblKarta5, lblKarta6, lblKarta7, lblKarta8, lblKarta9, lblKarta10, lblKarta11, lblKarta12, lblKarta13, lblKarta14, lblKarta15, lblKarta16, lblKarta17, lblKarta18, lblKarta19, lblKarta20, lblKarta21, lblKarta22, lblKarta23, lblKarta24, lblKarta25, lblKarta26, lblKarta27, lblKarta28, lblKarta29, lblKarta30, lblKarta31}
+        Dim ile, lz, karta As Short
+        Dim opis As String
+
+        LastRecord = FileLen(Application.StartupPath + "\Archiwum\Karty.dat") / Len(Karty)
+        If LastRecord = 0 Then Exit Sub
+
+        frmEzo.Text = "EZOTERYK 2.0 DEMO      A R C H I W U M   K A R T   K L A S Y C Z N Y C H"
+        BindingNavigatorLastIndex.Text = "z {" + LastRecord.ToString + "}"
+        ' ij is the 1-based grid row; its lp cell gives the record number in the file.
+        dgvArchiwum.Rows(ij - 1).Selected = True
+        dgvArchiwum.CurrentCell = dgvArchiwum.Item(0, ij - 1)
+        CurrentRecord = dgvArchiwum.Item(0, ij - 1).Value
+        BindingNavigatorCurrentIndex.Text = CurrentRecord.ToString
+
+        FileGet(file_num, objK, CurrentRecord)
+        Karty = objK
+        lblDatanew.Text = Karty.datanewInfo
+        txtPytanie.Text = Trim(Karty.pytanieInfo)
+        lblUkład.Text = dgvArchiwum.Item(3, ij - 1).Value
+        lblWybor.Text = dgvArchiwum.Item(4, ij - 1).Value
+
+        ' One signed 3-character field per card, rounded up because Trim drops the leading blanks
+        ' of the first field. With S, Y, K or U the first field is the significator.
+        ile = Len(Trim(Karty.kartkiInfo))
+        If ile / 3 = Int(ile / 3) Then ile = ile / 3 Else ile = Int(ile / 3) + 1
+        If UCase(Karty.sygnifikInfo) = "S" Or UCase(Karty.sygnifikInfo) = "Y" Or UCase(Karty.sygnifikInfo) = "K" Or UCase(Karty.sygnifikInfo) = "U" Then lz = 1 Else lz = 0
+
+        Panel12.Visible = ile <= 12
+        Panel24.Visible = ile > 12 And ile <= 24
+        Panel32.Visible = ile > 24
+        For a As Short = 1 To 32
+            If a <= ile Then
+                ' Card n is kar(n - 1) and Cassino_(n - 1); a negative number is the reversed card
+                ' with the "o" picture.
+                karta = CShort(Mid(Karty.kartkiInfo, 3 * a - 2, 3))
+                If a <= lz Then opis = "S - " Else opis = (a - lz).ToString + " - "
+                opis = opis + kar(Math.Abs(karta) - 1)
+                If karta < 0 Then opis = opis + " (odwr.)"
+                plKarta(a - 1).Text = opis
+                If ile <= 12 Then
+                    obrazki(a - 1).Image = New Bitmap(Application.StartupPath + "/Karty/Cassino_" + Strings.Right(Str(Math.Abs(karta) - 1), 2) + If(karta < 0, "o", "") + ".bmp")
+                    etykiety(a - 1).Text = opis
+                ElseIf ile <= 24 Then
+                    imgTar(a - 1).Image = New Bitmap(Application.StartupPath + "/Karty/Cassino_" + Strings.Right(Str(Math.Abs(karta) - 1), 2) + If(karta < 0, "o", "") + ".bmp")
+                    lblTar(a - 1).Text = opis
+                End If
+            Else
+                plKarta(a - 1).Text = Nothing
+            End If
+            If a <= 12 Then obrazki(a - 1).Visible = a <= ile : etykiety(a - 1).Visible = a <= ile
+            If a <= 24 Then imgTar(a - 1).Visible = a <= ile : lblTar(a - 1).Visible = a <= ile
+        Next a
+
+        ' The text keeps its "[n]" ending, which ToolStripArchiwum_SelectedIndexChanged reads.
+        ToolStripArchiwum.Text = Karty.datanewInfo + "  " + Trim(Karty.pytanieInfo) + "  " + Trim(lblUkład.Text) + "  " + lblWybor.Text + "  [" + Trim(CurrentRecord.ToString) + "]"
+    End Sub
+
     Private Sub dgvArchiwum_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvArchiwum.CellContentClick
         If LastRecord > 0 Then
             CurrentRecord = dgvArchiwum.CurrentRow.Cells("lp").Value

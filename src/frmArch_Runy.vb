@@ -183,6 +183,55 @@ Public Class frmArch_Runy
         End If
     End Sub
 
+    ''' <summary>
+    ''' Shows the reading in grid row ij: date, question, layout, choice and its runes, each as a
+    ''' picture in panRuny with its name below.
+    ''' </summary>
+    Public Sub WyswietlRuny()
+        Dim img() As PictureBox = {imgRuna0, imgRuna1, imgRuna2, imgRuna3, imgRuna4, imgRuna5, imgRuna6, imgRuna7, imgRuna8, _
+                                    imgRuna9, imgRuna10, imgRuna11}
+        Dim lbl() As Label = {lblRuna0, lblRuna1, lblRuna2, lblRuna3, lblRuna4, lblRuna5, _
+                                    lblRuna6, lblRuna7, lblRuna8, lblRuna9, lblRuna10, lblRuna11}
+        Dim ile, runka As Short
+
+        LastRecord = FileLen(Application.StartupPath & "\Archiwum\Runy.dat") / 125
+        If LastRecord = 0 Then Exit Sub
+
+        frmEzo.Text = "EZOTERYK 2.0 DEMO      A R C H I W U M   R U N"
+        BindingNavigatorLastIndex.Text = "z {" & LastRecord.ToString & "}"
+        ' ij is the 1-based grid row; its lp cell gives the record number in the file.
+        dgvArchiwum.Rows(ij - 1).Selected = True
+        dgvArchiwum.CurrentCell = dgvArchiwum.Item(0, ij - 1)
+        CurrentRecord = dgvArchiwum.Item(0, ij - 1).Value
+        BindingNavigatorCurrentIndex.Text = CurrentRecord.ToString
+
+        FileGet(file_num, objR, CurrentRecord)
+        Runy = objR
+        lblDataNew.Text = Runy.datanewInfo
+        txtPytanie.Text = Trim(Runy.pytanieInfo)
+        lblDewinacja.Text = dgvArchiwum.Item(3, ij - 1).Value
+        lblLosik.Text = dgvArchiwum.Item(4, ij - 1).Value
+
+        ' One signed 3-character field per rune; a blank field ends the list. Rune n is runa0(n)
+        ' and "Runa n.jpg" (two characters, so "Runa 5.jpg"); a negative n is the reversed rune
+        ' with the "o" picture.
+        ile = 0
+        For a As Short = 1 To 12
+            If Trim(Mid(Runy.runkiInfo, 3 * a - 2, 3)) = vbNullString Then Exit For
+            runka = CShort(Mid(Runy.runkiInfo, 3 * a - 2, 3))
+            img(a - 1).Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(runka)), 2) & If(runka < 0, "o", "") & ".jpg")
+            lbl(a - 1).Text = a.ToString & " - " & runa0(Math.Abs(runka)) & If(runka < 0, " (odwr.)", "")
+            ile = a
+        Next a
+        For a As Short = 0 To 11
+            img(a).Visible = a < ile
+            lbl(a).Visible = a < ile
+        Next a
+
+        ' The text keeps its "[n]" ending, which ToolStripArchiwum_SelectedIndexChanged reads.
+        ToolStripArchiwum.Text = Runy.datanewInfo & "  " & Trim(Runy.pytanieInfo) & "  " & Trim(lblDewinacja.Text) & "    [" & Trim(CurrentRecord.ToString) & "]"
+    End Sub
+
     Private Sub dgvArchiwum_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvArchiwum.CellContentClick
         If LastRecord > 0 Then
             CurrentRecord = dgvArchiwum.CurrentRow.Cells.Item("lp").Value

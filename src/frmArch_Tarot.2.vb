@@ -200,6 +200,109 @@ Partial Public Class frmArch_Tarot
         End If
     End Sub
 
+    ''' <summary>
+    ''' Shows the reading in grid row ij: date, question, spread, layout, choice and its cards, in
+    ''' the deck it was laid with. Up to 12 cards are shown as pictures in Panel12, up to 24 smaller
+    ''' in Panel24, more only by name in Panel32.
+    ''' </summary>
+    Public Sub WyswietlKarty()
+        Dim ImgTarot() As PictureBox = {ImgTarot0, ImgTarot1, ImgTarot2, ImgTarot3, ImgTarot4, ImgTarot5, ImgTarot6, ImgTarot7, ImgTarot8, ImgTarot9, ImgTarot10, ImgTarot11}
+        Dim lblTarot() As Label = {lblTarot0, lblTarot1, lblTarot2, lblTarot3, lblTarot4, lblTarot5, lblTarot6, lblTarot7, lblTarot8, lblTarot9, lblTarot10, lblTarot11}
+        Dim imgTar() As PictureBox = {imgTar0, imgTar1, imgTar2, imgTar3, imgTar4, imgTar5, imgTar6, imgTar7, imgTar8, imgTar9, imgTar10, imgTar11, imgTar12, imgTar13, imgTar14, imgTar15, imgTar16, imgTar17, imgTar18, imgTar19, imgTar20, imgTar21, imgTar22, imgTar23}
+        Dim lblTar() As Label = {lblTar0, lblTar1, lblTar2, lblTar3, lblTar4, lblTar5, lblTar6, lblTar7, lblTar8, lblTar9, lblTar10, lblTar11, lblTar12, lblTar13, lblTar14, lblTar15, lblTar16, lblTar17, lblTar18, lblTar19, lblTar20, lblTar21, lblTar22, lblTar23}
+        Dim lblKarta() As Label =
+        {
+        lblKarta0, lblKarta1, lblKarta2, lblKarta3, lblKarta4, lblKarta5, lblKarta6, lblKarta7, lblKarta8, lblKarta9, lblKarta10, lblKarta11, lblKarta12, lblKarta13, lblKarta14, lblKarta15, lblKarta16, lblKarta17, lblKarta18, lblKarta19, lblKarta20, lblKarta21, lblKarta22,
+        lblKarta23, lblKarta24, lblKarta25, lblKarta26, lblKarta27, lblKarta28, lblKarta29, lblKarta30, lblKarta31, lblKarta32, lblKarta33, lblKarta34, lblKarta35, lblKarta36, lblKarta37, lblKarta38, lblKarta39, lblKarta40, lblKarta41, lblKarta42, lblKarta43, lblKarta44
+        }
+        Dim ile, lz, karta As Short
+        Dim opis As String
+        Dim obraz As Image
+
+        LastRecord = FileLen(Application.StartupPath + "\Archiwum\Tarot.dat") / Len(Tarot)
+        If LastRecord = 0 Then Exit Sub
+
+        frmEzo.Text = "EZOTERYK 2.0 DEMO      A R C H I W U M   K A R T   T A R O T A"
+        BindingNavigatorLastIndex.Text = "z " + "{" + LastRecord.ToString + "}"
+        ' ij is the 1-based grid row; its lp cell gives the record number in the file.
+        dgvArchiwum.Rows(ij - 1).Selected = True
+        dgvArchiwum.CurrentCell = dgvArchiwum.Item(0, ij - 1)
+        CurrentRecord = dgvArchiwum.Item(0, ij - 1).Value
+        BindingNavigatorCurrentIndex.Text = CurrentRecord.ToString
+
+        FileGet(file_num, objT, CurrentRecord)
+        Tarot = objT
+        lblDatanew.Text = Tarot.datanewInfo
+        txtPytanie.Text = Trim(Tarot.pytanieInfo)
+        lblRozklad.Text = dgvArchiwum.Item(3, ij - 1).Value
+        lblUklad.Text = dgvArchiwum.Item(4, ij - 1).Value
+        lblWybor.Text = dgvArchiwum.Item(5, ij - 1).Value
+
+        ' The cards are shown in the deck of the reading; FormClosed gives taliaTarota back.
+        taliaLPZ = Tarot.taliaLPZInfo
+        If taliaLPZ <> "P" And taliaLPZ <> "L" And taliaLPZ <> "Z" Then taliaLPZ = "P"
+        If taliaTarota <> taliaLPZ Then
+            taliaTarota = taliaLPZ
+            If taliaTarota <> "P" Then wczytajBitmapyR()
+            WczytajArkana1()
+        End If
+
+        ' One signed 3-character field per card, rounded up because Trim drops the leading blanks
+        ' of the first field. S and K put one significator first, P two (own and partner's).
+        ile = Len(Trim(Tarot.kartkiInfo))
+        If ile / 3 = Int(ile / 3) Then ile = ile / 3 Else ile = Int(ile / 3) + 1
+        If UCase(Tarot.sygnifikInfo) = "S" Or UCase(Tarot.sygnifikInfo) = "K" Then
+            lz = 1
+        ElseIf UCase(Tarot.sygnifikInfo) = "P" Then
+            lz = 2
+        Else
+            lz = 0
+        End If
+
+        Panel12.Visible = ile <= 12
+        Panel24.Visible = ile > 12 And ile <= 24
+        Panel32.Visible = ile > 24
+        For i As Short = 1 To 45
+            If i <= ile Then
+                ' Card n is ark(n - 1) and Arkan(n - 1); a negative number is the reversed card.
+                karta = CShort(Mid(Tarot.kartkiInfo, 3 * i - 2, 3))
+                If lz = 1 And i = 1 Then
+                    opis = "S - "
+                ElseIf i <= lz Then
+                    opis = "S" + i.ToString + " - "
+                Else
+                    opis = (i - lz).ToString + " - "
+                End If
+                opis = opis + ark(Math.Abs(karta) - 1)
+                If karta < 0 Then opis = opis + " (odwr.)"
+                lblKarta(i - 1).Text = opis
+                If ile <= 24 Then
+                    If taliaTarota = "P" Then
+                        obraz = New Bitmap(Application.StartupPath + "/Tarot/Arkan" + Microsoft.VisualBasic.Right(Str(Math.Abs(karta) - 1), 2) + If(karta < 0, "o", "") + ".jpg")
+                    ElseIf karta > 0 Then
+                        obraz = bitmapR(karta - 1)
+                    Else
+                        obraz = bitmapRo(Math.Abs(karta) - 1)
+                    End If
+                    If ile <= 12 Then
+                        ImgTarot(i - 1).Image = obraz
+                        lblTarot(i - 1).Text = opis
+                    Else
+                        imgTar(i - 1).Image = obraz
+                        lblTar(i - 1).Text = opis
+                    End If
+                End If
+            Else
+                lblKarta(i - 1).Text = Nothing
+            End If
+            If i <= 12 Then ImgTarot(i - 1).Visible = i <= ile : lblTarot(i - 1).Visible = i <= ile
+            If i <= 24 Then imgTar(i - 1).Visible = i <= ile : lblTar(i - 1).Visible = i <= ile
+        Next i
+
+        ' The text keeps its "[n]" ending, which ToolStripArchiwum_SelectedIndexChanged reads.
+        Me.ToolStripArchiwum.Text = Tarot.datanewInfo + "  " + Trim(Tarot.pytanieInfo) + "  " + Trim(lblRozklad.Text) + "  " + Trim(lblUklad.Text) + "  " + lblWybor.Text + "  " + "[" + Trim(CurrentRecord.ToString) + "]"
+    End Sub
+
     Private Sub dgvArchiwum_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvArchiwum.CellContentClick
         If LastRecord > 0 Then
             CurrentRecord = dgvArchiwum.CurrentRow.Cells("lp").Value

@@ -30,6 +30,6 @@ Partial Public Class frmArch_Tarot
     ''' </summary>
     Dim rozkład As String
     Dim dewinacja As String
-    Dim blokuj As Boolean
+    Dim blokuj As Boolean = True
 
 End Class

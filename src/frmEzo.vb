@@ -55,27 +55,6 @@ Partial Public Class frmEzo
     Friend WithEvents ListaToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents mnuSprawdzSpisy As ToolStripMenuItem
 
-    ''' <summary>
-    ''' nIndex picks which device property is returned. hdc must be a live device context, for
-    ''' example from Graphics.GetHdc. Such a context has to be given back with ReleaseHdc before the
-    ''' Graphics is used or disposed again, or the handle leaks.
-    ''' </summary>
-    <DllImport("gdi32.dll")>
-    Private Shared Function GetDeviceCaps(
-    ByVal hdc As IntPtr, ByVal nIndex As Integer
-  ) As Integer
-    End Function
-
-    ''' <summary>
-    ''' Physical desktop height in pixels, which DPI virtualization does not scale. Dividing it by
-    ''' the height the form reports gives the display scale, e.g. 2160 / 1440 = 1.5 at 150 %.
-    ''' </summary>
-    Const DESKTOPVERTRES As Integer = &H75
-    ''' <summary>
-    ''' Horizontal counterpart of the value above, e.g. 3840 / 2560 = 1.5. Keep both at the same
-    ''' scale, or bitmaps captured at one size will be stretched on the other axis.
-    ''' </summary>
-    Const DESKTOPHORZRES As Integer = &H76
 
     Public m_PrintBitmap As Bitmap
     Dim resi As Boolean

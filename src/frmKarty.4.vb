@@ -174,10 +174,10 @@ Partial Public Class frmKarty
     Private Sub cboUkład_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboUkład.SelectedIndexChanged
         ' Reads the index back from the " [n]" suffix added when the list is filled. A "[" four
         ' characters from the end means two digits, and three from the end means one.
-        If Mid(Right(cboUkład.Text, 4), 1, 1) = "[" Then
-            lj = CByte(Mid(Right(cboUkład.Text, 3), 1, 2))
-        ElseIf Mid(Right(cboUkład.Text, 3), 1, 1) = "[" Then
-            lj = CByte(Mid(Right(cboUkład.Text, 2), 1, 1))
+        If Mid(Strings.Right(cboUkład.Text, 4), 1, 1) = "[" Then
+            lj = CByte(Mid(Strings.Right(cboUkład.Text, 3), 1, 2))
+        ElseIf Mid(Strings.Right(cboUkład.Text, 3), 1, 1) = "[" Then
+            lj = CByte(Mid(Strings.Right(cboUkład.Text, 2), 1, 1))
         End If
         ' The prefix lengths 12, 12, 7 and 21 match the four allowed names exactly, and an empty
         ' text passes.
@@ -229,7 +229,7 @@ Partial Public Class frmKarty
                     ' The file number is the card value minus one. Str pads it with a leading
                     ' space, so values below 11 leave a space before the digit, while syg 15 opens
                     ' Cassino_14.bmp.
-                    imgSygnifikator.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Right(Str(Math.Abs(tar(lt) - 1)), 2) & ".bmp")
+                    imgSygnifikator.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(tar(lt) - 1)), 2) & ".bmp")
                 Else
                     chkSygnifikator.Checked = False
                 End If
@@ -254,7 +254,7 @@ Partial Public Class frmKarty
         End If
         ' A second-to-last character "B" in kau(lj), or "R" for a stored layout, means the spread
         ' takes no significator. A chosen one is dropped and the user must start again.
-        If ((li = 0 And UCase(Mid(Right(kau(lj), 2), 1, 1)) = "B") Or (li = 1 And sygnifik = "R")) And syg <> 0 Then
+        If ((li = 0 And UCase(Mid(Strings.Right(kau(lj), 2), 1, 1)) = "B") Or (li = 1 And sygnifik = "R")) And syg <> 0 Then
             imgSygnifikator.Image = Nothing
             chkSygnifikator.Checked = False
             syg = 0
@@ -262,7 +262,7 @@ Partial Public Class frmKarty
             Exit Sub
         End If
         ' Any built-in spread without "B", or a stored layout marked "Y", needs a significator.
-        If ((li = 0 And UCase(Mid(Right(kau(lj), 2), 1, 1)) <> "B") Or (li = 1 And sygnifik = "Y")) And syg = 0 Then
+        If ((li = 0 And UCase(Mid(Strings.Right(kau(lj), 2), 1, 1)) <> "B") Or (li = 1 And sygnifik = "Y")) And syg = 0 Then
             MsgBox("Nie wybrano karty Sygnifikatora", MsgBoxStyle.Exclamation, "Rozkładanie kart tradycyjnych")
             cmdWybór.Focus()
             Exit Sub
@@ -339,7 +339,7 @@ Partial Public Class frmKarty
                 sygnifik = "B"
             End If
             ' The last character of kau(lj) must be a digit.
-            lp = CShort(Right(kau(lj), 1))
+            lp = CShort(Strings.Right(kau(lj), 1))
             frmEzo.Text = "EZOTERYK 2.0 DEMO      K A R T Y   T R A D Y C Y J N E      "
             ' Only these four indices open a reading window. For any other lj only the title is
             ' set.

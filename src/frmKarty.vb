@@ -54,9 +54,6 @@ Partial Public Class frmKarty
     Dim l As Short
     Dim lo As Boolean
     Dim olo As Boolean
-    Dim skalaX As Double
-    Dim skalaY As Double
-    Dim skalaF As Double
 #End Region
 
     ''' <summary>

@@ -27,8 +27,8 @@ Public Class frmKarty4
             'jest obrazek to właściwe pozycje kart Tarota
             'wyroczni pojedynczych lub układu z bieżącego rozkładu
             'odwrócenie obliczone składowych z tablicy tarup
-            If Right(wyrObr(k), 3) = " - " Then     'dla "- " w wynurzeniu znaku [brak] podane alc
-                ToolTip1.SetToolTip(p(index), Left(wyrObr(k), Len(wyrObr(k)) - 3))
+            If Strings.Right(wyrObr(k), 3) = " - " Then     'dla "- " w wynurzeniu znaku [brak] podane alc
+                ToolTip1.SetToolTip(p(index), Strings.Left(wyrObr(k), Len(wyrObr(k)) - 3))
             Else
                 ToolTip1.SetToolTip(p(index), wyrObr(k))
             End If
@@ -41,12 +41,12 @@ Public Class frmKarty4
                 ' "Cassino_11.bmp". The image files must follow this naming, and every Cassino_
                 ' path in this form builds its name the same way.
                 frmKarta.imgKarta.Image = New System.Drawing.Bitmap(Application.StartupPath & _
-                   "\Karty\" & "Cassino_" & Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".bmp")
+                   "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".bmp")
                 frmKarta.Text = " " & Str(Math.Abs(tarup(k))) & "  " & kar(Math.Abs(tarup(k)) - 1)
                 frmKarta.lblZnaczenie.Text = opiskar(Math.Abs(tarup(k)) - 1, 0)
             ElseIf tarup(k) < 0 Then  'podstawienie w lewym panelu odwróconej karty
                 frmKarta.imgKarta.Image = New System.Drawing.Bitmap(Application.StartupPath & _
-                    "\Karty\" & "Cassino_" & Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.bmp")
+                    "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.bmp")
                 frmKarta.Text = " " & Str(Math.Abs(tarup(k))) & "  " & kar(Math.Abs(tarup(k)) - 1) & "  (odwr.)"
                 frmKarta.lblZnaczenie.Text = opiskar(Math.Abs(tarup(k)) - 1, 1)
             Else
@@ -103,8 +103,8 @@ Public Class frmKarty4
                 ' last two characters are not part of the list. With ls = 0 the j-th slot number
                 ' is characters 2j+1 and 2j+2, so j = 1 reads characters 3–4. The matching j is
                 ' the layout position of the clicked slot.
-                For j As Short = 1 To Left(kau(lj), 2 + ls)      'numer karty w układzie własnym kart klasycznych
-                    If CShort(Mid(Left(kau(lj), Len(kau(lj)) - 2), (2 + ls) * j + 1, 2 + ls)) = index Then
+                For j As Short = 1 To Strings.Left(kau(lj), 2 + ls)      'numer karty w układzie własnym kart klasycznych
+                    If CShort(Mid(Strings.Left(kau(lj), Len(kau(lj)) - 2), (2 + ls) * j + 1, 2 + ls)) = index Then
                         tas(j) = Math.Abs(frmWłasny.vscTalia.Value)
                         tarwla(tas(j)) = True
                         If frmWłasny.chkOdwrót.Checked Then
@@ -127,24 +127,24 @@ Public Class frmKarty4
                         wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " [" & Str(i) & " ] - " & alc(lj, i)
                         ' sciezkaTarot and toolcik are indexed by the absolute position i + lz,
                         ' while alc and the displayed number use i.
-                        sciezkaTarot(i + lz) = Application.StartupPath & "\Karty\" & "Cassino_" & Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
+                        sciezkaTarot(i + lz) = Application.StartupPath & "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
                         p(index).Image = New System.Drawing.Bitmap(sciezkaTarot(i))
                     Else
                         wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " (odwr.) [" & Str(i) & " ] - " & alc(lj, i)
-                        sciezkaTarot(i + lz) = Application.StartupPath & "\Karty\" & "Cassino_" & Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.bmp"
+                        sciezkaTarot(i + lz) = Application.StartupPath & "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.bmp"
                         tarup(index) = -tarup(index)
                     End If
                 Else
                     wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " [" & Str(i) & " ] - " & alc(lj, i)
-                    sciezkaTarot(i + lz) = Application.StartupPath & "\Karty\" & "Cassino_" & Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
+                    sciezkaTarot(i + lz) = Application.StartupPath & "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
                 End If
-                If Right(wyrObr(index), 3) = " - " Then wyrObr(index) = Left(wyrObr(index), Len(wyrObr(index)) - 3)
+                If Strings.Right(wyrObr(index), 3) = " - " Then wyrObr(index) = Strings.Left(wyrObr(index), Len(wyrObr(index)) - 3)
                 ToolTip1.SetToolTip(p(index), wyrObr(index))
                 ' When this position has no meaning text, the tooltip points to the first later
                 ' position whose text is set. For example, an empty alc(lj, 3) with alc(lj, 5)
                 ' filled appends a note ending in "[5]".
                 If Trim(alc(lj, i)) = vbNullString Then
-                    For n As Short = i To Left(kau(lj), 2 + ls)
+                    For n As Short = i To Strings.Left(kau(lj), 2 + ls)
                         If Trim(alc(lj, n)) <> vbNullString Then
                             wyrObr(index) = wyrObr(index) & "znaczenie w rozkładzie jak [" & n.ToString & "]"
                             ToolTip1.SetToolTip(p(index), wyrObr(index))
@@ -171,7 +171,7 @@ Public Class frmKarty4
                     frmWłasny.lblKarta.Text = vbNullString
                 End If
             Else                          'klikający obrazek pełny - ściągnąć kartę
-                For m As Short = 1 + lz To Left(kau(lj), 2 + ls)
+                For m As Short = 1 + lz To Strings.Left(kau(lj), 2 + ls)
                     ' Matching is on the signed value, so orientation must agree. Once a match
                     ' clears tarup(index) to 0, the tas(m) <> 0 test stops later empty positions
                     ' from matching as well.
@@ -185,11 +185,11 @@ Public Class frmKarty4
                         If frmWłasny.imgKarta.Image Is Nothing Then
                             If tas(m) > 0 Then       'nie podstawiaj nowej karty do kontrolek, gdy
                                 frmWłasny.imgKarta.Image = New System.Drawing.Bitmap(Application.StartupPath & _
-                                        "\Karty\" & "Cassino_" & Right(Str(Math.Abs(tas(m)) - 1), 2) & ".bmp")
+                                        "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tas(m)) - 1), 2) & ".bmp")
                                 frmWłasny.chkOdwrót.Checked = False
                             Else
                                 frmWłasny.imgKarta.Image = New System.Drawing.Bitmap(Application.StartupPath & _
-                                      "\Karty\" & "Cassino_" & Right(Str(Math.Abs(tas(m)) - 1), 2) & "o.bmp")
+                                      "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tas(m)) - 1), 2) & "o.bmp")
                                 frmWłasny.chkOdwrót.Checked = True
                             End If
                             frmWłasny.lblKarta.Text = Str(Math.Abs(tas(m))) & "  " & kar(Math.Abs(tas(m)) - 1)
@@ -206,8 +206,8 @@ Public Class frmKarty4
             End If
             ' ile counts filled positions and lz the leading ones left out, so their sum equals
             ' the position count only when every position holds a card.
-            If ile + lz = CShort(Left(kau(lj), ls + 2)) Then ' rozłożone wszystkie karty
-                For i = 1 + lz To CShort(Left(kau(lj), ls + 2))    'odczyt z tabeli kolejnych numerów kart układu
+            If ile + lz = CShort(Strings.Left(kau(lj), ls + 2)) Then ' rozłożone wszystkie karty
+                For i = 1 + lz To CShort(Strings.Left(kau(lj), ls + 2))    'odczyt z tabeli kolejnych numerów kart układu
                     ' Each signed card number is right-aligned in 3 characters: 5 gives "  5" and
                     ' -12 gives "-12".
                     kartki = kartki & Space(3 - Len(tas(i).ToString)) & tas(i).ToString

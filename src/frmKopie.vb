@@ -303,7 +303,7 @@ B:
 
     End Sub
 
-    Private Sub picObraz_Click(sender As Object, e As EventArgs) Handles picObraz.Click, picObraz.Click
+    Private Sub picObraz_Click(sender As Object, e As EventArgs) Handles picObraz.Click
         picObraz.Visible = False
         picObraz.SendToBack()
     End Sub

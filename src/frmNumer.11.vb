@@ -568,4 +568,83 @@ Partial Public Class frmNumer
         txtInfo.Text = "Obecny Podpis został utworzony jako Imię i Nazwisko"
 
     End Sub
+
+    ' The chart modes: each option sets l0 and rebuilds the form through ustawFormę, like
+    ' optMarsylianski. The transits start from the current date and time.
+    Private Sub optKartaIndywidualna_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optKartaIndywidualna.CheckedChanged
+        If optKartaIndywidualna.Checked Then l0 = 1 : ustawFormę()
+    End Sub
+
+    Private Sub optKartaPartnerska_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optKartaPartnerska.CheckedChanged
+        If optKartaPartnerska.Checked Then l0 = 2 : ustawFormę()
+    End Sub
+
+    Private Sub optPrognozaIndywidualna_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optPrognozaIndywidualna.CheckedChanged
+        If optPrognozaIndywidualna.Checked Then l0 = 3 : ustawFormę() : cmdDataZegarowa.Checked = True
+    End Sub
+
+    Private Sub optProgramZycia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optProgramZycia.CheckedChanged
+        If optProgramZycia.Checked Then l0 = 4 : ustawFormę()
+    End Sub
+
+    Private Sub optWybórImion_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optWybórImion.CheckedChanged
+        If optWybórImion.Checked Then l0 = 5 : ustawFormę()
+    End Sub
+
+    Private Sub optOptimum_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optOptimum.CheckedChanged
+        If optOptimum.Checked Then l0 = 6 : ustawFormę()
+    End Sub
+
+    Private Sub optBierzmowanie_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optBierzmowanie.CheckedChanged
+        If optBierzmowanie.Checked Then l0 = 7 : ustawFormę()
+    End Sub
+
+    Private Sub chkZawartość_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkZawartość.CheckedChanged
+        Dim lblCyfra() As Label = {lblCyfra0, lblCyfra1, lblCyfra2, lblCyfra3, lblCyfra4, lblCyfra5, lblCyfra6, lblCyfra7, lblCyfra8}
+        Dim txtWibra() As TextBox = {txtWibra0, txtWibra1, txtWibra2, txtWibra3, txtWibra4, txtWibra5, txtWibra6, txtWibra7, txtWibra8}
+        ' The letter content of the child's names is shown only while the box is checked.
+        lblWibracje.Visible = chkZawartość.Checked
+        lblZawartość.Visible = chkZawartość.Checked
+        For i As Short = 0 To 8
+            lblCyfra(i).Visible = chkZawartość.Checked
+            txtWibra(i).Visible = chkZawartość.Checked
+        Next
+        If chkZawartość.Checked Then ObliczZawartość()
+    End Sub
+
+    Private Sub cmdDataZegarowa_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDataZegarowa.CheckedChanged
+        ' "Data bieżąca" sets the forecast to the clock's date and time. The button is released
+        ' again so that it can be pressed once more.
+        If cmdDataZegarowa.Checked Then
+            DataUniwersalna.Value = Now
+            CzasUniwersalny.Value = Now
+            cmdDataZegarowa.Checked = False
+        End If
+    End Sub
+
+    Private Sub DataUniwersalna_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataUniwersalna.GotFocus
+        txtInfo.Text = "Wpisz datę prognozy (dd-mm-rrrr)"
+    End Sub
+
+    Private Sub DataUniwersalna_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataUniwersalna.ValueChanged
+        ' Universal and personal vibrations of the forecast date. The universal year is the
+        ' vibration of the calendar year; the other fields follow from it and from txtRO.
+        n1 = DataUniwersalna.Value.Year
+        numereczek()
+        txtRU.Text = n1.ToString
+        mu() : du() : ro() : mo() : dzo()
+    End Sub
+
+    Private Sub CzasUniwersalny_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CzasUniwersalny.GotFocus
+        txtInfo.Text = "Wpisz czas prognozy (gg:mm)"
+    End Sub
+
+    Private Sub CzasUniwersalny_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CzasUniwersalny.Leave
+        cmdWykreślKartęNum.Focus()
+    End Sub
+
+    Private Sub CzasUniwersalny_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CzasUniwersalny.ValueChanged
+        du()
+    End Sub
+
 End Class

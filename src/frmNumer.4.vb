@@ -225,5 +225,225 @@ Partial Public Class frmNumer
 
     End Sub
 
+    ''' <summary>
+    ''' Droga Życia z daty d, m, y metodą wybraną w ustawieniach (iDruk(2)), jak ObliczDatę w
+    ''' frmPodpis. Wynik trafia do DrogaŻycia, do DrogaŻ (sprowadzonej do jednej cyfry) oraz do pól
+    ''' Drogi Życia osoby i dziecka.
+    ''' </summary>
+    Private Sub ObliczDatę()
+        Dim a(4) As Integer
+        Dim suma As Integer
+        If iDruk(2) = "W" Or iDruk(2) = "S" Then
+            n1 = d + m + y
+            numerek99()
+            a(1) = n1
+        End If
+        If iDruk(2) = "H" Or iDruk(2) = "S" Then
+            wyraz = CStr(d) + CStr(m) + CStr(y)
+            n1 = CInt(wyraz)
+            numerek99()
+            a(2) = n1
+        End If
+        If iDruk(2) = "R" Or iDruk(2) = "S" Then
+            n1 = d
+            numereczek()
+            suma = n1
+            n1 = m
+            numereczek()
+            suma = suma + n1
+            n1 = y
+            numereczek()
+            n1 = suma + n1
+            numerek99()
+            a(3) = n1
+        End If
+        If iDruk(2) = "S" Then
+            suma = d + m
+            n1 = y
+            numerek99()
+            n1 = n1 + suma
+            numerek99()
+            a(4) = n1
+            For i As Short = 1 To 4
+                If a(i) = 11 Or a(i) = 22 Or a(i) = 33 Or a(i) = 44 Or a(i) = 55 Or a(i) = 66 Or a(i) = 77 Or a(i) = 88 Or a(i) = 99 Then
+                    n1 = a(i)
+                    Exit For
+                End If
+            Next
+        End If
+        DrogaŻycia = n1
+        numereczek()
+        DrogaŻ = n1
+        txtDrogaŻycia.Text = DrogaŻycia.ToString
+        txtDrogaŻyciaM.Text = DrogaŻycia.ToString
+    End Sub
+
+    ''' <summary>
+    ''' Zawartość imion i nazwiska: ile liter ma każdą z wibracji 1 do 9. Przy imieniu bierzmowania
+    ''' (l0 = 7) liczone są imiona zaznaczone jako używane i nazwisko, przy imionach dziecka imiona
+    ''' zaznaczone jako używane i nazwisko, bez dopisanych do nich liczb.
+    ''' </summary>
+    Private Sub ObliczZawartość()
+        Dim ile(9) As Short
+        Dim txtWibra() As TextBox
+        Dim imiona As String = Nothing
+        If l0 = 7 Then
+            txtWibra = New TextBox() {txtWibra0I, txtWibra1I, txtWibra2I, txtWibra3I, txtWibra4I, txtWibra5I, txtWibra6I, txtWibra7I, txtWibra8I}
+            If chkUży1I.Checked Then imiona = imiona & Trim(txtImię1I.Text)
+            If chkUży2I.Checked Then imiona = imiona & Trim(txtImię2I.Text)
+            If chkUży3I.Checked Then imiona = imiona & Trim(cboImię3.Text)
+            imiona = imiona & Trim(txtNazwiskoI.Text)
+        Else
+            txtWibra = New TextBox() {txtWibra0, txtWibra1, txtWibra2, txtWibra3, txtWibra4, txtWibra5, txtWibra6, txtWibra7, txtWibra8}
+            wyraz = cboImię1.Text : lewuj()
+            If chkUży1M.Checked Then imiona = imiona & wyraz
+            wyraz = cboImię2.Text : lewuj()
+            If chkUży2M.Checked Then imiona = imiona & wyraz
+            wyraz = txtNazwiskoM.Text : lewuj()
+            imiona = imiona & wyraz
+        End If
+        wyraz = imiona
+        For i As Short = 1 To Len(wyraz)
+            ObliczNumerBis(i)
+            ' Znaki spoza alfabetu (myślnik, kropka) mają wibrację 0 i nie są liczone.
+            If n0 > 0 Then ile(n0) += 1
+        Next
+        For i As Short = 1 To 9
+            txtWibra(i - 1).Text = ile(i).ToString
+        Next
+    End Sub
+
+    Private Sub WyzerujZawartość()
+        Dim txtWibra() As TextBox = {txtWibra0, txtWibra1, txtWibra2, txtWibra3, txtWibra4, txtWibra5, txtWibra6, txtWibra7, txtWibra8, _
+                                     txtWibra0I, txtWibra1I, txtWibra2I, txtWibra3I, txtWibra4I, txtWibra5I, txtWibra6I, txtWibra7I, txtWibra8I}
+        For i As Short = 0 To 17
+            txtWibra(i).Text = "0"
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Po powrocie z karty dziecka liczby są liczone na nowo z danych formularza.
+    ''' </summary>
+    Public Sub ObliczLiczby()
+        WyświetlNumer()
+    End Sub
+
+    ''' <summary>
+    ''' Metoda Trójkąta: liczba dnia urodzenia dziecka, jej żywioł oraz wibracja pierwszej litery i
+    ''' liczba imienia wybranego w cboImię1. Żywioł to kolumna kwadratu liczb 1-9, w kolejności
+    ''' żywiołów spisu numerologicznego: 1, 4, 7 woda, 2, 5, 8 ogień, 3, 6, 9 powietrze.
+    ''' </summary>
+    Public Sub ObliczŻywioł()
+        n1 = DataM.Value.Day
+        numereczek()
+        txtLiczbaDnia.Text = n1.ToString
+        Żywioł = (n1 - 1) Mod 3 + 1
+        txtŻywioł.Text = Choose(Żywioł, "woda", "ogień", "powietrze")
+        wyraz = cboImię1.Text : lewuj()
+        If wyraz = vbNullString Then
+            txtLiteraImienia.Text = Nothing
+            txtLiczbaImienia.Text = Nothing
+        Else
+            ObliczNumerBis(1)
+            txtLiteraImienia.Text = n0.ToString
+            n1 = 0
+            For i As Short = 1 To Len(wyraz)
+                ObliczNumerBis(i)
+                n1 += n0
+            Next
+            numereczek()
+            txtLiczbaImienia.Text = n1.ToString
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Metoda Trójkąta: do cboImię1 trafiają imiona płci dziecka, których pierwsza litera i liczba
+    ''' imienia są razem z liczbą dnia urodzenia trzema różnymi liczbami tego samego żywiołu.
+    ''' </summary>
+    Private Sub ZnajdźPierwszeImię()
+        Dim imiona(,) As String
+        Dim ile, lit, dzien As Short
+        If seksus = "k" Then imiona = imie_k : ile = LastIk Else imiona = imie_m : ile = LastIm
+        dzien = CShort(Val(txtLiczbaDnia.Text))
+        For i As Short = 1 To ile
+            wyraz = imiona(i, 1)
+            ObliczNumerBis(1)
+            lit = n0
+            n1 = 0
+            For j As Short = 1 To Len(wyraz)
+                ObliczNumerBis(j)
+                n1 += n0
+            Next
+            numereczek()
+            If lit <> dzien And n1 <> dzien And lit <> n1 And (lit - 1) Mod 3 = (dzien - 1) Mod 3 And (n1 - 1) Mod 3 = (dzien - 1) Mod 3 Then
+                cboImię1.Items.Add(imiona(i, 1) & "  " & imiona(i, 2))
+            End If
+        Next
+        txtInfo.Text = "Dobrano pierwsze imiona dziecka: " & cboImię1.Items.Count.ToString & " (żywioł " & txtŻywioł.Text & ")"
+    End Sub
+
+    ''' <summary>
+    ''' Metoda Trójkąta: do cboImię2 trafiają imiona, dla których liczba nazwiska (l3) i liczby obu
+    ''' imion dają razem Drogę Życia dziecka.
+    ''' </summary>
+    Private Sub ZnajdźDrugieImię()
+        Dim imiona(,) As String
+        Dim ile, suma As Short
+        If seksus = "k" Then imiona = imie_k : ile = LastIk Else imiona = imie_m : ile = LastIm
+        cboImię2.Items.Clear()
+        wyraz = cboImię1.Text : lewuj()
+        wyraz1 = wyraz
+        suma = 0
+        For j As Short = 1 To Len(wyraz)
+            ObliczNumerBis(j)
+            suma += n0
+        Next
+        For i As Short = 1 To ile
+            wyraz = imiona(i, 1)
+            If wyraz <> wyraz1 Then
+                n1 = l3 + suma
+                For j As Short = 1 To Len(wyraz)
+                    ObliczNumerBis(j)
+                    n1 += n0
+                Next
+                numereczek()
+                If n1 = DrogaŻ Then cboImię2.Items.Add(imiona(i, 1) & "  " & imiona(i, 2))
+            End If
+        Next
+        txtInfo.Text = "Dobrano drugie imiona do imienia " & wyraz1 & ": " & cboImię2.Items.Count.ToString
+    End Sub
+
+    ''' <summary>
+    ''' Wczytuje do listy cboImię1 imiona płci dziecka (seksus), a poza wyborem imion dziecka płci z
+    ''' txtPłeć, w postaci "imię  liczba", jakiej oczekuje DobierzImie.
+    ''' </summary>
+    Private Sub WczytajImiona()
+        Dim płeć As String = LCase(txtPłeć.Text)
+        If l0 = 5 Then płeć = seksus
+        If płeć = "k" Then
+            For i As Short = 1 To LastIk
+                cboImię1.Items.Add(imie_k(i, 1) & "  " & imie_k(i, 2))
+            Next
+        ElseIf płeć = "m" Then
+            For i As Short = 1 To LastIm
+                cboImię1.Items.Add(imie_m(i, 1) & "  " & imie_m(i, 2))
+            Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Przed wykreśleniem karty dziecka jego dane trafiają do formularza danych osoby, bez liczb
+    ''' dopisanych do imion i nazwiska: z tych pól czytają karta i jej opis.
+    ''' </summary>
+    Private Sub czyścik()
+        wyraz = cboImię1.Text : lewuj() : txtImię1.Text = wyraz
+        wyraz = cboImię2.Text : lewuj() : txtImię2.Text = wyraz
+        wyraz = txtNazwiskoM.Text : lewuj() : txtNazwisko.Text = wyraz
+        txtImię3.Text = Nothing : txtNazwisko2.Text = Nothing : txtNazwisko3.Text = Nothing
+        txtPłeć.Text = LCase(txtPłećM.Text)
+        chkUży1.Checked = chkUży1M.Checked
+        chkUży2.Checked = chkUży2M.Checked
+        Data.Value = DataM.Value
+    End Sub
 
 End Class

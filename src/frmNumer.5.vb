@@ -97,4 +97,29 @@ Partial Public Class frmNumer
         txtMU.Text = Deklar.n1.ToString
     End Sub
 
+    ''' <summary>
+    ''' Rok Osobisty: dzień i miesiąc urodzenia plus rok kalendarzowy liczony od urodzin do urodzin,
+    ''' więc przed urodzinami w roku prognozy liczy się rok poprzedni.
+    ''' </summary>
+    Public Sub ro()
+        Dim rok As Integer = DataUniwersalna.Value.Year
+        If DataUniwersalna.Value.Month < Data.Value.Month Or DataUniwersalna.Value.Month = Data.Value.Month And DataUniwersalna.Value.Day < Data.Value.Day Then rok -= 1
+        Deklar.n1 = CShort(Data.Value.Day + Data.Value.Month + rok)
+        Proced.numereczek()
+        txtRO.Text = Deklar.n1.ToString
+    End Sub
+
+    ''' <summary>
+    ''' Dzień Uniwersalny: dzień prognozy plus wibracja miesiąca uniwersalnego z txtMU. Prognoza
+    ''' dodaje do niego godzinę i minutę czasu prognozy.
+    ''' </summary>
+    Public Sub du()
+        Deklar.n1 = CShort(DataUniwersalna.Value.Day + Val(txtMU.Text))
+        Proced.numereczek()
+        txtDU.Text = Deklar.n1.ToString
+        Deklar.n1 = CShort(Deklar.n1 + CzasUniwersalny.Value.Hour + CzasUniwersalny.Value.Minute)
+        Proced.numereczek()
+        txtPrognoza.Text = Deklar.n1.ToString
+    End Sub
+
 End Class

@@ -344,4 +344,173 @@ Partial Public Class frmNumer
 
     End Sub
 
+    ''' <summary>
+    ''' Liczby osoby, liczone tak jak w konwersji spisów osób (frmEzo.10): Droga Życia z daty
+    ''' urodzenia, Liczba Duszy z samogłosek, Liczba Realizacji ze spółgłosek i Cele Ekspresji ze
+    ''' wszystkich liter imion i nazwisk, Liczba Mocy z Drogi Życia i Celów, Obecny Podpis z liter
+    ''' podpisu i Przeznaczenie z Drogi Życia i Podpisu. Imiona i data pochodzą z pól trybu l0:
+    ''' dziecka (5), bierzmowania (7) lub osoby (pozostałe).
+    ''' </summary>
+    Public Sub WyświetlNumer()
+        Dim sumsam, sumspg, suma As Integer
+        Dim imiona As String
+        If l0 = 5 Then
+            d = DataM.Value.Day : m = DataM.Value.Month : y = DataM.Value.Year
+        ElseIf l0 = 7 Then
+            d = DataI.Value.Day : m = DataI.Value.Month : y = DataI.Value.Year
+        Else
+            d = Data.Value.Day : m = Data.Value.Month : y = Data.Value.Year
+        End If
+        ObliczDatę()
+        If l0 = 5 Then
+            wyraz = cboImię1.Text : lewuj() : imiona = wyraz
+            wyraz = cboImię2.Text : lewuj() : imiona = imiona & wyraz
+            wyraz = txtNazwiskoM.Text : lewuj() : imiona = imiona & wyraz
+        ElseIf l0 = 7 Then
+            imiona = Trim(txtImię1I.Text) & Trim(txtImię2I.Text) & Trim(cboImię3.Text) & Trim(txtNazwiskoI.Text)
+        Else
+            imiona = Trim(txtImię1.Text) & Trim(txtImię2.Text) & Trim(txtImię3.Text) & Trim(txtNazwisko.Text) & Trim(txtNazwisko2.Text) & Trim(txtNazwisko3.Text)
+        End If
+        If imiona = vbNullString Then
+            txtDusza.Text = Nothing : txtRealizacja.Text = Nothing : txtCele.Text = Nothing : txtMoc.Text = Nothing
+        Else
+            wyraz = imiona
+            For i As Short = 1 To Len(wyraz)
+                ObliczNumerBis(i)
+                suma += n0
+                If zn = "A" Or zn = "E" Or zn = "I" Or zn = "O" Or zn = "U" Or zn = "Ą" Or zn = "Ę" Or zn = "Ó" Or zn = "Y" And iDruk(1) = "T" Then
+                    sumsam += n0
+                Else
+                    sumspg += n0
+                End If
+            Next
+            n1 = sumsam : numerek33() : txtDusza.Text = n1.ToString
+            n1 = sumspg : numerek33() : txtRealizacja.Text = n1.ToString
+            n1 = suma : numerek33() : txtCele.Text = n1.ToString
+            n1 = DrogaŻycia + n1 : numereczek() : txtMoc.Text = n1.ToString
+        End If
+        If l0 <> 5 And l0 <> 7 Then
+            wyraz = Trim(txtPodpis.Text)
+            If wyraz = vbNullString Then
+                txtObecnyPodpis.Text = Nothing
+            Else
+                n1 = 0
+                For i As Short = 1 To Len(wyraz)
+                    ObliczNumerBis(i)
+                    n1 += n0
+                Next
+                numereczek()
+                txtObecnyPodpis.Text = n1.ToString
+                n1 = DrogaŻycia + n1 : numereczek() : txtPrzyszłość.Text = n1.ToString
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Czyści dane osoby, dziecka i bierzmowania: formularz czeka na nową osobę, którą Zapisz Dane
+    ''' dopisze na końcu spisu (ObecnyRecord za ostatnim rekordem).
+    ''' </summary>
+    Private Sub SchowajOsobęNum()
+        txtPłeć.Text = Nothing : txtPodpis.Text = Nothing
+        txtImię1.Text = Nothing : txtImię2.Text = Nothing : txtImię3.Text = Nothing
+        txtNazwisko.Text = Nothing : txtNazwisko2.Text = Nothing : txtNazwisko3.Text = Nothing
+        DataZm1.Visible = False : lblDataZm1.Visible = False : chkNazw1.Visible = False
+        DataZm2.Visible = False : lblDataZm2.Visible = False : chkNazw2.Visible = False
+        txtPłećM.Text = Nothing : txtNazwiskoM.Text = Nothing : cboImię1.Text = Nothing : cboImię2.Text = Nothing
+        txtPłećI.Text = Nothing : txtImię1I.Text = Nothing : txtImię2I.Text = Nothing : txtNazwiskoI.Text = Nothing : cboImię3.Text = Nothing
+        ObecnyRecord = OstatniRecord + 1
+    End Sub
+
+    ''' <summary>
+    ''' Dane osoby, z których frmPseudonim dobiera podpis i pseudonim; resztę zapamiętuje
+    ''' cmdWykreślKartęNum_Click.
+    ''' </summary>
+    Private Sub pamietajZmienne()
+        Plec = LCase(txtPłeć.Text)
+        Imie1 = Trim(txtImię1.Text) : Imie2 = Trim(txtImię2.Text) : Imie3 = Trim(txtImię3.Text)
+        Nazwisko1 = Trim(txtNazwisko.Text) : Nazwisko2 = Trim(txtNazwisko2.Text) : Nazwisko3 = Trim(txtNazwisko3.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Do cboImię3 trafiają imiona bierzmowania płci osoby: świętych (ranga "s") i/lub
+    ''' błogosławionych (ranga "b"), zależnie od chkŚwięci i chkBłogo.
+    ''' </summary>
+    Private Sub PrzeglądBazy()
+        Dim imiona(,) As String
+        Dim ile As Short
+        If txtPłećI.Text = "k" Then imiona = bierz_k : ile = LastIkb Else imiona = bierz_m : ile = LastImb
+        cboImię3.Items.Clear()
+        cboCele.Items.Clear()
+        For i As Short = 1 To ile
+            If chkŚwięci.Checked And InStr(imiona(i, 3), "s") > 0 Or chkBłogo.Checked And InStr(imiona(i, 3), "b") > 0 Then cboImię3.Items.Add(imiona(i, 1))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Dobór imienia bierzmowania. Dla Drogi Życia osoby (DrogaŻ) dureacel podaje trójki: Liczba
+    ''' Duszy, Liczba Realizacji, Cele Ekspresji. Imiona bierzmowania płci osoby, z którymi jej imiona
+    ''' i nazwisko dają trójkę i, trafiają do doskoewent(i, 1 ... cel(i)); trójki z imionami trafiają
+    ''' do cboCele, a wybór pierwszej z nich wypełnia cboImię3.
+    ''' </summary>
+    Private Sub DobierzBierzmo()
+        Dim imiona(,) As String
+        Dim ile, k, sam, spg As Short
+        If txtPłećI.Text = "k" Then imiona = bierz_k : ile = LastIkb Else imiona = bierz_m : ile = LastImb
+        ' celle: ilość trójek dureacel dla każdej Drogi Życia, po dwie cyfry
+        celle = Nothing
+        For i As Short = 1 To 9
+            celle = celle & Format(Len(dureacel(i)) \ 3, "00")
+        Next
+        cboImię3.Items.Clear()
+        cboCele.Items.Clear()
+        cboCele.Text = Nothing
+        If DrogaŻ = 0 Then Exit Sub
+        k = CShort(Mid(celle, 2 * DrogaŻ - 1, 2))
+        For i As Short = 1 To k
+            cel(i) = 0
+        Next
+        For j As Short = 1 To ile
+            If chkŚwięci.Checked And InStr(imiona(j, 3), "s") > 0 Or chkBłogo.Checked And InStr(imiona(j, 3), "b") > 0 Then
+                wyraz = Trim(txtImię1I.Text) & Trim(txtImię2I.Text) & imiona(j, 1) & Trim(txtNazwiskoI.Text)
+                sam = 0 : spg = 0
+                For n As Short = 1 To Len(wyraz)
+                    ObliczNumerBis(n)
+                    If zn = "A" Or zn = "E" Or zn = "I" Or zn = "O" Or zn = "U" Or zn = "Ą" Or zn = "Ę" Or zn = "Ó" Or zn = "Y" And iDruk(1) = "T" Then
+                        sam += n0
+                    Else
+                        spg += n0
+                    End If
+                Next
+                n1 = sam : numereczek() : sam = n1
+                n1 = spg : numereczek() : spg = n1
+                n1 = sam + spg : numereczek()
+                For i As Short = 1 To k
+                    If Mid(dureacel(DrogaŻ), 3 * i - 2, 3) = sam.ToString & spg.ToString & n1.ToString And cel(i) < 332 Then
+                        cel(i) += 1
+                        doskoewent(i, cel(i)) = imiona(j, 1)
+                    End If
+                Next
+            End If
+        Next
+        For i As Short = 1 To k
+            If cel(i) > 0 Then cboCele.Items.Add(" " + Mid(dureacel(DrogaŻ), 3 * i - 2, 1) + Space(4) + Mid(dureacel(DrogaŻ), 3 * i - 1, 1) + Space(4) + Mid(dureacel(DrogaŻ), 3 * i, 1))
+        Next
+        If cboCele.Items.Count > 0 Then cboCele.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>
+    ''' Liczby osoby z wybranym imieniem bierzmowania; txtLiczby pokazuje jej trójkę Liczba Duszy,
+    ''' Liczba Realizacji, Cele Ekspresji w postaci pozycji listy cboCele.
+    ''' </summary>
+    Private Sub ObliczBierzmo()
+        WyświetlNumer()
+        If cboImię3.Text = vbNullString Then
+            txtLiczby.Text = Nothing
+        Else
+            n1 = Val(txtDusza.Text) : numereczek() : wyraz = Str(n1)
+            n1 = Val(txtRealizacja.Text) : numereczek() : wyraz = wyraz & Space(4) & n1.ToString
+            n1 = Val(txtCele.Text) : numereczek() : txtLiczby.Text = wyraz & Space(4) & n1.ToString
+        End If
+    End Sub
+
 End Class

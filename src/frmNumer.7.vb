@@ -218,6 +218,7 @@ Partial Public Class frmNumer
 		' The record count assumes the file length is a whole multiple of the record size. For
 		' example 1400 bytes gives 100 records of 14. CShort caps the count at 32767.
 		LastIm = CShort(FileLen(Application.StartupPath & "\Numerologia\Imiona_m.dat") / 14)
+		ReDim imie_m(LastIm, 2)
 		' A handle that was already set is closed and its number reused, so loading the form again
 		' does not find the file still open.
 		If Imiona_mNum = 0 Then Imiona_mNum = FreeFile() Else FileClose(Imiona_mNum)
@@ -232,6 +233,7 @@ Partial Public Class frmNumer
 		Next
 
 		LastIk = CShort(FileLen(Application.StartupPath & "\Numerologia\Imiona_k.dat") / 14)
+		ReDim imie_k(LastIk, 2)
 		If Imiona_kNum = 0 Then Imiona_kNum = FreeFile() Else FileClose(Imiona_kNum)
 		FileOpen(Imiona_kNum, Application.StartupPath & "\Numerologia\Imiona_k.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 14)
 		For i = 1 To LastIk
@@ -244,6 +246,7 @@ Partial Public Class frmNumer
 		' Confirmation-name records are 16 bytes, two more than first-name records, and also carry
 		' ranga.
 		LastImb = CShort(FileLen(Application.StartupPath & "\Numerologia\Bierzmo_m.dat") / 16)
+		ReDim bierz_m(LastImb, 3)
 		If Bierzmo_mNUm = 0 Then Bierzmo_mNUm = FreeFile() Else FileClose(Bierzmo_mNUm)
 		FileOpen(Bierzmo_mNUm, Application.StartupPath & "\Numerologia\Bierzmo_m.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 16)
 
@@ -256,6 +259,7 @@ Partial Public Class frmNumer
 		Next
 
 		LastIkb = CShort(FileLen(Application.StartupPath & "\Numerologia\Bierzmo_k.dat") / 16)
+		ReDim bierz_k(LastIkb, 3)
 
 		If Bierzmo_kNum = 0 Then Bierzmo_kNum = FreeFile() Else FileClose(Bierzmo_kNum)
 		FileOpen(Bierzmo_kNum, Application.StartupPath & "\Numerologia\Bierzmo_k.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 16)
@@ -482,5 +486,37 @@ Partial Public Class frmNumer
 		End If
 		
 	End Sub	
+
+	Private Sub frmNumer_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+		Left = 0
+		Top = 0
+		' Resize układa formularz tylko wtedy, gdy forma = "Numer".
+		forma = "Numer"
+		Height = frmEzo.Height - 43
+		Width = frmEzo.Width - 20
+		wczytajNumerlLocal()
+		' Spisy tematyczne z folderu Osoby, odnalezione przy starcie programu.
+		If cboSpisy.Items.Count = 0 Then
+			For i As Short = 1 To spistem
+				cboSpisy.Items.Add(spistemat(i))
+			Next
+		End If
+	End Sub
+
+	Private Sub frmNumer_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+		' Resize nie układa już zamkniętego formularza, a spisy imion otwarte w Load zostają zamknięte.
+		forma = Nothing
+		FileClose(Imiona_mNum, Imiona_kNum)
+	End Sub
+
+	Private Sub cboSpisy_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSpisy.SelectedIndexChanged
+		' Wybrany spis tematyczny staje się spisem bieżącym (koniec zapisuje go w Spisy.txt), a jego
+		' osoby trafiają do cboNumer. ustawFormę ustala na nowo dostępność karty dla tego spisu.
+		spistemat(0) = cboSpisy.Text
+		SchowajOsobęNum()
+		WczytSpisNumer()
+		numerWczyt = 1
+		ustawFormę()
+	End Sub
 
 End Class

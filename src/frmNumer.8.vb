@@ -125,4 +125,132 @@ Partial Public Class frmNumer
         ' The form closes before the menu is loaded.
         Me.Close() : Proced.wczytajMenu()
     End Sub
+
+    Private Sub cmdNowaOsoba_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdNowaOsoba.Click
+        ' Formularz czeka na dane nowej osoby; Zapisz Dane dopisze ją na końcu spisu.
+        SchowajOsobęNum()
+        If l0 = 5 Then
+            txtPłećM.Focus()
+        ElseIf l0 = 7 Then
+            txtPłećI.Focus()
+        Else
+            txtPłeć.Focus()
+        End If
+    End Sub
+
+    Private Sub cmdPodpis_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPodpis.Click
+        ' Obecny Podpis tworzony jako Imię i Nazwisko.
+        txtPodpis.Text = Trim(Trim(txtImię1.Text) & " " & Trim(txtNazwisko.Text))
+    End Sub
+
+    ''' <summary>
+    ''' Zapisuje osobę z formularza danych w bieżącym spisie spistemat(0), w rekordzie ObecnyRecord:
+    ''' osobę wybraną z cboNumer na jej miejscu, nową osobę na końcu spisu. Rekord wypełniany jest
+    ''' jak w konwersji spisów (frmEzo.10). Bez płci, imienia lub nazwiska nic nie jest zapisywane.
+    ''' </summary>
+    Private Sub cmdZapiszDane_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdZapiszDane.Click
+        Dim chkAkt() As CheckBox = {chkAkt1, chkAkt2, chkAkt3, chkAkt4, chkAkt5, chkAkt6}
+        Dim chkUży() As CheckBox = {chkUży1, chkUży2, chkUży3, chkUży4, chkUży5, chkUży6}
+        Dim rekord As Short
+        If txtPłeć.Text = Nothing Or txtImię1.Text = Nothing Or txtNazwisko.Text = Nothing Then
+            txtInfo.Text = "Wprowadź płeć, imię i nazwisko osoby, którą chcesz zapisać w spisie " & spistemat(0)
+            Beep()
+            If txtPłeć.Text = Nothing Then
+                txtPłeć.Focus()
+            ElseIf txtImię1.Text = Nothing Then
+                txtImię1.Focus()
+            Else
+                txtNazwisko.Focus()
+            End If
+            Exit Sub
+        End If
+        ' Brakujący podpis, tak jak przy konwersji spisów, to imię i nazwisko.
+        If Trim(txtPodpis.Text) = vbNullString Then txtPodpis.Text = Trim(Trim(txtImię1.Text) & " " & Trim(txtNazwisko.Text))
+        WyświetlNumer()
+        ' Spis bieżący nie został jeszcze wczytany do cboNumer (albo jest pusty): osoba trafia na
+        ' jego koniec.
+        If numerWczyt = 0 Or numerNum = 0 Then
+            If numerNum > 0 Then FileClose(numerNum) Else numerNum = FreeFile()
+            bazadat = Application.StartupPath & "\Osoby\" & spistemat(0) & ".dat"
+            FileOpen(numerNum, bazadat, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
+            OstatniRecord = CShort(FileLen(bazadat) / 238)
+            ObecnyRecord = OstatniRecord + 1
+        End If
+        Numerol.Plec = LCase(txtPłeć.Text)
+        Numerol.Imie1 = Trim(txtImię1.Text) : Numerol.Imie2 = Trim(txtImię2.Text) : Numerol.Imie3 = Trim(txtImię3.Text)
+        Numerol.Nazwisko1 = Trim(txtNazwisko.Text) : Numerol.Nazwisko2 = Trim(txtNazwisko2.Text) : Numerol.Nazwisko3 = Trim(txtNazwisko3.Text)
+        Numerol.Podpis = Trim(txtPodpis.Text)
+        Numerol.Dzien1 = Mid(ng, 2 * Data.Value.Day + 1, 2) : Numerol.Miesiac1 = Mid(ng, 2 * Data.Value.Month + 1, 2) : Numerol.Rok1 = Data.Value.Year.ToString
+        ' Daty zmian nazwiska zapisywane są tylko przy drugim i trzecim nazwisku.
+        If Trim(txtNazwisko2.Text) <> vbNullString Then
+            Numerol.Dzien2 = Mid(ng, 2 * DataZm1.Value.Day + 1, 2) : Numerol.Miesiac2 = Mid(ng, 2 * DataZm1.Value.Month + 1, 2) : Numerol.Rok2 = DataZm1.Value.Year.ToString
+        Else
+            Numerol.Dzien2 = Space(2) : Numerol.Miesiac2 = Space(2) : Numerol.Rok2 = Space(4)
+        End If
+        If Trim(txtNazwisko3.Text) <> vbNullString Then
+            Numerol.Dzien3 = Mid(ng, 2 * DataZm2.Value.Day + 1, 2) : Numerol.Miesiac3 = Mid(ng, 2 * DataZm2.Value.Month + 1, 2) : Numerol.Rok3 = DataZm2.Value.Year.ToString
+        Else
+            Numerol.Dzien3 = Space(2) : Numerol.Miesiac3 = Space(2) : Numerol.Rok3 = Space(4)
+        End If
+        ' Pola wyboru zapisywane są jako cyfry 1 i 0; CShort(True) to -1.
+        Numerol.Akturo = Nothing : Numerol.Uzywka = Nothing
+        For i As Short = 0 To 5
+            Numerol.Akturo = Numerol.Akturo & (-CShort(chkAkt(i).Checked)).ToString
+            Numerol.Uzywka = Numerol.Uzywka & (-CShort(chkUży(i).Checked)).ToString
+        Next
+        Numerol.Pseudo = (-CShort(chkPseudo1.Checked)).ToString & (-CShort(chkPseudo2.Checked)).ToString
+        Numerol.DŻ = Mid(nd, 2 * Val(txtDrogaŻycia.Text) + 1, 2)
+        Numerol.LD = Microsoft.VisualBasic.Right(Str(Val(txtDusza.Text)), 2)
+        Numerol.LR = Microsoft.VisualBasic.Right(Str(Val(txtRealizacja.Text)), 2)
+        Numerol.CE = Microsoft.VisualBasic.Right(Str(Val(txtCele.Text)), 2)
+        Numerol.LM = txtMoc.Text : Numerol.OP = txtObecnyPodpis.Text : Numerol.PR = txtPrzyszłość.Text
+        FilePut(numerNum, Numerol, ObecnyRecord)
+        rekord = ObecnyRecord
+        WczytSpisNumer()
+        numerWczyt = 1
+        ' Zapisana osoba zostaje wybrana ze spisu, więc ponowne zapisanie poprawia ten sam rekord.
+        For i As Short = 0 To cboNumer.Items.Count - 1
+            If Strings.Right(cboNumer.Items(i).ToString, Len(rekord.ToString) + 3) = " [" & rekord.ToString & "]" Then
+                cboNumer.SelectedIndex = i
+                Exit For
+            End If
+        Next
+        txtInfo.Text = "Dane osoby zostały zapisane w spisie " & spistemat(0)
+    End Sub
+
+    ''' <summary>
+    ''' Usuwa z bieżącego spisu osobę wybraną z cboNumer: pozostałe rekordy trafiają do
+    ''' osoby\roboczy.dat, który zastępuje plik spisu, jak przy usuwaniu osoby w archiwum.
+    ''' </summary>
+    Private Sub cmdUsuńDane_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdUsuńDane.Click
+        Dim robNum, ile As Short
+        If numerWczyt = 0 Or numerNum = 0 Or ObecnyRecord > OstatniRecord Then
+            txtInfo.Text = "Wybierz z numerologicznego spisu osobę, którą chcesz usunąć"
+            Beep()
+            Exit Sub
+        End If
+        FileGet(numerNum, objN, ObecnyRecord)
+        Numerol = objN
+        wyraz = Trim(Numerol.Imie1) & " " & Trim(Numerol.Nazwisko1)
+        If MsgBox("Czy na pewno chcesz usunąć osobę " & wyraz & " ze spisu " & UCase(spistemat(0)) & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Numerologiczny spis osób") <> MsgBoxResult.Yes Then Exit Sub
+        robNum = FreeFile()
+        FileOpen(robNum, Application.StartupPath & "\osoby\roboczy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
+        ile = 0
+        For i As Short = 1 To OstatniRecord
+            If i <> ObecnyRecord Then
+                FileGet(numerNum, objN, i)
+                Numerol = objN
+                ile += 1
+                FilePut(robNum, Numerol, ile)
+            End If
+        Next
+        FileClose(robNum, numerNum)
+        numerNum = 0
+        Kill(bazadat)
+        Rename(Application.StartupPath & "\osoby\roboczy.dat", bazadat)
+        SchowajOsobęNum()
+        WczytSpisNumer()
+        txtInfo.Text = "Osoba " & wyraz & " została usunięta ze spisu " & UCase(spistemat(0))
+    End Sub
+
 End Class

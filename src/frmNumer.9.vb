@@ -213,4 +213,132 @@ Partial Public Class frmNumer
         'pokazanie formularza danych
         frmEzo.Show()
     End Sub
+
+    ''' <summary>
+    ''' Karta numerologiczna rysowana przez glowka (frm1, wydruk, PDF): osoba z datą urodzenia i
+    ''' liczbami z pól formularza (l0 = 1, 5, 7) albo dwie osoby karty partnerskiej (l0 = 2) z ich
+    ''' Drogami Życia, wspólną Drogą Życia i zgodnością z tablicy tabzgo.
+    ''' </summary>
+    Public Sub numer(ByVal graph As Graphics)
+        wybierzSkale()
+        menuDrukShow()
+        hName("Arial")
+        hSize(14)
+        poziomLogo = 0.5!
+        hlocate(1, 7)
+        wstawLogo(graph)
+        If l0 = 2 Then
+            hprint("P A R T N E R S K A   K A R T A   N U M E R O L O G I C Z N A", graph)
+            hSize(11)
+            ' Drogi Życia obu osób z ich dat urodzenia, sprowadzone do jednej cyfry
+            n1 = d1bior + m1bior + y1bior : numereczek() : DrogaŻycia1 = n1
+            n1 = d2bior + m2bior + y2bior : numereczek() : DrogaŻycia2 = n1
+            n1 = DrogaŻycia1 + DrogaŻycia2 : numereczek() : WDŻ = n1
+            wyraz = Mid(ng, 2 * d1bior + 1, 2) & "." & Mid(ng, 2 * m1bior + 1, 2) & "." & y1bior.ToString
+            If Not ksymena Then wyraz = Deklar.osoba1bior & ",  " & wyraz
+            hlocate(8, 7) : hprint("Osoba A:  " & wyraz & "      Droga Życia: " & DrogaŻycia1.ToString, graph)
+            wyraz = Mid(ng, 2 * d2bior + 1, 2) & "." & Mid(ng, 2 * m2bior + 1, 2) & "." & y2bior.ToString
+            If Not ksymena Then wyraz = Deklar.osoba2bior & ",  " & wyraz
+            hlocate(11, 7) : hprint("Osoba B:  " & wyraz & "      Droga Życia: " & DrogaŻycia2.ToString, graph)
+            hlocate(16, 7) : hprint("Wspólna Droga Życia:  " & WDŻ.ToString, graph)
+            hlocate(19, 7) : hprint("Zgodność Dróg Życia:  " & tabzgo(DrogaŻycia1, DrogaŻycia2), graph)
+        Else
+            hprint("K A R T A   N U M E R O L O G I C Z N A", graph)
+            hSize(11)
+            WyświetlNumer()
+            inn = Trim(Trim(txtImię1.Text) & " " & Trim(txtImię2.Text) & " " & Trim(txtImię3.Text)) & " " & Trim(Trim(txtNazwisko.Text) & " " & Trim(txtNazwisko2.Text) & " " & Trim(txtNazwisko3.Text))
+            If Not ksymena Then
+                hlocate(8, 7) : hprint("Imiona i nazwiska:  " & inn, graph)
+                If Trim(txtPodpis.Text) <> vbNullString Then hlocate(11, 7) : hprint("Obecny podpis:  " & Trim(txtPodpis.Text), graph)
+            End If
+            hlocate(14, 7) : hprint("Data urodzenia:  " & Mid(ng, 2 * d + 1, 2) & "." & Mid(ng, 2 * m + 1, 2) & "." & y.ToString, graph)
+            hlocate(19, 7) : hprint("Droga Życia:  " & txtDrogaŻycia.Text, graph)
+            If Not ksymena Then
+                hlocate(22, 7) : hprint("Liczba Duszy:  " & txtDusza.Text, graph)
+                hlocate(25, 7) : hprint("Liczba Realizacji:  " & txtRealizacja.Text, graph)
+                hlocate(28, 7) : hprint("Cele Ekspresji:  " & txtCele.Text, graph)
+                hlocate(31, 7) : hprint("Liczba Mocy:  " & txtMoc.Text, graph)
+                If txtObecnyPodpis.Text <> vbNullString Then
+                    hlocate(34, 7) : hprint("Obecny Podpis:  " & txtObecnyPodpis.Text, graph)
+                    hlocate(37, 7) : hprint("Przeznaczenie:  " & txtPrzyszłość.Text, graph)
+                End If
+            End If
+        End If
+        stopka(graph)
+    End Sub
+
+    ''' <summary>
+    ''' Tranzyty numerologiczne (l0 = 3): osoba, data i czas prognozy oraz wibracje uniwersalne i
+    ''' osobiste z pól ramki prognozy.
+    ''' </summary>
+    Public Sub prognoza(ByVal graph As Graphics)
+        wybierzSkale()
+        menuDrukShow()
+        hName("Arial")
+        hSize(14)
+        poziomLogo = 0.5!
+        hlocate(1, 7)
+        wstawLogo(graph)
+        hprint("T R A N Z Y T Y   N U M E R O L O G I C Z N E", graph)
+        hSize(11)
+        inn = Trim(Trim(txtImię1.Text) & " " & Trim(txtImię2.Text) & " " & Trim(txtImię3.Text)) & " " & Trim(txtNazwisko.Text)
+        wyraz = Mid(ng, 2 * DataUniwersalna.Value.Day + 1, 2) & "." & Mid(ng, 2 * DataUniwersalna.Value.Month + 1, 2) & "." & DataUniwersalna.Value.Year.ToString
+        wyrazObraz = inn & "_" & wyraz
+        hlocate(8, 7) : hprint("Osoba:  " & inn, graph)
+        hlocate(11, 7) : hprint("Data urodzenia:  " & Mid(ng, 2 * Data.Value.Day + 1, 2) & "." & Mid(ng, 2 * Data.Value.Month + 1, 2) & "." & Data.Value.Year.ToString & "      Droga Życia:  " & txtDrogaŻycia.Text, graph)
+        hlocate(14, 7) : hprint("Data i czas prognozy:  " & wyraz & "  " & Format(CzasUniwersalny.Value, "HH:mm"), graph)
+        hlocate(19, 7) : hprint("Wibracje uniwersalne:   roku " & txtRU.Text & "    miesiąca " & txtMU.Text & "    dnia " & txtDU.Text, graph)
+        hlocate(22, 7) : hprint("Wibracje osobiste:   roku " & txtRO.Text & "    miesiąca " & txtMO.Text & "    dnia " & txtDO.Text, graph)
+        hlocate(25, 7) : hprint("Prognoza numerologiczna:  " & txtPrognoza.Text, graph)
+        stopka(graph)
+    End Sub
+
+    ''' <summary>
+    ''' Trójkąt Marsyliański (l0 = 9) z wyrazu przygotowanego w cmdWykreślKartęNum_Click (do dziewięciu
+    ''' liter imienia i nazwiska albo cyfry daty urodzenia): dolny rząd to wibracje znaków, każdy
+    ''' wyższy to sumy sąsiednich liczb rzędu niższego sprowadzone do jednej cyfry, aż do wierzchołka.
+    ''' </summary>
+    Public Sub Marsylianski(ByVal graph As Graphics)
+        Dim rz(8, 9) As Short
+        Dim ile As Short
+        wybierzSkale()
+        menuDrukShow()
+        hName("Arial")
+        hSize(14)
+        poziomLogo = 0.5!
+        hlocate(1, 7)
+        wstawLogo(graph)
+        hprint("T R Ó J K Ą T   M A R S Y L I A Ń S K I", graph)
+        wyrazObraz = wyraz
+        ile = CShort(Len(wyraz))
+        For i As Short = 1 To ile
+            ObliczNumerBis(i)
+            rz(0, i) = n0
+        Next
+        For j As Short = 1 To ile - 1
+            For i As Short = 1 To ile - j
+                n1 = rz(j - 1, i) + rz(j - 1, i + 1)
+                numereczek()
+                rz(j, i) = n1
+            Next
+        Next
+        hSize(16)
+        For j As Short = 0 To ile - 1
+            ' wierzchołek trójkąta jest pogrubiony
+            If j = ile - 1 Then fontStyl = FontStyle.Bold
+            For i As Short = 1 To ile - j
+                hlocate(60 - 6 * j, 20 + 8 * i + 4 * j)
+                hprint(rz(j, i).ToString, graph)
+            Next
+        Next
+        fontStyl = FontStyle.Regular
+        If Not ksymena Then
+            For i As Short = 1 To ile
+                hlocate(66, 20 + 8 * i)
+                hprint(Mid(wyrazObraz, i, 1), graph)
+            Next
+        End If
+        stopka(graph)
+    End Sub
+
 End Class

@@ -131,6 +131,18 @@ Partial Public Class frmNumer
     Dim wk1 As Short 'ilosc liter 1 imienia
     Dim wk2 As Short 'ilosc liter 2 imienia
     Dim wksort As Boolean
+    Dim num As String 'numer rekordu osoby wybranej z cboNumer: "[n"
+    Dim num1 As Short
+    Dim g1 As Short
+    Dim NazwiskoC As String 'nazwisko używane na karcie indywidualnej
+    ''' <summary>
+    ''' Spisy imion (1 imię, 2 liczba) i imion bierzmowania (1 imię, 2 liczba, 3 ranga: "s" święty,
+    ''' "b" błogosławiony) wczytane w frmNumer_Load; wiersz i to rekord i pliku, wiersz 0 pusty.
+    ''' </summary>
+    Dim imie_m(,), imie_k(,) As String
+    Dim bierz_m(,), bierz_k(,) As String
+    Dim LastImb As Short 'ilość imion bierzmowania męskich
+    Dim LastIkb As Short 'ilość imion bierzmowania żeńskich
 
 #End Region
 

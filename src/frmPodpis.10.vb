@@ -113,7 +113,7 @@ Partial Public Class frmPodpis
         If Trim(lblPseudo0.Text) <> vbNullString Then
             ' A True comparison converts to -1 in VB, so negating it gives k2 = 1 when a(index) is
             ' 1 and 0 otherwise.
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo0.BackColor = Color.Red
             lblPseudo0.ForeColor = Color.White
             zn = lblPseudo0.Text
@@ -171,7 +171,7 @@ Partial Public Class frmPodpis
         index = 1
         k0 = 25
         If Trim(lblPseudo1.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo1.BackColor = Color.Red
             lblPseudo1.ForeColor = Color.White
             zn = lblPseudo1.Text
@@ -214,7 +214,7 @@ Partial Public Class frmPodpis
         index = 2
         k0 = 25
         If Trim(lblPseudo2.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo2.BackColor = Color.Red
             lblPseudo2.ForeColor = Color.White
             zn = lblPseudo2.Text
@@ -251,7 +251,7 @@ Partial Public Class frmPodpis
         index = 3
         k0 = 25
         If Trim(lblPseudo3.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo3.BackColor = Color.Red
             lblPseudo3.ForeColor = Color.White
             zn = lblPseudo3.Text
@@ -288,7 +288,7 @@ Partial Public Class frmPodpis
         index = 4
         k0 = 25
         If Trim(lblPseudo4.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo4.BackColor = Color.Red
             lblPseudo4.ForeColor = Color.White
             zn = lblPseudo4.Text
@@ -325,7 +325,7 @@ Partial Public Class frmPodpis
         index = 5
         k0 = 25
         If Trim(lblPseudo5.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo5.BackColor = Color.Red
             lblPseudo5.ForeColor = Color.White
             zn = lblPseudo5.Text
@@ -362,7 +362,7 @@ Partial Public Class frmPodpis
         index = 6
         k0 = 25
         If Trim(lblPseudo6.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo6.BackColor = Color.Red
             lblPseudo6.ForeColor = Color.White
             zn = lblPseudo6.Text
@@ -399,7 +399,7 @@ Partial Public Class frmPodpis
         index = 7
         k0 = 25
         If Trim(lblPseudo7.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo7.BackColor = Color.Red
             lblPseudo7.ForeColor = Color.White
             zn = lblPseudo7.Text
@@ -436,7 +436,7 @@ Partial Public Class frmPodpis
         index = 8
         k0 = 25
         If Trim(lblPseudo8.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo8.BackColor = Color.Red
             lblPseudo8.ForeColor = Color.White
             zn = lblPseudo8.Text
@@ -473,7 +473,7 @@ Partial Public Class frmPodpis
         index = 9
         k0 = 25
         If Trim(lblPseudo9.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo9.BackColor = Color.Red
             lblPseudo9.ForeColor = Color.White
             zn = lblPseudo9.Text
@@ -510,7 +510,7 @@ Partial Public Class frmPodpis
         index = 10
         k0 = 25
         If Trim(lblPseudo10.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo10.BackColor = Color.Red
             lblPseudo10.ForeColor = Color.White
             zn = lblPseudo10.Text
@@ -547,7 +547,7 @@ Partial Public Class frmPodpis
         index = 11
         k0 = 25
         If Trim(lblPseudo11.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo11.BackColor = Color.Red
             lblPseudo11.ForeColor = Color.White
             zn = lblPseudo11.Text
@@ -584,7 +584,7 @@ Partial Public Class frmPodpis
         index = 12
         k0 = 25
         If Trim(lblPseudo12.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo12.BackColor = Color.Red
             lblPseudo12.ForeColor = Color.White
             zn = lblPseudo12.Text
@@ -621,7 +621,7 @@ Partial Public Class frmPodpis
         index = 13
         k0 = 25
         If Trim(lblPseudo13.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo13.BackColor = Color.Red
             lblPseudo13.ForeColor = Color.White
             zn = lblPseudo13.Text
@@ -658,7 +658,7 @@ Partial Public Class frmPodpis
         index = 14
         k0 = 25
         If Trim(lblPseudo14.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo14.BackColor = Color.Red
             lblPseudo14.ForeColor = Color.White
             zn = lblPseudo14.Text
@@ -695,7 +695,7 @@ Partial Public Class frmPodpis
         index = 15
         k0 = 25
         If Trim(lblPseudo15.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo15.BackColor = Color.Red
             lblPseudo15.ForeColor = Color.White
             zn = lblPseudo15.Text
@@ -732,7 +732,7 @@ Partial Public Class frmPodpis
         index = 16
         k0 = 25
         If Trim(lblPseudo16.Text) <> vbNullString Then
-            k2 = -(a(index) = 1)
+            k2 = -CShort(a(index) = 1)
             lblPseudo16.BackColor = Color.Red
             lblPseudo16.ForeColor = Color.White
             zn = lblPseudo16.Text

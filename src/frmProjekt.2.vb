@@ -2,13 +2,6 @@ Partial Public Class frmProjekt
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Both are subtracted from the pointer position in przesunKarte. With both at zero, the card's
-    ''' top-left corner would follow the pointer.
-    ''' </summary>
-    Private x1 As Integer
-    Private y1 As Integer
-
-    ''' <summary>
     ''' Resets the designer for a new spread and shows the significator question with its Tak and
     ''' Nie buttons again.
     ''' </summary>

@@ -1,8 +1,6 @@
 Partial Public Class frmProjekt
     Inherits System.Windows.Forms.Form
 
-    Private blokuj As Boolean
-
     Private Sub imgKarta26_MouseMove(sender As Object, e As MouseEventArgs) Handles imgKarta26.MouseMove
         If (ToolTip And toolcik(27) <> Nothing) Then
             Me.ToolTip1.SetToolTip(imgKarta26, toolcik(27))

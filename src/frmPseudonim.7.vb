@@ -376,10 +376,10 @@ Partial Public Class frmPseudonim
                     wyraz = vbNullString
                     If wyraz1 <> vbNullString Then
                         If p = 1 Then
-                            wyraz = Left(wyraz1, 1) + ". "
+                            wyraz = Strings.Left(wyraz1, 1) + ". "
                             wyraz5 = "1"
                         ElseIf p = 2 And ik1 = 1 Then
-                            wyraz = Left(wyraz1, 2) + ". "
+                            wyraz = Strings.Left(wyraz1, 2) + ". "
                             wyraz5 = "2"
                         ElseIf p = 3 Then
                             wyraz = wyraz1 + " "
@@ -393,10 +393,10 @@ Partial Public Class frmPseudonim
                         If i = 0 Then
                             wyraz5 = wyraz5 + "0"
                         ElseIf i = 1 Then
-                            wyraz = wyraz + Left(wyraz2, 1) + ". "
+                            wyraz = wyraz + Strings.Left(wyraz2, 1) + ". "
                             wyraz5 = wyraz5 + "1"
                         ElseIf i = 2 And ik2 = 1 Then
-                            wyraz = wyraz + Left(wyraz2, 2) + ". "
+                            wyraz = wyraz + Strings.Left(wyraz2, 2) + ". "
                             wyraz5 = wyraz5 + "2"
                         ElseIf i = 3 Then
                             wyraz = wyraz + wyraz2 + " "
@@ -411,10 +411,10 @@ Partial Public Class frmPseudonim
                         If l = 0 Then
                             wyraz5 = wyraz5 + "0"
                         ElseIf l = 1 Then
-                            wyraz = wyraz + Left(wyraz3, 1) + ". "
+                            wyraz = wyraz + Strings.Left(wyraz3, 1) + ". "
                             wyraz5 = wyraz5 + "1"
                         ElseIf l = 2 And ik3 = 1 Then
-                            wyraz = wyraz + Left(wyraz3, 2) + ". "
+                            wyraz = wyraz + Strings.Left(wyraz3, 2) + ". "
                             wyraz5 = wyraz5 + "2"
                         ElseIf l = 3 Then
                             wyraz = wyraz + wyraz3 + " "

@@ -204,7 +204,7 @@ Partial Public Class frmSpisImion
     Private Sub cmdSort_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSort.Click
         Me.Cursor = Cursors.WaitCursor
         Try
-            Dim At As Short, wordApp, wordDoc, n As Short, m As Short, x As Short, k As Short, j As Short
+            Dim At As Short, wordApp As Object, wordDoc As Object, n As Short, m As Short, x As Short, k As Short, j As Short
 
             wordApp = CreateObject("Word.Application")
             wordDoc = wordApp.Documents.Add.Content.Paragraphs.add

@@ -16,7 +16,7 @@ Partial Public Class frmSpisImion
             wyraz2 = LCase(Trim(cboImiona.Text))
             ' The name is normalised to a capital first letter and the rest lower case, so "  aNNA
             ' " becomes "Anna". Both the duplicate check and the stored record use this form.
-            wyraz2 = UCase(Left(wyraz2, 1)) + Mid(wyraz2, 2, Len(wyraz2) - 1)
+            wyraz2 = UCase(Strings.Left(wyraz2, 1)) + Mid(wyraz2, 2, Len(wyraz2) - 1)
             'sprawdza czy takie imię już jest w bazie!
             Dim ZnalezionyRek As Short = 0
             ' The duplicate check compares trimmed stored names exactly, case included. It reads

@@ -1,11 +1,7 @@
 Partial Public Class frmSpisImion
     Inherits Form
 
-    Dim ox As Single, oy As Single, X() As Single, Y() As Single, S() As Single _
-        , przesun As Double, alfabet As String, ksiega() As String, kum() As String _
-        , litera As String, max() As String, wela As String, z1() As String, zas() As String _
-        , imie() As String, wyrazsam As String, wyrazkod As String _
-        , wyrazkolor As String, wyrazAnioł As String
+    Dim ox As Single
 
     ''' <summary>
     ''' Sets wyraz1 to the connective for the i-th item. Item 1 and the last item are tested first,

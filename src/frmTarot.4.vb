@@ -329,7 +329,7 @@ Partial Public Class frmTarot
             ' For layouts below 17, the second-to-last character of ku(lj, li) selects the
             ' significator rule. Layout 17 takes it from sygnifik and uses its own letters for the
             ' same rules.
-            litera = UCase(Mid(Right(ku(lj, li), 2), 1, 1))
+            litera = UCase(Mid(Strings.Right(ku(lj, li), 2), 1, 1))
         Else
             litera = sygnifik
         End If
@@ -594,7 +594,7 @@ Partial Public Class frmTarot
         Akcept = True
 
         If lj < 17 Then
-            litera = UCase(Mid(Right(ku(lj, li), 2), 1, 1))
+            litera = UCase(Mid(Strings.Right(ku(lj, li), 2), 1, 1))
         Else
             litera = sygnifik
         End If
@@ -928,7 +928,7 @@ Partial Public Class frmTarot
         If sygk > 0 Then
             If taliaTarota = "P" Then
                 Dim d As String =
-                        (Application.StartupPath & "\Tarot\Arkan" & Right(Str(Math.Abs(sygk) - 1), 2) & ".jpg")
+                        (Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(sygk) - 1), 2) & ".jpg")
                 frmArkan.imgArkan.Image = New Bitmap(d)
             Else
                 frmArkan.imgArkan.Image = bitmapR(sygk - 1)
@@ -938,7 +938,7 @@ Partial Public Class frmTarot
             If taliaTarota = "P" Then
                 ' Reversed cards use the same file name with an "o" before the extension.
                 Dim dr As String =
-                        (Application.StartupPath & "\Tarot\Arkan" & Right(Str(Math.Abs(sygk) - 1), 2) & "o.jpg")
+                        (Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(sygk) - 1), 2) & "o.jpg")
                 frmArkan.imgArkan.Image = New Bitmap(dr)
             Else
                 ' bitmapR and bitmapRo are indexed from 0, one below the card number.

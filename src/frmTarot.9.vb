@@ -28,7 +28,7 @@ Partial Public Class frmTarot
                 ' The uppercased second-to-last character of ku(lj, li) decides which
                 ' significators are required. For projected spreads, the letter that the previous
                 ' reading left in sygnifik is used instead.
-                znak = UCase(Mid(Right(ku(lj, li), 2), 1, 1))
+                znak = UCase(Mid(Strings.Right(ku(lj, li), 2), 1, 1))
             Else 'układy projektowane
                 znak = sygnifik
             End If
@@ -251,11 +251,11 @@ Partial Public Class frmTarot
                 "  " & Mid(ng, 2 * Now.Hour + 1, 2) & ":" & Mid(ng, 2 * Now.Minute + 1, 2)
             If lj < 17 Then
                 'prepare to load Układ
-                lp = CType(Right(ku(lj, li), 1), Int16)
+                lp = CType(Strings.Right(ku(lj, li), 1), Int16)
                 ' lp is the last character of ku(lj, li) and picks FrmUklad1–4 below. ls is 1 when
                 ' the character before it is lowercase (code above 96) and 0 otherwise, because
                 ' True converts to -1. For a code ending "s3", znak is "S", lp is 3 and ls is 1.
-                ls = -(Asc(Mid(Right(ku(lj, li), 2), 1, 1)) > 96)
+                ls = -(Asc(Mid(Strings.Right(ku(lj, li), 2), 1, 1)) > 96)
             Else
                 lp = ilekart
             End If

@@ -1,0 +1,70 @@
+/*
+ * Stand-in for the Windows calls gdi32 GetDeviceCaps and user32 GetWindowDC (frmEzo.odczytajSkale,
+ * Proced.GetDecoratedFormImage, frmMala). Mono has no user32, and gdi32 goes to libgdiplus, which has
+ * BitBlt but no GetDeviceCaps. The program's .config (src/App.config) sends these two entry points
+ * here; BitBlt stays libgdiplus's own, which copies the cairo surface of one Graphics handle (what
+ * Mono's Graphics.GetHdc returns) into another.
+ * Built by stubs/Stubs.targets: gcc -shared -fPIC win32.c -lX11 -l:libgdiplus.so.0 (needs libx11-dev).
+ */
+#include <X11/Xlib.h>
+
+#define DESKTOPVERTRES 117
+#define DESKTOPHORZRES 118
+
+extern int GdipCreateFromXDrawable_linux (Drawable d, Display *dpy, void **graphics);
+extern int GdipDeleteGraphics (void *graphics);
+
+static Display *ekran;
+static void *okno;
+
+static Display *
+otworz (void)
+{
+	if (!ekran)
+		ekran = XOpenDisplay (NULL);
+	return ekran;
+}
+
+/* The desktop's size in pixels, for DESKTOPHORZRES and DESKTOPVERTRES; hdc is not needed. */
+int
+GetDeviceCaps (void *hdc, int nIndex)
+{
+	Display *d = otworz ();
+	if (!d)
+		return 0;
+	if (nIndex == DESKTOPHORZRES)
+		return DisplayWidth (d, DefaultScreen (d));
+	if (nIndex == DESKTOPVERTRES)
+		return DisplayHeight (d, DefaultScreen (d));
+	return 0;
+}
+
+/*
+ * Under Mono a window handle is its X window. The handle returned is a libgdiplus Graphics drawing
+ * on the window's top-level X window (the window manager's frame, if there is one), so the
+ * libgdiplus BitBlt reads the whole window from it, title bar and borders included. One such
+ * Graphics is kept; the next call frees it, as the program never releases it.
+ */
+void *
+GetWindowDC (void *hwnd)
+{
+	Display *d = otworz ();
+	Window w = (Window) hwnd, root, parent, *dzieci;
+	unsigned int n;
+
+	if (!d)
+		return NULL;
+	while (XQueryTree (d, w, &root, &parent, &dzieci, &n)) {
+		if (dzieci)
+			XFree (dzieci);
+		if (parent == root || parent == None)
+			break;
+		w = parent;
+	}
+	if (okno)
+		GdipDeleteGraphics (okno);
+	okno = NULL;
+	XSync (d, False);
+	GdipCreateFromXDrawable_linux (w, d, &okno);
+	return okno;
+}
