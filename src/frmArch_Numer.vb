@@ -67,6 +67,8 @@ Public Class frmArch_Numer
     ''' Shows the person in grid row ij; the lp cell gives the record number in bazadat.
     ''' </summary>
     Public Sub WyswietlNumer()
+        Dim opis As String
+
         LastRecord = CShort(FileLen(bazadat) / 238)
         If LastRecord = 0 Then
             schowajRecord()
@@ -83,12 +85,15 @@ Public Class frmArch_Numer
         FileGet(numerNum, objN, CurrentRecord)
         Numerol = CType(objN, NumerolInfo)
         lblRecord.Text = CurrentRecord.ToString
-        lblDaneOsoby.Text = Trim(Numerol.Nazwisko1) & vbCrLf & Trim(Numerol.Nazwisko2) & Space(2) & Trim(Numerol.Dzien2) & "." & Trim(Numerol.Miesiac2) & "." & Trim(Numerol.Rok2) & vbCrLf & _
-            Trim(Numerol.Nazwisko3) & Space(2) & Trim(Numerol.Dzien3) & "." & Trim(Numerol.Miesiac3) & "." & Trim(Numerol.Rok3) & vbCrLf & _
-            Trim(Numerol.Imie1) & " " & Trim(Numerol.Imie2) & " " & Trim(Numerol.Imie3) & vbCrLf & Numerol.Plec & vbCrLf & _
+        ' A second or third surname is shown with the date it was taken, if one is stored.
+        opis = Trim(Numerol.Nazwisko1) & vbCrLf & Trim(Numerol.Nazwisko2)
+        If Val(Numerol.Rok2) > 0 Then opis = opis & "  (" & Mid$(ng, Val(Numerol.Dzien2) * 2 + 1, 2) & "." & Mid$(ng, Val(Numerol.Miesiac2) * 2 + 1, 2) & "." & Trim(Numerol.Rok2) & ")"
+        opis = opis & vbCrLf & Trim(Numerol.Nazwisko3)
+        If Val(Numerol.Rok3) > 0 Then opis = opis & "  (" & Mid$(ng, Val(Numerol.Dzien3) * 2 + 1, 2) & "." & Mid$(ng, Val(Numerol.Miesiac3) * 2 + 1, 2) & "." & Trim(Numerol.Rok3) & ")"
+        opis = opis & vbCrLf & Trim(Numerol.Imie1) & " " & Trim(Numerol.Imie2) & " " & Trim(Numerol.Imie3) & vbCrLf & Numerol.Plec & vbCrLf & _
             dgvArchiwum.Item(6, ij - 1).Value & vbCrLf & Trim(Numerol.Podpis)
-        ' The change dates of an unused second or third surname are blank, so only dots remain.
-        lblDaneOsoby.Text = Replace(lblDaneOsoby.Text, Space(2) & ".." & vbCrLf, vbCrLf)
+        ' Empty fields may be stored as Chr(0), which Trim leaves.
+        lblDaneOsoby.Text = Replace(opis, Chr(0), "")
         lblDaneLiczby.Text = Numerol.DŻ & vbCrLf & Numerol.LD & vbCrLf & Numerol.LR & vbCrLf & Numerol.CE & vbCrLf & _
             Numerol.LM & vbCrLf & Numerol.OP & vbCrLf & Numerol.PR
         panArchiwum.Visible = True

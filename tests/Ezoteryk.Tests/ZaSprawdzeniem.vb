@@ -198,6 +198,32 @@ Module ZaSprawdzeniem
         Return lista
     End Function
 
+    ''' <summary>
+    ''' Runs akcja and answers each message box that opens meanwhile with odpowiedz; returns their
+    ''' texts, so a test sees what the program said.
+    ''' </summary>
+    Function Komunikaty(akcja As Action, Optional odpowiedz As DialogResult = DialogResult.OK) As List(Of String)
+        Dim teksty As New List(Of String)
+        Dim zegar As New Timer With {.Interval = 100}
+        AddHandler zegar.Tick,
+            Sub()
+                For Each okno In Application.OpenForms.Cast(Of Form).ToList()
+                    Dim pole = okno.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    If pole IsNot Nothing AndAlso okno.Visible Then
+                        teksty.Add(CStr(pole.GetValue(okno)))
+                        okno.DialogResult = odpowiedz
+                    End If
+                Next
+            End Sub
+        zegar.Start()
+        Try
+            akcja()
+        Finally
+            zegar.Dispose()
+        End Try
+        Return teksty
+    End Function
+
     ''' <summary>Runs the program's events until warunek holds or the time runs out.</summary>
     Function Czekaj(warunek As Func(Of Boolean), Optional sekundy As Integer = 20) As Boolean
         Dim koniecCzasu = Now.AddSeconds(sekundy)

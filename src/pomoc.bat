@@ -1,0 +1,2 @@
+@echo off
+rem Opis programu: the program's help.
