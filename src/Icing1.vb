@@ -551,9 +551,9 @@ Module Icing1
                 ' number.
                 hprint("Heksagram " + Trim(heks(tg, td).ToString) + " " + hexa(heks(tg, td)), graph)
 
-                ' One image per hexagram, e.g. hexagram 12 reads "Icing\hex 12w.jpg" under the
+                ' One image per hexagram, e.g. hexagram 12 reads "Icing/hex 12w.jpg" under the
                 ' startup folder.
-                sciezka = Application.StartupPath & "\Icing\hex " & heks(tg, td) & "w.jpg"
+                sciezka = Application.StartupPath & "/Icing/hex " & heks(tg, td) & "w.jpg"
                 If aw = "zg" Then
                     hlocate(18, 4)
                     hprint(hexapl(heks(tg, td)), graph)
@@ -571,7 +571,7 @@ Module Icing1
                 ' before-change text has to be saved here.
                 obrazprzed = hex_tekst
                 If aw = "zg" Then
-                    sciezka = Application.StartupPath & "\Icing\hex " & heks(tgz, tdz) & "w.jpg"
+                    sciezka = Application.StartupPath & "/Icing/hex " & heks(tgz, tdz) & "w.jpg"
                     hlocate(10, 49)
                     hprint("PO PRZEMIANIE", graph)
                     hlocate(14, 49)
@@ -900,8 +900,8 @@ Module Icing1
             ' The small hexagram images are skipped when archiwum is set.
             If Not archiwum Then
                 For l As Short = 1 To 6
-                    hObraz(Application.StartupPath + "\Icing\" & hprzed(CInt(l)) & "w.bmp", 34.5 - 2.5 * l, 62, 0.3, graph)
-                    hObraz(Application.StartupPath + "\Icing\" & hpo(CInt(l)) & "w.bmp", 34.5 - 2.5 * l, 78, 0.3, graph)
+                    hObraz(Application.StartupPath + "/Icing/" & hprzed(CInt(l)) & "w.bmp", 34.5 - 2.5 * l, 62, 0.3, graph)
+                    hObraz(Application.StartupPath + "/Icing/" & hpo(CInt(l)) & "w.bmp", 34.5 - 2.5 * l, 78, 0.3, graph)
                 Next
                 hlocate(34, 65)
                 hprint("Hex. " & heks(tg, td).ToString, graph)
@@ -910,19 +910,19 @@ Module Icing1
             End If
             For i As Short = 1 To 6
                 If hprzed(i) = 9 Or hprzed(i) = 7 Then
-                    hObraz(Application.StartupPath + "\Icing\7w.bmp", CSng(37 - 3 * i), 2, 0.5, graph)
+                    hObraz(Application.StartupPath + "/Icing/7w.bmp", CSng(37 - 3 * i), 2, 0.5, graph)
                 Else
-                    hObraz(Application.StartupPath + "\Icing\8w.bmp", CSng(37 - 3 * i), 2, 0.5, graph)
+                    hObraz(Application.StartupPath + "/Icing/8w.bmp", CSng(37 - 3 * i), 2, 0.5, graph)
                 End If
                 If hpo(i) = 9 Or hpo(i) = 7 Then
-                    hObraz(Application.StartupPath + "\Icing\7w.bmp", CSng(37 - 3 * i), 32, 0.5, graph)
+                    hObraz(Application.StartupPath + "/Icing/7w.bmp", CSng(37 - 3 * i), 32, 0.5, graph)
                 Else
-                    hObraz(Application.StartupPath + "\Icing\8w.bmp", CSng(37 - 3 * i), 32, 0.5, graph)
+                    hObraz(Application.StartupPath + "/Icing/8w.bmp", CSng(37 - 3 * i), 32, 0.5, graph)
                 End If
             Next
             If izm = 1 Then
                 ' The arrow sits 1.25 rows below the top of the line image at row 37 - 3 * lz.
-                hObraz(Application.StartupPath + "\Icing\strzałka_p copy.jpg", CSng(38.25 - 3 * lz), 27.25, 1, graph)
+                hObraz(Application.StartupPath + "/Icing/strzałka_p copy.jpg", CSng(38.25 - 3 * lz), 27.25, 1, graph)
             Else
                 Dim z As Byte = izm
                 For i As Byte = 1 To z
@@ -930,18 +930,18 @@ Module Icing1
                     ' space. The bound izm equals the number of entries built by
                     ' obliczLinieZmienne.
                     j = CShort(Mid(liniezmienne, 2 * i - 1, 2))
-                    hObraz(Application.StartupPath + "\Icing\strzałka_p copy.jpg", CSng(38.25 - 3 * j), 27.25, 1, graph)
+                    hObraz(Application.StartupPath + "/Icing/strzałka_p copy.jpg", CSng(38.25 - 3 * j), 27.25, 1, graph)
                 Next
             End If
             'Rysowanie trigramów
-            hObraz(Application.StartupPath + "\Icing\TRIG" & Trim(tg.ToString) & "w.jpg", 58, 9, 0.5, graph)
-            hObraz(Application.StartupPath + "\Icing\TRIG" & Trim(td.ToString) & "w.jpg", 74, 9, 0.5, graph)
-            hObraz(Application.StartupPath + "\Icing\TRIG" & Trim(tgr.ToString) & "w.jpg", 60, 29, 0.5, graph)
-            hObraz(Application.StartupPath + "\Icing\TRIG" & Trim(tdr.ToString) & "w.jpg", 72, 29, 0.5, graph)
-            hObraz(Application.StartupPath + "\Icing\TRIG" & Trim(tgz.ToString) & "w.jpg", 58, 49, 0.5, graph)
-            hObraz(Application.StartupPath + "\Icing\TRIG" & Trim(tdz.ToString) & "w.jpg", 74, 49, 0.5, graph)
-            hObraz(Application.StartupPath + "\Icing\TRIG" & Trim(tgzr.ToString) & "w.jpg", 60, 69, 0.5, graph)
-            hObraz(Application.StartupPath + "\Icing\TRIG" & Trim(tdzr.ToString) & "w.jpg", 72, 69, 0.5, graph)
+            hObraz(Application.StartupPath + "/Icing/TRIG" & Trim(tg.ToString) & "w.jpg", 58, 9, 0.5, graph)
+            hObraz(Application.StartupPath + "/Icing/TRIG" & Trim(td.ToString) & "w.jpg", 74, 9, 0.5, graph)
+            hObraz(Application.StartupPath + "/Icing/TRIG" & Trim(tgr.ToString) & "w.jpg", 60, 29, 0.5, graph)
+            hObraz(Application.StartupPath + "/Icing/TRIG" & Trim(tdr.ToString) & "w.jpg", 72, 29, 0.5, graph)
+            hObraz(Application.StartupPath + "/Icing/TRIG" & Trim(tgz.ToString) & "w.jpg", 58, 49, 0.5, graph)
+            hObraz(Application.StartupPath + "/Icing/TRIG" & Trim(tdz.ToString) & "w.jpg", 74, 49, 0.5, graph)
+            hObraz(Application.StartupPath + "/Icing/TRIG" & Trim(tgzr.ToString) & "w.jpg", 60, 69, 0.5, graph)
+            hObraz(Application.StartupPath + "/Icing/TRIG" & Trim(tdzr.ToString) & "w.jpg", 72, 69, 0.5, graph)
             hSize(14)
             hlocate(40, 24)
             hprint("Trigramy tworzące heksagram", graph)
@@ -1036,9 +1036,9 @@ Module Icing1
     Private Sub linijka(ByVal i As Short, ByVal graph As Graphics)
         grubosc = 15
         If l = 7 Or l = 9 Then
-            hObraz(Application.StartupPath + "\Icing\7w.bmp", 44 - 4 * i, 24 + 40 * k, 0.5, graph)
+            hObraz(Application.StartupPath + "/Icing/7w.bmp", 44 - 4 * i, 24 + 40 * k, 0.5, graph)
         Else
-            hObraz(Application.StartupPath + "\Icing\8w.bmp", 44 - 4 * i, 24 + 40 * k, 0.5, graph)
+            hObraz(Application.StartupPath + "/Icing/8w.bmp", 44 - 4 * i, 24 + 40 * k, 0.5, graph)
         End If
         grubosc = 1
 
@@ -1046,9 +1046,9 @@ Module Icing1
     Private Sub ticek(ByVal i As Short, ByVal j As Short, ByVal graph As Graphics)
         grubosc = 15
         If l = 7 Or l = 9 Then
-            hObraz(Application.StartupPath + "\Icing\7w.bmp", CSng(93.2 - 8 * i - 2 * j), CSng(24.5 + 40 * k), 0.2, graph)
+            hObraz(Application.StartupPath + "/Icing/7w.bmp", CSng(93.2 - 8 * i - 2 * j), CSng(24.5 + 40 * k), 0.2, graph)
         Else
-            hObraz(Application.StartupPath + "\Icing\8w.bmp", CSng(93.2 - 8 * i - 2 * j), CSng(24.5 + 40 * k), 0.2, graph)
+            hObraz(Application.StartupPath + "/Icing/8w.bmp", CSng(93.2 - 8 * i - 2 * j), CSng(24.5 + 40 * k), 0.2, graph)
         End If
         grubosc = 1
 

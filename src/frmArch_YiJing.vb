@@ -103,8 +103,8 @@ Public Class frmArch_YiJing
             Next j
             If td > 0 And tg > 0 Then Exit For
         Next i
-        imgHexG.Image = New Bitmap(Application.StartupPath & "\Icing\TRIG" & Trim(tg.ToString) & ".jpg")
-        imgHexD.Image = New Bitmap(Application.StartupPath & "\Icing\TRIG" & Trim(td.ToString) & ".jpg")
+        imgHexG.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(tg.ToString) & ".jpg")
+        imgHexD.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(td.ToString) & ".jpg")
         lblHexPrzed.Text = ("Hex." & Trim(hex.ToString) & " " & hexa(hex))
         ' ih is True for the hexagram before change and False for the one after, matching the
         ' MouseEnter handlers.
@@ -134,8 +134,8 @@ Public Class frmArch_YiJing
 
         Icing1.obliczLinieZmienne()
 
-        imgHexpG.Image = New Bitmap(Application.StartupPath & "\Icing\TRIG" & Trim(tgz.ToString) & ".jpg")
-        imgHexpD.Image = New Bitmap(Application.StartupPath & "\Icing\TRIG" & Trim(tdz.ToString) & ".jpg")
+        imgHexpG.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(tgz.ToString) & ".jpg")
+        imgHexpD.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(tdz.ToString) & ".jpg")
         lblHexPo.Text = ("Hex." & Trim(hexp.ToString) & " " & hexa(hexp))
 
         ' The text must keep its "[n]" ending, because the combo's SelectedIndexChanged reads the

@@ -943,23 +943,23 @@ Partial Public Class frmChi
             ' New Bitmap throws when the file is missing or is not a readable image. In that case
             ' the labels, the descriptions and the menu below are not updated. GDI+ keeps the file
             ' open while this Bitmap exists.
-            picChi.Image = New Bitmap(Application.StartupPath & "\Icing\01" & ".jpg")
+            picChi.Image = New Bitmap(Application.StartupPath & "/Icing/01" & ".jpg")
         ElseIf (chiD = 2) Then
-            picChi.Image = New Bitmap(Application.StartupPath & "\Icing\02" & ".jpg")
+            picChi.Image = New Bitmap(Application.StartupPath & "/Icing/02" & ".jpg")
         ElseIf (chiD = 3) Then
-            picChi.Image = New Bitmap(Application.StartupPath & "\Icing\03" & ".jpg")
+            picChi.Image = New Bitmap(Application.StartupPath & "/Icing/03" & ".jpg")
         ElseIf (chiD = 4) Then
-            picChi.Image = New Bitmap(Application.StartupPath & "\Icing\04" & ".jpg")
+            picChi.Image = New Bitmap(Application.StartupPath & "/Icing/04" & ".jpg")
         ElseIf (chiD = 5) Then
-            picChi.Image = New Bitmap(Application.StartupPath & "\Icing\05" & ".jpg")
+            picChi.Image = New Bitmap(Application.StartupPath & "/Icing/05" & ".jpg")
         ElseIf (chiD = 6) Then
-            picChi.Image = New Bitmap(Application.StartupPath & "\Icing\06" & ".jpg")
+            picChi.Image = New Bitmap(Application.StartupPath & "/Icing/06" & ".jpg")
         ElseIf (chiD = 7) Then
-            picChi.Image = New Bitmap(Application.StartupPath & "\Icing\07" & ".jpg")
+            picChi.Image = New Bitmap(Application.StartupPath & "/Icing/07" & ".jpg")
         ElseIf (chiD = 8) Then
-            picChi.Image = New Bitmap(Application.StartupPath & "\Icing\08" & ".jpg")
+            picChi.Image = New Bitmap(Application.StartupPath & "/Icing/08" & ".jpg")
         ElseIf (chiD = 9) Then
-            picChi.Image = New Bitmap(Application.StartupPath & "\Icing\09" & ".jpg")
+            picChi.Image = New Bitmap(Application.StartupPath & "/Icing/09" & ".jpg")
         End If
 
         If (chiD = 1) Then

@@ -47,10 +47,10 @@ Partial Public Class frmEzo
             frmIching.imgZegar.Visible = True
             ' The Bitmap constructor throws if the jpg for this hexagram number is missing from
             ' the Icing folder.
-            frmIching.imgZegar.Image = New Bitmap(Application.StartupPath + "\Icing\hex " & heks(tgz, tdz) & ".jpg")
+            frmIching.imgZegar.Image = New Bitmap(Application.StartupPath + "/Icing/hex " & heks(tgz, tdz) & ".jpg")
             ' sciezka is built from the same path as the image shown above, so the two must change
             ' together.
-            sciezka = Application.StartupPath + "\Icing\hex " & heks(tgz, tdz) & ".jpg"
+            sciezka = Application.StartupPath + "/Icing/hex " & heks(tgz, tdz) & ".jpg"
             ' Only one of mnuPo and mnuPrzed stays visible, so each click switches the view to the
             ' other image.
             mnuPo.Visible = False
@@ -71,8 +71,8 @@ Partial Public Class frmEzo
             frmIching.lblOpis.Visible = True
             frmIching.lblOpis.Text = "Obraz:" & vbCrLf & hex_tekst
             frmIching.imgZegar.Visible = True
-            frmIching.imgZegar.Image = New Bitmap(Application.StartupPath + "\Icing\hex " & heks(tg, td) & ".jpg")
-            sciezka = Application.StartupPath + "\Icing\hex " & heks(tg, td) & ".jpg"
+            frmIching.imgZegar.Image = New Bitmap(Application.StartupPath + "/Icing/hex " & heks(tg, td) & ".jpg")
+            sciezka = Application.StartupPath + "/Icing/hex " & heks(tg, td) & ".jpg"
             mnuPrzed.Visible = False
             mnuPo.Visible = True
             mnuPo.Enabled = True

@@ -181,7 +181,7 @@ Partial Public Class frmIching
 
             ' Coin a of throw i goes to slot 3 * (i - 1): imgMoneta0, 3, 6, 9, 12 and 15, with the
             ' matching txt boxes. A value of 3 shows the REWERS picture and adds "O"; 2 shows
-            ' AWERS and adds "R". Files are ICING\MONETA REWERS or AWERS, then k, then "p" when
+            ' AWERS and adds "R". Files are Icing/MONETA REWERS or AWERS, then k, then "p" when
             ' moneta_polska or "a" otherwise, then .jpg. A missing file makes the Bitmap
             ' constructor throw, and GDI+ keeps the file locked while the image is alive.
             If a(i) = 3 Then
@@ -189,50 +189,50 @@ Partial Public Class frmIching
                 bw = "O " 'dla pierwszej wiązki monet
                 If i = 1 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta0.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(1).ToString & "p.jpg")
+                        Me.imgMoneta0.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(1).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta0.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(1).ToString & "a.jpg")
+                        Me.imgMoneta0.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(1).ToString & "a.jpg")
                     End If
                     Me.txt0.Text = Str(a(i))
                     Me.imgMoneta0.Visible = True
                 ElseIf i = 2 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta3.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(1).ToString & "p.jpg")
+                        Me.imgMoneta3.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(1).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta3.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(1).ToString & "a.jpg")
+                        Me.imgMoneta3.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(1).ToString & "a.jpg")
                     End If
                     Me.txt3.Text = Str(a(i))
                     Me.imgMoneta3.Visible = True
                 ElseIf i = 3 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta6.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(1).ToString & "p.jpg")
+                        Me.imgMoneta6.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(1).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta6.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(1).ToString & "a.jpg")
+                        Me.imgMoneta6.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(1).ToString & "a.jpg")
                     End If
                     Me.txt6.Text = Str(a(i))
                     Me.imgMoneta6.Visible = True
 
                 ElseIf i = 4 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta9.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(1).ToString & "p.jpg")
+                        Me.imgMoneta9.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(1).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta9.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(1).ToString & "a.jpg")
+                        Me.imgMoneta9.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(1).ToString & "a.jpg")
                     End If
                     Me.txt9.Text = Str(a(i))
                     Me.imgMoneta9.Visible = True
                 ElseIf i = 5 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta12.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(1).ToString & "p.jpg")
+                        Me.imgMoneta12.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(1).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta12.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(1).ToString & "a.jpg")
+                        Me.imgMoneta12.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(1).ToString & "a.jpg")
                     End If
                     Me.txt12.Text = Str(a(i))
                     Me.imgMoneta12.Visible = True
                 ElseIf i = 6 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta15.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(1).ToString & "p.jpg")
+                        Me.imgMoneta15.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(1).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta15.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(1).ToString & "a.jpg")
+                        Me.imgMoneta15.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(1).ToString & "a.jpg")
                     End If
                     Me.txt15.Text = Str(a(i))
                     Me.imgMoneta15.Visible = True
@@ -241,49 +241,49 @@ Partial Public Class frmIching
                 bw = "R " 'dla pierwszej wiązki monet
                 If i = 1 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta0.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(1).ToString & "p.jpg")
+                        Me.imgMoneta0.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(1).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta0.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(1).ToString & "a.jpg")
+                        Me.imgMoneta0.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(1).ToString & "a.jpg")
                     End If
                     Me.txt0.Text = Str(a(i))
                     Me.imgMoneta0.Visible = True
                 ElseIf i = 2 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta3.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(1).ToString & "p.jpg")
+                        Me.imgMoneta3.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(1).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta3.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(1).ToString & "a.jpg")
+                        Me.imgMoneta3.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(1).ToString & "a.jpg")
                     End If
                     Me.txt3.Text = Str(a(i))
                     Me.imgMoneta3.Visible = True
                 ElseIf i = 3 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta6.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(1).ToString & "p.jpg")
+                        Me.imgMoneta6.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(1).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta6.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(1).ToString & "a.jpg")
+                        Me.imgMoneta6.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(1).ToString & "a.jpg")
                     End If
                     Me.txt6.Text = Str(a(i))
                     Me.imgMoneta6.Visible = True
                 ElseIf i = 4 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta9.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(1).ToString & "p.jpg")
+                        Me.imgMoneta9.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(1).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta9.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(1).ToString & "a.jpg")
+                        Me.imgMoneta9.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(1).ToString & "a.jpg")
                     End If
                     Me.txt9.Text = Str(a(i))
                     Me.imgMoneta9.Visible = True
                 ElseIf i = 5 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta12.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(1).ToString & "p.jpg")
+                        Me.imgMoneta12.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(1).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta12.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(1).ToString & "a.jpg")
+                        Me.imgMoneta12.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(1).ToString & "a.jpg")
                     End If
                     Me.txt12.Text = Str(a(i))
                     Me.imgMoneta12.Visible = True
                 ElseIf i = 6 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta15.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(1).ToString & "p.jpg")
+                        Me.imgMoneta15.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(1).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta15.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(1).ToString & "a.jpg")
+                        Me.imgMoneta15.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(1).ToString & "a.jpg")
                     End If
                     Me.txt15.Text = Str(a(i))
                     Me.imgMoneta15.Visible = True
@@ -294,49 +294,49 @@ Partial Public Class frmIching
                 bw = bw & "O "
                 If i = 1 Then 'dla drugiej wiązki monet
                     If moneta_polska = True Then
-                        Me.imgMoneta1.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(2).ToString & "p.jpg")
+                        Me.imgMoneta1.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(2).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta1.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(2).ToString & "a.jpg")
+                        Me.imgMoneta1.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(2).ToString & "a.jpg")
                     End If
                     Me.txt1.Text = Str(b(i))
                     Me.imgMoneta1.Visible = True
                 ElseIf i = 2 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta4.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(2).ToString & "p.jpg")
+                        Me.imgMoneta4.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(2).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta4.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(2).ToString & "a.jpg")
+                        Me.imgMoneta4.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(2).ToString & "a.jpg")
                     End If
                     Me.txt4.Text = Str(b(i))
                     Me.imgMoneta4.Visible = True
                 ElseIf i = 3 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta7.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(2).ToString & "p.jpg")
+                        Me.imgMoneta7.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(2).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta7.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(2).ToString & "a.jpg")
+                        Me.imgMoneta7.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(2).ToString & "a.jpg")
                     End If
                     Me.txt7.Text = Str(b(i))
                     Me.imgMoneta7.Visible = True
                 ElseIf i = 4 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta10.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(2).ToString & "p.jpg")
+                        Me.imgMoneta10.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(2).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta10.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(2).ToString & "a.jpg")
+                        Me.imgMoneta10.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(2).ToString & "a.jpg")
                     End If
                     Me.txt10.Text = Str(b(i))
                     Me.imgMoneta10.Visible = True
                 ElseIf i = 5 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta13.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(2).ToString & "p.jpg")
+                        Me.imgMoneta13.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(2).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta13.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(2).ToString & "a.jpg")
+                        Me.imgMoneta13.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(2).ToString & "a.jpg")
                     End If
                     Me.txt13.Text = Str(b(i))
                     Me.imgMoneta13.Visible = True
                 ElseIf i = 6 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta16.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(2).ToString & "p.jpg")
+                        Me.imgMoneta16.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(2).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta16.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(2).ToString & "a.jpg")
+                        Me.imgMoneta16.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(2).ToString & "a.jpg")
                     End If
                     Me.txt16.Text = Str(b(i))
                     Me.imgMoneta16.Visible = True
@@ -345,49 +345,49 @@ Partial Public Class frmIching
                 bw = bw & "R "
                 If i = 1 Then 'dla drugiej wiązki monet
                     If moneta_polska = True Then
-                        Me.imgMoneta1.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(2).ToString & "p.jpg")
+                        Me.imgMoneta1.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(2).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta1.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(2).ToString & "a.jpg")
+                        Me.imgMoneta1.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(2).ToString & "a.jpg")
                     End If
                     Me.txt1.Text = Str(b(i))
                     Me.imgMoneta1.Visible = True
                 ElseIf i = 2 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta4.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(2).ToString & "p.jpg")
+                        Me.imgMoneta4.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(2).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta4.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(2).ToString & "a.jpg")
+                        Me.imgMoneta4.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(2).ToString & "a.jpg")
                     End If
                     Me.txt4.Text = Str(b(i))
                     Me.imgMoneta4.Visible = True
                 ElseIf i = 3 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta7.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(2).ToString & "p.jpg")
+                        Me.imgMoneta7.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(2).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta7.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(2).ToString & "a.jpg")
+                        Me.imgMoneta7.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(2).ToString & "a.jpg")
                     End If
                     Me.txt7.Text = Str(b(i))
                     Me.imgMoneta7.Visible = True
                 ElseIf i = 4 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta10.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(2).ToString & "p.jpg")
+                        Me.imgMoneta10.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(2).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta10.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(2).ToString & "a.jpg")
+                        Me.imgMoneta10.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(2).ToString & "a.jpg")
                     End If
                     Me.txt10.Text = Str(b(i))
                     Me.imgMoneta10.Visible = True
                 ElseIf i = 5 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta13.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(2).ToString & "p.jpg")
+                        Me.imgMoneta13.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(2).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta13.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(2).ToString & "a.jpg")
+                        Me.imgMoneta13.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(2).ToString & "a.jpg")
                     End If
                     Me.txt13.Text = Str(b(i))
                     Me.imgMoneta13.Visible = True
                 ElseIf i = 6 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta16.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(2).ToString & "p.jpg")
+                        Me.imgMoneta16.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(2).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta16.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(2).ToString & "a.jpg")
+                        Me.imgMoneta16.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(2).ToString & "a.jpg")
                     End If
                     Me.txt16.Text = Str(b(i))
                     Me.imgMoneta16.Visible = True
@@ -399,49 +399,49 @@ Partial Public Class frmIching
                 bw = bw & "O "
                 If i = 1 Then 'dla trzeciej wiązki monet
                     If moneta_polska = True Then
-                        Me.imgMoneta2.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(3).ToString & "p.jpg")
+                        Me.imgMoneta2.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(3).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta2.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(3).ToString & "a.jpg")
+                        Me.imgMoneta2.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(3).ToString & "a.jpg")
                     End If
                     Me.txt2.Text = Str(c(i))
                     Me.imgMoneta2.Visible = True
                 ElseIf i = 2 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta5.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(3).ToString & "p.jpg")
+                        Me.imgMoneta5.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(3).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta5.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(3).ToString & "a.jpg")
+                        Me.imgMoneta5.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(3).ToString & "a.jpg")
                     End If
                     Me.txt5.Text = Str(c(i))
                     Me.imgMoneta5.Visible = True
                 ElseIf i = 3 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta8.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(3).ToString & "p.jpg")
+                        Me.imgMoneta8.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(3).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta8.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(3).ToString & "a.jpg")
+                        Me.imgMoneta8.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(3).ToString & "a.jpg")
                     End If
                     Me.txt8.Text = Str(c(i))
                     Me.imgMoneta8.Visible = True
                 ElseIf i = 4 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta11.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(3).ToString & "p.jpg")
+                        Me.imgMoneta11.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(3).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta11.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(3).ToString & "a.jpg")
+                        Me.imgMoneta11.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(3).ToString & "a.jpg")
                     End If
                     Me.txt11.Text = Str(c(i))
                     Me.imgMoneta11.Visible = True
                 ElseIf i = 5 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta14.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(3).ToString & "p.jpg")
+                        Me.imgMoneta14.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(3).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta14.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(3).ToString & "a.jpg")
+                        Me.imgMoneta14.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(3).ToString & "a.jpg")
                     End If
                     Me.txt14.Text = Str(c(i))
                     Me.imgMoneta14.Visible = True
                 ElseIf i = 6 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta17.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(3).ToString & "p.jpg")
+                        Me.imgMoneta17.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(3).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta17.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA REWERS" & k(3).ToString & "a.jpg")
+                        Me.imgMoneta17.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA REWERS" & k(3).ToString & "a.jpg")
                     End If
                     Me.txt17.Text = Str(c(i))
                     Me.imgMoneta17.Visible = True
@@ -450,49 +450,49 @@ Partial Public Class frmIching
                 bw = bw & "R "
                 If i = 1 Then 'dla trzeciej wiązki monet
                     If moneta_polska = True Then
-                        Me.imgMoneta2.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(3).ToString & "p.jpg")
+                        Me.imgMoneta2.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(3).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta2.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(3).ToString & "a.jpg")
+                        Me.imgMoneta2.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(3).ToString & "a.jpg")
                     End If
                     Me.txt2.Text = Str(c(i))
                     Me.imgMoneta2.Visible = True
                 ElseIf i = 2 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta5.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(3).ToString & "p.jpg")
+                        Me.imgMoneta5.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(3).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta5.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(3).ToString & "a.jpg")
+                        Me.imgMoneta5.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(3).ToString & "a.jpg")
                     End If
                     Me.txt5.Text = Str(c(i))
                     Me.imgMoneta5.Visible = True
                 ElseIf i = 3 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta8.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(3).ToString & "p.jpg")
+                        Me.imgMoneta8.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(3).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta8.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(3).ToString & "a.jpg")
+                        Me.imgMoneta8.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(3).ToString & "a.jpg")
                     End If
                     Me.txt8.Text = Str(c(i))
                     Me.imgMoneta8.Visible = True
                 ElseIf i = 4 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta11.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(3).ToString & "p.jpg")
+                        Me.imgMoneta11.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(3).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta11.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(3).ToString & "a.jpg")
+                        Me.imgMoneta11.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(3).ToString & "a.jpg")
                     End If
                     Me.txt11.Text = Str(c(i))
                     Me.imgMoneta11.Visible = True
                 ElseIf i = 5 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta14.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(3).ToString & "p.jpg")
+                        Me.imgMoneta14.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(3).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta14.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(3).ToString & "a.jpg")
+                        Me.imgMoneta14.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(3).ToString & "a.jpg")
                     End If
                     Me.txt14.Text = Str(c(i))
                     Me.imgMoneta14.Visible = True
                 ElseIf i = 6 Then
                     If moneta_polska = True Then
-                        Me.imgMoneta17.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(3).ToString & "p.jpg")
+                        Me.imgMoneta17.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(3).ToString & "p.jpg")
                     Else
-                        Me.imgMoneta17.Image = New System.Drawing.Bitmap(Application.StartupPath & "\ICING\MONETA AWERS" & k(3).ToString & "a.jpg")
+                        Me.imgMoneta17.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Icing/MONETA AWERS" & k(3).ToString & "a.jpg")
                     End If
                     Me.txt17.Text = Str(c(i))
                     Me.imgMoneta17.Visible = True

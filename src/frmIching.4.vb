@@ -60,8 +60,8 @@ Partial Public Class frmIching
         opisic(7) = vbNullString
 
         ' New Bitmap throws if the picture file for this number is missing.
-        imgZegar.Image = New Bitmap(Application.StartupPath & "\Icing\hex " & heks(tgzeg, tdzeg) & ".jpg")
-        sciezka = Application.StartupPath & "\Icing\hex " & heks(tgzeg, tdzeg) & "w.jpg"
+        imgZegar.Image = New Bitmap(Application.StartupPath & "/Icing/hex " & heks(tgzeg, tdzeg) & ".jpg")
+        sciezka = Application.StartupPath & "/Icing/hex " & heks(tgzeg, tdzeg) & "w.jpg"
         zapis = True
         archiwum = False
     End Sub
@@ -139,8 +139,8 @@ Partial Public Class frmIching
             If ok = 0 Then lblOpis.Text = lblOpis.Text & vbCrLf & vbCrLf & "Dodany osąd dla linii zmiennej:" & vbCrLf & "linia" & Str(lz) & ": " & linos(hex, lz)
 
             imgZegar.Visible = True
-            imgZegar.Image = New Bitmap(Application.StartupPath & "\Icing\hex " & heks(tg, td) & ".jpg")
-            sciezka = Application.StartupPath & "\Icing\hex " & heks(tg, td) & "w.jpg"
+            imgZegar.Image = New Bitmap(Application.StartupPath & "/Icing/hex " & heks(tg, td) & ".jpg")
+            sciezka = Application.StartupPath & "/Icing/hex " & heks(tg, td) & "w.jpg"
             imgZegar.BringToFront()
             opisic(0) = heks(tg, td).ToString & "0"
             If heks(tg, td) < 10 Then opisic(0) = "0" & opisic(0)

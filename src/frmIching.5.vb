@@ -68,12 +68,12 @@ Partial Public Class frmIching
                 lblOpis.Visible = True : lblOpis.Text = "Obraz:" + vbCrLf + hex_tekst
                 imgZegar.Visible = True
                 ' The picture name is built from the hexagram number. For example, heks(tg, td) =
-                ' 12 gives "Icing\hex 12.jpg" under the start folder. A missing file makes the
+                ' 12 gives "Icing/hex 12.jpg" under the start folder. A missing file makes the
                 ' Bitmap constructor throw, and Load stops there.
-                imgZegar.Image = New Bitmap(Application.StartupPath + "\Icing\" + "hex " & heks(tg, td) & ".jpg")
+                imgZegar.Image = New Bitmap(Application.StartupPath + "/Icing/" + "hex " & heks(tg, td) & ".jpg")
                 ' sciezka holds the same path as the picture shown, so the two lines must stay in
                 ' step.
-                sciezka = Application.StartupPath + "\Icing\" + "hex " & heks(tg, td) & ".jpg"
+                sciezka = Application.StartupPath + "/Icing/" + "hex " & heks(tg, td) & ".jpg"
                 imgZegar.BringToFront() : imgZegar.Focus()
             Else
                 txtPytanie.ReadOnly = False
@@ -144,10 +144,10 @@ Partial Public Class frmIching
         ' Only 6, 7 and 8 have their own picture. Any other value, including 9, an empty box (Val
         ' gives 0) or text, falls to the circle picture.
         Select Case Val(txtSuma6.Text)
-            Case 6 : imgLinia6.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_krzyż.bmp")
-            Case 7 : imgLinia6.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła.bmp")
-            Case 8 : imgLinia6.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła.bmp")
-            Case Else : imgLinia6.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_koło.bmp")
+            Case 6 : imgLinia6.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_krzyż.bmp")
+            Case 7 : imgLinia6.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła.bmp")
+            Case 8 : imgLinia6.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła.bmp")
+            Case Else : imgLinia6.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_koło.bmp")
         End Select
 
         ' Cleared here so the small pictures below start from fresh values each time the sixth sum
@@ -158,17 +158,17 @@ Partial Public Class frmIching
         Select Case Val(txtSuma1.Text)
             ' The before picture of each line must be set before its after picture, because the
             ' Case Else of the after step reuses this image.
-            Case 6 : imgLinia1Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_krzyż_m.bmp")
-            Case 7 : imgLinia1Przed.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła_m.bmp")
-            Case 8 : imgLinia1Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła_m.bmp")
-            Case Else : imgLinia1Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_koło_m.bmp")
+            Case 6 : imgLinia1Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_krzyż_m.bmp")
+            Case 7 : imgLinia1Przed.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła_m.bmp")
+            Case 8 : imgLinia1Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła_m.bmp")
+            Case Else : imgLinia1Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_koło_m.bmp")
         End Select
 
         ' In the after picture a 6 turns into a solid line and a 9 into a broken one. Every other
         ' value keeps the before picture, and both boxes then hold the same Image object.
         Select Case Val(txtSuma1.Text)
-            Case 6 : imgLinia1Po.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła_m.bmp")
-            Case 9 : imgLinia1Po.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła_m.bmp")
+            Case 6 : imgLinia1Po.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła_m.bmp")
+            Case 9 : imgLinia1Po.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła_m.bmp")
             ' Sharing the image means that for 7 or 8 the before and after boxes show the same
             ' picture.
             Case Else : imgLinia1Po.Image = imgLinia1Przed.Image
@@ -176,117 +176,117 @@ Partial Public Class frmIching
 
         ' Monety : lina 2 
         Select Case Val(txtSuma2.Text)
-            Case 6 : imgLinia2Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_krzyż_m.bmp")
-            Case 7 : imgLinia2Przed.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła_m.bmp")
-            Case 8 : imgLinia2Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła_m.bmp")
-            Case Else : imgLinia2Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_koło_m.bmp")
+            Case 6 : imgLinia2Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_krzyż_m.bmp")
+            Case 7 : imgLinia2Przed.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła_m.bmp")
+            Case 8 : imgLinia2Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła_m.bmp")
+            Case Else : imgLinia2Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_koło_m.bmp")
         End Select
 
         Select Case Val(txtSuma2.Text)
-            Case 6 : imgLinia2Po.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła_m.bmp")
-            Case 9 : imgLinia2Po.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła_m.bmp")
+            Case 6 : imgLinia2Po.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła_m.bmp")
+            Case 9 : imgLinia2Po.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła_m.bmp")
             Case Else : imgLinia2Po.Image = imgLinia2Przed.Image
         End Select
 
         ' Monety : lina 3 
         Select Case Val(txtSuma3.Text)
-            Case 6 : imgLinia3Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_krzyż_m.bmp")
-            Case 7 : imgLinia3Przed.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła_m.bmp")
-            Case 8 : imgLinia3Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła_m.bmp")
-            Case Else : imgLinia3Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_koło_m.bmp")
+            Case 6 : imgLinia3Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_krzyż_m.bmp")
+            Case 7 : imgLinia3Przed.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła_m.bmp")
+            Case 8 : imgLinia3Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła_m.bmp")
+            Case Else : imgLinia3Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_koło_m.bmp")
         End Select
 
         Select Case Val(txtSuma3.Text)
-            Case 6 : imgLinia3Po.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła_m.bmp")
-            Case 9 : imgLinia3Po.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła_m.bmp")
+            Case 6 : imgLinia3Po.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła_m.bmp")
+            Case 9 : imgLinia3Po.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła_m.bmp")
             Case Else : imgLinia3Po.Image = imgLinia3Przed.Image
         End Select
 
         ' Monety : lina 4 
         Select Case Val(txtSuma4.Text)
-            Case 6 : imgLinia4Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_krzyż_m.bmp")
-            Case 7 : imgLinia4Przed.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła_m.bmp")
-            Case 8 : imgLinia4Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła_m.bmp")
-            Case Else : imgLinia4Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_koło_m.bmp")
+            Case 6 : imgLinia4Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_krzyż_m.bmp")
+            Case 7 : imgLinia4Przed.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła_m.bmp")
+            Case 8 : imgLinia4Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła_m.bmp")
+            Case Else : imgLinia4Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_koło_m.bmp")
         End Select
 
         Select Case Val(txtSuma4.Text)
-            Case 6 : imgLinia4Po.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła_m.bmp")
-            Case 9 : imgLinia4Po.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła_m.bmp") : liniezmienne += " 4"
+            Case 6 : imgLinia4Po.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła_m.bmp")
+            Case 9 : imgLinia4Po.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła_m.bmp") : liniezmienne += " 4"
             Case Else : imgLinia4Po.Image = imgLinia4Przed.Image
         End Select
 
         ' Monety : lina 5
         Select Case Val(txtSuma5.Text)
-            Case 6 : imgLinia5Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_krzyż_m.bmp")
-            Case 7 : imgLinia5Przed.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła_m.bmp")
-            Case 8 : imgLinia5Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła_m.bmp")
-            Case Else : imgLinia5Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_koło_m.bmp")
+            Case 6 : imgLinia5Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_krzyż_m.bmp")
+            Case 7 : imgLinia5Przed.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła_m.bmp")
+            Case 8 : imgLinia5Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła_m.bmp")
+            Case Else : imgLinia5Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_koło_m.bmp")
         End Select
 
         Select Case Val(txtSuma5.Text)
-            Case 6 : imgLinia5Po.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła_m.bmp")
-            Case 9 : imgLinia5Po.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła_m.bmp")
+            Case 6 : imgLinia5Po.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła_m.bmp")
+            Case 9 : imgLinia5Po.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła_m.bmp")
             Case Else : imgLinia5Po.Image = imgLinia5Przed.Image
         End Select
 
         ' Monety : linia 6
         Select Case Val(txtSuma6.Text)
-            Case 6 : imgLinia6Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_krzyż_m.bmp")
-            Case 7 : imgLinia6Przed.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła_m.bmp")
-            Case 8 : imgLinia6Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła_m.bmp")
-            Case Else : imgLinia6Przed.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_koło_m.bmp")
+            Case 6 : imgLinia6Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_krzyż_m.bmp")
+            Case 7 : imgLinia6Przed.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła_m.bmp")
+            Case 8 : imgLinia6Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła_m.bmp")
+            Case Else : imgLinia6Przed.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_koło_m.bmp")
         End Select
 
         Select Case Val(txtSuma6.Text)
-            Case 6 : imgLinia6Po.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła_m.bmp")
-            Case 9 : imgLinia6Po.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła_m.bmp")
+            Case 6 : imgLinia6Po.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła_m.bmp")
+            Case 9 : imgLinia6Po.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła_m.bmp")
             Case Else : imgLinia6Po.Image = imgLinia6Przed.Image
         End Select
     End Sub
 
     Private Sub txtSuma1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSuma1.TextChanged
         Select Case Val(txtSuma1.Text)
-            Case 6 : imgLinia1.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_krzyż.bmp")
-            Case 7 : imgLinia1.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła.bmp")
-            Case 8 : imgLinia1.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła.bmp")
-            Case Else : imgLinia1.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_koło.bmp")
+            Case 6 : imgLinia1.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_krzyż.bmp")
+            Case 7 : imgLinia1.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła.bmp")
+            Case 8 : imgLinia1.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła.bmp")
+            Case Else : imgLinia1.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_koło.bmp")
         End Select
     End Sub
 
     Private Sub txtSuma2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSuma2.TextChanged
         Select Case Val(txtSuma2.Text)
-            Case 6 : imgLinia2.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_krzyż.bmp")
-            Case 7 : imgLinia2.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła.bmp")
-            Case 8 : imgLinia2.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła.bmp")
-            Case Else : imgLinia2.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_koło.bmp")
+            Case 6 : imgLinia2.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_krzyż.bmp")
+            Case 7 : imgLinia2.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła.bmp")
+            Case 8 : imgLinia2.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła.bmp")
+            Case Else : imgLinia2.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_koło.bmp")
         End Select
     End Sub
 
     Private Sub txtSuma3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSuma3.TextChanged
         Select Case Val(txtSuma3.Text)
-            Case 6 : imgLinia3.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_krzyż.bmp")
-            Case 7 : imgLinia3.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła.bmp")
-            Case 8 : imgLinia3.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła.bmp")
-            Case Else : imgLinia3.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_koło.bmp")
+            Case 6 : imgLinia3.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_krzyż.bmp")
+            Case 7 : imgLinia3.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła.bmp")
+            Case 8 : imgLinia3.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła.bmp")
+            Case Else : imgLinia3.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_koło.bmp")
         End Select
     End Sub
 
     Private Sub txtSuma4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSuma4.TextChanged
         Select Case Val(txtSuma4.Text)
-            Case 6 : imgLinia4.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_krzyż.bmp")
-            Case 7 : imgLinia4.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła.bmp")
-            Case 8 : imgLinia4.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła.bmp")
-            Case Else : imgLinia4.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_koło.bmp")
+            Case 6 : imgLinia4.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_krzyż.bmp")
+            Case 7 : imgLinia4.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła.bmp")
+            Case 8 : imgLinia4.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła.bmp")
+            Case Else : imgLinia4.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_koło.bmp")
         End Select
     End Sub
 
     Private Sub txtSuma5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSuma5.TextChanged
         Select Case Val(txtSuma5.Text)
-            Case 6 : imgLinia5.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_krzyż.bmp")
-            Case 7 : imgLinia5.Image = New Bitmap(Application.StartupPath + "\ICING\cała_zwykła.bmp")
-            Case 8 : imgLinia5.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_zwykła.bmp")
-            Case Else : imgLinia5.Image = New Bitmap(Application.StartupPath + "\ICING\przerywana_koło.bmp")
+            Case 6 : imgLinia5.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_krzyż.bmp")
+            Case 7 : imgLinia5.Image = New Bitmap(Application.StartupPath + "/Icing/cała_zwykła.bmp")
+            Case 8 : imgLinia5.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_zwykła.bmp")
+            Case Else : imgLinia5.Image = New Bitmap(Application.StartupPath + "/Icing/przerywana_koło.bmp")
         End Select
     End Sub
 

@@ -286,20 +286,20 @@ Public Class frmIcing
         If Not archiwum Then
             ' The file name is the line value itself, so the Icing folder needs 6.jpg and 9.jpg as
             ' well as 7.jpg and 8.jpg for the changed line of the clock path.
-            imgLinia1Przed.Image = New Bitmap(Application.StartupPath & "\Icing\" & Trim(hprzed(1).ToString) & ".jpg")
-            imgLinia2Przed.Image = New Bitmap(Application.StartupPath & "\Icing\" & Trim(hprzed(2).ToString) & ".jpg")
-            imgLinia3Przed.Image = New Bitmap(Application.StartupPath & "\Icing\" & Trim(hprzed(3).ToString) & ".jpg")
-            imgLinia4Przed.Image = New Bitmap(Application.StartupPath & "\Icing\" & Trim(hprzed(4).ToString) & ".jpg")
-            imgLinia5Przed.Image = New Bitmap(Application.StartupPath & "\Icing\" & Trim(hprzed(5).ToString) & ".jpg")
-            imgLinia6Przed.Image = New Bitmap(Application.StartupPath & "\Icing\" & Trim(hprzed(6).ToString) & ".jpg")
+            imgLinia1Przed.Image = New Bitmap(Application.StartupPath & "/Icing/" & Trim(hprzed(1).ToString) & ".jpg")
+            imgLinia2Przed.Image = New Bitmap(Application.StartupPath & "/Icing/" & Trim(hprzed(2).ToString) & ".jpg")
+            imgLinia3Przed.Image = New Bitmap(Application.StartupPath & "/Icing/" & Trim(hprzed(3).ToString) & ".jpg")
+            imgLinia4Przed.Image = New Bitmap(Application.StartupPath & "/Icing/" & Trim(hprzed(4).ToString) & ".jpg")
+            imgLinia5Przed.Image = New Bitmap(Application.StartupPath & "/Icing/" & Trim(hprzed(5).ToString) & ".jpg")
+            imgLinia6Przed.Image = New Bitmap(Application.StartupPath & "/Icing/" & Trim(hprzed(6).ToString) & ".jpg")
 
 
-            imgLinia1Po.Image = New Bitmap(Application.StartupPath & "\Icing\" & Trim(hpo(1).ToString) & ".jpg")
-            imgLinia2Po.Image = New Bitmap(Application.StartupPath & "\Icing\" & Trim(hpo(2).ToString) & ".jpg")
-            imgLinia3Po.Image = New Bitmap(Application.StartupPath & "\Icing\" & Trim(hpo(3).ToString) & ".jpg")
-            imgLinia4Po.Image = New Bitmap(Application.StartupPath & "\Icing\" & Trim(hpo(4).ToString) & ".jpg")
-            imgLinia5Po.Image = New Bitmap(Application.StartupPath & "\Icing\" & Trim(hpo(5).ToString) & ".jpg")
-            imgLinia6Po.Image = New Bitmap(Application.StartupPath & "\Icing\" & Trim(hpo(6).ToString) & ".jpg")
+            imgLinia1Po.Image = New Bitmap(Application.StartupPath & "/Icing/" & Trim(hpo(1).ToString) & ".jpg")
+            imgLinia2Po.Image = New Bitmap(Application.StartupPath & "/Icing/" & Trim(hpo(2).ToString) & ".jpg")
+            imgLinia3Po.Image = New Bitmap(Application.StartupPath & "/Icing/" & Trim(hpo(3).ToString) & ".jpg")
+            imgLinia4Po.Image = New Bitmap(Application.StartupPath & "/Icing/" & Trim(hpo(4).ToString) & ".jpg")
+            imgLinia5Po.Image = New Bitmap(Application.StartupPath & "/Icing/" & Trim(hpo(5).ToString) & ".jpg")
+            imgLinia6Po.Image = New Bitmap(Application.StartupPath & "/Icing/" & Trim(hpo(6).ToString) & ".jpg")
 
             lblHexPrzed.Text = "HEX." & heks(tg, td).ToString
             lblHexPo.Text = "HEX." & heks(tgz, tdz).ToString
@@ -308,66 +308,66 @@ Public Class frmIcing
         ' 7 and 9 share the solid image and 8 and 6 the broken one, so these frames show only the
         ' shape of the line, not whether it changes.
         If hprzed(1) = 7 Or hprzed(1) = 9 Then
-            imgLinia1.Image = New Bitmap(Application.StartupPath & "\Icing\7.jpg")
+            imgLinia1.Image = New Bitmap(Application.StartupPath & "/Icing/7.jpg")
         Else
-            imgLinia1.Image = New Bitmap(Application.StartupPath & "\Icing\8.jpg")
+            imgLinia1.Image = New Bitmap(Application.StartupPath & "/Icing/8.jpg")
         End If
         If hprzed(2) = 7 Or hprzed(2) = 9 Then
-            imgLinia2.Image = New Bitmap(Application.StartupPath & "\Icing\7.jpg")
+            imgLinia2.Image = New Bitmap(Application.StartupPath & "/Icing/7.jpg")
         Else
-            imgLinia2.Image = New Bitmap(Application.StartupPath & "\Icing\8.jpg")
+            imgLinia2.Image = New Bitmap(Application.StartupPath & "/Icing/8.jpg")
         End If
         If hprzed(3) = 7 Or hprzed(3) = 9 Then
-            imgLinia3.Image = New Bitmap(Application.StartupPath & "\Icing\7.jpg")
+            imgLinia3.Image = New Bitmap(Application.StartupPath & "/Icing/7.jpg")
         Else
-            imgLinia3.Image = New Bitmap(Application.StartupPath & "\Icing\8.jpg")
+            imgLinia3.Image = New Bitmap(Application.StartupPath & "/Icing/8.jpg")
         End If
         If hprzed(4) = 7 Or hprzed(4) = 9 Then
-            imgLinia4.Image = New Bitmap(Application.StartupPath & "\Icing\7.jpg")
+            imgLinia4.Image = New Bitmap(Application.StartupPath & "/Icing/7.jpg")
         Else
-            imgLinia4.Image = New Bitmap(Application.StartupPath & "\Icing\8.jpg")
+            imgLinia4.Image = New Bitmap(Application.StartupPath & "/Icing/8.jpg")
         End If
         If hprzed(5) = 7 Or hprzed(5) = 9 Then
-            imgLinia5.Image = New Bitmap(Application.StartupPath & "\Icing\7.jpg")
+            imgLinia5.Image = New Bitmap(Application.StartupPath & "/Icing/7.jpg")
         Else
-            imgLinia5.Image = New Bitmap(Application.StartupPath & "\Icing\8.jpg")
+            imgLinia5.Image = New Bitmap(Application.StartupPath & "/Icing/8.jpg")
         End If
         If hprzed(6) = 7 Or hprzed(6) = 9 Then
-            imgLinia6.Image = New Bitmap(Application.StartupPath & "\Icing\7.jpg")
+            imgLinia6.Image = New Bitmap(Application.StartupPath & "/Icing/7.jpg")
         Else
-            imgLinia6.Image = New Bitmap(Application.StartupPath & "\Icing\8.jpg")
+            imgLinia6.Image = New Bitmap(Application.StartupPath & "/Icing/8.jpg")
         End If
 
 
         If hpo(1) = 7 Or hpo(1) = 9 Then
-            imgLInia1P.Image = New Bitmap(Application.StartupPath & "\Icing\7.jpg")
+            imgLInia1P.Image = New Bitmap(Application.StartupPath & "/Icing/7.jpg")
         Else
-            imgLInia1P.Image = New Bitmap(Application.StartupPath & "\Icing\8.jpg")
+            imgLInia1P.Image = New Bitmap(Application.StartupPath & "/Icing/8.jpg")
         End If
         If hpo(2) = 7 Or hpo(2) = 9 Then
-            imgLinia2P.Image = New Bitmap(Application.StartupPath & "\Icing\7.jpg")
+            imgLinia2P.Image = New Bitmap(Application.StartupPath & "/Icing/7.jpg")
         Else
-            imgLinia2P.Image = New Bitmap(Application.StartupPath & "\Icing\8.jpg")
+            imgLinia2P.Image = New Bitmap(Application.StartupPath & "/Icing/8.jpg")
         End If
         If hpo(3) = 7 Or hpo(3) = 9 Then
-            imgLinia3P.Image = New Bitmap(Application.StartupPath & "\Icing\7.jpg")
+            imgLinia3P.Image = New Bitmap(Application.StartupPath & "/Icing/7.jpg")
         Else
-            imgLinia3P.Image = New Bitmap(Application.StartupPath & "\Icing\8.jpg")
+            imgLinia3P.Image = New Bitmap(Application.StartupPath & "/Icing/8.jpg")
         End If
         If hpo(4) = 7 Or hpo(4) = 9 Then
-            imgLinia4P.Image = New Bitmap(Application.StartupPath & "\Icing\7.jpg")
+            imgLinia4P.Image = New Bitmap(Application.StartupPath & "/Icing/7.jpg")
         Else
-            imgLinia4P.Image = New Bitmap(Application.StartupPath & "\Icing\8.jpg")
+            imgLinia4P.Image = New Bitmap(Application.StartupPath & "/Icing/8.jpg")
         End If
         If hpo(5) = 7 Or hpo(5) = 9 Then
-            imgLInia5P.Image = New Bitmap(Application.StartupPath & "\Icing\7.jpg")
+            imgLInia5P.Image = New Bitmap(Application.StartupPath & "/Icing/7.jpg")
         Else
-            imgLInia5P.Image = New Bitmap(Application.StartupPath & "\Icing\8.jpg")
+            imgLInia5P.Image = New Bitmap(Application.StartupPath & "/Icing/8.jpg")
         End If
         If hpo(6) = 7 Or hpo(6) = 9 Then
-            imgLInia6P.Image = New Bitmap(Application.StartupPath & "\Icing\7.jpg")
+            imgLInia6P.Image = New Bitmap(Application.StartupPath & "/Icing/7.jpg")
         Else
-            imgLInia6P.Image = New Bitmap(Application.StartupPath & "\Icing\8.jpg")
+            imgLInia6P.Image = New Bitmap(Application.StartupPath & "/Icing/8.jpg")
         End If
 
 
@@ -387,11 +387,11 @@ Public Class frmIcing
 
 
         ' Image names are TRIG0.jpg to TRIG7.jpg, by the 0-based code.
-        imgTrigG.Image = New Bitmap(Application.StartupPath & "\Icing\TRIG" & Trim(tg.ToString) & ".jpg")
-        imgTrigD.Image = New Bitmap(Application.StartupPath & "\Icing\TRIG" & Trim(td.ToString) & ".jpg")
+        imgTrigG.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(tg.ToString) & ".jpg")
+        imgTrigD.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(td.ToString) & ".jpg")
 
-        imgTripG.Image = New Bitmap(Application.StartupPath & "\Icing\TRIG" & Trim(tgz.ToString) & ".jpg")
-        imgTripD.Image = New Bitmap(Application.StartupPath & "\Icing\TRIG" & Trim(tdz.ToString) & ".jpg")
+        imgTripG.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(tgz.ToString) & ".jpg")
+        imgTripD.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(tdz.ToString) & ".jpg")
 
         fraTrigGR.Text = "Trigr." + Str(tgr + 1) + " " + trigb(tgr)
         fraTrigDR.Text = "Trigr." + Str(tdr + 1) + " " + trigb(tdr)
@@ -400,11 +400,11 @@ Public Class frmIcing
         fraTripDR.Text = "Trigr." + Str(tdzr + 1) + " " + trigb(tdzr)
 
 
-        imgTrigGR.Image = New Bitmap(Application.StartupPath & "\Icing\TRIG" & Trim(tgr.ToString) & ".jpg")
-        imgTrigDR.Image = New Bitmap(Application.StartupPath & "\Icing\TRIG" & Trim(tdr.ToString) & ".jpg")
+        imgTrigGR.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(tgr.ToString) & ".jpg")
+        imgTrigDR.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(tdr.ToString) & ".jpg")
 
-        imgTripGR.Image = New Bitmap(Application.StartupPath & "\Icing\TRIG" & Trim(tgzr.ToString) & ".jpg")
-        imgTripDR.Image = New Bitmap(Application.StartupPath & "\Icing\TRIG" & Trim(tdzr.ToString) & ".jpg")
+        imgTripGR.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(tgzr.ToString) & ".jpg")
+        imgTripDR.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(tdzr.ToString) & ".jpg")
 
         Dim il As Byte
         ' Three-character key made of the two-digit hexagram number plus "0". Hexagram 5 gives
