@@ -639,7 +639,9 @@ Module Deklar
     ''' </summary>
     Public mistr, karmi, szcze As String
     Public jest As Byte
-    Public n0, n1, n2, n11, n12, n13 As Short
+    Public n0, n2, n11, n12, n13 As Short
+    ''' <summary>Integer: frmPodpis.ObliczDatę puts a whole date, up to eight digits, in it.</summary>
+    Public n1 As Integer
     Public byl As Byte
     Public l0, l1 As Short
     Public ksymena, opisnum As Boolean

@@ -170,7 +170,7 @@ Partial Module Proced
         yoo = kolumna
         fonto = fontSize
         foant = fontName
-        hObraz(Application.StartupPath + "\Ezoteryk.ico", xoo - 1 + poziomLogo, yoo - 5, 0.1, graph)
+        hObraz(Application.StartupPath + "/Ezoteryk.ico", xoo - 1 + poziomLogo, yoo - 5, 0.1, graph)
 
         ' Horizontal letter offsets are multiplied by this ratio so the arc keeps its shape when X
         ' and Y scales differ.

@@ -216,7 +216,7 @@ Partial Module Proced
         ' Tarot cards come from preloaded bitmaps instead of files, except for deck "P" and the
         ' program icon.
         If (horoskop = "tarot" Or horoskop = "projekttarot") And taliaTarota <> "P" And
-            sciezka <> Application.StartupPath & "\Ezoteryk.ico" Then
+            sciezka <> Application.StartupPath & "/Ezoteryk.ico" Then
 
             If taliaTarota = "L" Then
                 ' A trailing "o" selects the card by number; 400 wide at z0=1 gives 400*0.75/2.07,

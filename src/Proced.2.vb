@@ -22,7 +22,7 @@ Partial Module Proced
         ElseIf pdf Then
             sciezynka = Application.StartupPath & "\Obrazy_pdf\"
         Else
-            sciezynka = Application.StartupPath & "\Obrazy\"
+            sciezynka = Application.StartupPath & "/Obrazy/"
         End If
         ' Without a PDF save or a screen copy, only the folder is set, with no file name or
         ' extension.

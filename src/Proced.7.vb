@@ -73,7 +73,7 @@ Partial Friend Module Proced
                         Dim obrazki1() As PictureBox = {.imgKarta0}
 
                         ' The Bitmap constructor throws if the file is missing.
-                        obrazki1(nrObr).Image = New System.Drawing.Bitmap(Application.StartupPath & "\Karty\" & nazwaObr)
+                        obrazki1(nrObr).Image = New System.Drawing.Bitmap(Application.StartupPath & "/Karty/" & nazwaObr)
 
                         .ToolTip1.SetToolTip(obrazki1(nrObr), tipObr)
 
@@ -91,7 +91,7 @@ Partial Friend Module Proced
                     With frmKarty3
                         Dim obrazki3() As PictureBox = {.imgKarta0, .imgKarta1, .imgKarta2, .imgKarta3, .imgKarta4, .imgKarta5, .imgKarta6, .imgKarta7, .imgKarta8, .imgKarta9, .imgKarta10, .imgKarta11, .imgKarta12, .imgKarta13, .imgKarta14, .imgKarta15, .imgKarta16, .imgKarta17, .imgKarta18, .imgKarta19, .imgKarta20, .imgKarta21, .imgKarta22, .imgKarta23}
 
-                        obrazki3(nrObr).Image = New Bitmap(Application.StartupPath & "\Karty\" & nazwaObr)
+                        obrazki3(nrObr).Image = New Bitmap(Application.StartupPath & "/Karty/" & nazwaObr)
 
                         .ToolTip1.SetToolTip(obrazki3(nrObr), tipObr)
 
@@ -109,7 +109,7 @@ Partial Friend Module Proced
                     With frmKarty4
                         Dim obrazki4() As PictureBox = {.imgKarta0, .imgKarta1, .imgKarta2, .imgKarta3, .imgKarta4, .imgKarta5, .imgKarta6, .imgKarta7, .imgKarta8, .imgKarta9, .imgKarta10, .imgKarta11, .imgKarta12, .imgKarta13, .imgKarta14, .imgKarta15, .imgKarta16, .imgKarta17, .imgKarta18, .imgKarta19, .imgKarta20, .imgKarta21, .imgKarta22, .imgKarta23, .imgKarta24, .imgKarta25, .imgKarta26, .imgKarta27, .imgKarta28, .imgKarta29, .imgKarta30, .imgKarta31}
 
-                        obrazki4(nrObr).Image = New Bitmap(Application.StartupPath & "\Karty\" & nazwaObr)
+                        obrazki4(nrObr).Image = New Bitmap(Application.StartupPath & "/Karty/" & nazwaObr)
 
                         .ToolTip1.SetToolTip(obrazki4(nrObr), tipObr)
 
@@ -124,7 +124,7 @@ Partial Friend Module Proced
 
             End Select
 
-            sciezkaTarot(i) = Application.StartupPath & "\Karty\" & nazwaObr
+            sciezkaTarot(i) = Application.StartupPath & "/Karty/" & nazwaObr
             toolcik(i) = tipObr
 
             ' Drops the last three characters, so "X [A]" becomes "X ".

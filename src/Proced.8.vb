@@ -104,7 +104,7 @@ Module Proced
                 With imgKarty(nrObr)
                     If Not wlasny Then
                         ' Bitmap throws if the file is missing.
-                        .Image = New Bitmap(Application.StartupPath & "\Karty\" & nazwaObr)
+                        .Image = New Bitmap(Application.StartupPath & "/Karty/" & nazwaObr)
                         frmKarty1.ToolTip1.SetToolTip(imgKarty(nrObr), tipObr)
                     Else
                         .Image = Nothing
@@ -136,7 +136,7 @@ Module Proced
                 Dim imgKarty() As PictureBox = {frmKarty3.imgKarta0, frmKarty3.imgKarta1, frmKarty3.imgKarta2, frmKarty3.imgKarta3, frmKarty3.imgKarta4, frmKarty3.imgKarta5, frmKarty3.imgKarta6, frmKarty3.imgKarta7, frmKarty3.imgKarta8, frmKarty3.imgKarta9, frmKarty3.imgKarta10, frmKarty3.imgKarta11, frmKarty3.imgKarta12, frmKarty3.imgKarta13, frmKarty3.imgKarta14, frmKarty3.imgKarta15, frmKarty3.imgKarta16, frmKarty3.imgKarta17, frmKarty3.imgKarta18, frmKarty3.imgKarta19, frmKarty3.imgKarta20, frmKarty3.imgKarta21, frmKarty3.imgKarta22, frmKarty3.imgKarta23}
                 With imgKarty(nrObr)
                     If Not wlasny Then
-                        .Image = New Bitmap(Application.StartupPath & "\Karty\" & nazwaObr)
+                        .Image = New Bitmap(Application.StartupPath & "/Karty/" & nazwaObr)
                         frmKarty3.ToolTip1.SetToolTip(imgKarty(nrObr), tipObr)
                     Else
                         .Image = Nothing
@@ -156,7 +156,7 @@ Module Proced
                 Dim imgKarty() As PictureBox = {frmKarty4.imgKarta0, frmKarty4.imgKarta1, frmKarty4.imgKarta2, frmKarty4.imgKarta3, frmKarty4.imgKarta4, frmKarty4.imgKarta5, frmKarty4.imgKarta6, frmKarty4.imgKarta7, frmKarty4.imgKarta8, frmKarty4.imgKarta9, frmKarty4.imgKarta10, frmKarty4.imgKarta11, frmKarty4.imgKarta12, frmKarty4.imgKarta13, frmKarty4.imgKarta14, frmKarty4.imgKarta15, frmKarty4.imgKarta16, frmKarty4.imgKarta17, frmKarty4.imgKarta18, frmKarty4.imgKarta19, frmKarty4.imgKarta20, frmKarty4.imgKarta21, frmKarty4.imgKarta22, frmKarty4.imgKarta23, frmKarty4.imgKarta24, frmKarty4.imgKarta25, frmKarty4.imgKarta26, frmKarty4.imgKarta27, frmKarty4.imgKarta28, frmKarty4.imgKarta29, frmKarty4.imgKarta30, frmKarty4.imgKarta31}
                 With imgKarty(nrObr)
                     If Not wlasny Then
-                        .Image = New Bitmap(Application.StartupPath & "\Karty\" & nazwaObr)
+                        .Image = New Bitmap(Application.StartupPath & "/Karty/" & nazwaObr)
                         frmKarty4.ToolTip1.SetToolTip(imgKarty(nrObr), tipObr)
                     Else
                         .Image = Nothing
@@ -173,7 +173,7 @@ Module Proced
                 End With
         End Select
         ' The path and tooltip are recorded even when lp is not 1, 3 or 4.
-        sciezkaTarot(i) = Application.StartupPath & "\Karty\" & nazwaObr
+        sciezkaTarot(i) = Application.StartupPath & "/Karty/" & nazwaObr
         toolcik(i) = tipObr
         If lj = 0 Then toolcik(i) = Mid(toolcik(i), 1, Len(toolcik(i)) - 3) 'usunięcie nr arkanu, żeby przy porównaniu nie przeszkadzało
         tarup(nrObr) = tas(j)

@@ -44,7 +44,7 @@ Public Class frmArch_Numer
             If Asc(Numerol.Imie2) = 0 Then Numerol.Imie2 = Space(25)
             ' Day and month take two characters of ng each, day 7 gives "07".
             data_ur = Mid$(ng, CShort(Numerol.Dzien1) * 2 + 1, 2) & "." & Mid$(ng, CShort(Numerol.Miesiac1) * 2 + 1, 2) & "." & Trim(Numerol.Rok1)
-            ' The fifth column holds the surname other than the one in use.
+            ' The pseudonim column holds the surname other than the one in use.
             If n_informacja <> Trim(Numerol.Nazwisko1) Then
                 dgvArchiwum.Rows.Add(a, Numerol.Plec, n_informacja, Trim(Numerol.Imie1), Trim(Numerol.Imie2), _
                 Trim(Numerol.Nazwisko1), data_ur, Trim(Numerol.Podpis), Numerol.DŻ, Numerol.LD, Numerol.LR, Numerol.CE, Numerol.LM, Numerol.OP, Numerol.PR)

@@ -228,7 +228,7 @@ Partial Public Class frmChi
     ''' Every activation switches the form between birth mode and transit mode according to
     ''' tranzyty, enabling one set of controls and disabling the other.
     ''' </summary>
-    Private Sub frmChi_Activated(sender As Object, e As EventArgs) _
+    Friend Sub frmChi_Activated(sender As Object, e As EventArgs) _
         Handles Me.Activated
         'dla forma = 'Chi"
         '-----------------

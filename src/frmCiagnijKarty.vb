@@ -471,7 +471,7 @@ Public Class frmCiagnijKarty
             If Pikcza(k - 1).Visible = True Then
                 ' Visible cards get the back image from Karty\Rewers.jpg under the startup folder,
                 ' so that file must exist. Drawn cards lose their image.
-                Pikcza(k - 1).Image = New Bitmap(Application.StartupPath & "\Karty\Rewers.jpg")
+                Pikcza(k - 1).Image = New Bitmap(Application.StartupPath & "/Karty/Rewers.jpg")
             Else
                 Pikcza(k - 1).Image = Nothing
             End If

@@ -262,7 +262,7 @@ Partial Public Class frmEzo
             bmp.Save(sciezynka, System.Drawing.Imaging.ImageFormat.Png)
             MsgBox("Obraz zapisano w pliku " & sciezynka, MsgBoxStyle.Information, "Zapis obrazu")
         Else
-            sciezynka = Application.StartupPath & "\Obrazy\Chi"
+            sciezynka = Application.StartupPath & "/Obrazy/Chi"
             frm1.SaveFileDialog1.Filter = "mapa bitowa (*.png)|*.png|(*.bmp)|*.bmp"
             frm1.SaveFileDialog1.InitialDirectory = sciezynka
             frm1.SaveFileDialog1.FileName = "Obraz Chi 9 Gwiazd"

@@ -469,14 +469,15 @@ Partial Public Class frmEzo
     Private Sub mnuRadix_Click(sender As Object, e As EventArgs) Handles mnuRadix.Click
 
         ' The radix and transit items differ only in tranzyty, which is set before frmChi is
-        ' shown.
-        Me.Hide() : tranzyty = False : frmChi.Show() : Me.Show()
+        ' shown. Mono raises no Activated for an MDI child that is already active, so its
+        ' handler, which switches the mode, is called here as well.
+        Me.Hide() : tranzyty = False : frmChi.Show() : frmChi.frmChi_Activated(Nothing, Nothing) : Me.Show()
 
     End Sub
 
     Private Sub mnuTranzyty_Click(sender As Object, e As EventArgs) Handles mnuTranzyty.Click
 
-        Me.Hide() : tranzyty = True : frmChi.Show() : Me.Show()
+        Me.Hide() : tranzyty = True : frmChi.Show() : frmChi.frmChi_Activated(Nothing, Nothing) : Me.Show()
 
     End Sub
 

@@ -36,10 +36,10 @@ Partial Public Class frmKarty
             StrimgTasuj(i - 1).Left = 0
             StrimgTasuj(i - 1).Top = 0
 
-            StrimgTasuj(i - 1).Image = New Bitmap(Application.StartupPath & "\Karty\Rewers.jpg")
+            StrimgTasuj(i - 1).Image = New Bitmap(Application.StartupPath & "/Karty/Rewers.jpg")
             StrimgTasuj(i - 1).Visible = True
 
-            grafika.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewers.jpg"), 0, 0, 113, 175)
+            grafika.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewers.jpg"), 0, 0, 113, 175)
             StrimgTasuj(i - 1).Refresh()
         Next
 
@@ -160,9 +160,9 @@ imgTasuj42, imgTasuj43, imgTasuj44, imgTasuj45, imgTasuj46, imgTasuj47, imgTasuj
             ' The sign of a tar entry picks the back image: positive uses Rewers.bmp, negative
             ' uses Rewerso.bmp.
             If tar(i) > 0 Then
-                grafika.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewers.bmp"), l1, 0, CInt(113 * skalaY), CInt(175 * skalaY))
+                grafika.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewers.bmp"), l1, 0, CInt(113 * skalaY), CInt(175 * skalaY))
             Else
-                grafika.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewerso.bmp"), l1, 0, CInt(113 * skalaY), CInt(175 * skalaY))
+                grafika.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewerso.bmp"), l1, 0, CInt(113 * skalaY), CInt(175 * skalaY))
             End If
 
             tasup(i) = 0
@@ -283,7 +283,7 @@ imgTasuj42, imgTasuj43, imgTasuj44, imgTasuj45, imgTasuj46, imgTasuj47, imgTasuj
 
         If optM.Checked Then
 
-            imgSygnifikator.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_ 5.bmp")
+            imgSygnifikator.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_ 5.bmp")
             syg = 6
             chkSygnifikator.Checked = True
 
@@ -293,7 +293,7 @@ imgTasuj42, imgTasuj43, imgTasuj44, imgTasuj45, imgTasuj46, imgTasuj47, imgTasuj
 
         ElseIf optK.Checked Then
 
-            imgSygnifikator.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_ 9.bmp")
+            imgSygnifikator.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_ 9.bmp")
             syg = 10
             chkSygnifikator.Checked = True
 
@@ -303,7 +303,7 @@ imgTasuj42, imgTasuj43, imgTasuj44, imgTasuj45, imgTasuj46, imgTasuj47, imgTasuj
 
         ' With neither option checked, the significator is cleared, the full deck is restored (lz
         ' 0, lt back to the deck size) and a selection form is opened.
-        imgSygnifikator.Image = New Bitmap(Application.StartupPath & "\Karty\Rewers.bmp")
+        imgSygnifikator.Image = New Bitmap(Application.StartupPath & "/Karty/Rewers.bmp")
         syg = 0
         lz = 0
         lk = talia

@@ -53,9 +53,9 @@ Partial Public Class frmKarty
             g.RotateTransform(i)
 
             If tar(x) > 0 Then
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
             Else
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
             End If
             PictureBox(x - 1).BringToFront()
             PictureBox(x - 1).Refresh()
@@ -180,9 +180,9 @@ Partial Public Class frmKarty
                 PictureBox(x).BringToFront()
                 PictureBox(x).Refresh()
                 If tar(x) > 0 Then
-                    g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                    g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
                 Else
-                    g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                    g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
                 End If
                 l1 += (9 * skalaX)
             Next x
@@ -199,9 +199,9 @@ Partial Public Class frmKarty
                 PictureBox(x).BringToFront()
                 PictureBox(x).Refresh()
                 If tar(x + 1) > 0 Then
-                    g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                    g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
                 Else
-                    g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                    g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
                 End If
                 l1 += (9 * skalaX)
             Next x
@@ -234,9 +234,9 @@ Partial Public Class frmKarty
             tar(x) = tarup(x)
         Next x
         If tar(lt - lz) > 0 Then
-            g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewers.bmp"), lp, 0, 113 * skalaY, 175 * skalaY)
+            g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewers.bmp"), lp, 0, 113 * skalaY, 175 * skalaY)
         Else
-            g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewerso.bmp"), lp, 0, 113 * skalaY, 175 * skalaY)
+            g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewerso.bmp"), lp, 0, 113 * skalaY, 175 * skalaY)
         End If
 
         If chkTest.Checked Then UkładKart()
@@ -324,9 +324,9 @@ Partial Public Class frmKarty
             PictureBox(x).BringToFront()
             PictureBox(x).Refresh()
             If tar(x) > 0 Then
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
             Else
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
             End If
             l1 += (11 * skalaX)
         Next x
@@ -338,9 +338,9 @@ Partial Public Class frmKarty
             PictureBox(x).BringToFront()
             PictureBox(x).Refresh()
             If tar(x) > 0 Then
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
             Else
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
             End If
             l1 += (11 * skalaX)
         Next x
@@ -421,9 +421,9 @@ Partial Public Class frmKarty
             PictureBox(x).BringToFront()
             PictureBox(x).Refresh()
             If tar(x) > 0 Then
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
             Else
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
             End If
             l1 += (11 * skalaX)
         Next x
@@ -434,9 +434,9 @@ Partial Public Class frmKarty
             PictureBox(x).BringToFront()
             PictureBox(x).Refresh()
             If tar(x) > 0 Then
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
             Else
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
             End If
             l1 += (11 * skalaX)
         Next x
@@ -447,9 +447,9 @@ Partial Public Class frmKarty
             PictureBox(x).BringToFront()
             PictureBox(x).Refresh()
             If tar(x) > 0 Then
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewers.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
             Else
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewerso.bmp"), l1, 0, 113 * skalaY, 175 * skalaY)
             End If
             l1 += (11 * skalaX)
         Next x

@@ -44,9 +44,9 @@ Partial Public Class frmKarty
             picKarty(l).BringToFront()
             picKarty(l).Refresh()
             If tar(l + 1) > 0 Then
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewers.bmp"), l1, 0, CInt(113 * skalaY), CInt(175 * skalaY))
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewers.bmp"), l1, 0, CInt(113 * skalaY), CInt(175 * skalaY))
             Else
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewerso.bmp"), l1, 0, CInt(113 * skalaY), CInt(175 * skalaY))
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewerso.bmp"), l1, 0, CInt(113 * skalaY), CInt(175 * skalaY))
             End If
             l1 = l1 + 11 * skalaX
         Next
@@ -57,10 +57,10 @@ Partial Public Class frmKarty
             picKarty(l).BringToFront()
             picKarty(l).Refresh()
             If tar(l + 1) > 0 Then
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewers.bmp"), l1, 0, CInt(113 * skalaY), CInt(175 * skalaY))
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewers.bmp"), l1, 0, CInt(113 * skalaY), CInt(175 * skalaY))
             Else
-                picKarty(l).Image = New Bitmap(Application.StartupPath & "\Karty\Rewerso.bmp") 'oraz do kontrolek
-                g.DrawImage(New Bitmap(Application.StartupPath & "\Karty\Rewerso.bmp"), l1, 0, CInt(113 * skalaY), CInt(175 * skalaY))
+                picKarty(l).Image = New Bitmap(Application.StartupPath & "/Karty/Rewerso.bmp") 'oraz do kontrolek
+                g.DrawImage(New Bitmap(Application.StartupPath & "/Karty/Rewerso.bmp"), l1, 0, CInt(113 * skalaY), CInt(175 * skalaY))
             End If
             l1 = l1 + 11 * skalaX
         Next
@@ -229,7 +229,7 @@ Partial Public Class frmKarty
                     ' The file number is the card value minus one. Str pads it with a leading
                     ' space, so values below 11 leave a space before the digit, while syg 15 opens
                     ' Cassino_14.bmp.
-                    imgSygnifikator.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(tar(lt) - 1)), 2) & ".bmp")
+                    imgSygnifikator.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(tar(lt) - 1)), 2) & ".bmp")
                 Else
                     chkSygnifikator.Checked = False
                 End If

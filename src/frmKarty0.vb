@@ -28,7 +28,7 @@ Public Class frmKarty0
 
             ' The file name uses the raw two-character field, space included. A missing file makes
             ' the Bitmap constructor throw.
-            frmKarta.imgKarta.Image = New System.Drawing.Bitmap(Application.StartupPath + "\Karty\Cassino_" + Mid(s, 2 * Deklar.index + 1, 2) + ".bmp")
+            frmKarta.imgKarta.Image = New System.Drawing.Bitmap(Application.StartupPath + "/Karty/Cassino_" + Mid(s, 2 * Deklar.index + 1, 2) + ".bmp")
 
             ' s now holds only the card number. CInt accepts the leading space, so " 5" becomes 5
             ' and the title shows "6".
@@ -67,9 +67,9 @@ Public Class frmKarty0
             If Deklar.index < 10 Then
                 ' Card numbers below 10 need the space so the name matches files like "Cassino_
                 ' 3.bmp". From 10 up the name is "Cassino_12.bmp".
-                frmProjekt.imgKarta0.Image = New System.Drawing.Bitmap(Application.StartupPath + "\Karty\Cassino_ " + Deklar.index.ToString + ".bmp")
+                frmProjekt.imgKarta0.Image = New System.Drawing.Bitmap(Application.StartupPath + "/Karty/Cassino_ " + Deklar.index.ToString + ".bmp")
             Else
-                frmProjekt.imgKarta0.Image = New System.Drawing.Bitmap(Application.StartupPath + "\Karty\Cassino_" + Deklar.index.ToString + ".bmp")
+                frmProjekt.imgKarta0.Image = New System.Drawing.Bitmap(Application.StartupPath + "/Karty/Cassino_" + Deklar.index.ToString + ".bmp")
             End If
 
             frmProjekt.lblSygnifikator.Text = "Posługując się suwakami lub także myszą zmień rozmiar wybranej karty Sygnifikatora i umieść ją we właściwym miejscu układu."
@@ -114,11 +114,11 @@ Public Class frmKarty0
         ' Same file-name padding as in the design path above.
         If Deklar.index < 10 Then
 
-            frmKarty.imgSygnifikator.Image = New System.Drawing.Bitmap(Application.StartupPath + "\Karty\Cassino_ " + Deklar.index.ToString + ".bmp")
+            frmKarty.imgSygnifikator.Image = New System.Drawing.Bitmap(Application.StartupPath + "/Karty/Cassino_ " + Deklar.index.ToString + ".bmp")
 
         Else
 
-            frmKarty.imgSygnifikator.Image = New System.Drawing.Bitmap(Application.StartupPath + "\Karty\Cassino_" + Deklar.index.ToString + ".bmp")
+            frmKarty.imgSygnifikator.Image = New System.Drawing.Bitmap(Application.StartupPath + "/Karty/Cassino_" + Deklar.index.ToString + ".bmp")
 
         End If
 

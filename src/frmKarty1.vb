@@ -46,11 +46,11 @@ Public Class frmKarty1
                         ' Str puts a leading space before positive numbers, so card 5 gives
                         ' "Cassino_ 4.bmp" and card 15 gives "Cassino_14.bmp"; reversed pictures
                         ' add "o" before the extension.
-                        sciezkaTarot(img) = Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right$(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
+                        sciezkaTarot(img) = Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right$(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
                         imgo(index).Image = New Bitmap(sciezkaTarot(img))
                     Else
                         wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " (odwr.) [" & Str(img) & " ] - " & alc(lj, img)
-                        sciezkaTarot(img) = Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right$(Str(Math.Abs(tarup(index)) - 1), 2) & "o.bmp"
+                        sciezkaTarot(img) = Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right$(Str(Math.Abs(tarup(index)) - 1), 2) & "o.bmp"
                         ' tarup(index) takes the same sign as tas(img), so the removal branch can
                         ' match them by plain equality.
                         tarup(index) = -tarup(index)
@@ -58,7 +58,7 @@ Public Class frmKarty1
                     End If
                 Else
                     wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " [" & Str(img) & " ] - " & alc(lj, img)
-                    sciezkaTarot(img) = Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right$(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
+                    sciezkaTarot(img) = Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right$(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
                 End If
                 ToolTip1.SetToolTip(imgo(index), wyrObr(index))
                 toolcik(img) = wyrObr(index)
@@ -81,10 +81,10 @@ Public Class frmKarty1
                         imgo(index).Image = Nothing : ToolTip1.SetToolTip(imgo(index), "Wstaw wybraną w prawym panelu kartę klasyczną klikając" & vbCrLf & "pustą kartę Układu, powtórne kliknięcie usunie kartę")
                         If frmWłasny.imgKarta.Image Is Nothing Then
                             If tas(j) > 0 Then
-                                frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right$(Str(Math.Abs(tas(j)) - 1), 2) & ".bmp")
+                                frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right$(Str(Math.Abs(tas(j)) - 1), 2) & ".bmp")
                                 frmWłasny.chkOdwrót.Checked = False
                             Else
-                                frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right$(Str(Math.Abs(tas(j)) - 1), 2) & "o.bmp")
+                                frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right$(Str(Math.Abs(tas(j)) - 1), 2) & "o.bmp")
                                 frmWłasny.chkOdwrót.Checked = True
                             End If
                             frmWłasny.lblKarta.Text = Str(Math.Abs(tas(j))) & "  " & kar(Math.Abs(tas(j)) - 1)

@@ -47,7 +47,7 @@ Public Class frmKarty2
         ToolTip1.SetToolTip(imgKarta(k), "klikając w kartę wybierzesz ją jako kartę Sygnifikatora")
         ' The two-character field goes straight into the file name, so cards below 10 are looked
         ' up as "Cassino_ 4.bmp", with the space included.
-        frmKarta.imgKarta.Image = New System.Drawing.Bitmap(Application.StartupPath & "\Karty\Cassino_" & Mid(a, 2 * index + 1, 2) & ".bmp")
+        frmKarta.imgKarta.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Karty/Cassino_" & Mid(a, 2 * index + 1, 2) & ".bmp")
         a = Mid(a, 2 * index + 1, 2)
         ' The field is a zero-based card number. The title shows it one-based, so " 8" is shown as
         ' 9.
@@ -73,9 +73,9 @@ Public Class frmKarty2
             ' The space after "Cassino_" matches the padded two-character names used for cards
             ' below 10.
             If index < 10 Then
-                frmProjekt.imgKarta0.Image = New System.Drawing.Bitmap(Application.StartupPath & "\Karty\Cassino_ " & index.ToString & ".bmp")
+                frmProjekt.imgKarta0.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Karty/Cassino_ " & index.ToString & ".bmp")
             Else
-                frmProjekt.imgKarta0.Image = New System.Drawing.Bitmap(Application.StartupPath & "\Karty\Cassino_" & index.ToString & ".bmp")
+                frmProjekt.imgKarta0.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Karty/Cassino_" & index.ToString & ".bmp")
             End If
 
             frmProjekt.lblSygnifikator.Text =
@@ -108,9 +108,9 @@ Public Class frmKarty2
         End If
 
         If index < 10 Then
-            frmKarty.imgSygnifikator.Image = New System.Drawing.Bitmap(Application.StartupPath & "\Karty\Cassino_ " & index.ToString & ".bmp")
+            frmKarty.imgSygnifikator.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Karty/Cassino_ " & index.ToString & ".bmp")
         Else
-            frmKarty.imgSygnifikator.Image = New System.Drawing.Bitmap(Application.StartupPath & "\Karty\Cassino_" & index.ToString & ".bmp")
+            frmKarty.imgSygnifikator.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Karty/Cassino_" & index.ToString & ".bmp")
         End If
         syg = index + 1
         wybierz = False

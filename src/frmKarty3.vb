@@ -21,13 +21,13 @@ Public Class frmKarty3
                 ' Str puts a leading space before a positive number and Right keeps the last two
                 ' characters. For tarup(k) = 5 this gives Str(4) = " 4", so the file is "Cassino_
                 ' 4.bmp"; for 13 it is "Cassino_12.bmp".
-                frmKarta.imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".bmp")
+                frmKarta.imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".bmp")
                 frmKarta.Text = " " & Str(Math.Abs(tarup(k))) & "  " & kar(Math.Abs(tarup(k)) - 1)
                 frmKarta.lblZnaczenie.Text = opiskar(Math.Abs(tarup(k)) - 1, 0)
             ElseIf tarup(k) = 0 Then
                 MsgBox("Tarup(k) = 0", MsgBoxStyle.Exclamation, "Błąd")
             ElseIf tarup(k) < 0 Then
-                frmKarta.imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.bmp")
+                frmKarta.imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.bmp")
                 frmKarta.Text = " " & Str(Math.Abs(tarup(k))) & "  " & kar(Math.Abs(tarup(k)) - 1) & "  (odwr.)"
                 frmKarta.lblZnaczenie.Text = opiskar(Math.Abs(tarup(k)) - 1, 1)
             Else
@@ -106,18 +106,18 @@ Public Class frmKarty3
                 If Not rozrozniaj And Math.Abs(tas(k)) > 2 And Math.Abs(tas(k)) <> 4 And Math.Abs(tas(k)) <> 21 And Math.Abs(tas(k)) <> 22 And Math.Abs(tas(k)) <> 24 And Math.Abs(tas(k)) < 29 Then
                     MsgBox("Zostało wybrane nierozróżnianie kart identycznych po odwróceniu. Karta zostanie wstawiona w pozycji nieodwróconej", MsgBoxStyle.Exclamation, "Układ własny kart klasycznych")
                     wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " [" & Str(pozycja) & " ] - " & alc(lj, pozycja)
-                    sciezkaTarot(pozycja + lz) = Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
+                    sciezkaTarot(pozycja + lz) = Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
                     imgKarta(index).Image = New Bitmap(sciezkaTarot(pozycja))
                 Else
                     wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " (odwr.) [" & Str(pozycja) & " ] - " & alc(lj, pozycja)
-                    sciezkaTarot(pozycja + lz) = Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.bmp"
+                    sciezkaTarot(pozycja + lz) = Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.bmp"
                     ' Negating tarup makes wyswietlKarte show this slot with the reversed image
                     ' and description.
                     tarup(index) = -tarup(index)
                 End If
             Else
                 wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " [" & Str(pozycja) & " ] - " & alc(lj, pozycja)
-                sciezkaTarot(pozycja + lz) = Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
+                sciezkaTarot(pozycja + lz) = Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
             End If
             ToolTip1.SetToolTip(imgKarta(index), wyrObr(index))
             ' A position without its own meaning gets a tooltip naming the next position, up to
@@ -162,10 +162,10 @@ Public Class frmKarty3
                     ' its orientation is restored in chkOdwrót.
                     If frmWłasny.imgKarta.Image Is Nothing Then
                         If tas(i) > 0 Then
-                            frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(tas(i)) - 1), 2) & ".bmp")
+                            frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(tas(i)) - 1), 2) & ".bmp")
                             frmWłasny.chkOdwrót.Checked = False
                         Else
-                            frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(tas(i)) - 1), 2) & "o.bmp")
+                            frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(tas(i)) - 1), 2) & "o.bmp")
                             frmWłasny.chkOdwrót.Checked = True
                         End If
                         frmWłasny.lblKarta.Text = Str(Math.Abs(tas(i))) & "  " & kar(Math.Abs(tas(i)) - 1)

@@ -41,12 +41,12 @@ Public Class frmKarty4
                 ' "Cassino_11.bmp". The image files must follow this naming, and every Cassino_
                 ' path in this form builds its name the same way.
                 frmKarta.imgKarta.Image = New System.Drawing.Bitmap(Application.StartupPath & _
-                   "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".bmp")
+                   "/Karty/" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".bmp")
                 frmKarta.Text = " " & Str(Math.Abs(tarup(k))) & "  " & kar(Math.Abs(tarup(k)) - 1)
                 frmKarta.lblZnaczenie.Text = opiskar(Math.Abs(tarup(k)) - 1, 0)
             ElseIf tarup(k) < 0 Then  'podstawienie w lewym panelu odwróconej karty
                 frmKarta.imgKarta.Image = New System.Drawing.Bitmap(Application.StartupPath & _
-                    "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.bmp")
+                    "/Karty/" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.bmp")
                 frmKarta.Text = " " & Str(Math.Abs(tarup(k))) & "  " & kar(Math.Abs(tarup(k)) - 1) & "  (odwr.)"
                 frmKarta.lblZnaczenie.Text = opiskar(Math.Abs(tarup(k)) - 1, 1)
             Else
@@ -127,16 +127,16 @@ Public Class frmKarty4
                         wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " [" & Str(i) & " ] - " & alc(lj, i)
                         ' sciezkaTarot and toolcik are indexed by the absolute position i + lz,
                         ' while alc and the displayed number use i.
-                        sciezkaTarot(i + lz) = Application.StartupPath & "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
+                        sciezkaTarot(i + lz) = Application.StartupPath & "/Karty/" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
                         p(index).Image = New System.Drawing.Bitmap(sciezkaTarot(i))
                     Else
                         wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " (odwr.) [" & Str(i) & " ] - " & alc(lj, i)
-                        sciezkaTarot(i + lz) = Application.StartupPath & "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.bmp"
+                        sciezkaTarot(i + lz) = Application.StartupPath & "/Karty/" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.bmp"
                         tarup(index) = -tarup(index)
                     End If
                 Else
                     wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " [" & Str(i) & " ] - " & alc(lj, i)
-                    sciezkaTarot(i + lz) = Application.StartupPath & "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
+                    sciezkaTarot(i + lz) = Application.StartupPath & "/Karty/" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
                 End If
                 If Strings.Right(wyrObr(index), 3) = " - " Then wyrObr(index) = Strings.Left(wyrObr(index), Len(wyrObr(index)) - 3)
                 ToolTip1.SetToolTip(p(index), wyrObr(index))
@@ -185,11 +185,11 @@ Public Class frmKarty4
                         If frmWłasny.imgKarta.Image Is Nothing Then
                             If tas(m) > 0 Then       'nie podstawiaj nowej karty do kontrolek, gdy
                                 frmWłasny.imgKarta.Image = New System.Drawing.Bitmap(Application.StartupPath & _
-                                        "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tas(m)) - 1), 2) & ".bmp")
+                                        "/Karty/" & "Cassino_" & Strings.Right(Str(Math.Abs(tas(m)) - 1), 2) & ".bmp")
                                 frmWłasny.chkOdwrót.Checked = False
                             Else
                                 frmWłasny.imgKarta.Image = New System.Drawing.Bitmap(Application.StartupPath & _
-                                      "\Karty\" & "Cassino_" & Strings.Right(Str(Math.Abs(tas(m)) - 1), 2) & "o.bmp")
+                                      "/Karty/" & "Cassino_" & Strings.Right(Str(Math.Abs(tas(m)) - 1), 2) & "o.bmp")
                                 frmWłasny.chkOdwrót.Checked = True
                             End If
                             frmWłasny.lblKarta.Text = Str(Math.Abs(tas(m))) & "  " & kar(Math.Abs(tas(m)) - 1)

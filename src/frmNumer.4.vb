@@ -226,9 +226,9 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Droga Życia z daty d, m, y metodą wybraną w ustawieniach (iDruk(2)), jak ObliczDatę w
-    ''' frmPodpis. Wynik trafia do DrogaŻycia, do DrogaŻ (sprowadzonej do jednej cyfry) oraz do pól
-    ''' Drogi Życia osoby i dziecka.
+    ''' The life path of the date in d, m, y by the method chosen in the settings (iDruk(2)), as
+    ''' ObliczDatę in frmPodpis does it. The result goes to DrogaŻycia, to DrogaŻ (reduced to one
+    ''' digit) and to the life path fields of the person and of the child.
     ''' </summary>
     Private Sub ObliczDatę()
         Dim a(4) As Integer
@@ -239,8 +239,13 @@ Partial Public Class frmNumer
             a(1) = n1
         End If
         If iDruk(2) = "H" Or iDruk(2) = "S" Then
+            ' The digits of day, month and year written side by side are summed here, which is
+            ' numerek99's own first step, so n1 never has to hold the whole seven-digit number.
             wyraz = CStr(d) + CStr(m) + CStr(y)
-            n1 = CInt(wyraz)
+            n1 = 0
+            For i As Short = 1 To Len(wyraz)
+                n1 += CShort(Mid(wyraz, i, 1))
+            Next
             numerek99()
             a(2) = n1
         End If
@@ -279,9 +284,9 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Zawartość imion i nazwiska: ile liter ma każdą z wibracji 1 do 9. Przy imieniu bierzmowania
-    ''' (l0 = 7) liczone są imiona zaznaczone jako używane i nazwisko, przy imionach dziecka imiona
-    ''' zaznaczone jako używane i nazwisko, bez dopisanych do nich liczb.
+    ''' Letter content of the names: how many letters carry each vibration 1 to 9. For the
+    ''' confirmation name (l0 = 7) the names ticked as used and the surname count; for the child's
+    ''' names the names ticked as used and the surname, without the numbers written after them.
     ''' </summary>
     Private Sub ObliczZawartość()
         Dim ile(9) As Short
@@ -305,7 +310,7 @@ Partial Public Class frmNumer
         wyraz = imiona
         For i As Short = 1 To Len(wyraz)
             ObliczNumerBis(i)
-            ' Znaki spoza alfabetu (myślnik, kropka) mają wibrację 0 i nie są liczone.
+            ' Characters outside the alphabet (hyphen, full stop) have vibration 0 and are not counted.
             If n0 > 0 Then ile(n0) += 1
         Next
         For i As Short = 1 To 9
@@ -322,16 +327,17 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Po powrocie z karty dziecka liczby są liczone na nowo z danych formularza.
+    ''' On the way back from the child's chart the numbers are worked out again from the form.
     ''' </summary>
     Public Sub ObliczLiczby()
         WyświetlNumer()
     End Sub
 
     ''' <summary>
-    ''' Metoda Trójkąta: liczba dnia urodzenia dziecka, jej żywioł oraz wibracja pierwszej litery i
-    ''' liczba imienia wybranego w cboImię1. Żywioł to kolumna kwadratu liczb 1-9, w kolejności
-    ''' żywiołów spisu numerologicznego: 1, 4, 7 woda, 2, 5, 8 ogień, 3, 6, 9 powietrze.
+    ''' Triangle method: the number of the child's birth day and its element, and the vibration of
+    ''' the first letter and the number of the name chosen in cboImię1. An element is a column of
+    ''' the square of the numbers 1-9, in the order of the elements in the numerology list: 1, 4, 7
+    ''' water, 2, 5, 8 fire, 3, 6, 9 air.
     ''' </summary>
     Public Sub ObliczŻywioł()
         n1 = DataM.Value.Day
@@ -357,8 +363,8 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Metoda Trójkąta: do cboImię1 trafiają imiona płci dziecka, których pierwsza litera i liczba
-    ''' imienia są razem z liczbą dnia urodzenia trzema różnymi liczbami tego samego żywiołu.
+    ''' Triangle method: cboImię1 gets the names of the child's sex whose first letter and name
+    ''' number are, with the birth day's number, three different numbers of the same element.
     ''' </summary>
     Private Sub ZnajdźPierwszeImię()
         Dim imiona(,) As String
@@ -383,8 +389,8 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Metoda Trójkąta: do cboImię2 trafiają imiona, dla których liczba nazwiska (l3) i liczby obu
-    ''' imion dają razem Drogę Życia dziecka.
+    ''' Triangle method: cboImię2 gets the names for which the surname's number (l3) and the numbers
+    ''' of both first names add up to the child's life path.
     ''' </summary>
     Private Sub ZnajdźDrugieImię()
         Dim imiona(,) As String
@@ -414,8 +420,8 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Wczytuje do listy cboImię1 imiona płci dziecka (seksus), a poza wyborem imion dziecka płci z
-    ''' txtPłeć, w postaci "imię  liczba", jakiej oczekuje DobierzImie.
+    ''' Fills cboImię1 with the names of the child's sex (seksus), or outside the child's names of
+    ''' the sex in txtPłeć, written "name  number" as DobierzImie expects them.
     ''' </summary>
     Private Sub WczytajImiona()
         Dim płeć As String = LCase(txtPłeć.Text)
@@ -432,8 +438,8 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Przed wykreśleniem karty dziecka jego dane trafiają do formularza danych osoby, bez liczb
-    ''' dopisanych do imion i nazwiska: z tych pól czytają karta i jej opis.
+    ''' Before the child's chart is drawn its data go to the person's fields, without the numbers
+    ''' written after the names and the surname: the chart and its description read those fields.
     ''' </summary>
     Private Sub czyścik()
         wyraz = cboImię1.Text : lewuj() : txtImię1.Text = wyraz

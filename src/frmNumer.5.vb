@@ -98,8 +98,8 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Rok Osobisty: dzień i miesiąc urodzenia plus rok kalendarzowy liczony od urodzin do urodzin,
-    ''' więc przed urodzinami w roku prognozy liczy się rok poprzedni.
+    ''' Personal year: birth day and month plus the calendar year counted from birthday to
+    ''' birthday, so before the birthday in the forecast year the previous year counts.
     ''' </summary>
     Public Sub ro()
         Dim rok As Integer = DataUniwersalna.Value.Year
@@ -110,8 +110,8 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Dzień Uniwersalny: dzień prognozy plus wibracja miesiąca uniwersalnego z txtMU. Prognoza
-    ''' dodaje do niego godzinę i minutę czasu prognozy.
+    ''' Universal day: the forecast day plus the universal month's vibration in txtMU. The forecast
+    ''' adds the hour and minute of the forecast time to it.
     ''' </summary>
     Public Sub du()
         Deklar.n1 = CShort(DataUniwersalna.Value.Day + Val(txtMU.Text))

@@ -345,11 +345,12 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Liczby osoby, liczone tak jak w konwersji spisów osób (frmEzo.10): Droga Życia z daty
-    ''' urodzenia, Liczba Duszy z samogłosek, Liczba Realizacji ze spółgłosek i Cele Ekspresji ze
-    ''' wszystkich liter imion i nazwisk, Liczba Mocy z Drogi Życia i Celów, Obecny Podpis z liter
-    ''' podpisu i Przeznaczenie z Drogi Życia i Podpisu. Imiona i data pochodzą z pól trybu l0:
-    ''' dziecka (5), bierzmowania (7) lub osoby (pozostałe).
+    ''' The person's numbers, worked out as the conversion of the person lists does (frmEzo.10):
+    ''' life path from the birth date, soul number from the vowels, realisation number from the
+    ''' consonants and expression goals from all letters of the names and surnames, power number
+    ''' from life path and goals, current signature from the signature's letters and destiny from
+    ''' life path and signature. Names and date come from the fields of mode l0: the child (5), the
+    ''' confirmation (7) or the person (the others).
     ''' </summary>
     Public Sub WyświetlNumer()
         Dim sumsam, sumspg, suma As Integer
@@ -407,8 +408,8 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Czyści dane osoby, dziecka i bierzmowania: formularz czeka na nową osobę, którą Zapisz Dane
-    ''' dopisze na końcu spisu (ObecnyRecord za ostatnim rekordem).
+    ''' Clears the person's, the child's and the confirmation data: the form waits for a new person,
+    ''' whom Zapisz Dane adds at the end of the list (ObecnyRecord after the last record).
     ''' </summary>
     Private Sub SchowajOsobęNum()
         txtPłeć.Text = Nothing : txtPodpis.Text = Nothing
@@ -422,8 +423,8 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Dane osoby, z których frmPseudonim dobiera podpis i pseudonim; resztę zapamiętuje
-    ''' cmdWykreślKartęNum_Click.
+    ''' The person's data from which frmPseudonim chooses signature and pseudonym; the rest is kept
+    ''' by cmdWykreślKartęNum_Click.
     ''' </summary>
     Private Sub pamietajZmienne()
         Plec = LCase(txtPłeć.Text)
@@ -432,8 +433,8 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Do cboImię3 trafiają imiona bierzmowania płci osoby: świętych (ranga "s") i/lub
-    ''' błogosławionych (ranga "b"), zależnie od chkŚwięci i chkBłogo.
+    ''' cboImię3 gets the confirmation names of the person's sex: saints (ranga "s") and/or blessed
+    ''' (ranga "b"), as chkŚwięci and chkBłogo say.
     ''' </summary>
     Private Sub PrzeglądBazy()
         Dim imiona(,) As String
@@ -447,16 +448,16 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Dobór imienia bierzmowania. Dla Drogi Życia osoby (DrogaŻ) dureacel podaje trójki: Liczba
-    ''' Duszy, Liczba Realizacji, Cele Ekspresji. Imiona bierzmowania płci osoby, z którymi jej imiona
-    ''' i nazwisko dają trójkę i, trafiają do doskoewent(i, 1 ... cel(i)); trójki z imionami trafiają
-    ''' do cboCele, a wybór pierwszej z nich wypełnia cboImię3.
+    ''' Choice of a confirmation name. For the person's life path (DrogaŻ) dureacel gives triples of
+    ''' soul number, realisation number and expression goals. The confirmation names of the
+    ''' person's sex with which the person's names and surname give triple i go to doskoewent(i, 1
+    ''' ... cel(i)); the triples that have names go to cboCele, and choosing the first fills cboImię3.
     ''' </summary>
     Private Sub DobierzBierzmo()
         Dim imiona(,) As String
         Dim ile, k, sam, spg As Short
         If txtPłećI.Text = "k" Then imiona = bierz_k : ile = LastIkb Else imiona = bierz_m : ile = LastImb
-        ' celle: ilość trójek dureacel dla każdej Drogi Życia, po dwie cyfry
+        ' celle: the number of dureacel triples for each life path, two digits each
         celle = Nothing
         For i As Short = 1 To 9
             celle = celle & Format(Len(dureacel(i)) \ 3, "00")
@@ -499,8 +500,8 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Liczby osoby z wybranym imieniem bierzmowania; txtLiczby pokazuje jej trójkę Liczba Duszy,
-    ''' Liczba Realizacji, Cele Ekspresji w postaci pozycji listy cboCele.
+    ''' The person's numbers with the chosen confirmation name; txtLiczby shows its triple of soul
+    ''' number, realisation number and expression goals written as the items of cboCele are.
     ''' </summary>
     Private Sub ObliczBierzmo()
         WyświetlNumer()

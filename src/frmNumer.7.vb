@@ -490,12 +490,12 @@ Partial Public Class frmNumer
 	Private Sub frmNumer_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 		Left = 0
 		Top = 0
-		' Resize układa formularz tylko wtedy, gdy forma = "Numer".
+		' Resize lays the form out only while forma is "Numer".
 		forma = "Numer"
 		Height = frmEzo.Height - 43
 		Width = frmEzo.Width - 20
 		wczytajNumerlLocal()
-		' Spisy tematyczne z folderu Osoby, odnalezione przy starcie programu.
+		' The topic lists of the Osoby folder, found at the program's start.
 		If cboSpisy.Items.Count = 0 Then
 			For i As Short = 1 To spistem
 				cboSpisy.Items.Add(spistemat(i))
@@ -504,14 +504,14 @@ Partial Public Class frmNumer
 	End Sub
 
 	Private Sub frmNumer_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-		' Resize nie układa już zamkniętego formularza, a spisy imion otwarte w Load zostają zamknięte.
+		' Resize leaves the closed form alone, and the name lists opened in Load are closed.
 		forma = Nothing
 		FileClose(Imiona_mNum, Imiona_kNum)
 	End Sub
 
 	Private Sub cboSpisy_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSpisy.SelectedIndexChanged
-		' Wybrany spis tematyczny staje się spisem bieżącym (koniec zapisuje go w Spisy.txt), a jego
-		' osoby trafiają do cboNumer. ustawFormę ustala na nowo dostępność karty dla tego spisu.
+		' The chosen topic list becomes the current one (koniec writes it to Spisy.txt) and its persons
+		' go to cboNumer. ustawFormę decides again whether the chart is offered for this list.
 		spistemat(0) = cboSpisy.Text
 		SchowajOsobęNum()
 		WczytSpisNumer()

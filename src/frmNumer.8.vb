@@ -127,7 +127,7 @@ Partial Public Class frmNumer
     End Sub
 
     Private Sub cmdNowaOsoba_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdNowaOsoba.Click
-        ' Formularz czeka na dane nowej osoby; Zapisz Dane dopisze ją na końcu spisu.
+        ' The form waits for a new person's data; Zapisz Dane adds the person at the end of the list.
         SchowajOsobęNum()
         If l0 = 5 Then
             txtPłećM.Focus()
@@ -139,14 +139,15 @@ Partial Public Class frmNumer
     End Sub
 
     Private Sub cmdPodpis_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPodpis.Click
-        ' Obecny Podpis tworzony jako Imię i Nazwisko.
+        ' The current signature is made of first name and surname.
         txtPodpis.Text = Trim(Trim(txtImię1.Text) & " " & Trim(txtNazwisko.Text))
     End Sub
 
     ''' <summary>
-    ''' Zapisuje osobę z formularza danych w bieżącym spisie spistemat(0), w rekordzie ObecnyRecord:
-    ''' osobę wybraną z cboNumer na jej miejscu, nową osobę na końcu spisu. Rekord wypełniany jest
-    ''' jak w konwersji spisów (frmEzo.10). Bez płci, imienia lub nazwiska nic nie jest zapisywane.
+    ''' Saves the person of the data form in the current list spistemat(0), in record ObecnyRecord:
+    ''' a person chosen from cboNumer in its place, a new person at the end of the list. The record
+    ''' is filled as the list conversion (frmEzo.10) fills it. Without sex, first name or surname
+    ''' nothing is saved.
     ''' </summary>
     Private Sub cmdZapiszDane_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdZapiszDane.Click
         Dim chkAkt() As CheckBox = {chkAkt1, chkAkt2, chkAkt3, chkAkt4, chkAkt5, chkAkt6}
@@ -164,11 +165,11 @@ Partial Public Class frmNumer
             End If
             Exit Sub
         End If
-        ' Brakujący podpis, tak jak przy konwersji spisów, to imię i nazwisko.
+        ' A missing signature is first name and surname, as in the list conversion.
         If Trim(txtPodpis.Text) = vbNullString Then txtPodpis.Text = Trim(Trim(txtImię1.Text) & " " & Trim(txtNazwisko.Text))
         WyświetlNumer()
-        ' Spis bieżący nie został jeszcze wczytany do cboNumer (albo jest pusty): osoba trafia na
-        ' jego koniec.
+        ' The current list has not been read into cboNumer yet (or is empty): the person goes to its
+        ' end.
         If numerWczyt = 0 Or numerNum = 0 Then
             If numerNum > 0 Then FileClose(numerNum) Else numerNum = FreeFile()
             bazadat = Application.StartupPath & "\Osoby\" & spistemat(0) & ".dat"
@@ -181,7 +182,7 @@ Partial Public Class frmNumer
         Numerol.Nazwisko1 = Trim(txtNazwisko.Text) : Numerol.Nazwisko2 = Trim(txtNazwisko2.Text) : Numerol.Nazwisko3 = Trim(txtNazwisko3.Text)
         Numerol.Podpis = Trim(txtPodpis.Text)
         Numerol.Dzien1 = Mid(ng, 2 * Data.Value.Day + 1, 2) : Numerol.Miesiac1 = Mid(ng, 2 * Data.Value.Month + 1, 2) : Numerol.Rok1 = Data.Value.Year.ToString
-        ' Daty zmian nazwiska zapisywane są tylko przy drugim i trzecim nazwisku.
+        ' Surname change dates are saved only with a second and third surname.
         If Trim(txtNazwisko2.Text) <> vbNullString Then
             Numerol.Dzien2 = Mid(ng, 2 * DataZm1.Value.Day + 1, 2) : Numerol.Miesiac2 = Mid(ng, 2 * DataZm1.Value.Month + 1, 2) : Numerol.Rok2 = DataZm1.Value.Year.ToString
         Else
@@ -192,7 +193,7 @@ Partial Public Class frmNumer
         Else
             Numerol.Dzien3 = Space(2) : Numerol.Miesiac3 = Space(2) : Numerol.Rok3 = Space(4)
         End If
-        ' Pola wyboru zapisywane są jako cyfry 1 i 0; CShort(True) to -1.
+        ' The check boxes are saved as the digits 1 and 0; CShort(True) is -1.
         Numerol.Akturo = Nothing : Numerol.Uzywka = Nothing
         For i As Short = 0 To 5
             Numerol.Akturo = Numerol.Akturo & (-CShort(chkAkt(i).Checked)).ToString
@@ -208,7 +209,7 @@ Partial Public Class frmNumer
         rekord = ObecnyRecord
         WczytSpisNumer()
         numerWczyt = 1
-        ' Zapisana osoba zostaje wybrana ze spisu, więc ponowne zapisanie poprawia ten sam rekord.
+        ' The saved person is chosen from the list, so saving again corrects the same record.
         For i As Short = 0 To cboNumer.Items.Count - 1
             If Strings.Right(cboNumer.Items(i).ToString, Len(rekord.ToString) + 3) = " [" & rekord.ToString & "]" Then
                 cboNumer.SelectedIndex = i
@@ -219,8 +220,9 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Usuwa z bieżącego spisu osobę wybraną z cboNumer: pozostałe rekordy trafiają do
-    ''' osoby\roboczy.dat, który zastępuje plik spisu, jak przy usuwaniu osoby w archiwum.
+    ''' Removes the person chosen from cboNumer from the current list: the other records go to
+    ''' Osoby\roboczy.dat, which replaces the list's file, as when a person is deleted in the
+    ''' archive.
     ''' </summary>
     Private Sub cmdUsuńDane_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdUsuńDane.Click
         Dim robNum, ile As Short
@@ -234,7 +236,7 @@ Partial Public Class frmNumer
         wyraz = Trim(Numerol.Imie1) & " " & Trim(Numerol.Nazwisko1)
         If MsgBox("Czy na pewno chcesz usunąć osobę " & wyraz & " ze spisu " & UCase(spistemat(0)) & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Numerologiczny spis osób") <> MsgBoxResult.Yes Then Exit Sub
         robNum = FreeFile()
-        FileOpen(robNum, Application.StartupPath & "\osoby\roboczy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
+        FileOpen(robNum, Application.StartupPath & "\Osoby\roboczy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
         ile = 0
         For i As Short = 1 To OstatniRecord
             If i <> ObecnyRecord Then
@@ -247,7 +249,7 @@ Partial Public Class frmNumer
         FileClose(robNum, numerNum)
         numerNum = 0
         Kill(bazadat)
-        Rename(Application.StartupPath & "\osoby\roboczy.dat", bazadat)
+        Rename(Application.StartupPath & "\Osoby\roboczy.dat", bazadat)
         SchowajOsobęNum()
         WczytSpisNumer()
         txtInfo.Text = "Osoba " & wyraz & " została usunięta ze spisu " & UCase(spistemat(0))

@@ -215,9 +215,9 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Karta numerologiczna rysowana przez glowka (frm1, wydruk, PDF): osoba z datą urodzenia i
-    ''' liczbami z pól formularza (l0 = 1, 5, 7) albo dwie osoby karty partnerskiej (l0 = 2) z ich
-    ''' Drogami Życia, wspólną Drogą Życia i zgodnością z tablicy tabzgo.
+    ''' The numerology chart drawn by glowka (frm1, print, PDF): the person with birth date and the
+    ''' numbers of the form's fields (l0 = 1, 5, 7), or the two persons of the partner chart (l0 = 2)
+    ''' with their life paths, the common life path and the agreement from the tabzgo table.
     ''' </summary>
     Public Sub numer(ByVal graph As Graphics)
         wybierzSkale()
@@ -230,7 +230,7 @@ Partial Public Class frmNumer
         If l0 = 2 Then
             hprint("P A R T N E R S K A   K A R T A   N U M E R O L O G I C Z N A", graph)
             hSize(11)
-            ' Drogi Życia obu osób z ich dat urodzenia, sprowadzone do jednej cyfry
+            ' The life paths of both persons from their birth dates, reduced to one digit
             n1 = d1bior + m1bior + y1bior : numereczek() : DrogaŻycia1 = n1
             n1 = d2bior + m2bior + y2bior : numereczek() : DrogaŻycia2 = n1
             n1 = DrogaŻycia1 + DrogaŻycia2 : numereczek() : WDŻ = n1
@@ -268,8 +268,8 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Tranzyty numerologiczne (l0 = 3): osoba, data i czas prognozy oraz wibracje uniwersalne i
-    ''' osobiste z pól ramki prognozy.
+    ''' Numerology transits (l0 = 3): the person, the forecast's date and time, and the universal and
+    ''' personal vibrations of the forecast frame's fields.
     ''' </summary>
     Public Sub prognoza(ByVal graph As Graphics)
         wybierzSkale()
@@ -294,9 +294,10 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' Trójkąt Marsyliański (l0 = 9) z wyrazu przygotowanego w cmdWykreślKartęNum_Click (do dziewięciu
-    ''' liter imienia i nazwiska albo cyfry daty urodzenia): dolny rząd to wibracje znaków, każdy
-    ''' wyższy to sumy sąsiednich liczb rzędu niższego sprowadzone do jednej cyfry, aż do wierzchołka.
+    ''' Marseille triangle (l0 = 9) of the wyraz made in cmdWykreślKartęNum_Click (up to nine letters
+    ''' of first name and surname, or the digits of the birth date): the bottom row holds the
+    ''' characters' vibrations, each row above the sums of neighbours below reduced to one digit, up
+    ''' to the apex.
     ''' </summary>
     Public Sub Marsylianski(ByVal graph As Graphics)
         Dim rz(8, 9) As Short
@@ -324,7 +325,7 @@ Partial Public Class frmNumer
         Next
         hSize(16)
         For j As Short = 0 To ile - 1
-            ' wierzchołek trójkąta jest pogrubiony
+            ' the apex is bold
             If j = ile - 1 Then fontStyl = FontStyle.Bold
             For i As Short = 1 To ile - j
                 hlocate(60 - 6 * j, 20 + 8 * i + 4 * j)

@@ -136,8 +136,8 @@ Partial Public Class frmNumer
     Dim g1 As Short
     Dim NazwiskoC As String 'nazwisko używane na karcie indywidualnej
     ''' <summary>
-    ''' Spisy imion (1 imię, 2 liczba) i imion bierzmowania (1 imię, 2 liczba, 3 ranga: "s" święty,
-    ''' "b" błogosławiony) wczytane w frmNumer_Load; wiersz i to rekord i pliku, wiersz 0 pusty.
+    ''' The name lists (1 name, 2 number) and confirmation name lists (1 name, 2 number, 3 ranga:
+    ''' "s" saint, "b" blessed) read in frmNumer_Load; row i is record i of the file, row 0 is empty.
     ''' </summary>
     Dim imie_m(,), imie_k(,) As String
     Dim bierz_m(,), bierz_k(,) As String

@@ -141,7 +141,7 @@ Public Class frmWłasny
 
         If horoskop = "tarot" Or horoskop = "projekttarot" Then
             If taliaTarota = "P" Then
-                imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(liczbaPaska - 1), 2) & ".jpg")
+                imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(liczbaPaska - 1), 2) & ".jpg")
             Else
                 imgKarta.Image = bitmapR(liczbaPaska - 1)
             End If
@@ -150,7 +150,7 @@ Public Class frmWłasny
             ' at 293 use the 1-based value.
             lblKarta.Text = CStr(liczbaPaska - 1) & "  " & ark(Math.Abs(liczbaPaska) - 1)
         ElseIf horoskop = "karty" Or horoskop = "projektkarty" Then
-            imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_ " & CStr(liczbaPaska - 1) & ".bmp")
+            imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_ " & CStr(liczbaPaska - 1) & ".bmp")
             lblKarta.Text = CStr(liczbaPaska) & "  " & kar(Math.Abs(liczbaPaska) - 1)
         End If
 
@@ -229,13 +229,13 @@ Public Class frmWłasny
                         ' The file number is 0-based. Str pads positives with a space and Right
                         ' keeps two characters. Value 12 gives "Arkan11.jpg"; value 6 gives "Arkan
                         ' 5.jpg" with a space.
-                        imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & ".jpg")
+                        imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & ".jpg")
                     Else
                         imgKarta.Image = bitmapR(vscTalia.Value - 1)
                     End If
                 Else
                     If taliaTarota = "P" Then
-                        imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & "o.jpg")
+                        imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & "o.jpg")
                     Else
                         imgKarta.Image = bitmapRo(Math.Abs(vscTalia.Value) - 1)
                     End If
@@ -249,22 +249,22 @@ Public Class frmWłasny
                     If rozrozniaj = False Then
                         chkOdwrót.Checked = False
                         chkOdwrót.Visible = False
-                        imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & ".bmp")
+                        imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & ".bmp")
                     Else
                         chkOdwrót.Visible = True
                         If chkOdwrót.Checked = False Then
-                            imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & ".bmp")
+                            imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & ".bmp")
                         Else
-                            imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & "o.bmp")
+                            imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & "o.bmp")
                         End If
                     End If
                 Else
                     If chkOdwrót.Checked = False Then
                         chkOdwrót.Visible = True
-                        imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & ".bmp")
+                        imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & ".bmp")
                     Else
                         chkOdwrót.Visible = True
-                        imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & "o.bmp")
+                        imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & "o.bmp")
                     End If
                 End If
                 lblKarta.Text = Str(Math.Abs(vscTalia.Value)) & "  " & kar(Math.Abs(vscTalia.Value) - 1)
@@ -286,13 +286,13 @@ Public Class frmWłasny
         If horoskop = "tarot" Or horoskop = "projekttarot" Then
             If chkOdwrót.Checked = False Then
                 If taliaTarota = "P" Then
-                    imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & ".jpg")
+                    imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & ".jpg")
                 Else
                     imgKarta.Image = bitmapR(vscTalia.Value - 1)
                 End If
             Else
                 If taliaTarota = "P" Then
-                    imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & "o.jpg")
+                    imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & "o.jpg")
                 Else
                     imgKarta.Image = bitmapRo(Math.Abs(vscTalia.Value) - 1)
                 End If
@@ -302,12 +302,12 @@ Public Class frmWłasny
             If chkOdwrót.Checked Then
                 chkOdwrót.Visible = True
                 If imgKarta.Image IsNot Nothing Then
-                    imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & "o.bmp")
+                    imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & "o.bmp")
                 End If
             Else
                 chkOdwrót.Visible = True
                 If imgKarta.Image IsNot Nothing Then
-                    imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & ".bmp")
+                    imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(vscTalia.Value) - 1), 2) & ".bmp")
                 End If
             End If
         End If
