@@ -548,10 +548,10 @@ Module Deklar
     Public i, j, k, k1, ikk, ij As Short
     Public l As Short
     ''' <summary>
-    ''' tas, tar and tarup hold the card numbers of the positions 1 to 78 (negative when reversed);
-    ''' tasup and tarwla mark the cards 1 to 78 already drawn or laid.
+    ''' tas, tar and tarup hold the card numbers of the positions 1 to 84 (the rune board has 84;
+    ''' negative when reversed); tasup and tarwla mark the cards 1 to 78 already drawn or laid.
     ''' </summary>
-    Public tas(78), tar(78), tarup(78), tasup(78) As Short
+    Public tas(84), tar(84), tarup(84), tasup(78) As Short
     Public tarwla(78) As Boolean
     Public toolcik(78), wyrObr(78), sciezkaTarot(78) As String
     Public xObr(78), yObr(78) As Single

@@ -555,12 +555,12 @@ Partial Module Proced
             Else
                 spistemat(0) = Nothing
             End If
-            ' When no name is stored, the default is "osoby", or the first listed file when
-            ' konwersZ is set. The default is written back to Spisy.txt so the next start finds
-            ' it.
+            ' When no name is stored, the default is "Osoby" (the Osoby.dat made above), or the
+            ' first listed file when konwersZ is set. The default is written back to Spisy.txt so
+            ' the next start finds it.
             If spistemat(0) = Nothing Then
                 If konwersZ = False Then
-                    spistemat(0) = "osoby"
+                    spistemat(0) = "Osoby"
                 Else
                     spistemat(0) = spistemat(1)
                 End If
@@ -586,7 +586,7 @@ Partial Module Proced
                 Next i1
                 If wyraz = Nothing Then
                     If konwersZ = False Then
-                        spistemat(0) = "osoby"
+                        spistemat(0) = "Osoby"
                     Else
                         spistemat(0) = spistemat(1)
                     End If
@@ -608,7 +608,7 @@ Partial Module Proced
             For i1 = 1 To spistem
                 bazadat = Application.StartupPath + "\Osoby\" + spistemat(i1) + ".dat"
                 If FileSystem.FileLen(Application.StartupPath + "\Osoby\" + spistemat(i1) + ".dat") > 0 Then
-                    FileSystem.FileCopy(Application.StartupPath + "\Osoby\" + spistemat(i1) + ".dat", Application.StartupPath + "\osoby\" + spistemat(i1) + ".old")
+                    FileSystem.FileCopy(Application.StartupPath + "\Osoby\" + spistemat(i1) + ".dat", Application.StartupPath + "\Osoby\" + spistemat(i1) + ".old")
                 End If
             Next i1
             ' spistemOld keeps the topic count as it was at startup.

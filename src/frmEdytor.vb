@@ -177,7 +177,8 @@ Public Class frmEdytor
         FileClose(savenum)
         Me.Text = "EZOTERYK 2.0 DEMO      " & SaveFileDialog1.FileName
         CurrentFileName = SaveFileDialog1.FileName
-        ChDrive(Microsoft.VisualBasic.Left(sciezka2, 1))
+        ' Only a Windows path starts with a drive letter; elsewhere there is no drive to change.
+        If Mid(sciezka2, 2, 1) = ":" Then ChDrive(Microsoft.VisualBasic.Left(sciezka2, 1))
         ChDir(sciezka2)
         ' FileOk runs while ShowDialog is still open. sciezka2 here therefore still holds the
         ' Opisy folder set before the dialog.
@@ -530,7 +531,7 @@ Public Class frmEdytor
                 ' "ab".
                 For i2 As Int16 = Len(nazwapliku) - 4 To 1 Step -1
                     wyraz = Mid(nazwapliku, i2, 1)
-                    If wyraz = "\" Then
+                    If wyraz = "\" Or wyraz = "/" Then
                         j = i2
                         Exit For
                     Else : k += 1
@@ -883,7 +884,7 @@ Public Class frmEdytor
         ' and the loop stops with both matches marked.
         Do While index < RichTextBox1.Text.LastIndexOf(txtFind.Text)
 
-            RichTextBox1.Find(txtFind.Text, index, RichTextBox1.TextLength, 0)
+            RichTextBox1.Select(RichTextBox1.Find(txtFind.Text, index, RichTextBox1.TextLength, 0), Len(txtFind.Text))
             RichTextBox1.SelectionBackColor = Color.Red
             index = RichTextBox1.Text.IndexOf(txtFind.Text, index) + 1
             iloscZmian += 1
@@ -946,7 +947,7 @@ Public Class frmEdytor
             ' zmiana wyszukanego systemu na podświetlony
             Dim s As String = txtFind.Text
             Do While index < RichTextBox1.Text.LastIndexOf(s)
-                RichTextBox1.Find(s, index, RichTextBox1.TextLength, 0)
+                RichTextBox1.Select(RichTextBox1.Find(s, index, RichTextBox1.TextLength, 0), Len(s))
                 RichTextBox1.SelectionBackColor = Color.Red
                 iloscZmian += 1
                 index = RichTextBox1.Text.IndexOf(s, index) + 1
@@ -976,11 +977,13 @@ Public Class frmEdytor
         temp = RichTextBox1.Text
         RichTextBox1.Text = ""
         RichTextBox1.Text = temp
-        Do While index < RichTextBox1.Text.LastIndexOf(txtFind.Text)
-            RichTextBox1.Find(txtFind.Text, index, RichTextBox1.TextLength, 0)
+        ' Find selects the match on Windows but not under Mono, so the match is selected here.
+        ' The search goes on just past the inserted text, so every match is replaced once.
+        Do While index <= RichTextBox1.Text.LastIndexOf(txtFind.Text)
+            RichTextBox1.Select(RichTextBox1.Find(txtFind.Text, index, RichTextBox1.TextLength, 0), Len(txtFind.Text))
             RichTextBox1.SelectionBackColor = Color.Red
             RichTextBox1.SelectedText = txtRename.Text
-            index = RichTextBox1.Text.IndexOf(txtFind.Text, index) + 1
+            index = RichTextBox1.SelectionStart
             iloscZmian += 1
         Loop
         If iloscZmian = 0 Then

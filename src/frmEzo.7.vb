@@ -183,6 +183,7 @@ Partial Public Class frmEzo
 
             ' "zg" readings open frmIching; every other type opens frmIcing.
             If aw = "zg" Then
+                frmIching.MdiParent = Me
                 frmIching.Show()
             Else
                 frmIcing.Show()
@@ -267,11 +268,11 @@ Partial Public Class frmEzo
                 If Mid(Runy.runkiInfo, 3 * a - 2, 3) = "   " Then Exit For
 
                 If Val(Mid(Runy.runkiInfo, 3 * a - 2, 3)) > 0 Then
-                    runka(a - 1) = Application.StartupPath & "\Runy" & "\Runa" & Mid(Runy.runkiInfo, 3 * a - 1, 2) & ".jpg"
+                    runka(a - 1) = Application.StartupPath & "/Runy" & "/Runa" & Mid(Runy.runkiInfo, 3 * a - 1, 2) & ".jpg"
                 ElseIf Math.Abs(CShort(Mid(Runy.runkiInfo, 3 * a - 2, 3))) < 10 Then
-                    runka(a - 1) = Application.StartupPath & "\Runy" & "\Runa " & Mid(Runy.runkiInfo, 3 * a, 1) & "o.jpg"
+                    runka(a - 1) = Application.StartupPath & "/Runy" & "/Runa " & Mid(Runy.runkiInfo, 3 * a, 1) & "o.jpg"
                 Else
-                    runka(a - 1) = Application.StartupPath & "\Runy" & "\Runa" & Mid(Runy.runkiInfo, 3 * a - 1, 2) & "o.jpg"
+                    runka(a - 1) = Application.StartupPath & "/Runy" & "/Runa" & Mid(Runy.runkiInfo, 3 * a - 1, 2) & "o.jpg"
                 End If
 
                 tas(a) = CShort(Mid(Runy.runkiInfo, 3 * a - 2, 3))

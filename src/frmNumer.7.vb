@@ -273,7 +273,8 @@ Partial Public Class frmNumer
 
 		If numerNum = 0 Then numerNum = FreeFile() Else FileClose(numerNum)
 		' Each person record is 238 bytes. The same size divides the file length for the count
-		' below.
+		' below. The list opened is the current one, spistemat(0).
+		bazadat = Application.StartupPath & "\Osoby\" & spistemat(0) & ".dat"
 		FileOpen(numerNum, bazadat, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
 
 		OstatniRecord = CShort(FileLen(bazadat) / 238)
@@ -287,14 +288,8 @@ Partial Public Class frmNumer
 		SchowajOsobęNum()
 		''' imiona żeńskie i męskie które wczytane raz pozostają w RAMie do rozpatrzenia
 		txtPłeć.Text = "m"
-		Imiona_mNum = FreeFile()
-		LastIm = CShort(FileLen(Application.StartupPath & "\Numerologia\Imiona_m.dat") / 14)
-		FileOpen(Imiona_mNum, Application.StartupPath & "\Numerologia\Imiona_m.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 14)
 		WczytajImiona()
 		txtPłeć.Text = "k"
-		Imiona_kNum = FreeFile()
-		LastIk = CShort(FileLen(Application.StartupPath & "\Numerologia\Imiona_k.dat") / 14)
-		FileOpen(Imiona_kNum, Application.StartupPath & "\Numerologia\Imiona_k.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 14)
 		WczytajImiona()
 		' Both lists are loaded by now, so the gender field is emptied and the form opens with no
 		' gender chosen.

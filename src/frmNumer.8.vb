@@ -178,8 +178,10 @@ Partial Public Class frmNumer
             ObecnyRecord = OstatniRecord + 1
         End If
         Numerol.Plec = LCase(txtPłeć.Text)
-        Numerol.Imie1 = Trim(txtImię1.Text) : Numerol.Imie2 = Trim(txtImię2.Text) : Numerol.Imie3 = Trim(txtImię3.Text)
-        Numerol.Nazwisko1 = Trim(txtNazwisko.Text) : Numerol.Nazwisko2 = Trim(txtNazwisko2.Text) : Numerol.Nazwisko3 = Trim(txtNazwisko3.Text)
+        ' An empty name goes in as spaces: FilePut writes an empty string as Chr(0)s, which the list
+        ' checks (frmEzo.10) take for a field never written.
+        Numerol.Imie1 = Trim(txtImię1.Text) : Numerol.Imie2 = LSet(Trim(txtImię2.Text), 25) : Numerol.Imie3 = LSet(Trim(txtImię3.Text), 25)
+        Numerol.Nazwisko1 = Trim(txtNazwisko.Text) : Numerol.Nazwisko2 = LSet(Trim(txtNazwisko2.Text), 24) : Numerol.Nazwisko3 = LSet(Trim(txtNazwisko3.Text), 24)
         Numerol.Podpis = Trim(txtPodpis.Text)
         Numerol.Dzien1 = Mid(ng, 2 * Data.Value.Day + 1, 2) : Numerol.Miesiac1 = Mid(ng, 2 * Data.Value.Month + 1, 2) : Numerol.Rok1 = Data.Value.Year.ToString
         ' Surname change dates are saved only with a second and third surname.

@@ -74,11 +74,11 @@ Partial Public Class frmRuny
         runkiarch += Space(3 - Len(tas(index + 1).ToString)) & tas(index + 1).ToString
 
         If j < 5 Then
-            runka(i) = Application.StartupPath & "\Runy\" & nazwaObr
+            runka(i) = Application.StartupPath & "/Runy/" & nazwaObr
         ElseIf j = 5 Then
-            runka(i) = Application.StartupPath & "\Runy\" & nazwaObr
+            runka(i) = Application.StartupPath & "/Runy/" & nazwaObr
         ElseIf j < 10 Then
-            runka(i) = Application.StartupPath & "\Runy\" & nazwaObr
+            runka(i) = Application.StartupPath & "/Runy/" & nazwaObr
         End If
 
         ' i counts from 0, so this branch runs on the pick that fills slot k - 1.

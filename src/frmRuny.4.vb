@@ -202,7 +202,7 @@ Partial Public Class frmRuny
                 imgRuna(datadeklar - 1).Width = kartaW(datadeklar - 1) * skalaY
                 imgRuna(datadeklar - 1).Height = kartaH(datadeklar - 1) * skalaY
                 ' Every dealt rune shows the same face-down image until it is clicked.
-                imgRuna(datadeklar - 1).Image = New Bitmap(Application.StartupPath & "\Runy\runa0.jpg")
+                imgRuna(datadeklar - 1).Image = New Bitmap(Application.StartupPath & "/Runy/runa0.jpg")
             Next x
         End If
 

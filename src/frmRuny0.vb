@@ -19,7 +19,7 @@ Public Class frmRuny0
         ' Str puts a leading space before a positive number and Right keeps its last two
         ' characters. So index 0 gives "Runa 1.jpg" with a space, and index 9 gives "Runa10.jpg".
         ' Renaming the image files must follow this pattern.
-        frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(index + 1), 2) & ".jpg")
+        frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(index + 1), 2) & ".jpg")
         ' The name and description lists are read at position index + 1, so rune index 0 uses item
         ' 1.
         frmKamien.lblNazwa.Text = runa0.Item(index + 1)

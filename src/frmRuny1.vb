@@ -125,15 +125,15 @@ Public Class frmRuny1
                 If Not (Not nieodwracalne And (Math.Abs(tar(index + 1)) = 7 Or (Math.Abs(tar(index + 1)) > 8 And Math.Abs(tar(index + 1)) < 14) Or Math.Abs(tar(index + 1)) = 16 Or Math.Abs(tar(index + 1)) = 22 Or Math.Abs(tar(index + 1)) = 23)) Then
                     ' Str$ puts a leading space before positive numbers, so Right(..., 2) gives "
                     ' 5" for 5 and "12" for 12. That yields "Runa 5o.jpg" and "Runa12o.jpg".
-                    runka(index) = Application.StartupPath & "\Runy\Runa" & Strings.Right(Str$(Math.Abs(tar(index + 1))), 2) & "o.jpg"
+                    runka(index) = Application.StartupPath & "/Runy/Runa" & Strings.Right(Str$(Math.Abs(tar(index + 1))), 2) & "o.jpg"
                     tar(index + 1) = -tar(index + 1)
                 Else
                     MsgBox("Zostało wybrane nieodwracanie run nieodwracalnych. Runa zostanie wstawiona w pozycji nieodwróconej", MsgBoxStyle.Exclamation, "Rozkład własny run")
-                    runka(index) = Application.StartupPath & "\Runy\Runa" & Strings.Right(Str$(Math.Abs(tar(index + 1))), 2) & ".jpg"
+                    runka(index) = Application.StartupPath & "/Runy/Runa" & Strings.Right(Str$(Math.Abs(tar(index + 1))), 2) & ".jpg"
                     imgRuna(index).Image = New Bitmap(runka(index))
                 End If
             Else
-                runka(index) = Application.StartupPath & "\Runy\Runa" & Strings.Right(Str$(Math.Abs(tar(index + 1))), 2) & ".jpg"
+                runka(index) = Application.StartupPath & "/Runy/Runa" & Strings.Right(Str$(Math.Abs(tar(index + 1))), 2) & ".jpg"
             End If
             If tar(index + 1) > 0 Then
                 toolcik(index + 1) = runa0(tar(index + 1)) & " - " & runa0a(tar(index + 1))
@@ -337,9 +337,9 @@ Public Class frmRuny1
     Private Sub imgRuna2_MouseMove(sender As Object, e As MouseEventArgs) Handles imgRuna2.MouseMove
         ' Slot 2 reads tar(3). The "o.jpg" file is the reversed image.
         If tar(3) > 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str$(Math.Abs(tar(3))), 2) & ".jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str$(Math.Abs(tar(3))), 2) & ".jpg")
         ElseIf tar(3) < 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str$(Math.Abs(tar(3))), 2) & "o.jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str$(Math.Abs(tar(3))), 2) & "o.jpg")
         End If
         If tar(3) <> 0 Then
             frmKamien.Show()
@@ -366,9 +366,9 @@ Public Class frmRuny1
 
     Private Sub imgRuna0_MouseMove(sender As Object, e As MouseEventArgs) Handles imgRuna0.MouseMove
         If tar(1) > 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str$(Math.Abs(tar(1))), 2) & ".jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str$(Math.Abs(tar(1))), 2) & ".jpg")
         ElseIf tar(1) < 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str$(Math.Abs(tar(1))), 2) & "o.jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str$(Math.Abs(tar(1))), 2) & "o.jpg")
         End If
         If tar(1) <> 0 Then
             frmKamien.Show()
@@ -396,9 +396,9 @@ Public Class frmRuny1
 
     Private Sub imgRuna1_MouseMove(sender As Object, e As MouseEventArgs) Handles imgRuna1.MouseMove
         If tar(2) > 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str$(Math.Abs(tar(2))), 2) & ".jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str$(Math.Abs(tar(2))), 2) & ".jpg")
         ElseIf tar(2) < 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str$(Math.Abs(tar(2))), 2) & "o.jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str$(Math.Abs(tar(2))), 2) & "o.jpg")
         End If
         If tar(2) <> 0 Then
             frmKamien.Show()

@@ -84,17 +84,17 @@ Public Class frmRuny2
                                            (Math.Abs(tar(index + 1)) = 16) Or (Math.Abs(tar(index + 1)) = 22) Or (Math.Abs(tar(index + 1)) = 23))) Then
                     ' Str adds a leading space to positive numbers and Right keeps two characters.
                     ' So 7 gives "Runa 7o.jpg" and 16 gives "Runa16o.jpg".
-                    runka(index) = Application.StartupPath + "\Runy\Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + "o.jpg"
+                    runka(index) = Application.StartupPath + "/Runy/Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + "o.jpg"
                     ' A negative tar value marks a reversed rune. tar is 1-based while index is
                     ' 0-based.
                     tar(index + 1) = -tar(index + 1)
                 Else
                     MsgBox("Zostało wybrane nieodwracanie run nieodwracalnych. Runa zostanie wstawiona w pozycji nieodwróconej", MsgBoxStyle.Exclamation, "Rozkład własny run")
-                    runka(index) = Application.StartupPath + "\Runy\Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + ".jpg"
+                    runka(index) = Application.StartupPath + "/Runy/Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + ".jpg"
                     imgRuna(index).Image = New Bitmap(runka(index))
                 End If
             Else
-                runka(index) = Application.StartupPath + "\Runy\Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + ".jpg"
+                runka(index) = Application.StartupPath + "/Runy/Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + ".jpg"
             End If
             'Definiowanie Tooltip
             If tar(index + 1) > 0 Then
@@ -229,9 +229,9 @@ Public Class frmRuny2
     Private Sub imgRuna0_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles imgRuna0.MouseMove
         If tar(index + 1) > 0 Then
             ' The image file is loaded again on every mouse move over the rune.
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "\Runy\Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + ".jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "/Runy/Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + ".jpg")
         ElseIf tar(index + 1) < 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "\Runy\Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + "o.jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "/Runy/Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + "o.jpg")
         End If
         If tar(index + 1) <> 0 Then
             pozycjaX = imgRuna0.Left
@@ -251,9 +251,9 @@ Public Class frmRuny2
     End Sub
     Private Sub imgRuna1_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles imgRuna1.MouseMove
         If tar(index + 1) > 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "\Runy\Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + ".jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "/Runy/Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + ".jpg")
         ElseIf tar(index + 1) < 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "\Runy\Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + "o.jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "/Runy/Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + "o.jpg")
         End If
         If tar(index + 1) <> 0 Then
             pozycjaX = imgRuna1.Left
@@ -272,9 +272,9 @@ Public Class frmRuny2
     End Sub
     Private Sub imgRuna2_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles imgRuna2.MouseMove
         If tar(index + 1) > 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "\Runy\Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + ".jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "/Runy/Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + ".jpg")
         ElseIf tar(index + 1) < 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "\Runy\Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + "o.jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "/Runy/Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + "o.jpg")
         End If
         If tar(index + 1) <> 0 Then
             pozycjaX = imgRuna2.Left
@@ -293,9 +293,9 @@ Public Class frmRuny2
     End Sub
     Private Sub imgRuna3_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles imgRuna3.MouseMove
         If tar(index + 1) > 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "\Runy\Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + ".jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "/Runy/Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + ".jpg")
         ElseIf tar(index + 1) < 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "\Runy\Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + "o.jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath + "/Runy/Runa" + VB.Right(Str(Math.Abs(tar(index + 1))), 2) + "o.jpg")
         End If
         If tar(index + 1) <> 0 Then
             pozycjaX = imgRuna3.Left

@@ -187,17 +187,17 @@ Public Class frmRuny3
                         ' Str pads positive numbers with a leading space, so Right(..., 2) gives "
                         ' 7" for 7 and "12" for 12. Only one- and two-digit numbers keep all their
                         ' digits.
-                        runka(index) = Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg"
+                        runka(index) = Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg"
                         ' A negative tar marks a reversed rune. The path above is built from the
                         ' absolute value, so the order of these two lines does not matter.
                         tar(index + 1) = -tar(index + 1)
                     Else
                         MsgBox("Zostało wybrane nieodwracanie run nieodwracalnych. Runa zostanie wstawiona w pozycji nieodwróconej", MsgBoxStyle.Exclamation, "Rozkład własny run")
-                        runka(index) = Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg"
+                        runka(index) = Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg"
                         imgRuna(index).Image = New Bitmap(runka(index))
                     End If
                 Else
-                    runka(index) = Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg"
+                    runka(index) = Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg"
                 End If
                 If tar(index + 1) > 0 Then
                     toolcik(index + 1) = runa0(tar(index + 1)) & " - " & runa0a(tar(index + 1))
@@ -310,9 +310,9 @@ Public Class frmRuny3
     Private Sub imgRuna0_MouseMove(sender As Object, e As MouseEventArgs) Handles imgRuna0.MouseMove
         ' index is set by MouseEnter, so this relies on MouseEnter having run for the same image.
         If tar(index + 1) > 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg")
         ElseIf tar(index + 1) < 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg")
         End If
         ' vbEmpty is 0 here, so the meaning window is shown only for a placed rune of either
         ' orientation.
@@ -336,9 +336,9 @@ Public Class frmRuny3
 
     Private Sub imgRuna1_MouseMove(sender As Object, e As MouseEventArgs) Handles imgRuna1.MouseMove
         If tar(index + 1) > 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg")
         ElseIf tar(index + 1) < 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg")
         End If
         If tar(index + 1) <> vbEmpty Then
             frmKamien.Show()
@@ -360,9 +360,9 @@ Public Class frmRuny3
 
     Private Sub imgRuna2_MouseMove(sender As Object, e As MouseEventArgs) Handles imgRuna2.MouseMove
         If tar(index + 1) > 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg")
         ElseIf tar(index + 1) < 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg")
         End If
         If tar(index + 1) <> vbEmpty Then
             frmKamien.Show()
@@ -384,9 +384,9 @@ Public Class frmRuny3
 
     Private Sub imgRuna3_MouseMove(sender As Object, e As MouseEventArgs) Handles imgRuna3.MouseMove
         If tar(index + 1) > 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg")
         ElseIf tar(index + 1) < 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg")
         End If
         If tar(index + 1) <> vbEmpty Then
             frmKamien.Show()
@@ -408,9 +408,9 @@ Public Class frmRuny3
 
     Private Sub imgRuna4_MouseMove(sender As Object, e As MouseEventArgs) Handles imgRuna4.MouseMove
         If tar(index + 1) > 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg")
         ElseIf tar(index + 1) < 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg")
         End If
         If tar(index + 1) <> vbEmpty Then
             frmKamien.Show()
@@ -432,9 +432,9 @@ Public Class frmRuny3
 
     Private Sub imgRuna5_MouseMove(sender As Object, e As MouseEventArgs) Handles imgRuna5.MouseMove
         If tar(index + 1) > 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & ".jpg")
         ElseIf tar(index + 1) < 0 Then
-            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg")
+            frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Strings.Right(Str(Math.Abs(tar(index + 1))), 2) & "o.jpg")
         End If
         If tar(index + 1) <> vbEmpty Then
             frmKamien.Show()

@@ -56,9 +56,11 @@ Public Class frmSygni0a
 
         frmEzo.Hide()
 
-        frmTarot.Show()
-
+        ' frmTarot, a child of frmEzo, is shown after frmEzo: shown while frmEzo is hidden it
+        ' stays hidden under Mono.
         frmEzo.Show()
+
+        frmTarot.Show()
 
     End Sub
     Private Sub NajedźKarte()

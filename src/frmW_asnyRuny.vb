@@ -24,7 +24,7 @@ Public Class frmWłasnyRuny
             tarwla(i) = False
         Next
         vscTalia.Value = liczbaPaska
-        imgRuna.Image = New Bitmap(Application.StartupPath & "\Runy\Runa " & liczbaPaska.ToString & ".jpg")
+        imgRuna.Image = New Bitmap(Application.StartupPath & "/Runy/Runa " & liczbaPaska.ToString & ".jpg")
         If centruj Then
             frmEzo.Left = (pixX - frmEzo.Width) / 2
             frmEzo.Top = (pixY - frmEzo.Height) / 2
@@ -91,9 +91,9 @@ Public Class frmWłasnyRuny
             ' Str puts a leading space before non-negative numbers, so Right(…, 2) gives " 5" for
             ' 5 and "12" for 12. The files are therefore "Runa 5.jpg" and "Runa12.jpg", the same
             ' names the Load path builds.
-            imgRuna.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(liczbaPaska)), 2) & ".jpg")
+            imgRuna.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(liczbaPaska)), 2) & ".jpg")
         Else
-            imgRuna.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(liczbaPaska)), 2) & "o.jpg")
+            imgRuna.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(liczbaPaska)), 2) & "o.jpg")
         End If
 
         lblRuna.Text = Str(Math.Abs(liczbaPaska)) & "  " & runa(Math.Abs(liczbaPaska))
@@ -107,9 +107,9 @@ Public Class frmWłasnyRuny
             Exit Sub
         End If
         If Not chkOdwrót.Checked Then
-            imgRuna.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(vscTalia.Value)), 2) & ".jpg")
+            imgRuna.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(vscTalia.Value)), 2) & ".jpg")
         Else
-            imgRuna.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(vscTalia.Value)), 2) & "o.jpg")
+            imgRuna.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(vscTalia.Value)), 2) & "o.jpg")
         End If
     End Sub
 End Class

@@ -115,6 +115,8 @@ Public Class ChinskaTest
         Try
             Forms.frmEzo.mnuRadix.PerformClick()
             Assert.True(Forms.frmEzo.mnuObrazChi.Enabled)
+            ' The form is on screen before its picture is asked for.
+            Czekaj(Function() False, 1)
             ' Saving without PDF (Ustawienia) asks for the file in Obrazy\Chi, a folder the program
             ' expects and does not make.
             zapisPDF = False
@@ -149,6 +151,10 @@ Public Class ChinskaTest
             Using obraz As New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(plik)))
                 Assert.Equal(Forms.frmChi.Width, obraz.Width)
                 Assert.Equal(Forms.frmChi.Height, obraz.Height)
+                ' It shows the form, not an empty window.
+                Dim barwy = From x In Enumerable.Range(0, 10), y In Enumerable.Range(0, 10)
+                            Select obraz.GetPixel(x * obraz.Width \ 10, y * obraz.Height \ 10)
+                Assert.True(barwy.Distinct().Count() > 2)
             End Using
         Finally
             zapisPDF = ustawienie

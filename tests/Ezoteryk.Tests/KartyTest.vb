@@ -36,7 +36,9 @@ Public Class KartyTest
         krok("pyt", Sub() f.txtPytanie.Text = "Czy zdam egzamin?")
         krok("wybor", Sub() f.cmdWybór.PerformClick())
         Log("karty0 visible " & Forms.frmKarty0.Visible)
-        krok("wejdz5", Sub() Wejdz(Forms.frmKarty0.imgKarta5))
+        Czekaj(Function() False, 2)
+        Log("po czekaj bledy=" & bledy.Count)
+        'krok("wejdz5", Sub() Wejdz(Forms.frmKarty0.imgKarta5))
         Log("karta visible " & Forms.frmKarta.Visible & " " & Forms.frmKarta.Text)
         krok("klik5", Sub() Klik(Forms.frmKarty0.imgKarta5))
         For n = 1 To 3

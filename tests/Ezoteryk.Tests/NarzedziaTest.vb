@@ -124,6 +124,31 @@ Public Class NarzedziaTest
         End Try
     End Function
 
+    ''' <summary>
+    ''' Runs akcja and answers with OK each dialog window that opens meanwhile (colour, font, page
+    ''' setup, print preview); returns the names of their types.
+    ''' </summary>
+    Shared Function Okna(akcja As Action) As List(Of String)
+        Dim nazwy As New List(Of String)
+        Dim zegar As New Timer With {.Interval = 300}
+        AddHandler zegar.Tick,
+            Sub()
+                For Each okno In Application.OpenForms.Cast(Of Form).ToList()
+                    If okno.Visible AndAlso okno.Modal AndAlso Not okno.GetType().Name.StartsWith("MessageBox") Then
+                        nazwy.Add(okno.GetType().Name)
+                        okno.DialogResult = DialogResult.OK
+                    End If
+                Next
+            End Sub
+        zegar.Start()
+        Try
+            akcja()
+        Finally
+            zegar.Dispose()
+        End Try
+        Return nazwy
+    End Function
+
     <Fact>
     Sub Edytor_pisze_zamienia_zapisuje_otwiera_i_wysyla_do_Worda()
         ZaSprawdzeniem.Start()
@@ -153,7 +178,12 @@ Public Class NarzedziaTest
         e.RichTextBox1.SelectAll()
         e.mnuEditCopy.PerformClick()
         Console.WriteLine("schowek: " & Clipboard.GetText())
-        Console.WriteLine(String.Join("|", Komunikaty(Sub() e.mnuFilePreview.PerformClick())))
+        Console.WriteLine("podglad " & String.Join("|", Okna(Sub() e.mnuFilePreview.PerformClick())))
+        Console.WriteLine("strona " & String.Join("|", Okna(Sub() e.mnuUstawienia.PerformClick())))
+        Console.WriteLine("czcionka " & String.Join("|", Okna(Sub() e.mnuFont.PerformClick())))
+        Console.WriteLine("kolor " & String.Join("|", Okna(Sub() e.mnuKolorTła.PerformClick())))
+        e.mnuDomyuśłne.PerformClick()
+        Console.WriteLine("druk " & String.Join("|", Okna(Sub() e.mnuFilePrint.PerformClick())))
         e.mnuFileExit.PerformClick()
         Console.WriteLine(Czekaj(Function() Forms.frmEzo.MenuEzo1.Visible AndAlso Not e.Visible, 30))
     End Sub
