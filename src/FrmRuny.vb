@@ -24,6 +24,9 @@ Partial Public Class frmRuny
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' The parent is set before the window exists: Mono gives a shown form a new window when it
+        ' gets its parent and leaves the old one behind.
+        Me.MdiParent = frmEzo
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -1,5 +1,12 @@
 Public Class FrmUklad1
 
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     ''' <summary>
     ''' Forma umożliwia ręczne rozrzucenie kart na "stole" w tym formularzu
     ''' </summary>
@@ -39,13 +46,13 @@ Public Class FrmUklad1
                 wyrObr(index) = ark(Math.Abs(tarup(index)) - 1) & " (odwr.) - " & alch(lj, li, poz) 'opis kodowanej karty
                 ' Str$ puts a leading space before a non-negative number, so Right(...,2) gives
                 ' "12" for 12 but " 5" for 5.
-                If taliaTarota = "P" Then : sciezkaTarot(poz) = Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str$(Math.Abs(frmWłasny.vscTalia.Value) - 1), 2) + "o.jpg"
+                If taliaTarota = "P" Then : sciezkaTarot(poz) = Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str$(Math.Abs(frmWłasny.vscTalia.Value) - 1), 2) + "o.jpg"
                 Else : sciezkaTarot(poz) = (Math.Abs(frmWłasny.vscTalia.Value) - 1).ToString & "o"
                 End If : tarup(index) = -tarup(index) 'oznaczenie odwrócenia karty
                 lblKarta.Text = lblKarta.Text & " (odwr.)"
             Else '----------------------------------OPIS z prawej strony
                 wyrObr(index) = ark(Math.Abs(tarup(index)) - 1) & " - " & alch(lj, li, poz) 'opis kodowanej karty
-                If taliaTarota = "P" Then : sciezkaTarot(poz) = Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str$(Math.Abs(frmWłasny.vscTalia.Value) - 1), 2) + ".jpg"
+                If taliaTarota = "P" Then : sciezkaTarot(poz) = Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str$(Math.Abs(frmWłasny.vscTalia.Value) - 1), 2) + ".jpg"
                 Else : sciezkaTarot(poz) = (Math.Abs(frmWłasny.vscTalia.Value) - 1).ToString
                 End If
             End If
@@ -70,11 +77,11 @@ Public Class FrmUklad1
                     ' so a card already chosen there is not overwritten.
                     If frmWłasny.imgKarta.Image Is Nothing Then
                         If tas(m) > 0 Then
-                            If taliaTarota = "P" Then : frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str$(Math.Abs(tas(m)) - 1), 2) + ".jpg")
+                            If taliaTarota = "P" Then : frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str$(Math.Abs(tas(m)) - 1), 2) + ".jpg")
                             Else : frmWłasny.imgKarta.Image = bitmapR(tas(m) - 1)
                             End If : frmWłasny.chkOdwrót.Checked = False
                         Else
-                            If taliaTarota = "P" Then : frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str$(Math.Abs(tas(m)) - 1), 2) + "o.jpg")
+                            If taliaTarota = "P" Then : frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str$(Math.Abs(tas(m)) - 1), 2) + "o.jpg")
                             Else : frmWłasny.imgKarta.Image = bitmapRo(Math.Abs(tas(m)) - 1) '------------------ odwrócenie 
                             End If : frmWłasny.chkOdwrót.Checked = True
                         End If
@@ -118,7 +125,6 @@ Public Class FrmUklad1
     End Sub
     '---------------------------- Ł A D O W A N I E      F O R M U L A R Z A
     Private Sub Uklad1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        MdiParent = frmEzo
         BackColor = wybraneTlo
         lblKarta.BackColor = wybraneTlo : txtOpis.BackColor = wybraneTlo
         menuTarot() '--------------------- wyłączanie menu odpowiedniego do bieżącego rozrzucenia

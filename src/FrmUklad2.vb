@@ -1,4 +1,11 @@
 Public Class FrmUklad2
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     Dim x As Short
     Dim k As Short
     Dim ile As Short = 0
@@ -30,14 +37,14 @@ Public Class FrmUklad2
                     ' Right(Str(n), 2) keeps the last two characters of Str's output, which has a
                     ' leading space for non-negative numbers. For tarup 13 this gives "12", so the
                     ' file is Arkan12.jpg.
-                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".jpg")
+                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".jpg")
                 Else
                     frmArkan.imgArkan.Image = bitmapR(tarup(k) - 1)
                 End If
                 frmArkan.Text = " " & Str(tarup(k) - 1) & "  " & ark(tarup(k) - 1)
             ElseIf tarup(k) < 0 Then
                 If taliaTarota = "P" Then
-                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.jpg")
+                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.jpg")
                 Else
                     frmArkan.imgArkan.Image = bitmapRo(Math.Abs(tarup(k)) - 1)
                 End If
@@ -116,7 +123,7 @@ Public Class FrmUklad2
                 If odwrócenie Then
                     wyrObr(index) = ark(Math.Abs(tarup(index)) - 1) & " (odwr.) [" & Str(nrkolurozkl) & " ] - " & alch(lj, li, nrkolurozkl)
                     If taliaTarota = "P" Then
-                        sciezkaTarot(nrkolurozkl + lz) = Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.jpg"
+                        sciezkaTarot(nrkolurozkl + lz) = Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.jpg"
                     Else
                         sciezkaTarot(nrkolurozkl + lz) = (Math.Abs(tarup(index)) - 1).ToString & "o"
                     End If
@@ -124,7 +131,7 @@ Public Class FrmUklad2
                 Else
                     wyrObr(index) = ark(Math.Abs(tarup(index)) - 1) & " [" & Str(nrkolurozkl) & " ] - " & alch(lj, li, nrkolurozkl)
                     If taliaTarota = "P" Then
-                        sciezkaTarot(nrkolurozkl + lz) = Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".jpg"
+                        sciezkaTarot(nrkolurozkl + lz) = Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".jpg"
                     Else
                         sciezkaTarot(nrkolurozkl + lz) = (Math.Abs(tarup(index)) - 1).ToString
                     End If
@@ -165,14 +172,14 @@ Public Class FrmUklad2
                         If frmWłasny.imgKarta.Image Is Nothing Then
                             If tas(pk) > 0 Then
                                 If taliaTarota = "P" Then
-                                    frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tas(pk)) - 1), 2) & ".jpg")
+                                    frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tas(pk)) - 1), 2) & ".jpg")
                                 Else
                                     frmWłasny.imgKarta.Image = bitmapR(tas(pk) - 1)
                                 End If
                                 frmWłasny.chkOdwrót.Checked = False
                             Else
                                 If taliaTarota = "P" Then
-                                    frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tas(pk)) - 1), 2) & "o.jpg")
+                                    frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tas(pk)) - 1), 2) & "o.jpg")
                                 Else
                                     frmWłasny.imgKarta.Image = bitmapRo(Math.Abs(tas(pk)) - 1)
                                 End If
@@ -230,7 +237,6 @@ Public Class FrmUklad2
     End Sub
 
     Private Sub FrmUklad2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.MdiParent = (frmEzo)
         Me.BackColor = wybraneTlo
         menuTarot()
         For j As Short = 0 To 9

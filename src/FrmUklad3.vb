@@ -1,5 +1,12 @@
 Public Class FrmUklad3
 
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     ''' <summary>
     ''' ile counts the cards placed in custom mode and keeps its value between clicks.
     ''' </summary>
@@ -32,11 +39,11 @@ Public Class FrmUklad3
         If tarup(k) > 0 Then
             ' Str puts a space before non-negative numbers, so Right(..., 2) gives " 5" for card 5
             ' and "12" for card 12 in the file name.
-            If taliaTarota = "P" Then frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".jpg") _
+            If taliaTarota = "P" Then frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".jpg") _
                             Else frmArkan.imgArkan.Image = bitmapR(tarup(k) - 1)
             frmArkan.Text = " " & Str(tarup(k) - 1) & "  " & ark(tarup(k) - 1)
         ElseIf tarup(k) < 0 Then
-            If taliaTarota = "P" Then frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.jpg") _
+            If taliaTarota = "P" Then frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.jpg") _
                             Else frmArkan.imgArkan.Image = bitmapRo(Math.Abs(tarup(k)) - 1)
             frmArkan.Text = " " & Str(Math.Abs(tarup(k)) - 1) & "  " & ark(Math.Abs(tarup(k)) - 1) & "  (odwr.)"
         Else
@@ -107,7 +114,7 @@ Public Class FrmUklad3
                 If odwrócenie Then
                     wyrObr(index) = ark(Math.Abs(tarup(index)) - 1) & " (odwr.) [" & Str(x) & " ] - " _
                                 & alch(lj, li, x)
-                    If taliaTarota = "P" Then sciezkaTarot(x + lz) = Application.StartupPath & "\Tarot\Arkan" _
+                    If taliaTarota = "P" Then sciezkaTarot(x + lz) = Application.StartupPath & "/Tarot/Arkan" _
                                             & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.jpg" Else _
                                              sciezkaTarot(x + lz) = CStr(Math.Abs(tarup(index)) - 1) & "o"
 
@@ -116,7 +123,7 @@ Public Class FrmUklad3
                 Else
                     wyrObr(index) = ark(Math.Abs(tarup(index)) - 1) & " [" & Str(x) & " ] - " _
                                 & alch(lj, li, x)
-                    If taliaTarota = "P" Then sciezkaTarot(x + lz) = Application.StartupPath & "\Tarot\Arkan" _
+                    If taliaTarota = "P" Then sciezkaTarot(x + lz) = Application.StartupPath & "/Tarot/Arkan" _
                                             & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".jpg" Else _
                                              sciezkaTarot(x + lz) = CStr(Math.Abs(tarup(index)) - 1)
 
@@ -161,11 +168,11 @@ Public Class FrmUklad3
                         ' empty, and chkOdwrót is set to match its reversed state.
                         If frmWłasny.imgKarta.Image Is Nothing Then
                             If tas(i) > 0 Then
-                                If taliaTarota = "P" Then frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tas(i)) - 1), 2) & ".jpg") _
+                                If taliaTarota = "P" Then frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tas(i)) - 1), 2) & ".jpg") _
                                                 Else frmWłasny.imgKarta.Image = bitmapR(tas(i) - 1)
                                 frmWłasny.chkOdwrót.Checked = False
                             Else
-                                If taliaTarota = "P" Then frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tas(i)) - 1), 2) & "o.jpg") _
+                                If taliaTarota = "P" Then frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tas(i)) - 1), 2) & "o.jpg") _
                                                  Else frmWłasny.imgKarta.Image = bitmapRo(Math.Abs(tas(i)) - 1)
                                 frmWłasny.chkOdwrót.Checked = True
                             End If
@@ -231,7 +238,6 @@ Public Class FrmUklad3
     End Sub
 
     Private Sub FrmUklad3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        MdiParent = frmEzo
         BackColor = wybraneTlo
 
         menuTarot()

@@ -1,5 +1,12 @@
 Public Class FrmUklad4
 
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     Dim x, k As Int16
     Dim ile As Int16 = 0
     Dim ok As Boolean
@@ -19,7 +26,7 @@ Public Class FrmUklad4
                 If taliaTarota = "P" Then
                     ' Str adds a leading space to non-negative numbers and Right keeps two
                     ' characters, so card 12 gives "Arkan12.jpg" but card 5 gives "Arkan 5.jpg".
-                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".jpg")
+                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & ".jpg")
                 Else
                     frmArkan.imgArkan.Image = bitmapR(tarup(k) - 1)
                 End If
@@ -29,7 +36,7 @@ Public Class FrmUklad4
                 ' preview stops after the warning.
                 If tarup(k) < 0 Then
                     If taliaTarota = "P" Then
-                        frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.jpg")
+                        frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tarup(k)) - 1), 2) & "o.jpg")
                     Else
                         frmArkan.imgArkan.Image = bitmapRo(Math.Abs(tarup(k)) - 1)
                     End If
@@ -109,7 +116,7 @@ Public Class FrmUklad4
                 If odwrócenie Then
                     wyrObr(index) = ark(Math.Abs(tarup(index)) - 1) & " (odwr.)" & " [" & Str(i) & " ]" & " - " & alch(lj, li, i)
                     If taliaTarota = "P" Then
-                        sciezkaTarot(i + lz) = Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.jpg"
+                        sciezkaTarot(i + lz) = Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.jpg"
                     Else
                         sciezkaTarot(i + lz) = (Math.Abs(tarup(index)) - 1).ToString & "o"
                     End If
@@ -119,7 +126,7 @@ Public Class FrmUklad4
                 Else
                     wyrObr(index) = ark(Math.Abs(tarup(index)) - 1) & " " & "[" & Str(i) & " ]" & " - " & alch(lj, li, i)
                     If taliaTarota = "P" Then
-                        sciezkaTarot(i + lz) = Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".jpg"
+                        sciezkaTarot(i + lz) = Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".jpg"
                     Else
                         sciezkaTarot(i + lz) = (Math.Abs(tarup(index)) - 1).ToString
                     End If
@@ -176,14 +183,14 @@ Public Class FrmUklad4
                             ' reversed check box.
                             If tas(m) > 0 Then
                                 If taliaTarota = "P" Then
-                                    frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tas(m)) - 1), 2) & ".jpg")
+                                    frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tas(m)) - 1), 2) & ".jpg")
                                 Else
                                     frmWłasny.imgKarta.Image = bitmapR(tas(m) - 1)
                                 End If
                                 frmWłasny.chkOdwrót.Checked = False
                             Else
                                 If taliaTarota = "P" Then
-                                    frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(tas(m)) - 1), 2) & "o.jpg")
+                                    frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(tas(m)) - 1), 2) & "o.jpg")
                                 Else
                                     frmWłasny.imgKarta.Image = bitmapRo(Math.Abs(tas(m)) - 1)
                                 End If
@@ -245,8 +252,6 @@ Public Class FrmUklad4
     End Sub
     Private Sub FrmUklad4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' The window opens inside frmEzo.
-        MdiParent = frmEzo
         BackColor = wybraneTlo
 
         menuTarot()

@@ -18,9 +18,9 @@ Partial Module Proced
         If zapisDOC Then
             sciezynka = Application.StartupPath & "\Opisy_Word\"
         ElseIf kopiaakt > 0 Then
-            sciezynka = Application.StartupPath & "\Kopie ekranowe\"
+            sciezynka = Application.StartupPath & "/Kopie ekranowe/"
         ElseIf pdf Then
-            sciezynka = Application.StartupPath & "\Obrazy_pdf\"
+            sciezynka = Application.StartupPath & "/Obrazy_Pdf/"
         Else
             sciezynka = Application.StartupPath & "/Obrazy/"
         End If

@@ -70,7 +70,7 @@ Partial Module Proced
                 Dim pic = {FrmUklad1.ImgTarot0}
                 If wlasny = False Then
                     If taliaTarota = "P" Then
-                        pic(nrObr).Image = New Bitmap(Application.StartupPath & "\Tarot\" & nazwaObr)
+                        pic(nrObr).Image = New Bitmap(Application.StartupPath & "/Tarot/" & nazwaObr)
                     Else
                         If tas(j) > 0 Then
                             ' Decks other than "P" use preloaded bitmaps. bitmapRo holds the
@@ -118,7 +118,7 @@ Partial Module Proced
 
                 If wlasny = False Then
                     If taliaTarota = "P" Then
-                        pic(nrObr).Image = New Bitmap(Application.StartupPath & "\Tarot\" & nazwaObr)
+                        pic(nrObr).Image = New Bitmap(Application.StartupPath & "/Tarot/" & nazwaObr)
                     Else
                         If tas(j) > 0 Then
                             pic(nrObr).Image = bitmapR(tas(j) - 1)
@@ -147,7 +147,7 @@ Partial Module Proced
 
                 If wlasny = False Then
                     If taliaTarota = "P" Then
-                        pic(nrObr).Image = New Bitmap(Application.StartupPath & "\Tarot\" & nazwaObr)
+                        pic(nrObr).Image = New Bitmap(Application.StartupPath & "/Tarot/" & nazwaObr)
                     Else
                         If tas(j) > 0 Then
                             pic(nrObr).Image = bitmapR(tas(j) - 1)
@@ -175,7 +175,7 @@ Partial Module Proced
 
                 If wlasny = False Then
                     If taliaTarota = "P" Then
-                        pic(nrObr).Image = New Bitmap(Application.StartupPath & "\Tarot\" & nazwaObr)
+                        pic(nrObr).Image = New Bitmap(Application.StartupPath & "/Tarot/" & nazwaObr)
                     Else
                         If tas(j) > 0 Then
                             pic(nrObr).Image = bitmapR(tas(j) - 1)
@@ -201,7 +201,7 @@ Partial Module Proced
         End Select
 
         If taliaTarota = "P" Then
-            sciezkaTarot(i) = Application.StartupPath & "\Tarot\" & nazwaObr
+            sciezkaTarot(i) = Application.StartupPath & "/Tarot/" & nazwaObr
         Else
             ' For other decks only a short key is stored. "Arkan12o.jpg" gives "12o" and "Arkan
             ' 5.jpg" gives "5"; Trim removes the space left by Str.

@@ -104,6 +104,8 @@ bagg:
             FileClose(FileNum)
             FileNum = 0
         End If
+        ' An MDI child before it is shown, as under Mono one made in its Load leaves a stray window.
+        frm1.MdiParent = frmEzo
         frm1.Show()
         aktywna = True
         Call wczytajMenu()

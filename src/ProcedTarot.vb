@@ -90,7 +90,7 @@ Partial Module Proced
 						' accept 0-9, 0-20 and 0-35.
 						Dim karty() As PictureBox = {FrmUklad1.ImgTarot0}
 						If taliaTarota = "P" Then
-							karty(nrObr).Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\" & nazwaObr)
+							karty(nrObr).Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/" & nazwaObr)
 						ElseIf Right(nazwaObr, 5) = "o.jpg" 
 							' For "Arkan11o.jpg" this takes "11o.jpg", so index 11 is used. For "
 							' 4o.jpg", CInt(" 4") gives 4.
@@ -111,7 +111,7 @@ Partial Module Proced
 							FrmUklad2.ImgTarot4, FrmUklad2.ImgTarot5, FrmUklad2.ImgTarot6, FrmUklad2.ImgTarot7,
 							FrmUklad2.ImgTarot8, FrmUklad2.ImgTarot9}
 						If taliaTarota = "P" Then
-							karty(nrObr).Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\" & nazwaObr)
+							karty(nrObr).Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/" & nazwaObr)
 						ElseIf Right(nazwaObr, 5) = "o.jpg" 
 							wyrazTarot = Right(nazwaObr, 7)
 							karty(nrObr).Image = bitmapRo(CInt(Mid(wyrazTarot, 1, 2)))
@@ -133,7 +133,7 @@ Partial Module Proced
 							FrmUklad3.ImgTarot16, FrmUklad3.ImgTarot17, FrmUklad3.ImgTarot18, FrmUklad3.ImgTarot19,
 							FrmUklad3.ImgTarot20}
 						If taliaTarota = "P" Then
-							karty(nrObr).Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\" & nazwaObr)
+							karty(nrObr).Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/" & nazwaObr)
 						ElseIf Right(nazwaObr, 5) = "o.jpg" 
 							wyrazTarot = Right(nazwaObr, 7)
 							karty(nrObr).Image = bitmapRo(CInt(Mid(wyrazTarot, 1, 2)))
@@ -158,7 +158,7 @@ Partial Module Proced
 							FrmUklad4.ImgTarot28, FrmUklad4.ImgTarot29, FrmUklad4.ImgTarot30, FrmUklad4.ImgTarot31,
 							FrmUklad4.ImgTarot32, FrmUklad4.ImgTarot33, FrmUklad4.ImgTarot34, FrmUklad4.ImgTarot35}
 						If taliaTarota = "P" Then
-							karty(nrObr).Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\" & nazwaObr)
+							karty(nrObr).Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/" & nazwaObr)
 						ElseIf Right(nazwaObr, 5) = "o.jpg" 
 							wyrazTarot = Right(nazwaObr, 7)
 							karty(nrObr).Image = bitmapRo(CInt(Mid(wyrazTarot, 1, 2)))
@@ -174,7 +174,7 @@ Partial Module Proced
 						yObr(i) = karty(nrObr).Top
 				End Select 
 				If taliaTarota = "P" Then
-					sciezkaTarot(i) = System.Windows.Forms.Application.StartupPath & "\Tarot\" & nazwaObr
+					sciezkaTarot(i) = System.Windows.Forms.Application.StartupPath & "/Tarot/" & nazwaObr
 				ElseIf Right(nazwaObr, 5) = "o.jpg" 
 					' Deck "P" stores the full file path. Other decks store only the index, with
 					' "o" added when reversed, for example "11o" or "4".

@@ -164,7 +164,9 @@ Partial Public Class frmArch_Karty
         Karty = objK
         lblDatanew.Text = Karty.datanewInfo
         txtPytanie.Text = Trim(Karty.pytanieInfo)
-        lblUkład.Text = dgvArchiwum.Item(3, ij - 1).Value
+        ' ukladkart names the layout of the reading shown: Usuń (frmEzo) asks about it by name.
+        ukladkart = dgvArchiwum.Item(3, ij - 1).Value
+        lblUkład.Text = ukladkart
         lblWybor.Text = dgvArchiwum.Item(4, ij - 1).Value
 
         ' One signed 3-character field per card, rounded up because Trim drops the leading blanks

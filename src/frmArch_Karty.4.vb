@@ -45,7 +45,15 @@ Partial Public Class frmArch_Karty
             plKarta(I).Font = New Drawing.Font(plKarta(I).Font.Name, CInt(8 * skalaY), plKarta(I).Font.Style, plKarta(I).Font.Unit)
         Next
     End Sub
+    ''' <summary>
+    ''' True while BindingNavigator1_Resize runs: the sizes it sets raise Resize again, and under
+    ''' Mono the toolbar's layout does not settle, so the nested calls are skipped.
+    ''' </summary>
+    Dim blokuj As Boolean
+
     Private Sub BindingNavigator1_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles BindingNavigator1.Resize
+        If blokuj Then Exit Sub
+        blokuj = True
         ' The navigator resizes itself inside its own Resize handler. Each size is a fixed product
         ' of the scale, so repeated calls set the same values.
         Me.BindingNavigator1.Height = 27 * skalaY
@@ -76,6 +84,7 @@ Partial Public Class frmArch_Karty
         Me.BindingNavigatorDeleteIndex.Width = 23 * skalaX
         Me.BindingNavigatorDeleteIndex.Height = 24 * skalaY
         Me.BindingNavigatorDeleteIndex.Font = New Drawing.Font(Me.BindingNavigatorDeleteIndex.Font.Name, CInt(9 * skalaY), Me.BindingNavigatorDeleteIndex.Font.Style, Me.BindingNavigatorDeleteIndex.Font.Unit)
+        blokuj = False
     End Sub
     Private Sub frmArch_Karty_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' The export menu belongs to the main form, so closing this window hides it there. Nothing

@@ -11,6 +11,9 @@ Partial Public Class frmArch_Karty
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
     End Sub
 
     'Form overrides dispose to clean up the component list.

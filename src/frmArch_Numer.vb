@@ -11,6 +11,14 @@ Public Class frmArch_Numer
     Dim keyascii As Integer
     Dim blokuj As Boolean = True
 
+    Public Sub New()
+        InitializeComponent()
+        ' The parent is set before the window exists: under Mono, setting it in Load makes the
+        ' window anew (Load runs twice) and leaves the first one on screen, which still sends
+        ' messages after the form is closed. Load's own assignment then changes nothing.
+        MdiParent = frmEzo
+    End Sub
+
     ''' <summary>
     ''' Opens the list spistemat(0) on numerNum and fills the grid and the combo with its people.
     ''' The rows follow the layout frmEzo.9 uses after deleting a person.

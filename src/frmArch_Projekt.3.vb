@@ -141,9 +141,9 @@ Partial Public Class frmArch_Projekt
                     ' Str puts a leading space before non-negative numbers, so card 5 gives
                     ' "Cassino_ 4.bmp" and card 12 gives "Cassino_11.bmp". Single-digit file names
                     ' therefore contain a space.
-                    imgSygnif.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(CInt(sygnifi) - 1), 2) & ".bmp")
+                    imgSygnif.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(CInt(sygnifi) - 1), 2) & ".bmp")
                 Else
-                    imgSygnif.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(CInt(sygnifi)) - 1), 2) & "o.bmp")
+                    imgSygnif.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(CInt(sygnifi)) - 1), 2) & "o.bmp")
                 End If
                 lblSygnif.Enabled = True
                 ' kar is indexed by the same n - 1 as the picture, so the name and the image
@@ -188,9 +188,9 @@ Partial Public Class frmArch_Projekt
             ElseIf sygnifik = "U" Then
                 wyrazS = "Układu"
                 If CInt(sygnifi) > 0 Then
-                    imgSygnif.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(CInt(sygnifi) - 1), 2) & ".bmp")
+                    imgSygnif.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(CInt(sygnifi) - 1), 2) & ".bmp")
                 Else
-                    imgSygnif.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(CInt(sygnifi)) - 1), 2) & "o.bmp")
+                    imgSygnif.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(CInt(sygnifi)) - 1), 2) & "o.bmp")
                 End If
                 lblSygnif.Enabled = True
                 lblSygUkł.Text = kar(Math.Abs(CInt(sygnifi)) - 1)
@@ -231,9 +231,9 @@ Partial Public Class frmArch_Projekt
             ElseIf sygnifik = "U" Then
                 wyrazS = "Układu"
                 If CInt(sygnifi) > 0 Then
-                    imgSygnif.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(CInt(sygnifi) - 1), 2) & ".bmp")
+                    imgSygnif.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(CInt(sygnifi) - 1), 2) & ".bmp")
                 Else
-                    imgSygnif.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(CInt(sygnifi)) - 1), 2) & "o.bmp")
+                    imgSygnif.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(CInt(sygnifi)) - 1), 2) & "o.bmp")
                 End If
                 lblSygnif.Enabled = True
                 lblSygUkł.Text = kar(Math.Abs(CInt(sygnifi)) - 1)
@@ -243,8 +243,8 @@ Partial Public Class frmArch_Projekt
             txtZnaczenie.Text = toolcik(1)
             cboArchiwum.Text = Trim(ProjektKarty52.ukladkartInfo) & "  " & ProjektKarty52.dataprojInfo & "  [" & Trim(ij.ToString) & "]"
         ElseIf wyraz = "ProjektRuny" Then
-            ' Rune records are read without a significator, so the picture and name stay as
-            ' cleared above.
+            ' Rune records have no significator card, so the picture and name stay as cleared
+            ' above; sygnifik takes their "P" marker, which a correction writes back.
             FileGet(projektNum, objPR, CurrentRecord)
             ProjektRuny = objPR
             id = ProjektRuny.idInfo
@@ -265,6 +265,7 @@ Partial Public Class frmArch_Projekt
             Next
             rozmiarkart = ProjektRuny.rozmiarkartInfo
             lblRozmiar.Text = Microsoft.VisualBasic.Left(rozmiarkart, 3) & " x " & Microsoft.VisualBasic.Right(rozmiarkart, 3)
+            sygnifik = ProjektRuny.sygnifikInfo
             numKarta.Value = 1
             numKarta.Maximum = CInt(ilekart)
             txtZnaczenie.Text = toolcik(1)
@@ -304,9 +305,9 @@ Partial Public Class frmArch_Projekt
                 If CInt(sygnifi) > 0 Then
                     ' Tarot pictures follow the same numbering and leading-space rule as the
                     ' cards, but as "Arkan" .jpg files.
-                    imgSygnif.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(CInt(sygnifi) - 1), 2) & ".jpg")
+                    imgSygnif.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(CInt(sygnifi) - 1), 2) & ".jpg")
                 Else
-                    imgSygnif.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(CInt(sygnifi)) - 1), 2) & "o.jpg")
+                    imgSygnif.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(CInt(sygnifi)) - 1), 2) & "o.jpg")
                 End If
 
                 ' ark is indexed by |sygnifi| - 1, matching the picture number.
@@ -349,9 +350,9 @@ Partial Public Class frmArch_Projekt
             ElseIf sygnifik = "U" Then
                 wyrazS = "Układu"
                 If CInt(sygnifi) > 0 Then
-                    imgSygnif.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(CInt(sygnifi) - 1), 2) & ".jpg")
+                    imgSygnif.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(CInt(sygnifi) - 1), 2) & ".jpg")
                 Else
-                    imgSygnif.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(CInt(sygnifi)) - 1), 2) & "o.jpg")
+                    imgSygnif.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(CInt(sygnifi)) - 1), 2) & "o.jpg")
                 End If
 
                 lblSygUkł.Text = ark(Math.Abs(CInt(sygnifi)) - 1)
@@ -392,9 +393,9 @@ Partial Public Class frmArch_Projekt
             ElseIf sygnifik = "U" Then
                 wyrazS = "Układu"
                 If CInt(sygnifi) > 0 Then
-                    imgSygnif.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(CInt(sygnifi) - 1), 2) & ".jpg")
+                    imgSygnif.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(CInt(sygnifi) - 1), 2) & ".jpg")
                 Else
-                    imgSygnif.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(CInt(sygnifi)) - 1), 2) & "o.jpg")
+                    imgSygnif.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(CInt(sygnifi)) - 1), 2) & "o.jpg")
                 End If
                 lblSygUkł.Text = ark(Math.Abs(CInt(sygnifi)) - 1)
             End If

@@ -26,9 +26,11 @@ Partial Public Class frmArch_Projekt
         End If
     End Sub
 
-    Private Sub frmArch_Projekt_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmArch_Projekt_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.VisibleChanged
         ' Activated fires each time the form regains focus, so the position reset and
-        ' wczytajProjektLocal run on every activation, not just once.
+        ' wczytajProjektLocal run on every activation, not just once. Under Mono a child form shown
+        ' again (after a deletion checked the readings' archive) is not activated, so showing it
+        ' does the same.
         Me.Top = 0
         Me.Left = 0
         Deklar.forma = "Arch_Projekt"

@@ -257,6 +257,8 @@ Partial Public Class frmArch_Projekt
         ' Without a pending correction, this handler only restores the locked look and writes
         ' nothing.
         If korekta = True Then
+            ' The meanings are rebuilt from scratch, so text left by an earlier save does not carry over.
+            znaczeniekart = Nothing
             For f As Short = 1 To ilekart
                 ' Each card meaning is right-aligned in a fixed 64-character slot, so the meanings
                 ' field grows by 64 characters per card (3 cards give 192). A meaning longer than

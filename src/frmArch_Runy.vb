@@ -209,7 +209,9 @@ Public Class frmArch_Runy
         Runy = objR
         lblDataNew.Text = Runy.datanewInfo
         txtPytanie.Text = Trim(Runy.pytanieInfo)
-        lblDewinacja.Text = dgvArchiwum.Item(3, ij - 1).Value
+        ' układRun names the layout of the reading shown: Odtwórz (frmEzo) redraws it with it.
+        układRun = dgvArchiwum.Item(3, ij - 1).Value
+        lblDewinacja.Text = układRun
         lblLosik.Text = dgvArchiwum.Item(4, ij - 1).Value
 
         ' One signed 3-character field per rune; a blank field ends the list. Rune n is runa0(n)

@@ -144,12 +144,14 @@ Public Class frmBarwy
         iDruk(7) = tlo.ToString()
         ZapiszUstawienia()
         frmEzo.Hide() : Me.Close()
-        frmUstawienia.Show() : frmEzo.Show()
+        ' frmEzo first: under Mono a hidden MDI child stays hidden when shown under a hidden parent.
+        frmEzo.Show() : frmUstawienia.Show()
     End Sub
     ' WYJŚCIE z klikiem ANULUJ (KASUJ,DEL)
     Private Sub cmdAnuluj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAnuluj.Click
         frmEzo.Hide() : Me.Close()
-        frmUstawienia.Show() : frmEzo.Show()
+        ' frmEzo first: under Mono a hidden MDI child stays hidden when shown under a hidden parent.
+        frmEzo.Show() : frmUstawienia.Show()
     End Sub
     '****************************************************
     '********************Auto Skalowanie*****************

@@ -144,19 +144,21 @@ Public Class frmBarwyKlas
 
         frmEzo.Hide()
         Me.Close()
+        ' frmEzo first: under Mono a hidden MDI child stays hidden when shown under a hidden parent.
+        frmEzo.Show()
 #Disable Warning BC42016 ' Konwersja typu „Ezoteryk.frmUstawienia” na typ „Form”.
         frmUstawienia.Show()
 #Enable Warning BC42016 ' Konwersja typu „Ezoteryk.frmUstawienia” na typ „Form”.
-        frmEzo.Show()
     End Sub
 
     Private Sub cmdAnuluj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAnuluj.Click
         frmEzo.Hide()
         Me.Close()
+        ' frmEzo first: under Mono a hidden MDI child stays hidden when shown under a hidden parent.
+        frmEzo.Show()
 #Disable Warning BC42016 ' Konwersja typu „Ezoteryk.frmUstawienia” na typ „Form”.
         frmUstawienia.Show()
 #Enable Warning BC42016 ' Konwersja typu „Ezoteryk.frmUstawienia” na typ „Form”.
-        frmEzo.Show()
     End Sub
     '-------------------------------------------------------------------------------
     '               skalowanie i wymiarowanie pojedynczej forimy

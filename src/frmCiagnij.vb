@@ -1,5 +1,12 @@
 Public Class frmCiagnij
 
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     ' Pikcza(n) is imgTasujn (the designer spells box 35 imgtasuj35), the same order as imgCard
     ' in Proced.losujClick.
     Private Function Talia() As PictureBox()
@@ -89,7 +96,6 @@ Public Class frmCiagnij
         Dim Pikcza() As PictureBox = Talia()
         Dim rewers As Image = Nothing
         Me.Hide()
-        Me.MdiParent = frmEzo
         Me.BackColor = wybraneTlo
         ' The card back of the chosen deck, as Tarot_Load picks it.
         If taliaTarota = "L" Then

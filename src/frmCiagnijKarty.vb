@@ -76,6 +76,13 @@ Public Class frmCiagnijKarty
         ' Clearing ckk stops Resize from laying out the boxes again.
         ckk = False
     End Sub
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     Private Sub frmCiagnijKarty_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim k As Short
         Dim Pikcza() As PictureBox = {imgTasuj0, imgTasuj1, imgTasuj2, imgTasuj3, imgTasuj4, imgTasuj5, imgTasuj6, imgTasuj7, imgTasuj8,

@@ -106,7 +106,7 @@ Public Class frmDruk
         ' The logo image is reloaded from the startup folder on every page, and drukujLogo draws
         ' it from this field. If the icon file cannot be opened, the Bitmap constructor throws
         ' before anything is drawn.
-        bitmapa = New Bitmap(Application.StartupPath & "\Ezoteryk.ico")
+        bitmapa = New Bitmap(Application.StartupPath & "/Ezoteryk.ico")
         Dim tloZapas As Byte
 
         ' In monochrome mode tlo and kolor are cleared for the whole page. They are put back only

@@ -419,6 +419,10 @@ Public Class frmEdytor
         RichTextBox1.BackColor = frm1.BackColor
         RichTextBox1.ForeColor = frm1.ForeColor
         SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Opisy"
+        ' The headings of the numerological and Yi Jing descriptions that cboNumer and cboIching
+        ' list.
+        SpisNumer()
+        SpisIching()
 
         mnuOpisy.Visible = False
         ' When l0 = 1 and the birth data match one of two fixed sets, the matching sample

@@ -16,7 +16,7 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
     Dim liczKor As Short
     Dim ped As String
 
-    Dim katalog As String = System.Windows.Forms.Application.StartupPath & "\osoby"
+    Dim katalog As String = System.Windows.Forms.Application.StartupPath & "\Osoby"
     wyraz = Nothing
     If Me.Opacity < 1 Then Me.Opacity = 1
     ' A database open at the start is closed before its file may be replaced; konwert = 1 makes
@@ -32,12 +32,12 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
     Dim pliki As String() = System.IO.Directory.GetFiles(katalog)
     System.Array.Sort(pliki)
     For Each datfile As String In pliki
-        zet = FileLen(System.Windows.Forms.Application.StartupPath & "\osoby\" & System.IO.Path.GetFileName(datfile))
+        zet = FileLen(System.Windows.Forms.Application.StartupPath & "\Osoby\" & System.IO.Path.GetFileName(datfile))
         ' Any empty file in the folder is deleted, whatever its extension, before format
         ' detection.
         If zet = 0 Then
             ' jezeli plik pusty
-            Kill(System.Windows.Forms.Application.StartupPath & "\osoby\" & System.IO.Path.GetFileName(datfile))
+            Kill(System.Windows.Forms.Application.StartupPath & "\Osoby\" & System.IO.Path.GetFileName(datfile))
             ' wywal plik
             GoTo 52091
         End If
@@ -48,22 +48,22 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
             ' znaleziono bazę txt z poprzedniej wersji
             If zet = 0 Then
                 ' jezeli plik pusty
-                Kill(System.Windows.Forms.Application.StartupPath & "\osoby\" & System.IO.Path.GetFileName(datfile))
+                Kill(System.Windows.Forms.Application.StartupPath & "\Osoby\" & System.IO.Path.GetFileName(datfile))
                 ' wywal plik
                 GoTo 52091
             End If
             MsgBox("Znaleziono bazę danych numerologicznych wersji 3.7 lub starszej programu Astrolog " & System.IO.Path.GetFileNameWithoutExtension(datfile) & ".txt", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Konwersja starszej wersji bazy numerologicznej")
             Me.Refresh()
             b = FreeFile()
-            FileOpen(b, System.Windows.Forms.Application.StartupPath & "\osoby\" & System.IO.Path.GetFileName(datfile), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 200)
+            FileOpen(b, System.Windows.Forms.Application.StartupPath & "\Osoby\" & System.IO.Path.GetFileName(datfile), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 200)
             Me.Text = ped & "      Korekta starej wersji bazy numerologicznej - baza numerologiczna " & System.IO.Path.GetFileName(datfile)
             a = FreeFile()
             ' roboczy.dat is the working copy in the current 238-byte record format; it replaces
             ' the source file only after every record has been read.
-            FileOpen(a, System.Windows.Forms.Application.StartupPath & "\osoby\roboczy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
+            FileOpen(a, System.Windows.Forms.Application.StartupPath & "\Osoby\roboczy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
             ' The length is already known to be a multiple of 200, so the division is exact.
             ' CShort throws once a file holds more than 32767 records.
-            LastRecord = CShort(FileLen(System.Windows.Forms.Application.StartupPath & "\osoby\" & System.IO.Path.GetFileName(datfile)) / 200)
+            LastRecord = CShort(FileLen(System.Windows.Forms.Application.StartupPath & "\Osoby\" & System.IO.Path.GetFileName(datfile)) / 200)
             liczn = 0
             For lol = 1 To LastRecord
                 n7 = False
@@ -238,26 +238,26 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
             FileClose(a) : a = 0
             ' Both files are closed before the source is deleted and the working copy takes its
             ' name with a .dat extension. Rename fails if that .dat name already exists.
-            Kill(System.Windows.Forms.Application.StartupPath & "\osoby\" & System.IO.Path.GetFileName(datfile))
-            Rename(System.Windows.Forms.Application.StartupPath & "\osoby\roboczy.dat", System.Windows.Forms.Application.StartupPath & "\osoby\" & System.IO.Path.GetFileNameWithoutExtension(datfile) & ".dat")
+            Kill(System.Windows.Forms.Application.StartupPath & "\Osoby\" & System.IO.Path.GetFileName(datfile))
+            Rename(System.Windows.Forms.Application.StartupPath & "\Osoby\roboczy.dat", System.Windows.Forms.Application.StartupPath & "\Osoby\" & System.IO.Path.GetFileNameWithoutExtension(datfile) & ".dat")
             MsgBox("Przekonwertowano plik " & System.IO.Path.GetFileNameWithoutExtension(datfile) & ".txt", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Konwersja starszej wersji bazy numerologicznej")
             Me.Refresh()
         ElseIf LCase(System.IO.Path.GetExtension(datfile)) = ".txt" And zet / 227 = Int(zet / 227) Then
             ' znaleziono bazę txt z poprzedniej wersji
             If zet = 0 Then
                 ' jezeli plik pusty
-                Kill(System.Windows.Forms.Application.StartupPath & "\osoby\" & System.IO.Path.GetFileName(datfile))
+                Kill(System.Windows.Forms.Application.StartupPath & "\Osoby\" & System.IO.Path.GetFileName(datfile))
                 ' wywal plik
                 GoTo 52091
             End If
             MsgBox("Znaleziono bazę danych numerologicznych wersji 3.8 programu Astrolog " & System.IO.Path.GetFileNameWithoutExtension(datfile) & ".txt", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Konwersja starszej wersji bazy numerologicznej")
             Me.Refresh()
             b = FreeFile()
-            FileOpen(b, System.Windows.Forms.Application.StartupPath & "\osoby\" & System.IO.Path.GetFileName(datfile), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 227)
+            FileOpen(b, System.Windows.Forms.Application.StartupPath & "\Osoby\" & System.IO.Path.GetFileName(datfile), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 227)
             Me.Text = ped & "      Korekta starej wersji bazy numerologicznej - baza numerologiczna " & System.IO.Path.GetFileName(datfile)
             a = FreeFile()
-            FileOpen(a, System.Windows.Forms.Application.StartupPath & "\osoby\roboczy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
-            LastRecord = CShort(FileLen(System.Windows.Forms.Application.StartupPath & "\osoby\" & System.IO.Path.GetFileName(datfile)) / 227)
+            FileOpen(a, System.Windows.Forms.Application.StartupPath & "\Osoby\roboczy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
+            LastRecord = CShort(FileLen(System.Windows.Forms.Application.StartupPath & "\Osoby\" & System.IO.Path.GetFileName(datfile)) / 227)
             liczn = 0
             For lol = 1 To LastRecord
                 n7 = False
@@ -406,8 +406,8 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
             Next lol
             FileClose(b) : b = 0
             FileClose(a) : a = 0
-            Kill(System.Windows.Forms.Application.StartupPath & "\osoby\" & System.IO.Path.GetFileName(datfile))
-            Rename(System.Windows.Forms.Application.StartupPath & "\osoby\roboczy.dat", System.Windows.Forms.Application.StartupPath & "\osoby\" & System.IO.Path.GetFileNameWithoutExtension(datfile) & ".dat")
+            Kill(System.Windows.Forms.Application.StartupPath & "\Osoby\" & System.IO.Path.GetFileName(datfile))
+            Rename(System.Windows.Forms.Application.StartupPath & "\Osoby\roboczy.dat", System.Windows.Forms.Application.StartupPath & "\Osoby\" & System.IO.Path.GetFileNameWithoutExtension(datfile) & ".dat")
             MsgBox("Przekonwertowano plik " & System.IO.Path.GetFileNameWithoutExtension(datfile) & ".txt", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Konwersja starszej wersji bazy numerologicznej")
             Me.Refresh()
         End If
@@ -419,7 +419,7 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
     For Each datfile As String In System.IO.Directory.GetFiles _
     (katalog)
         If System.IO.Path.GetExtension(datfile) = ".dat" Then
-            zet = FileLen(System.Windows.Forms.Application.StartupPath & "\osoby\" & System.IO.Path.GetFileName(datfile))
+            zet = FileLen(System.Windows.Forms.Application.StartupPath & "\Osoby\" & System.IO.Path.GetFileName(datfile))
             ' Only files whose length is a whole number of 238-byte records are listed. An empty
             ' .dat passes this test but is skipped below because its record count is zero.
             If zet / 238 = Int(zet / 238) Then
@@ -431,18 +431,18 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
     Me.Cursor = Cursors.Default
     Me.Text = ped & "      Sprawdzenie i korekta bazy numerologicznej"
     For ll As Byte = 1 To spistem
-        If FileLen((System.Windows.Forms.Application.StartupPath & "\osoby\" & spistemat(ll) & ".dat")) / 238 > 0 Then
+        If FileLen((System.Windows.Forms.Application.StartupPath & "\Osoby\" & spistemat(ll) & ".dat")) / 238 > 0 Then
             Dim odpowiedz As MsgBoxResult = MsgBox("Czy chcesz sprawdzić bazę  numerologiczną " & spistemat(ll) & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "  Sprawdzenie bazy numerologicznej " & spistemat(ll))
             Me.Refresh()
             Select Case odpowiedz
                 Case MsgBoxResult.Yes
                     Me.Cursor = Cursors.WaitCursor
-                    bazadat = System.Windows.Forms.Application.StartupPath & "\osoby\" & spistemat(ll) & ".dat"
+                    bazadat = System.Windows.Forms.Application.StartupPath & "\Osoby\" & spistemat(ll) & ".dat"
                     LastRecord = CShort(FileLen(bazadat) / 238)
                     ' b is reset to 0 after every close, so this only closes a handle still open.
                     If b > 0 Then FileClose(b)
                     b = FreeFile()
-                    FileOpen(b, System.Windows.Forms.Application.StartupPath & "\osoby\" & spistemat(ll) & ".dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
+                    FileOpen(b, System.Windows.Forms.Application.StartupPath & "\Osoby\" & spistemat(ll) & ".dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
                     Me.Text = ped & "      Sprawdzenie i korekta bazy numerologicznej - baza numerologiczna " & spistemat(ll)
                     Me.Refresh()
                     a = FreeFile()
@@ -542,8 +542,8 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
                     FileClose(a) : a = 0
                     ' The original is always replaced by the rebuilt copy, even when no record was
                     ' dropped.
-                    Kill(System.Windows.Forms.Application.StartupPath & "\osoby\" & spistemat(ll) & ".dat")
-                    Rename(System.Windows.Forms.Application.StartupPath & "\roboczy.dat", System.Windows.Forms.Application.StartupPath & "\osoby\" & spistemat(ll) & ".dat")
+                    Kill(System.Windows.Forms.Application.StartupPath & "\Osoby\" & spistemat(ll) & ".dat")
+                    Rename(System.Windows.Forms.Application.StartupPath & "\roboczy.dat", System.Windows.Forms.Application.StartupPath & "\Osoby\" & spistemat(ll) & ".dat")
                     If liczKor > 0 Then
                         MsgBox("Baza numerologiczna " & spistemat(ll) & " została sprawdzona i skorygowana" & vbCrLf & "Liczba skorygowanych rekordów: " & liczKor.ToString, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, " Sprawdzenie i korekta bazy numerologicznej " & spistemat(ll))
                     Else
@@ -559,8 +559,8 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
     Me.Refresh()
     If konwert = 1 Then
         ' spistemat(0) is never assigned in this method; the list above is filled from index 1.
-        numerNum = FreeFile() : bazadat = System.Windows.Forms.Application.StartupPath & "\osoby\" & spistemat(0) & ".dat"
-        FileOpen(numerNum, System.Windows.Forms.Application.StartupPath & "\osoby\" & spistemat(0) & ".dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
+        numerNum = FreeFile() : bazadat = System.Windows.Forms.Application.StartupPath & "\Osoby\" & spistemat(0) & ".dat"
+        FileOpen(numerNum, System.Windows.Forms.Application.StartupPath & "\Osoby\" & spistemat(0) & ".dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
     End If
     MenuEzo1.Enabled = True
     Me.Text = "EZOTERYK 2.0 DEMO"

@@ -13,7 +13,7 @@ Partial Public Class frmEzo
         Dim foldnam, rsql As String
         Dim infoOsoby2, NumerolInfo2 As NumerolInfo
 		Dim lBook As Byte
-        foldnam = Application.StartupPath & "\osoby"
+        foldnam = Application.StartupPath & "\Osoby"
 		wyraz = vbNullString
 		' Stops the fade timer and shows the form fully before the checks start.
 		If Me.Opacity < 1 Then
@@ -39,56 +39,56 @@ Partial Public Class frmEzo
 		Dim fildlugosc As Double
         For i = 1 To spistem
             Me.Text = rsql & "      Sprawdzanie spisu numerologicznego: " & spistemat(i) & ".dat "
-            If File.Exists(Application.StartupPath + "\osoby\" + spistemat(i) + ".dat") Then
+            If File.Exists(Application.StartupPath + "\Osoby\" + spistemat(i) + ".dat") Then
                 ' Records are 238 bytes each, so a whole quotient means an intact file. For
                 ' example, 2380 bytes gives 10 records, while 2381 gives 10.004 and marks the list
                 ' as damaged.
-                zet = FileLen(Application.StartupPath + "\osoby\" + spistemat(i) + ".dat") / 238
+                zet = FileLen(Application.StartupPath + "\Osoby\" + spistemat(i) + ".dat") / 238
                 Me.Text = Me.Text + LastRecord.ToString + " rekordów"
                 If zet <> Int(zet) Then
-                    If File.Exists(Application.StartupPath + "\osoby\" + spistemat(i) + ".old") Then
-                        zet = FileLen(Application.StartupPath + "\osoby\" + spistemat(i) + ".old") / 238
+                    If File.Exists(Application.StartupPath + "\Osoby\" + spistemat(i) + ".old") Then
+                        zet = FileLen(Application.StartupPath + "\Osoby\" + spistemat(i) + ".old") / 238
                         ' The .old copy is used only if it is itself a whole number of records and
                         ' not empty. Otherwise it is set aside as .bad and the damaged .dat stays
                         ' in place.
                         If zet = Int(zet) And zet > 0 Then
-                            FileCopy(Application.StartupPath + "\osoby\" + spistemat(i) + ".old", Application.StartupPath + "\osoby\" + spistemat(i) + ".dat")
+                            FileCopy(Application.StartupPath + "\Osoby\" + spistemat(i) + ".old", Application.StartupPath + "\Osoby\" + spistemat(i) + ".dat")
                             MsgBox("Błędna długość spisu " & spistemat(i) & vbCrLf & "Plik " & spistemat(i) & ".dat odtworzono z kopii zapasowej", MsgBoxStyle.Exclamation, "Sprawdzanie spisów numerologicznych")
                         Else
-                            Rename(Application.StartupPath + "\osoby\" + spistemat(i) + ".old", Application.StartupPath + "\osoby\" + spistemat(i) + ".bad")
+                            Rename(Application.StartupPath + "\Osoby\" + spistemat(i) + ".old", Application.StartupPath + "\Osoby\" + spistemat(i) + ".bad")
                             MsgBox("Błędna długość spisu " & spistemat(i) & vbCrLf & "Plik " & spistemat(i) & ".old przemianowano na " & spistemat(i) & ".bad", MsgBoxStyle.Exclamation, "Sprawdzanie spisów numerologicznych")
                         End If
                     Else
-                        Rename(Application.StartupPath + "\osoby\" + spistemat(i) + ".dat", Application.StartupPath + "\osoby\" + spistemat(i) + ".bad")
+                        Rename(Application.StartupPath + "\Osoby\" + spistemat(i) + ".dat", Application.StartupPath + "\Osoby\" + spistemat(i) + ".bad")
                         MsgBox("Błędna długość spisu " & spistemat(i) & vbCrLf & "Plik " & spistemat(i) & ".dat przemianowano na " & spistemat(i) & ".bad", MsgBoxStyle.Exclamation, "Sprawdzanie spisów numerologicznych")
                     End If
                 Else
                     fildlugosc = zet
                     lp = lp + 1
-                    If File.Exists(Application.StartupPath + "\osoby\" + spistemat(i) + ".old") Then
-                        zet = FileLen(Application.StartupPath + "\osoby\" + spistemat(i) + ".old") / 238
+                    If File.Exists(Application.StartupPath + "\Osoby\" + spistemat(i) + ".old") Then
+                        zet = FileLen(Application.StartupPath + "\Osoby\" + spistemat(i) + ".old") / 238
                     Else
                         zet = 0
                     End If
                     ' When there is no .old, zet is 0, so any non-empty .dat gets a fresh backup.
                     ' A .dat with 0 records and no .old gets no backup.
                     If fildlugosc <> zet Then
-                        FileCopy(Application.StartupPath + "\osoby\" + spistemat(i) + ".dat", Application.StartupPath + "\osoby\" + spistemat(i) + ".old")
+                        FileCopy(Application.StartupPath + "\Osoby\" + spistemat(i) + ".dat", Application.StartupPath + "\Osoby\" + spistemat(i) + ".old")
                         MsgBox("Utworzono kopię pliku " & spistemat(i) & ".dat o " & fildlugosc.ToString & " rekordach", MsgBoxStyle.Information, "Sprawdzanie spisów numerologicznych")
                     End If
                 End If
-            ElseIf File.Exists(Application.StartupPath + "\osoby\" + spistemat(i) + ".old") Then
-                zet = FileLen(Application.StartupPath + "\osoby\" + spistemat(i) + ".old")
+            ElseIf File.Exists(Application.StartupPath + "\Osoby\" + spistemat(i) + ".old") Then
+                zet = FileLen(Application.StartupPath + "\Osoby\" + spistemat(i) + ".old")
                 If zet / 238 = Int(zet / 238) And zet > 0 Then
-                    FileCopy(Application.StartupPath + "\osoby\" + spistemat(i) + ".old", Application.StartupPath + "\osoby\" + spistemat(i) + ".dat")
+                    FileCopy(Application.StartupPath + "\Osoby\" + spistemat(i) + ".old", Application.StartupPath + "\Osoby\" + spistemat(i) + ".dat")
                     MsgBox("Brak spisu " + spistemat(i) & vbCrLf & "Plik " & spistemat(i) & ".dat odtworzono z kopii zapasowej", MsgBoxStyle.Exclamation, "Sprawdzanie spisów numerologicznych")
                 Else
                     If zet = 0 Then
                         ' An empty backup cannot restore anything, so it is deleted without a
                         ' message.
-                        Kill(Application.StartupPath + "\osoby\" + spistemat(i) + ".old")
+                        Kill(Application.StartupPath + "\Osoby\" + spistemat(i) + ".old")
                     Else
-                        FileCopy(Application.StartupPath + "\osoby\" + spistemat(i) + ".old", Application.StartupPath + "\osoby\" + spistemat(i) + ".bad")
+                        FileCopy(Application.StartupPath + "\Osoby\" + spistemat(i) + ".old", Application.StartupPath + "\Osoby\" + spistemat(i) + ".bad")
                         MsgBox("Błędna długość spisu " & spistemat(i) & vbCrLf & "Plik " & spistemat(i) & ".old przemianowano na " & spistemat(i) & ".bad", MsgBoxStyle.Exclamation, "Sprawdzanie spisów numerologicznych")
                     End If
                 End If
@@ -103,7 +103,7 @@ Partial Public Class frmEzo
         Dim pliki1 As String() = IO.Directory.GetFiles(foldnam)
         Array.Sort(Of String)(pliki1)
         For Each sFile As String In pliki1
-            zet = FileLen(Application.StartupPath + "\osoby\" + Path.GetFileName(sFile))
+            zet = FileLen(Application.StartupPath + "\Osoby\" + Path.GetFileName(sFile))
             ' A zero-length .dat still counts, because 0 / 238 is a whole number.
             If LCase((Path.GetExtension(sFile))) = ".dat" And zet / 238 = Int(zet / 238) Then i = i + 1
         Next
@@ -126,10 +126,10 @@ Partial Public Class frmEzo
         For i = 1 To spistem
             nrOstatni = 0 : nrPierwszy = 0
             osobyNum = FreeFile()
-            If File.Exists(Application.StartupPath + "\osoby\" + spistemat(i) + ".dat") Then
+            If File.Exists(Application.StartupPath + "\Osoby\" + spistemat(i) + ".dat") Then
                 Me.Text = rsql & "      Sprawdzanie pustych rekordów spisu tematycznego: " & spistemat(i) + ".dat "
-                LastRecord = FileLen(Application.StartupPath + "\osoby\" + spistemat(i) + ".dat") / 238
-                FileOpen(osobyNum, Application.StartupPath + "\osoby\" + spistemat(i) + ".dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
+                LastRecord = FileLen(Application.StartupPath + "\Osoby\" + spistemat(i) + ".dat") / 238
+                FileOpen(osobyNum, Application.StartupPath + "\Osoby\" + spistemat(i) + ".dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
                 If lBook > 0 Then FileClose(lBook)
                 lBook = FreeFile()
                 FileOpen(lBook, Application.StartupPath + "\roboczy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
@@ -153,8 +153,8 @@ Partial Public Class frmEzo
                 lBook = 0
                 FileClose(osobyNum)
                 osobyNum = 0
-                Kill(Application.StartupPath + "\osoby\" + spistemat(i) + ".dat")
-                Rename(Application.StartupPath + "\roboczy.dat", Application.StartupPath + "\osoby\" + spistemat(i) + ".dat")
+                Kill(Application.StartupPath + "\Osoby\" + spistemat(i) + ".dat")
+                Rename(Application.StartupPath + "\roboczy.dat", Application.StartupPath + "\Osoby\" + spistemat(i) + ".dat")
                 If nrPierwszy > 0 Then
                     MsgBox("Ilość znalezionych i usuniętych pustych rekordów w spisie numnerologicznym " & spistemat(i) & " wynosi: " & nrPierwszy.ToString, MsgBoxStyle.Information, "Sprawdzanie pustych rekordów w spisach numerologicznych")
                 End If
@@ -166,14 +166,14 @@ Partial Public Class frmEzo
         Dim pliki2 As String() = IO.Directory.GetFiles(foldnam)
         Array.Sort(Of String)(pliki2)
         For Each sFile As String In pliki2
-            zet = FileLen(Application.StartupPath + "\osoby\" + Path.GetFileName(sFile))
+            zet = FileLen(Application.StartupPath + "\Osoby\" + Path.GetFileName(sFile))
             If LCase((Path.GetExtension(sFile))) = ".old" And zet / 238 = Int(zet / 238) Then
                 If zet = 0 Then
-                    Kill(Application.StartupPath + "\osoby\" + Path.GetFileName(sFile))
+                    Kill(Application.StartupPath + "\Osoby\" + Path.GetFileName(sFile))
 
-                ElseIf Not File.Exists(Application.StartupPath & "\osoby\" + Path.GetFileNameWithoutExtension(sFile) + ".dat") Then
+                ElseIf Not File.Exists(Application.StartupPath & "\Osoby\" + Path.GetFileNameWithoutExtension(sFile) + ".dat") Then
                     If MsgBox("Brak spisu " & Path.GetFileNameWithoutExtension(sFile) & ".dat" & vbCrLf & "Czy odbudować go z kopii zapasowej ?", vbQuestion + vbYesNo, "Odbudowa spisu numerologicznego") = vbYes Then
-                        FileCopy(Application.StartupPath & "\osoby\" & Path.GetFileNameWithoutExtension(sFile) & ".old", Application.StartupPath & "\osoby\" & Path.GetFileNameWithoutExtension(sFile) & ".dat")
+                        FileCopy(Application.StartupPath & "\Osoby\" & Path.GetFileNameWithoutExtension(sFile) & ".old", Application.StartupPath & "\Osoby\" & Path.GetFileNameWithoutExtension(sFile) & ".dat")
                         MsgBox("Udbudowano plik " & Path.GetFileNameWithoutExtension(sFile) & ".dat", MsgBoxStyle.Information, "Odbudowa spisów numerologicznych")
                     End If
                 End If
@@ -187,7 +187,7 @@ Partial Public Class frmEzo
         Dim pliki3 As String() = IO.Directory.GetFiles(foldnam)
         Array.Sort(Of String)(pliki3)
         For Each sFile As String In pliki3
-            zet = FileLen(Application.StartupPath & "\osoby\" & Path.GetFileName(sFile)) / 238
+            zet = FileLen(Application.StartupPath & "\Osoby\" & Path.GetFileName(sFile)) / 238
             wyraz = Path.GetFileName(sFile)
             If LCase((Path.GetExtension(sFile))) = ".dat" And zet = Int(zet) Then
                 i = i + 1
@@ -199,7 +199,7 @@ Partial Public Class frmEzo
                 End If
 
             ElseIf LCase((Path.GetExtension(sFile))) = "old" And zet = 0 Then
-                Kill(Application.StartupPath & "\osoby\" & Path.GetFileName(sFile))
+                Kill(Application.StartupPath & "\Osoby\" & Path.GetFileName(sFile))
             End If
 
         Next
@@ -217,7 +217,7 @@ Partial Public Class frmEzo
         For i = 1 To spistem
             ' The combined list is left out here and reported on its own line below.
             If LCase(spistemat(i)) <> "zbiorczy" Then
-                LastRecord = FileLen(Application.StartupPath & "\osoby\" & spistemat(i) & ".dat") / 238
+                LastRecord = FileLen(Application.StartupPath & "\Osoby\" & spistemat(i) & ".dat") / 238
                 wyraz = wyraz & spistemat(i) & "   " & LastRecord.ToString & " rek." & vbCrLf
             End If
         Next i
@@ -229,7 +229,7 @@ Partial Public Class frmEzo
             spistem = spistem + 1
             spistemat(spistem) = "Zbiorczy"
             lBook = FreeFile()
-            FileOpen(lBook, Application.StartupPath & "\osoby\zbiorczy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
+            FileOpen(lBook, Application.StartupPath & "\Osoby\Zbiorczy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
             FileClose(lBook)
             lBook = 0
         Else
@@ -248,7 +248,7 @@ Partial Public Class frmEzo
                 nrOstatni = 0
                 ' The previous combined list is kept as zbiorczy.old before roboczy.dat replaces
                 ' it.
-                FileCopy(Application.StartupPath & "\osoby\zbiorczy.dat", Application.StartupPath & "\osoby\zbiorczy.old")
+                FileCopy(Application.StartupPath & "\Osoby\Zbiorczy.dat", Application.StartupPath & "\Osoby\Zbiorczy.old")
                 If lBook > 0 Then FileClose(lBook)
                 lBook = FreeFile()
                 FileOpen(lBook, Application.StartupPath & "\roboczy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
@@ -260,9 +260,9 @@ Partial Public Class frmEzo
 
                             If osobyNum > 0 Then FileClose(osobyNum)
                             osobyNum = FreeFile()
-                            LastRecord = FileLen(Application.StartupPath & "\osoby\" & spistemat(i) & ".dat") / 238
+                            LastRecord = FileLen(Application.StartupPath & "\Osoby\" & spistemat(i) & ".dat") / 238
 
-                            FileOpen(osobyNum, Application.StartupPath & "\osoby\" & spistemat(i) & ".dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
+                            FileOpen(osobyNum, Application.StartupPath & "\Osoby\" & spistemat(i) & ".dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
                             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
                             For k As Short = 1 To LastRecord
                                 ' nrOstatni is not reset between lists, so each included list is
@@ -284,8 +284,8 @@ Partial Public Class frmEzo
                 lBook = 0
                 FileClose(osobyNum)
                 osobyNum = 0
-                Kill(Application.StartupPath & "\osoby\zbiorczy.dat")
-                Rename(Application.StartupPath & "\roboczy.dat", Application.StartupPath & "\osoby\zbiorczy.dat")
+                Kill(Application.StartupPath & "\Osoby\Zbiorczy.dat")
+                Rename(Application.StartupPath & "\roboczy.dat", Application.StartupPath & "\Osoby\Zbiorczy.dat")
                 MsgBox("Spis zbiorczy został odbudowany i zawiera " & nrOstatni.ToString & " rekordów" + vbCrLf + _
                         "Poprzedni plik zbiorczy.dat zachowano jako zbiorczy.old", MsgBoxStyle.Information, "Odbudowa spisu zbiorczego")
             End If
@@ -302,14 +302,14 @@ Partial Public Class frmEzo
             For i = 1 To spistem
                 ' A list with 0 or 1 records cannot hold duplicates, so it is skipped without
                 ' asking.
-                If FileLen(Application.StartupPath & "\osoby\" & spistemat(i) & ".dat") / 238 > 1 Then
+                If FileLen(Application.StartupPath & "\Osoby\" & spistemat(i) & ".dat") / 238 > 1 Then
                     If MsgBox("Czy checsz sprawdzić i usunąć podwójne rekordy w spisie tematycznym " & spistemat(i) & " ?", vbYesNo + vbQuestion, "Sprawdzenie i korekta spisów tematycznych") = vbYes Then
                         Me.Cursor = Cursors.WaitCursor
                         numerNum = FreeFile()
-                        FileOpen(numerNum, Application.StartupPath & "\osoby\" & spistemat(i) & ".dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
+                        FileOpen(numerNum, Application.StartupPath & "\Osoby\" & spistemat(i) & ".dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
                         lBook = FreeFile()
                         FileOpen(lBook, Application.StartupPath & "\roboczy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
-                        LastRecord = FileLen(Application.StartupPath & "\osoby\" & spistemat(i) & ".dat") / 238
+                        LastRecord = FileLen(Application.StartupPath & "\Osoby\" & spistemat(i) & ".dat") / 238
                         nrOstatni = 0
                         nrPierwszy = 0
 
@@ -394,8 +394,8 @@ Partial Public Class frmEzo
                             ' For example, 50 records with 3 duplicates removed gives 47.
                             MsgBox("Ilość znalezionych i usuniętych rekordów podwójnych w spisie " & spistemat(i) & " wynosi: " + nrPierwszy.ToString + vbCrLf + _
                                     "Obecna ilośc rekordów wynosi:" & Str(LastRecord - nrPierwszy), MsgBoxStyle.Information, "Sprawdzanie podwójnych rekordów w spisach numerologicznych")
-                            Call Kill(Application.StartupPath & "\osoby\" & spistemat(i) & ".dat")
-                            Call Rename(Application.StartupPath & "\roboczy.dat", Application.StartupPath & "\osoby\" & spistemat(i) & ".dat")
+                            Call Kill(Application.StartupPath & "\Osoby\" & spistemat(i) & ".dat")
+                            Call Rename(Application.StartupPath & "\roboczy.dat", Application.StartupPath & "\Osoby\" & spistemat(i) & ".dat")
                         End If
                         Me.Cursor = Cursors.Default
                     End If
@@ -405,8 +405,8 @@ Partial Public Class frmEzo
         ' List 0 is reopened as the current list. Index 0 is never changed by the rescan, which
         ' fills from index 1.
         numerNum = FreeFile()
-        FileOpen(numerNum, Application.StartupPath & "\osoby\" & spistemat(0) & ".dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
-        LastRecord = FileLen(Application.StartupPath & "\osoby\" & spistemat(0) & ".dat") / 238
+        FileOpen(numerNum, Application.StartupPath & "\Osoby\" & spistemat(0) & ".dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
+        LastRecord = FileLen(Application.StartupPath & "\Osoby\" & spistemat(0) & ".dat") / 238
 
         ' After the check, browsing starts again from the first record.
         CurrentRecord = 1

@@ -50,6 +50,7 @@ Partial Public Class frmEzo
         ' Reading mode and design mode of the same kind reopen the same archive.
         If horoskop = "tarot" Or horoskop = "projekttarot" Then     ' v.1.3
             Call powrotTarot()
+            frmArch_Tarot.MdiParent = Me
             frmArch_Tarot.Show()
             Me.Show()
         ElseIf horoskop = "karty" Or horoskop = "projektkarty" Then
@@ -97,6 +98,7 @@ Partial Public Class frmEzo
         ' lt is the card count for talia: 22 major plus 56 minor arcana gives 78 for the whole
         ' deck.
         lt = 78
+        frmProjekt.MdiParent = Me
         frmProjekt.Show()
         Me.Show()
     End Sub
@@ -112,6 +114,7 @@ Partial Public Class frmEzo
         horoskop = "projekttarot"
         talia = "duże"
         lt = 22
+        frmProjekt.MdiParent = Me
         frmProjekt.Show()
         Me.Show()
     End Sub
@@ -127,6 +130,7 @@ Partial Public Class frmEzo
         horoskop = "projekttarot"
         talia = "małe"
         lt = 56
+        frmProjekt.MdiParent = Me
         frmProjekt.Show()
         Me.Show()
     End Sub
@@ -143,6 +147,7 @@ Partial Public Class frmEzo
         ' Runes have no deck variant, so talia is cleared.
         talia = vbNullString
         lt = 24
+        frmProjekt.MdiParent = Me
         frmProjekt.Show()
         Me.Show()
     End Sub
@@ -158,6 +163,7 @@ Partial Public Class frmEzo
         horoskop = "projektkarty"
         talia = "24"
         lt = 24
+        frmProjekt.MdiParent = Me
         frmProjekt.Show()
         Me.Show()
     End Sub
@@ -173,6 +179,7 @@ Partial Public Class frmEzo
         horoskop = "projektkarty"
         talia = "32"
         lt = 32
+        frmProjekt.MdiParent = Me
         frmProjekt.Show()
         Me.Show()
     End Sub
@@ -188,6 +195,7 @@ Partial Public Class frmEzo
         horoskop = "projektkarty"
         talia = "52"
         lt = 52
+        frmProjekt.MdiParent = Me
         frmProjekt.Show()
         Me.Show()
     End Sub
@@ -198,6 +206,7 @@ Partial Public Class frmEzo
         MenuEzo1.Hide()
         Me.Hide()
         MenuForm.BackColor = Color.FromArgb(209, 211, 212)
+        frmArch_Projekt.MdiParent = Me
         frmArch_Projekt.Show()
         Me.Show()
     End Sub
@@ -489,6 +498,7 @@ Partial Public Class frmEzo
         wyraz = vbNullString
         Me.Hide()
         MenuEzo1.Hide()
+        frmUstawienia.MdiParent = Me
         frmUstawienia.Show()
         Me.Show()
     End Sub
@@ -499,6 +509,8 @@ Partial Public Class frmEzo
         '........................................................
         Me.Hide()
         MenuEzo1.Hide()
+        ' An MDI child before it is shown, as under Mono one made in its Load leaves a stray window.
+        frmBackup.MdiParent = Me
         frmBackup.Show()
         Me.Show()
     End Sub

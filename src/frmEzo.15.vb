@@ -45,7 +45,6 @@ Partial Public Class frmEzo
                 ' Stops the outer loop once the inner loop has matched.
                 If pdf Then Exit For
             Next
-            End
         End If
         If aktywna Then
             If pdf Then

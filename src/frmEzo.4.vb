@@ -118,6 +118,8 @@ L0:
         wyraz = "nasze"
         Hide()
         MenuEzo1.Hide()
+        ' An MDI child before it is shown, as under Mono one made in its Load leaves a stray window.
+        frmUstawienia.MdiParent = Me
         frmUstawienia.Show()
         Show()
     End Sub
@@ -468,6 +470,9 @@ L0:
         MenuEzo1.Hide()
         MenuForm.Show()
         menuHide()
+        ' An MDI child before it is shown: made one in its Load, under Mono the closed form
+        ' still gets its old window's messages.
+        frmIching.MdiParent = Me
         frmIching.Show()
         Text = "EZOTERYK 2.0 DEMO      Y I   J I N G   -   K O M P U T E R O W E   R Z U T Y   T R Z E M A   M O N E T A M I"
         Show()

@@ -268,6 +268,8 @@ Partial Public Class frmEzo
                         .PrinterSettings.PrintToFile = True
                         .DocumentName = sciezynka
                         .PrinterSettings.PrintFileName = sciezynka
+                        ' Without the status dialog, which under Mono asks for the file again.
+                        .PrintController = New System.Drawing.Printing.StandardPrintController
                         .Print()
                         MsgBox("Obraz formularza zapisano w pliku " & sciezynka, MsgBoxStyle.Information, "Drukarka " & nazwa & " - zapis do pliku PDF ")
                     Else

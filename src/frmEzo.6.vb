@@ -141,7 +141,9 @@ Partial Public Class frmEzo
             los = Nothing : wlasny = False : odkryj = Nothing : archiwum = False : mnuArch.Visible = False
 
             powrotTarot()
-            Me.Hide()
+            ' frmEzo is shown before frmTarot: Mono leaves hidden a child shown again while its
+            ' parent is hidden.
+            Me.Show()
             frmTarot.Show()
             Me.Text = "EZOTERYK 2.0 DEMO      T A R O T"
             zet = 1
@@ -208,7 +210,9 @@ Partial Public Class frmEzo
             ' Project mode for runes closes frmProjekt and falls back to plain "runy".
             If horoskop = "projektruny" Then frmProjekt.Close()
             horoskop = "runy"
-            frmRuny.Show() : powrotRuny() : forma = "Runy"
+            ' frmEzo is shown before frmRuny (Mono leaves hidden a child shown again while its parent
+            ' is hidden), so the result form is closed first: frmRuny's Activated sets forma.
+            powrotRuny() : Me.Show() : frmRuny.Show() : forma = "Runy"
         ElseIf horoskop = "karty" Or horoskop = "projektkarty" Then
             powKar = False
             If wlasny Or los = "W" Then
@@ -224,7 +228,8 @@ Partial Public Class frmEzo
             ' the name list.
             If l0 = 8 Then
                 partra = ""
-                Me.Hide() : frm1.Hide() : aktywna = False : frmSpisImion.Show()
+                ' Shown after frmEzo, as in mnuSpisImion_Click.
+                Me.Hide() : frm1.Hide() : aktywna = False : Me.Show() : frmSpisImion.Show()
             ElseIf l0 = 5 Then
                 frmNumer.Show()
                 frmNumer.txtInfo.Text = "Wpisz płeć dziecka lub wybierz płeć, nazwisko i datę urodzenia dziecka ze spisu danych numerologicznych"
@@ -243,7 +248,9 @@ Partial Public Class frmEzo
     Private Sub mnuTarot_Click(sender As Object, e As EventArgs) Handles mnuTarot.Click
 
         horoskop = "tarot" : Me.Hide() : MenuEzo1.Hide()
-        frmTarot.Show() : Me.Show()
+        ' frmEzo is shown first: Mono leaves hidden a child shown again while its parent is
+        ' hidden.
+        Me.Show() : frmTarot.Show()
 
     End Sub
 
@@ -449,7 +456,9 @@ Partial Public Class frmEzo
 
     Private Sub mnuRuny_Click(sender As Object, e As EventArgs) Handles mnuRuny.Click
         horoskop = "runy" : Me.Hide() : MenuEzo1.Hide()
-        frmRuny.Show() : Me.Show()
+        ' frmEzo is shown first: Mono leaves hidden a child shown again while its parent is
+        ' hidden.
+        Me.Show() : frmRuny.Show()
     End Sub
 
     Private Sub mnuChinska_Click(sender As Object, e As EventArgs) Handles mnuChinska.Click
@@ -484,12 +493,14 @@ Partial Public Class frmEzo
     Private Sub mnuAnalizuj_Click(sender As Object, e As EventArgs) Handles mnuAnaliza.Click
 
         Me.Hide()
+        ' This form is shown before frmIcing: Mono leaves hidden a child shown again while its
+        ' parent is hidden.
         If wyrazik = "frm1" Then
-            frmIcing.Show() : frm1.Hide() : aktywna = False
+            Me.Show() : frmIcing.Show() : frm1.Hide() : aktywna = False
         ElseIf forma = "Iching" Then
             ' Coming from frmIching, wyrazik becomes "iching" so the source form is recorded.
             wyrazik = LCase(forma)
-            frmIcing.Show() : frmIching.Hide()
+            Me.Show() : frmIcing.Show() : frmIching.Hide()
         End If
         Me.Show()
         mnuAnaliza.Visible = False
@@ -497,7 +508,9 @@ Partial Public Class frmEzo
 
     Private Sub mnuSpisImion_Click(sender As Object, e As EventArgs) Handles mnuSpisImion.Click
         horoskop = "numer" : l0 = 8
-        Me.Hide() : MenuEzo1.Hide() : frmSpisImion.Show() : Me.Show()
+        ' frmSpisImion, a child of frmEzo, is shown after frmEzo: shown again while frmEzo is
+        ' hidden it stays hidden under Mono.
+        Me.Hide() : MenuEzo1.Hide() : Me.Show() : frmSpisImion.Show()
     End Sub
 
     Private Sub frmEzo_Deactivate(sender As Object, e As EventArgs) Handles Me.Deactivate

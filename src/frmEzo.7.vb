@@ -18,6 +18,9 @@ Partial Public Class frmEzo
             ' on each side. For example, width 1000 with lupka 5 gives 990.
             frm1.Width = Me.Width - 20 + 2 * lupka
             frm1.Height = Me.Height - 70 + 2 * lupka
+            ' An MDI child before it is shown (as in mnuZegar_Click): made one in its Load, under
+            ' Mono the closed form still gets its old window's messages.
+            frm1.MdiParent = Me
             frm1.Show()
             aktywna = True
             Me.Show()
@@ -31,6 +34,7 @@ Partial Public Class frmEzo
             mnuZapisz.Enabled = Not zapis
             frm1.Width = Me.Width - 20 + 2 * lupka
             frm1.Height = Me.Height - 70 + 2 * lupka
+            frm1.MdiParent = Me
             frm1.Show()
             aktywna = True
             Me.Show()
@@ -153,6 +157,9 @@ Partial Public Class frmEzo
         mnuWykresl.Visible = False
         mnuZapisz.Visible = False
 
+        ' An MDI child before it is shown: made one in its Load, under Mono the closed form
+        ' still gets its old window's messages.
+        frmArch_YiJing.MdiParent = Me
         frmArch_YiJing.Show()
 
         Me.Show()
@@ -183,10 +190,13 @@ Partial Public Class frmEzo
 
             ' "zg" readings open frmIching; every other type opens frmIcing.
             If aw = "zg" Then
+                ' Made an MDI child before Load, which would set it after activating the form.
                 frmIching.MdiParent = Me
                 frmIching.Show()
             Else
-                frmIcing.Show()
+                ' Shown after this form: Mono leaves hidden a child shown again while its parent is
+                ' hidden.
+                Me.Show() : frmIcing.Show()
             End If
 
         ElseIf forma = "Arch_Numer" Then

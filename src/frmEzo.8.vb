@@ -13,8 +13,10 @@ Partial Public Class frmEzo
         ' The interpretation view is open, so it is hidden and the reading screen matching
         ' horoskop is shown again.
         If frm1.Visible = True Then
-            Me.Hide()
+            ' frm1 is hidden before frmEzo: hidden while frmEzo is hidden it stays on screen under
+            ' Mono.
             frm1.Hide()
+            Me.Hide()
             aktywna = False : wyrazik = Nothing
             menuDrukHide()
             If horoskop = "icing" Then
@@ -52,7 +54,8 @@ Partial Public Class frmEzo
                 menuHide()
                 ' l0 = 8 returns to the name list instead of the numerology screen.
                 If l0 = 8 Then
-                    frmSpisImion.Show()
+                    ' Shown after frmEzo, as in mnuSpisImion_Click.
+                    Me.Show() : frmSpisImion.Show()
                 Else
                     frmNumer.Show()
                     ' In a single-line If both calls depend on l0 = 5, so numbers and element are

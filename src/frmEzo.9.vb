@@ -137,7 +137,7 @@ Partial Public Class frmEzo
                     n_numer = FreeFile()
                     Dim Ninfo As New NumerolInfo
                     n_informacja = Nothing
-                    FileOpen(n_numer, Application.StartupPath & "\osoby\roboczy.dat", vbRandom, OpenAccess.ReadWrite, OpenShare.Shared, Len(Numerol))
+                    FileOpen(n_numer, Application.StartupPath & "\Osoby\roboczy.dat", vbRandom, OpenAccess.ReadWrite, OpenShare.Shared, Len(Numerol))
                     jd = 0
                     ' bazadat is the path of the numerology file currently open, and its records
                     ' are read through numerNum.
@@ -214,7 +214,7 @@ Partial Public Class frmEzo
                     End If
 
                     'zapisywanie bazy archiwum oraz ponowny odczyt
-                    Rename(Application.StartupPath & "\osoby\roboczy.dat", bazadat)
+                    Rename(Application.StartupPath & "\Osoby\roboczy.dat", bazadat)
                     LastRecord = CShort(FileLen(bazadat) / 238)
                     ' The message must be shown before the loop below, because the loop reuses
                     ' n_informacja for each surname.
@@ -740,6 +740,7 @@ Partial Public Class frmEzo
                     If OstatniRecord > 0 Then
                         ' The card archive is shown so that matching rows can be marked red. Grid
                         ' row lp1 - 1 is assumed to be file record lp1.
+                        frmArch_Karty.MdiParent = Me
                         frmArch_Karty.Show()
                         Show()
                         ' An open handle is closed and its number reused for Karty.dat. Otherwise
@@ -877,6 +878,7 @@ Partial Public Class frmEzo
                     'deklaracja wstępna bazy kart potrzebnej do usunięcia kart ewentualnie wykonanych za pomocą usuwajego projektu
                     OstatniRecord = CShort(FileLen(Application.StartupPath & "\Archiwum\Karty.dat") / Len(Karty))
                     If OstatniRecord > 0 Then
+                        frmArch_Karty.MdiParent = Me
                         frmArch_Karty.Show()
                         Show()
                         If file_num > 0 Then
@@ -1099,8 +1101,10 @@ Partial Public Class frmEzo
                     frmArch_Projekt.Hide()
 
                     'deklaracja wstępna bazy kart potrzebnej do usunięcia kart ewentualnie wykonanych za pomocą usuwajego projektu
-                    OstatniRecord = CShort(FileLen(Application.StartupPath & "\Archiwum\Runy.dat") / Len(Runy))
+                    ' Main does not create a missing Runy.dat: with no rune readings there are none to check.
+                    OstatniRecord = If(IO.File.Exists(Application.StartupPath & "\Archiwum\Runy.dat"), CShort(FileLen(Application.StartupPath & "\Archiwum\Runy.dat") / Len(Runy)), 0)
                     If OstatniRecord > 0 Then
+                        frmArch_Runy.MdiParent = Me
                         frmArch_Runy.Show()
                         Show()
                         If file_num > 0 Then
@@ -1216,6 +1220,7 @@ Partial Public Class frmEzo
                     'deklaracja wstępna bazy kart potrzebnej do usunięcia kart ewentualnie wykonanych za pomocą usuwajego projektu
                     OstatniRecord = CShort(FileLen(Application.StartupPath & "\Archiwum\Tarot.dat") / Len(Tarot))
                     If OstatniRecord > 0 Then
+                        frmArch_Tarot.MdiParent = Me
                         frmArch_Tarot.Show()
                         Show()
                         If file_num > 0 Then
@@ -1332,6 +1337,7 @@ Partial Public Class frmEzo
                     'deklaracja wstępna bazy kart potrzebnej do usunięcia kart ewentualnie wykonanych za pomocą usuwajego projektu
                     OstatniRecord = CShort(FileLen(Application.StartupPath & "\Archiwum\Tarot.dat") / Len(Tarot))
                     If OstatniRecord > 0 Then
+                        frmArch_Tarot.MdiParent = Me
                         frmArch_Tarot.Show()
                         Show()
                         If file_num > 0 Then
@@ -1444,6 +1450,7 @@ Partial Public Class frmEzo
                     'deklaracja wstępna bazy kart potrzebnej do usunięcia kart ewentualnie wykonanych za pomocą usuwajego projektu
                     OstatniRecord = CShort(FileLen(Application.StartupPath & "\Archiwum\Tarot.dat") / Len(Tarot))
                     If OstatniRecord > 0 Then
+                        frmArch_Tarot.MdiParent = Me
                         frmArch_Tarot.Show()
                         Show()
                         If file_num > 0 Then

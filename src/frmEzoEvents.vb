@@ -92,6 +92,8 @@ Partial Public Class frmEzo
         menuIcing() 'Procedury
         mnuWykresl.Visible = False
         mnuZapisz.Visible = False
+        ' An MDI child before it is shown, as under Mono one made in its Load leaves a stray window.
+        frmArch_Runy.MdiParent = Me
         frmArch_Runy.Show()
         Show()
     End Sub
@@ -100,6 +102,7 @@ Partial Public Class frmEzo
         MenuEzo1.Hide()
         Hide()
         MenuForm.BackColor = Color.FromArgb(209, 211, 212)
+        frmArch_Tarot.MdiParent = Me
         frmArch_Tarot.Show()
         Show()
     End Sub

@@ -39,6 +39,9 @@ Partial Public Class frmEzo
             ' The folder is read after the deletion, so the removed base does not reappear in the
             ' list.
             pliki = System.IO.Directory.GetFiles(Application.StartupPath & "\Osoby")
+            ' Sorted as at the program's start, so the first list that becomes the default is the
+            ' same one Main would choose.
+            Array.Sort(pliki)
 
             'schowanie rekordu z danymi
             frmArch_Numer.schowajRecord()

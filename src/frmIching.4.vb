@@ -256,8 +256,10 @@ Partial Public Class frmIching
             frmEzo.mnuAnaliza.Visible = True : frmEzo.mnuAnaliza.Enabled = True
         End If
         txtPytanie.BringToFront() : lblOpis.BringToFront()
-        ' The layout depends on aw, so it is recomputed on each activation.
+        ' The layout depends on aw, so it is recomputed on each activation and applied at once
+        ' (under Mono no Resize follows the activation).
         wczytajHeksagramyLocal()
+        frmIching_Resize(Me, EventArgs.Empty)
     End Sub
     Private Sub frmIching_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' koniec runs only when this form is still the current one and closing was not started

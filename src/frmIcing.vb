@@ -182,6 +182,8 @@ Public Class frmIcing
 
         ' ======> rozmieszczenie skladników na kartce
         Call wczytajHeksagramyLocal()
+        ' Applied at once: under Mono no Resize follows the activation.
+        frmIcing_Resize(Me, EventArgs.Empty)
 
         ' ======> obliczenie heksagramu PRZED przemianą i zmiennych
         If aw = "zg" Or aw = "ze" Then

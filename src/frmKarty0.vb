@@ -179,6 +179,13 @@ Public Class frmKarty0
 
     End Sub
 
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     Private Sub frmKarty0_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Must be set before showing, so the form lives inside frmEzo and Resize can size it from

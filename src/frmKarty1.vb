@@ -130,6 +130,13 @@ Public Class frmKarty1
         ' Resize acts only while forma is "Karty1", so this marks the form as the active one.
         forma = "Karty1"
     End Sub
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     Private Sub frmKarty1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.MdiParent = frmEzo
         Me.BackColor = wybraneTloK : Me.lblKarta.BackColor = wybraneTloK : Me.txtOpis.BackColor = wybraneTloK

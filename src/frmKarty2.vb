@@ -149,6 +149,13 @@ Public Class frmKarty2
         forma = "Karty2"
     End Sub
 
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     Private Sub frmKarty2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MdiParent = frmEzo
         ' The base sizes and positions stored here are what Resize scales.

@@ -222,6 +222,13 @@ Public Class frmKarty3
         forma = "Karty3"
     End Sub
 
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     Private Sub frmKarty3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = frmEzo
         Me.BackColor = wybraneTloK

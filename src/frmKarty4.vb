@@ -246,6 +246,13 @@ Public Class frmKarty4
 
     End Sub
 
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     Private Sub frmKarty4_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         'właściwa umowa formy potomnej
         MdiParent = frmEzo

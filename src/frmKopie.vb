@@ -95,7 +95,7 @@ Public Class frmKopie
                     ' The marker is exactly 16 characters. If it starts at n in a 40-character
                     ' path, Right keeps 40 - 10 - 15 = 15 characters, which is the text after the
                     ' marker.
-                    If Mid(Deklar.kopiaHor(k), n, 16) = "\Kopie ekranowe\" Then
+                    If Mid(Deklar.kopiaHor(k), n, 16) = "/Kopie ekranowe/" Then
                         pomoc = Microsoft.VisualBasic.Right(Deklar.kopiaHor(k), Len(Deklar.kopiaHor(k)) - n - 15)
                         Exit For
                     End If
@@ -367,11 +367,11 @@ B:
         folder = vbNullString
 
         If optLista.Checked Or optKopie.Checked Then
-            folder = "\Kopie ekranowe\"
+            folder = "/Kopie ekranowe/"
         ElseIf optPng.Checked Then
-            folder = "\Obrazy\"
+            folder = "/Obrazy/"
         ElseIf optPdf.Checked Then
-            folder = "\Obrazy_Pdf\"
+            folder = "/Obrazy_Pdf/"
         End If
 
         ' Rows can be re-sorted by clicking a header, so the row is found by its shown number

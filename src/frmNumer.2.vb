@@ -38,6 +38,10 @@ Partial Public Class frmNumer
   Public Sub New()
     MyBase.New()
     InitializeComponent()
+    ' The parent is set before the window exists: under Mono, setting it in Load makes the window
+    ' anew and leaves the first one on screen, which still sends messages after the form is closed.
+    ' Load's own assignment then changes nothing.
+    MdiParent = frmEzo
   End Sub
 
   'Form overrides dispose to clean up the component list.

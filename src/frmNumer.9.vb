@@ -209,6 +209,9 @@ Partial Public Class frmNumer
         frmEzo.Hide()
         ' wloz and aktywna are set around frm1.Show, with frmEzo hidden before and shown again
         ' after.
+        ' The parent is set before frm1's window is made: under Mono, frm1's Load setting it makes
+        ' the window anew and leaves the first one on screen after frm1 is closed.
+        If frm1.MdiParent Is Nothing Then frm1.MdiParent = frmEzo
         wloz = True : frm1.Show() : aktywna = True
         'pokazanie formularza danych
         frmEzo.Show()

@@ -1,5 +1,13 @@
 Public Class frmProgram
 
+    Public Sub New()
+        InitializeComponent()
+        ' The parent is set before the window exists: under Mono, setting it in Load makes the
+        ' window anew (Load runs twice) and leaves the first one on screen, which still sends
+        ' messages after the form is closed. Load's own assignment then changes nothing.
+        MdiParent = frmEzo
+    End Sub
+
     ''' <summary>
     ''' Fills the grid with 101 years (x = 0 to 100), two rows per year. The elem = 1 row holds the
     ''' letters, personal year and essence; the elem = 2 row holds the opportunity cycle.

@@ -40,7 +40,7 @@ Partial Public Class frmProjekt
                 Deklar.syg = 0
                 imgKarta0.Visible = True
                 If Deklar.horoskop = "projektkarty" Then
-                    imgKarta0.Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "\Karty\Cassino_ 5.bmp")
+                    imgKarta0.Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "/Karty/Cassino_ 5.bmp")
                     ' Fixes the sample significator to card 6 and marks it used below, so card
                     ' picking never offers it again.
                     Deklar.tas(1) = 6          '// karta przykładowy Sygnifikator
@@ -50,7 +50,7 @@ Partial Public Class frmProjekt
                     txtHeight.Text = "56"
                 ElseIf Deklar.horoskop = "projekttarot" Then
                     If Deklar.taliaTarota = "P" Then
-                        imgKarta0.Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Arkan 4.jpg")
+                        imgKarta0.Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Arkan 4.jpg")
                     Else
                         imgKarta0.Image = Deklar.bitmapR(4)
                     End If
@@ -93,7 +93,7 @@ Partial Public Class frmProjekt
                 Deklar.wybierz = False
                 imgKarta1.Visible = True
                 If Deklar.taliaTarota = "P" Then
-                    imgKarta1.Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Arkan 3.jpg")
+                    imgKarta1.Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Arkan 3.jpg")
                 Else
                     imgKarta1.Image = Deklar.bitmapR(3)
                 End If
@@ -147,29 +147,29 @@ Partial Public Class frmProjekt
             Deklar.tarwla(j + 1) = True
             If Deklar.horoskop = "projektkarty" Then
                 If Deklar.index < 10 Then
-                    imgKarta(Deklar.index).Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "\Karty\Cassino_ " & j.ToString & ".bmp")
+                    imgKarta(Deklar.index).Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "/Karty/Cassino_ " & j.ToString & ".bmp")
                 Else
-                    imgKarta(Deklar.index).Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "\Karty\Cassino_" & j.ToString & ".bmp")
+                    imgKarta(Deklar.index).Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "/Karty/Cassino_" & j.ToString & ".bmp")
                 End If
             ElseIf Deklar.horoskop = "projekttarot" Then
                 If Deklar.index < 10 Then
                     If Deklar.taliaTarota = "P" Then
-                        imgKarta(Deklar.index).Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Arkan " & j.ToString & ".jpg")
+                        imgKarta(Deklar.index).Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Arkan " & j.ToString & ".jpg")
                     Else
                         imgKarta(Deklar.index).Image = Deklar.bitmapR(j)
                     End If
                 Else
                     If Deklar.taliaTarota = "P" Then
-                        imgKarta(Deklar.index).Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Arkan" & j.ToString & ".jpg")
+                        imgKarta(Deklar.index).Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Arkan" & j.ToString & ".jpg")
                     Else
                         imgKarta(Deklar.index).Image = Deklar.bitmapR(j)
                     End If
                 End If
             ElseIf Deklar.horoskop = "projektruny" Then
                 If Deklar.index < 9 Then
-                    imgKarta(Deklar.index).Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "\Runy\Runa " & (j + 1).ToString & ".jpg")
+                    imgKarta(Deklar.index).Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "/Runy/Runa " & (j + 1).ToString & ".jpg")
                 Else
-                    imgKarta(Deklar.index).Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "\Runy\Runa" & (j + 1).ToString & ".jpg")
+                    imgKarta(Deklar.index).Image = New Bitmap(System.Windows.Forms.Application.StartupPath & "/Runy/Runa" & (j + 1).ToString & ".jpg")
                 End If
             End If
             If Deklar.horoskop = "projektruny" Then

@@ -159,11 +159,11 @@ Partial Public Class frmProjekt
                         ' Str adds a leading space to non-negative numbers, and Right keeps the
                         ' last two characters. Index 5 gives " 5" and 12 gives "12", so the file
                         ' names must follow that pattern.
-                        ctrlArray(n - 1).Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & ".bmp")
-                        sciezkaTarot(n) = Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & ".bmp"
+                        ctrlArray(n - 1).Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & ".bmp")
+                        sciezkaTarot(n) = Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & ".bmp"
                     Else
-                        ctrlArray(n - 1).Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & "o.bmp")
-                        sciezkaTarot(n) = Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & "o.bmp"
+                        ctrlArray(n - 1).Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & "o.bmp")
+                        sciezkaTarot(n) = Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & "o.bmp"
                     End If
                     ' With one signifier, position 1 carries the signifier label instead of a
                     ' number. Later positions are numbered n - lz, so position 2 shows [1].
@@ -191,8 +191,8 @@ Partial Public Class frmProjekt
                 ElseIf horoskop = "projekttarot" Then
                     If tas(n) > 0 Then
                         If taliaTarota = "P" Then
-                            ctrlArray(n - 1).Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & ".jpg")
-                            sciezkaTarot(n) = Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & ".jpg"
+                            ctrlArray(n - 1).Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & ".jpg")
+                            sciezkaTarot(n) = Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & ".jpg"
                         Else
                             ' For decks other than "P", sciezkaTarot stores the bitmap index
                             ' instead of a file path, with "o" appended when reversed.
@@ -201,8 +201,8 @@ Partial Public Class frmProjekt
                         End If
                     Else
                         If taliaTarota = "P" Then
-                            ctrlArray(n - 1).Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & "o.jpg")
-                            sciezkaTarot(n) = Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & "o.jpg"
+                            ctrlArray(n - 1).Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & "o.jpg")
+                            sciezkaTarot(n) = Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n)) - 1), 2) & "o.jpg"
                         Else
                             ctrlArray(n - 1).Image = bitmapRo(Math.Abs(tas(n)) - 1)
                             sciezkaTarot(n) = CStr(Math.Abs(tas(n)) - 1) & "o"
@@ -226,11 +226,11 @@ Partial Public Class frmProjekt
                     If tas(n) > 0 Then
                         ' Rune file numbers use Abs(tas(n)) without the -1 that cards and tarot
                         ' subtract.
-                        ctrlArray(n - 1).Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n))), 2) & ".jpg")
-                        sciezkaTarot(n) = Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n))), 2) & ".jpg"
+                        ctrlArray(n - 1).Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n))), 2) & ".jpg")
+                        sciezkaTarot(n) = Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n))), 2) & ".jpg"
                     Else
-                        ctrlArray(n - 1).Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n))), 2) & "o.jpg")
-                        sciezkaTarot(n) = Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n))), 2) & "o.jpg"
+                        ctrlArray(n - 1).Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n))), 2) & "o.jpg")
+                        sciezkaTarot(n) = Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(n))), 2) & "o.jpg"
                     End If
                     toolcik(n) = n.ToString & " - " & toolcik(n)
                 End If
@@ -254,8 +254,8 @@ Partial Public Class frmProjekt
                     toolcik(1) = kar(Math.Abs(tar(lt)) - 1) & " [K] - Sygnifikator Układu"
                 End If
 
-                ctrlArray(0).Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & ".bmp")
-                sciezkaTarot(1) = Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & ".bmp"
+                ctrlArray(0).Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & ".bmp")
+                sciezkaTarot(1) = Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & ".bmp"
             ElseIf horoskop = "projekttarot" Then
                 If sygnifik = "Y" Then
                     toolcik(1) = ark(Math.Abs(tar(lt)) - 1) & " [S] - Sygnifikator Własny"
@@ -267,23 +267,23 @@ Partial Public Class frmProjekt
                 ' loop.
                 If tar(lt) > 0 Then
                     If taliaTarota = "P" Then
-                        ctrlArray(0).Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & ".jpg")
+                        ctrlArray(0).Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & ".jpg")
                     Else
                         ctrlArray(0).Image = bitmapR(tar(lt) - 1)
                     End If
                     If taliaTarota = "P" Then
-                        sciezkaTarot(1) = Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & ".jpg"
+                        sciezkaTarot(1) = Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & ".jpg"
                     Else
                         sciezkaTarot(1) = CStr(Math.Abs(tar(lt)) - 1)
                     End If
                 Else
                     If taliaTarota = "P" Then
-                        ctrlArray(0).Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & "o.jpg")
+                        ctrlArray(0).Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & "o.jpg")
                     Else
                         ctrlArray(0).Image = bitmapRo(Math.Abs(tar(lt)) - 1)
                     End If
                     If taliaTarota = "P" Then
-                        sciezkaTarot(1) = Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & "o.jpg"
+                        sciezkaTarot(1) = Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & "o.jpg"
                     Else
                         sciezkaTarot(1) = CStr(Math.Abs(tar(lt)) - 1) & "o"
                     End If
@@ -310,16 +310,16 @@ Partial Public Class frmProjekt
             kartki = Space(3 - Len(sygn.ToString)) & sygn.ToString & Space(3 - Len(sygp.ToString)) & sygp.ToString
             If tar(lt) > 0 Then
                 If taliaTarota = "P" Then
-                    ctrlArray(0).Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & ".jpg")
-                    sciezkaTarot(1) = Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & ".jpg"
+                    ctrlArray(0).Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & ".jpg")
+                    sciezkaTarot(1) = Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & ".jpg"
                 Else
                     ctrlArray(0).Image = bitmapR(tar(lt) - 1)
                     sciezkaTarot(1) = CStr(Math.Abs(tar(lt)) - 1)
                 End If
             ElseIf tar(lt) < 0 Then
                 If taliaTarota = "P" Then
-                    ctrlArray(0).Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & "o.jpg")
-                    sciezkaTarot(1) = Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & "o.jpg"
+                    ctrlArray(0).Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & "o.jpg")
+                    sciezkaTarot(1) = Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt)) - 1), 2) & "o.jpg"
                 Else
                     ctrlArray(0).Image = bitmapRo(Math.Abs(tar(lt)) - 1)
                     sciezkaTarot(1) = CStr(Math.Abs(tar(lt)) - 1) & "o"
@@ -327,16 +327,16 @@ Partial Public Class frmProjekt
             End If
             If tar(lt - 1) > 0 Then
                 If taliaTarota = "P" Then
-                    ctrlArray(1).Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt - 1)) - 1), 2) & ".jpg")
-                    sciezkaTarot(2) = Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt - 1)) - 1), 2) & ".jpg"
+                    ctrlArray(1).Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt - 1)) - 1), 2) & ".jpg")
+                    sciezkaTarot(2) = Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt - 1)) - 1), 2) & ".jpg"
                 Else
                     ctrlArray(1).Image = bitmapR(tar(lt - 1) - 1)
                     sciezkaTarot(2) = CStr(Math.Abs(tar(lt - 1)) - 1)
                 End If
             ElseIf tar(lt - 1) < 0 Then
                 If taliaTarota = "P" Then
-                    ctrlArray(1).Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt - 1)) - 1), 2) & "o.jpg")
-                    sciezkaTarot(2) = Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt - 1)) - 1), 2) & "o.jpg"
+                    ctrlArray(1).Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt - 1)) - 1), 2) & "o.jpg")
+                    sciezkaTarot(2) = Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(lt - 1)) - 1), 2) & "o.jpg"
                 Else
                     ctrlArray(1).Image = bitmapRo(Math.Abs(tar(lt - 1)) - 1)
                     sciezkaTarot(2) = CStr(Math.Abs(tar(lt - 1)) - 1) & "o"

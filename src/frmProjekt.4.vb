@@ -49,7 +49,7 @@ Partial Public Class frmProjekt
                                         ' Str puts a leading space before a positive number, so
                                         ' rune 7 gives "Runa 7.jpg" and rune 12 gives
                                         ' "Runa12.jpg".
-                                        Karty(index).Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(tas(k)), 2) & ".jpg")
+                                        Karty(index).Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(tas(k)), 2) & ".jpg")
                                     Else
                                         tas(k) = -tas(k)
                                     End If
@@ -82,7 +82,7 @@ Partial Public Class frmProjekt
                                     ' the card number, so card 3 loads "Cassino_ 2.bmp".
                                     If horoskop = "projektkarty" And Not rozrozniaj And Math.Abs(tas(k)) > 2 And Math.Abs(tas(k)) <> 4 And Math.Abs(tas(k)) <> 21 And Math.Abs(tas(k)) <> 22 And Math.Abs(tas(k)) <> 24 And Math.Abs(tas(k)) < 29 Then
                                         MsgBox("Zostało wybrane nierozróżnianie kart identycznych po odwróceniu. Karta zostanie wstawiona w pozycji nieodwróconej", vbExclamation, "Projektowanie rozkładu kart klasycznych")
-                                        Karty(index).Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(tas(k) - 1), 2) & ".bmp")
+                                        Karty(index).Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(tas(k) - 1), 2) & ".bmp")
                                     Else
                                         tas(k) = -tas(k)
                                     End If
@@ -98,34 +98,34 @@ Partial Public Class frmProjekt
                 If odwrócenie Then
                     If horoskop = "projektkarty" Then
                         wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " (odwr.) [" & Str(wk) & " ] - " & toolcik(index + 1)
-                        sciezkaTarot(CShort(wk + lz)) = Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.bmp"
+                        sciezkaTarot(CShort(wk + lz)) = Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.bmp"
                     ElseIf horoskop = "projekttarot" Then
                         wyrObr(index) = ark(Math.Abs(tarup(index)) - 1) & " (odwr.) [" & Str(wk) & " ] - " & toolcik(index + 1)
                         If taliaTarota = "P" Then
-                            sciezkaTarot(CShort(wk + lz)) = Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.jpg"
+                            sciezkaTarot(CShort(wk + lz)) = Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.jpg"
                         Else
                             ' Without the "P" deck the entry is not a path but the 0-based card
                             ' index, with "o" appended when reversed; card 5 reversed gives "4o".
                             sciezkaTarot(CShort(wk + lz)) = (Math.Abs(tarup(index)) - 1).ToString & "o"
                         End If
                     ElseIf horoskop = "projektruny" Then
-                        sciezkaTarot(CShort(wk + lz)) = Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tarup(index))), 2) & "o.jpg"
+                        sciezkaTarot(CShort(wk + lz)) = Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tarup(index))), 2) & "o.jpg"
                     End If
                     ' A negative tarup marks the slot as reversed.
                     tarup(index) = -tarup(index)
                 Else
                     If horoskop = "projektkarty" Then
                         wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " [" & Str(wk) & " ] - " & toolcik(index + 1)
-                        sciezkaTarot(CShort(wk + lz)) = Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
+                        sciezkaTarot(CShort(wk + lz)) = Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
                     ElseIf horoskop = "projekttarot" Then
                         wyrObr(index) = ark(Math.Abs(tarup(index)) - 1) & " [" & Str(wk) & " ] - " & toolcik(index + 1)
                         If taliaTarota = "P" Then
-                            sciezkaTarot(CShort(wk + lz)) = Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".jpg"
+                            sciezkaTarot(CShort(wk + lz)) = Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".jpg"
                         Else
                             sciezkaTarot(CShort(wk + lz)) = (Math.Abs(tarup(index)) - 1).ToString
                         End If
                     ElseIf horoskop = "projektruny" Then
-                        sciezkaTarot(CShort(wk + lz)) = Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tarup(index))), 2) & ".jpg"
+                        sciezkaTarot(CShort(wk + lz)) = Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tarup(index))), 2) & ".jpg"
                     End If
                 End If
                 ' When toolcik for the slot is empty, the text ends in " - ", which is cut: "Name
@@ -178,10 +178,10 @@ Partial Public Class frmProjekt
                             ' stays.
                             If frmWłasnyRuny.imgRuna.Image Is Nothing Then
                                 If tas(i) > 0 Then
-                                    frmWłasnyRuny.imgRuna.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(i))), 2) & ".jpg")
+                                    frmWłasnyRuny.imgRuna.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(i))), 2) & ".jpg")
                                     frmWłasnyRuny.chkOdwrót.Checked = False
                                 Else
-                                    frmWłasnyRuny.imgRuna.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(i))), 2) & "o.jpg")
+                                    frmWłasnyRuny.imgRuna.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(i))), 2) & "o.jpg")
                                     frmWłasnyRuny.chkOdwrót.Checked = True
                                 End If
                                 frmWłasnyRuny.lblRuna.Text = Str(Math.Abs(tas(i))) & "  " & kar(Math.Abs(tas(i)) - 1)
@@ -205,10 +205,10 @@ Partial Public Class frmProjekt
                             If frmWłasny.imgKarta.Image Is Nothing Then
                                 If tas(i) > 0 Then
                                     If horoskop = "projektkarty" Then
-                                        frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(i)) - 1), 2) & ".bmp")
+                                        frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(i)) - 1), 2) & ".bmp")
                                     ElseIf horoskop = "projekttarot" Then
                                         If taliaTarota = "P" Then
-                                            frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(i)) - 1), 2) & ".jpg")
+                                            frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(i)) - 1), 2) & ".jpg")
                                         Else
                                             frmWłasny.imgKarta.Image = bitmapR(tas(i) - 1)
                                         End If
@@ -216,10 +216,10 @@ Partial Public Class frmProjekt
                                     frmWłasny.chkOdwrót.Checked = False
                                 Else
                                     If horoskop = "projektkarty" Then
-                                        frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(i)) - 1), 2) & "o.bmp")
+                                        frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(i)) - 1), 2) & "o.bmp")
                                     ElseIf horoskop = "projekttarot" Then
                                         If taliaTarota = "P" Then
-                                            frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(i)) - 1), 2) & "o.jpg")
+                                            frmWłasny.imgKarta.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(i)) - 1), 2) & "o.jpg")
                                         Else
                                             frmWłasny.imgKarta.Image = bitmapRo(Math.Abs(tas(i)) - 1)
                                         End If

@@ -123,7 +123,7 @@ Partial Public Class frmProjekt
                 ' Right(Str(n), 2) keeps the last two characters, and Str puts a leading space
                 ' before non-negative numbers. For example, tas(k) = 13 gives Str(12) = " 12" and
                 ' "Cassino_12.bmp", while tas(k) = 5 gives " 4" and "Cassino_ 4.bmp".
-                frmKarta.imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(k)) - 1), 2) & ".bmp")
+                frmKarta.imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(k)) - 1), 2) & ".bmp")
                 frmKarta.Text = " " & Str(Math.Abs(tas(k))) + "  " & kar(Math.Abs(tas(k)) - 1)
                 frmKarta.Show()
                 frmKarta.lblZnaczenie.Text = opiskar(Math.Abs(tas(k)) - 1, 0)
@@ -131,7 +131,7 @@ Partial Public Class frmProjekt
             ElseIf horoskop = "projekttarot" And tas(k) > 0 Then
 
                 If taliaTarota = "P" Then
-                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(k)) - 1), 2) & ".jpg")
+                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(k)) - 1), 2) & ".jpg")
                 Else
                     frmArkan.imgArkan.Image = bitmapR(tas(k) - 1)
                 End If
@@ -145,7 +145,7 @@ Partial Public Class frmProjekt
                 ' Runes use the magnitude without -1, both in the file name and in runa0, runa0a
                 ' and runa0b, so those arrays are indexed from 1. For example, tas(k) = 12 loads
                 ' "Runa12.jpg".
-                frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(k))), 2) & ".jpg")
+                frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(k))), 2) & ".jpg")
 
                 frmKamien.lblNazwa.Text = Str(Math.Abs(tas(k))) + "  " & runa0(Math.Abs(tas(k)))
                 frmKamien.lblKamien.Text = runa0a(Math.Abs(tas(k)))
@@ -155,7 +155,7 @@ Partial Public Class frmProjekt
 
             ElseIf horoskop = "projektkarty" And tas(k) < 0 Then
 
-                frmKarta.imgKarta.Image = New Bitmap(Application.StartupPath & "\Karty\Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(k)) - 1), 2) & "o.bmp")
+                frmKarta.imgKarta.Image = New Bitmap(Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(k)) - 1), 2) & "o.bmp")
                 frmKarta.Text = " " & Str(Math.Abs(tas(k))) + "  " & kar(Math.Abs(tas(k)) - 1) + "  (odwr.)"
                 frmKarta.Show()
                 frmKarta.lblZnaczenie.Text = opiskar(Math.Abs(tas(k)) - 1, 1)
@@ -163,7 +163,7 @@ Partial Public Class frmProjekt
             ElseIf horoskop = "projekttarot" And tas(k) < 0 Then
 
                 If taliaTarota = "P" Then
-                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(k)) - 1), 2) & "o.jpg")
+                    frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(k)) - 1), 2) & "o.jpg")
                 Else
                     frmArkan.imgArkan.Image = bitmapRo(Math.Abs(tas(k)) - 1)
                 End If
@@ -174,7 +174,7 @@ Partial Public Class frmProjekt
 
             ElseIf horoskop = "projektruny" And tas(k) < 0 Then
 
-                frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "\Runy\Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(k))), 2) & "o.jpg")
+                frmKamien.imgKamien.Image = New Bitmap(Application.StartupPath & "/Runy/Runa" & Microsoft.VisualBasic.Right(Str(Math.Abs(tas(k))), 2) & "o.jpg")
 
                 frmKamien.lblNazwa.Text = Str(Math.Abs(tas(k))) + "  " & runa0(Math.Abs(tas(k))) + "  (odwr.)"
                 frmKamien.lblKamien.Text = runa0b(Math.Abs(tas(k)))

@@ -8,8 +8,9 @@ Partial Public Class frmProjekt
         karta1 = New System.Windows.Forms.PictureBox() {imgKarta0, imgKarta1, imgKarta2, imgKarta3, imgKarta4, imgKarta5, imgKarta6, imgKarta7, imgKarta8, imgKarta9, imgKarta10, imgKarta11, imgKarta12, imgKarta13, imgKarta14, imgKarta15, imgKarta16, imgKarta17, imgKarta18, imgKarta19, imgKarta20, imgKarta21, imgKarta22, imgKarta23, imgKarta24, imgKarta25, imgKarta26, imgKarta27, imgKarta28, imgKarta29, imgKarta30, imgKarta31}
         Dim iloscznakow As Short = 0
         ReDim x(32), w(32)
-        ' The meanings are rebuilt from scratch on every save, so text from an earlier save does
-        ' not carry over.
+        ' The positions and meanings are rebuilt from scratch on every save, so text from an earlier
+        ' save does not carry over.
+        kolejnekarty = Nothing
         znaczeniekart = Nothing
         'sprawdzic czy wypełniono wszystkie istotne pola
         If txtNazwa.Text = Nothing Then
@@ -126,7 +127,7 @@ Partial Public Class frmProjekt
                 id = Space(3 - Len((LastRecord + 1).ToString)) & (LastRecord + 1).ToString
                 FileOpen(kartynum, Application.StartupPath & "\Archiwum\ProjektKarty24.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(ProjektKarty24))
                 FilePut(kartynum, New ProjektKarty24Info(id, dataproj, ilekart, ukladkart, taliakart, kolejnekarty, rozmiarkart, znaczeniekart, sygnifik, sygnifi), LastRecord + 1)
-                ReDim projektK24(LastRecord + 1)
+                ReDim Preserve projektK24(LastRecord + 1)
                 projektK24(LastRecord + 1) = Trim(ukladkart)
                 projektK24max = CType(LastRecord + 1, Byte)
             ElseIf talia = "32" Then
@@ -139,7 +140,7 @@ Partial Public Class frmProjekt
                 id = Space(3 - Len((LastRecord + 1).ToString)) & (LastRecord + 1).ToString
                 FileOpen(kartynum, Application.StartupPath & "\Archiwum\ProjektKarty32.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(ProjektKarty32))
                 FilePut(kartynum, New ProjektKarty32Info(id, dataproj, ilekart, ukladkart, taliakart, kolejnekarty, rozmiarkart, znaczeniekart, sygnifik, sygnifi), LastRecord + 1)
-                ReDim projektK32(LastRecord + 1)
+                ReDim Preserve projektK32(LastRecord + 1)
                 projektK32(LastRecord + 1) = Trim(ukladkart)
                 projektK32max = CType(LastRecord + 1, Byte)
             ElseIf talia = "52" Then
@@ -152,7 +153,7 @@ Partial Public Class frmProjekt
                 id = Space(3 - Len((LastRecord + 1).ToString)) & (LastRecord + 1).ToString
                 FileOpen(kartynum, Application.StartupPath & "\Archiwum\ProjektKarty52.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(ProjektKarty52))
                 FilePut(kartynum, New ProjektKarty52Info(id, dataproj, ilekart, ukladkart, taliakart, kolejnekarty, rozmiarkart, znaczeniekart, sygnifik, sygnifi), LastRecord + 1)
-                ReDim projektK52(LastRecord + 1)
+                ReDim Preserve projektK52(LastRecord + 1)
                 projektK52(LastRecord + 1) = Trim(ukladkart)
                 projektK52max = CType(LastRecord + 1, Byte)
             End If
@@ -169,7 +170,7 @@ Partial Public Class frmProjekt
                 id = Space(3 - Len((LastRecord + 1).ToString)) & (LastRecord + 1).ToString
                 FileOpen(kartynum, Application.StartupPath & "\Archiwum\ProjektTarotD.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(ProjektTarotD))
                 FilePut(kartynum, New ProjektTarotDInfo(id, dataproj, ilekart, ukladkart, taliakart, kolejnekarty, rozmiarkart, znaczeniekart, sygnifik, sygnifi), LastRecord + 1)
-                ReDim projektTD(LastRecord + 1)
+                ReDim Preserve projektTD(LastRecord + 1)
                 projektTD(LastRecord + 1) = Trim(ukladkart)
                 projektTDmax = CType(LastRecord + 1, Byte)
             ElseIf LCase(Microsoft.VisualBasic.Left(talia, 1)) = "m" Then
@@ -182,7 +183,7 @@ Partial Public Class frmProjekt
                 id = Space(3 - Len((LastRecord + 1).ToString)) & (LastRecord + 1).ToString
                 FileOpen(kartynum, Application.StartupPath & "\Archiwum\ProjektTarotM.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(ProjektTarotM))
                 FilePut(kartynum, New ProjektTarotMInfo(id, dataproj, ilekart, ukladkart, taliakart, kolejnekarty, rozmiarkart, znaczeniekart, sygnifik, sygnifi), LastRecord + 1)
-                ReDim projektTM(LastRecord + 1)
+                ReDim Preserve projektTM(LastRecord + 1)
                 projektTM(LastRecord + 1) = Trim(ukladkart)
                 projektTMmax = CType(LastRecord + 1, Byte)
             ElseIf LCase(Microsoft.VisualBasic.Left(talia, 1)) = "c" Then
@@ -195,7 +196,7 @@ Partial Public Class frmProjekt
                 id = Space(3 - Len((LastRecord + 1).ToString)) & (LastRecord + 1).ToString
                 FileOpen(kartynum, Application.StartupPath & "\Archiwum\ProjektTarotT.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(ProjektTarotT))
                 FilePut(kartynum, New ProjektTarotTInfo(id, dataproj, ilekart, ukladkart, taliakart, kolejnekarty, rozmiarkart, znaczeniekart, sygnifik, sygnifi), LastRecord + 1)
-                ReDim projektTT(LastRecord + 1)
+                ReDim Preserve projektTT(LastRecord + 1)
                 projektTT(LastRecord + 1) = Trim(ukladkart)
                 projektTTmax = CType(LastRecord + 1, Byte)
             End If
@@ -209,7 +210,7 @@ Partial Public Class frmProjekt
             id = Space(3 - Len((LastRecord + 1).ToString)) & (LastRecord + 1).ToString
             FileOpen(kartynum, Application.StartupPath & "\Archiwum\ProjektRuny.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(ProjektRuny))
             FilePut(kartynum, New ProjektRunyInfo(id, dataproj, ilekart, ukladkart, kolejnekarty, rozmiarkart, znaczeniekart, sygnifik), LastRecord + 1)
-            ReDim projektR(LastRecord + 1)
+            ReDim Preserve projektR(LastRecord + 1)
             projektR(LastRecord + 1) = Trim(ukladkart)
             projektRmax = CType(LastRecord + 1, Byte)
         End If

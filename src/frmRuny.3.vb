@@ -35,7 +35,6 @@ Partial Public Class frmRuny
     Private Sub frmRuny_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim imgRuna() As PictureBox = {imgRuna0, imgRuna1, imgRuna2, imgRuna3, imgRuna4, imgRuna5, imgRuna6, imgRuna7, imgRuna8, imgRuna9, imgRuna10, imgRuna11, imgRuna12, imgRuna13, imgRuna14, imgRuna15, imgRuna16, imgRuna17, imgRuna18, imgRuna19, imgRuna20, imgRuna21, imgRuna22, imgRuna23, imgRuna24, imgRuna25, imgRuna26, imgRuna27, imgRuna28, imgRuna29, imgRuna30, imgRuna31, imgRuna32, imgRuna33, imgRuna34, imgRuna35, imgRuna36, imgRuna37, imgRuna38, imgRuna39, imgRuna40, imgRuna41, imgRuna42, imgRuna43, imgRuna44, imgRuna45, imgRuna46, imgRuna47, imgRuna48, imgRuna49, imgRuna50, imgRuna51, imgRuna52, imgRuna53, imgRuna54, imgRuna55, imgRuna56, imgRuna57, imgRuna58, imgRuna59, imgRuna60, imgRuna61, imgRuna62, imgRuna63, imgRuna64, imgRuna65, imgRuna66, imgRuna67, imgRuna68, imgRuna69, imgRuna70, imgRuna71, imgRuna72, imgRuna73, imgRuna74, imgRuna75, imgRuna76, imgRuna77, imgRuna78, imgRuna79, imgRuna80, imgRuna81, imgRuna82, imgRuna83}
 
-        Me.MdiParent = frmEzo
         frmEzo.MenuForm.BackColor = Color.White
         wlasny = False
         WczytajUkładyRunLocal()

@@ -83,9 +83,12 @@ Public Class frmRuny0
     End Sub
 
     ''' <summary>
-    ''' As an MDI child, this form's coordinates are relative to the client area of frmEzo.
+    ''' As an MDI child, this form's coordinates are relative to the client area of frmEzo. The
+    ''' parent is set before the window exists: Mono gives a shown form a new window when it gets
+    ''' its parent and leaves the old one behind.
     ''' </summary>
-    Private Sub frmRuny0_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Public Sub New()
+        InitializeComponent()
         Me.MdiParent = frmEzo
     End Sub
     ''' <summary>

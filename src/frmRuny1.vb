@@ -309,9 +309,11 @@ Public Class frmRuny1
         End If
     End Sub
 
-    Private Sub frmRuny1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Public Sub New()
+        InitializeComponent()
         ' This makes the form an MDI child of frmEzo, which is why Left and Top are set to 0 on
-        ' activation.
+        ' activation. It is set before the window exists: Mono gives a shown form a new window
+        ' when it gets its parent and leaves the old one behind.
         MdiParent = frmEzo
     End Sub
 

@@ -209,7 +209,10 @@ Public Class frmRuny2
         End If
     End Sub
 
-    Private Sub frmRuny2_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Public Sub New()
+        InitializeComponent()
+        ' The parent is set before the window exists: Mono gives a shown form a new window when it
+        ' gets its parent and leaves the old one behind.
         Me.MdiParent = frmEzo
     End Sub
 

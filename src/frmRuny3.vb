@@ -288,11 +288,15 @@ Public Class frmRuny3
         menuRuny()
         ' Positions are reloaded on every activation and used by the next Resize.
         wczytajRunyLocal()
+        ' Resize lays the slots out and loads the runes; Mono raises none after the activation.
+        frmRuny3_Resize(Me, EventArgs.Empty)
     End Sub
 
-    Private Sub frmRuny3_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Public Sub New()
+        InitializeComponent()
         ' frmEzo hosts this form as an MDI child. Resize sizes it from frmEzo and places frmKamien
-        ' relative to frmEzo.
+        ' relative to frmEzo. The parent is set before the window exists: Mono gives a shown form a
+        ' new window when it gets its parent and leaves the old one behind.
         Me.MdiParent = frmEzo
     End Sub
 

@@ -2,17 +2,12 @@ Partial Public Class frmSpisImion
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Load makes this form a child of the main window, closes two other tool windows if shown, and
-    ''' fills the letter tables, vowel set, letter groups, description texts and the letter ranks in
-    ''' porlit. It then ticks the option that matches seksus. Every value is assigned again each
-    ''' time an instance loads, so earlier changes to these values are overwritten.
+    ''' Load closes two other tool windows if shown, and fills the letter tables, vowel set, letter
+    ''' groups, description texts and the letter ranks in porlit. It then ticks the option that
+    ''' matches seksus. Every value is assigned again each time an instance loads, so earlier
+    ''' changes to these values are overwritten.
     ''' </summary>
     Private Sub frmSpisImion_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Setting MdiParent makes this a child window of frmEzo. frmEzo must have IsMdiContainer
-        ' set, or this line throws ArgumentException. Going through My.Forms uses the default
-        ' instance and creates one if none exists.
-        MdiParent = My.Forms.frmEzo
-
         ' Reading Visible through My.Forms creates a default instance if none exists. A new
         ' instance is not visible, so in that case nothing is closed. Close disposes the form, and
         ' the next My.Forms access creates a fresh one.

@@ -651,9 +651,15 @@ Partial Public Class frmSpisImion
             Call menuHide()
             frmEzo.Hide()
             wloz = True
+            ' frm1's parent is set before its window exists: set in its Load, it recreates the
+            ' window, and under Mono the closed form then still gets the old window's messages.
+            frm1.MdiParent = frmEzo
             frm1.Show()
             aktywna = True
             frmEzo.Show()
+            ' Under Mono frm1, once hidden, stays hidden when shown while frmEzo is hidden: it is
+            ' shown again now.
+            frm1.Show()
         End If
         ' The saved values come back after the Word run, whether or not it failed, and after the
         ' on-screen hand-over.

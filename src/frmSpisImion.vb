@@ -134,6 +134,9 @@ Partial Public Class frmSpisImion
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load, it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = My.Forms.frmEzo
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -1,4 +1,11 @@
 Public Class frmSygni0a
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     Dim x As Short, k As Short, i As Short
 
     Private Sub KliknijKarte()
@@ -83,14 +90,14 @@ Public Class frmSygni0a
                 ' Str puts a leading space before a non-negative number, and Right(..., 2) keeps
                 ' that space for one digit. Card 5 gives "Arkan 5.jpg" and card 12 gives
                 ' "Arkan12.jpg".
-                frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath + "\Tarot\Arkan" + Microsoft.VisualBasic.Right(Str(k - 1), 2) + ".jpg")
+                frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan" + Microsoft.VisualBasic.Right(Str(k - 1), 2) + ".jpg")
             Else
                 frmArkan.imgArkan.Image = bitmapR(k - 1)
             End If
             frmArkan.Text = " " + Str(k - 1) + "  " + ark(Math.Abs(k) - 1)
         Else
             If taliaTarota = "P" Then
-                frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath + "\Tarot\Arkan" + Microsoft.VisualBasic.Right(Str(Math.Abs(k) - 1), 2) + "o.jpg")
+                frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan" + Microsoft.VisualBasic.Right(Str(Math.Abs(k) - 1), 2) + "o.jpg")
             Else
                 frmArkan.imgArkan.Image = bitmapRo(Math.Abs(k) - 1)
             End If
@@ -124,13 +131,13 @@ Public Class frmSygni0a
             ' that NajedźKarte builds.
             If index < 10 Then
                 If taliaTarota = "P" Then
-                    frmProjekt.imgKarta0.Image = New Bitmap(Application.StartupPath + "\Tarot\Arkan " + index.ToString + ".jpg")
+                    frmProjekt.imgKarta0.Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan " + index.ToString + ".jpg")
                 Else
                     frmProjekt.imgKarta0.Image = bitmapR(index)
                 End If
             Else
                 If taliaTarota = "P" Then
-                    frmProjekt.imgKarta0.Image = New Bitmap(Application.StartupPath + "\Tarot\Arkan" + index.ToString + ".jpg")
+                    frmProjekt.imgKarta0.Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan" + index.ToString + ".jpg")
                 Else
                     frmProjekt.imgKarta0.Image = bitmapRo(index)
                 End If
@@ -158,13 +165,13 @@ Public Class frmSygni0a
         'wybór Sygnifikatora tarota do listy
         If index < 10 Then
             If taliaTarota = "P" Then
-                frmTarot.imgUkład.Image = New Bitmap(Application.StartupPath + "\Tarot\Arkan " + index.ToString + ".jpg")
+                frmTarot.imgUkład.Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan " + index.ToString + ".jpg")
             Else
                 frmTarot.imgUkład.Image = bitmapR(index)
             End If
         Else
             If taliaTarota = "P" Then
-                frmTarot.imgUkład.Image = New Bitmap(Application.StartupPath + "\Tarot\Arkan" + index.ToString + ".jpg")
+                frmTarot.imgUkład.Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan" + index.ToString + ".jpg")
             Else
                 frmTarot.imgUkład.Image = bitmapR(index)
             End If
@@ -203,9 +210,6 @@ Public Class frmSygni0a
         If skalaX > 1 And skalaY > 1 Then
             Me.BackgroundImage = Nothing
         End If
-
-        ' As an MDI child, the 0,0 position set in Activated is relative to frmEzo's client area.
-        Me.MdiParent = frmEzo
 
         For i As Short = 0 To 21
             ' CShort(True) is -1, so each bracketed test adds the opposite of its coefficient.

@@ -1,5 +1,12 @@
 Public Class frmSygni1
 
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     Dim x, k, i As Int16
 
     Private Sub KliknijSygnifikator()
@@ -66,8 +73,10 @@ frmTarot.imgTasuj76, frmTarot.imgTasuj77}
         zloz = True
         Me.Close()
         frmEzo.Hide()
-        frmTarot.Show()
+        ' frmTarot, a child of frmEzo, is shown after frmEzo: shown while frmEzo is hidden it
+        ' stays hidden under Mono.
         frmEzo.Show()
+        frmTarot.Show()
 
     End Sub
 
@@ -80,7 +89,6 @@ frmTarot.imgTasuj76, frmTarot.imgTasuj77}
     Private Sub frmSygni1_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         If skalaX > 1 And skalaY > 1 Then Me.BackgroundImage = Nothing
-        MdiParent = frmEzo
         If frmTarot.optLosowanie.Checked = True Then
             frmEzo.Text = "             W y b ó r     S y g n i f i k a t o r a     z     t r z e c h     w y l o s o w a n y c h     k a r t"
         Else

@@ -93,8 +93,8 @@ Partial Public Class frmTarot
                         imgTasuj(j).Image = bitmapT
                         graphics.DrawImage(bitmapT, l1, 0, CInt(szerokosckart * skalaY), CInt(175 * skalaY))
                     ElseIf taliaTarota = "P" Then
-                        imgTasuj(j).Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Rewerso.jpg")
-                        graphics.DrawImage(New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Rewerso.jpg"), l1, 0, CInt(100 * skalaY), CInt(175 * skalaY))
+                        imgTasuj(j).Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Rewerso.jpg")
+                        graphics.DrawImage(New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Rewerso.jpg"), l1, 0, CInt(100 * skalaY), CInt(175 * skalaY))
                     Else
                         imgTasuj(j).Image = bitmapT
                         graphics.DrawImage(bitmapT, l1, 0, CInt(szerokosckart * skalaY), CInt(175 * skalaY))
@@ -114,8 +114,8 @@ Partial Public Class frmTarot
                         imgTasuj(j).Image = bitmapT
                         graphics.DrawImage(bitmapT, l1, 0, CInt(szerokosckart * skalaY), CInt(175 * skalaY))
                     ElseIf taliaTarota = "P" Then
-                        imgTasuj(j).Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Rewerso.jpg")
-                        graphics.DrawImage(New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Rewerso.jpg"), l1, 0, CInt(100 * skalaY), CInt(175 * skalaY))
+                        imgTasuj(j).Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Rewerso.jpg")
+                        graphics.DrawImage(New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Rewerso.jpg"), l1, 0, CInt(100 * skalaY), CInt(175 * skalaY))
                     Else
                         imgTasuj(j).Image = bitmapT
                         graphics.DrawImage(bitmapT, l1, 0, CInt(szerokosckart * skalaY), CInt(175 * skalaY))
@@ -146,7 +146,7 @@ Partial Public Class frmTarot
                 graphics.DrawImage(bitmapT, pozycja, 0, CInt(szerokosckart * skalaY), CInt(175 * skalaY))
             Else
                 If taliaTarota = "P" Then
-                    graphics.DrawImage(New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Rewerso.jpg"), pozycja, 0, CInt(100 * skalaY), CInt(175 * skalaY))
+                    graphics.DrawImage(New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Rewerso.jpg"), pozycja, 0, CInt(100 * skalaY), CInt(175 * skalaY))
                 Else
                     graphics.DrawImage(bitmapT, pozycja, 0, CInt(szerokosckart * skalaY), CInt(175 * skalaY))
                 End If
@@ -225,13 +225,13 @@ Partial Public Class frmTarot
                                 If taliaTarota = "P" Then
                                     ' The name takes the last two characters of Str(i), so 14
                                     ' gives "Arkan14.jpg" and 5 gives "Arkan 5.jpg" with a space.
-                                    ImgWyb0(i).Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(i), 2) & ".jpg")
+                                    ImgWyb0(i).Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(i), 2) & ".jpg")
                                 Else
                                     ImgWyb0(i).Image = bitmapR(i)
                                 End If
                             Else
                                 If taliaTarota = "P" Then
-                                    ImgWyb0(i).Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(i), 2) & "o.jpg")
+                                    ImgWyb0(i).Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(i), 2) & "o.jpg")
                                 Else
                                     ImgWyb0(i).Image = bitmapRo(i)
                                 End If
@@ -319,13 +319,13 @@ Partial Public Class frmTarot
                         ' Upright picture when the card is upright or reversals are switched off.
                         If sygn > 0 Or Not chkWspak.Checked Then
                             If taliaTarota = "P" Then
-                                imgSygnifikator.Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygn) - 1), 2) & ".jpg")
+                                imgSygnifikator.Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygn) - 1), 2) & ".jpg")
                             Else
                                 imgSygnifikator.Image = bitmapR(sygn - 1)
                             End If
                         Else
                             If taliaTarota = "P" Then
-                                imgSygnifikator.Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygn) - 1), 2) & "o.jpg")
+                                imgSygnifikator.Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygn) - 1), 2) & "o.jpg")
                             Else
                                 imgSygnifikator.Image = bitmapRo(Abs(sygn) - 1)
                             End If
@@ -340,13 +340,13 @@ Partial Public Class frmTarot
                         BadajZmianę(sygp, sygold)
                         If sygp > 0 Or Not chkWspak.Checked Then
                             If taliaTarota = "P" Then
-                                imgPartner.Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygp) - 1), 2) & ".jpg")
+                                imgPartner.Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygp) - 1), 2) & ".jpg")
                             Else
                                 imgPartner.Image = bitmapR(sygp - 1)
                             End If
                         Else
                             If taliaTarota = "P" Then
-                                imgPartner.Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygp) - 1), 2) & "o.jpg")
+                                imgPartner.Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygp) - 1), 2) & "o.jpg")
                             Else
                                 imgPartner.Image = bitmapRo(Abs(sygp) - 1)
                             End If

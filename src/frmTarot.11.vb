@@ -115,13 +115,13 @@ Partial Public Class frmTarot
                         ' characters. Value 13 gives " 12" and the file Arkan12.jpg; value 3 gives
                         ' " 2" and the file "Arkan 2.jpg". Other decks use the preloaded bitmapR
                         ' arrays, indexed from 0.
-                        imgSygnifik(i - 1).Image = New Bitmap(Application.StartupPath + "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(l)) - 1), 2) & ".jpg")
+                        imgSygnifik(i - 1).Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(l)) - 1), 2) & ".jpg")
                     Else
                         imgSygnifik(i - 1).Image = bitmapR(tar(l) - 1)
                     End If
                 Else
                     If taliaTarota = "P" Then
-                        imgSygnifik(i - 1).Image = New Bitmap(Application.StartupPath + "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(l)) - 1), 2) & "o.jpg")
+                        imgSygnifik(i - 1).Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(l)) - 1), 2) & "o.jpg")
                     Else
                         imgSygnifik(i - 1).Image = bitmapRo(Math.Abs(tar(l)) - 1)
                     End If
@@ -250,7 +250,7 @@ Partial Public Class frmTarot
         frmArkan.imgArkan.Image = imgPartner.Image
         If sygp > 0 Then
             If taliaTarota = "P" Then
-                frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath + "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(sygp) - 1), 2) & ".jpg")
+                frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(sygp) - 1), 2) & ".jpg")
             Else
                 frmArkan.imgArkan.Image = bitmapR(sygp - 1)
             End If
@@ -258,7 +258,7 @@ Partial Public Class frmTarot
             frmArkan.Text = " " & Str(sygp - 1) & "  " & ark(Math.Abs(sygp) - 1)
         Else
             If taliaTarota = "P" Then
-                frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath + "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(sygp) - 1), 2) & "o.jpg")
+                frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(sygp) - 1), 2) & "o.jpg")
             Else
                 frmArkan.imgArkan.Image = bitmapRo(Math.Abs(sygp) - 1)
             End If
@@ -278,14 +278,14 @@ Partial Public Class frmTarot
         frmArkan.imgArkan.Image = imgSygnifikator.Image
         If sygn > 0 Then
             If taliaTarota = "P" Then
-                frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath + "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(sygn) - 1), 2) & ".jpg")
+                frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(sygn) - 1), 2) & ".jpg")
             Else
                 frmArkan.imgArkan.Image = bitmapR(sygn - 1)
             End If
             frmArkan.Text = " " & Str(sygn - 1) & "  " & ark(Math.Abs(sygn) - 1)
         Else
             If taliaTarota = "P" Then
-                frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath + "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(sygn) - 1), 2) & "o.jpg")
+                frmArkan.imgArkan.Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(sygn) - 1), 2) & "o.jpg")
             Else
                 frmArkan.imgArkan.Image = bitmapRo(Math.Abs(sygn) - 1)
             End If

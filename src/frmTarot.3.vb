@@ -187,7 +187,7 @@ Partial Public Class frmTarot
 							' numbers and Right keeps two characters, so value 6 gives "Arkan
 							' 5.jpg" and value 16 gives "Arkan15.jpg".
 							imgSygnifikator.Image = New Bitmap(Application.StartupPath & _
-							  "\Tarot\" & "Arkan" & VB.Right(Str(Math.Abs(sygn) - 1), 2) & ".jpg")
+							  "/Tarot/" & "Arkan" & VB.Right(Str(Math.Abs(sygn) - 1), 2) & ".jpg")
 						Else
 							imgSygnifikator.Image = bitmapR(sygn - 1)
 						End If
@@ -195,7 +195,7 @@ Partial Public Class frmTarot
 						'wróżka odwrócona, karta z walorem ujemnym:narysuj kartę odwróconą.
 						If taliaTarota = "P" Then
 							imgSygnifikator.Image = New Bitmap(Application.StartupPath & _
-							  "\Tarot\" & "Arkan" & VB.Right(Str(Math.Abs(sygn) - 1), 2) & "o.jpg")
+							  "/Tarot/" & "Arkan" & VB.Right(Str(Math.Abs(sygn) - 1), 2) & "o.jpg")
 						Else
 							imgSygnifikator.Image = bitmapRo(Math.Abs(sygn) - 1)
 						End If
@@ -215,7 +215,7 @@ Partial Public Class frmTarot
 					If sygp > 0 Or Not chkWspak.Checked Then
 						If taliaTarota = "P" Then
 							imgPartner.Image = New Bitmap(Application.StartupPath & _
-							  "\Tarot\" & "Arkan" & VB.Right(Str(Math.Abs(sygp) - 1), 2) & ".jpg")
+							  "/Tarot/" & "Arkan" & VB.Right(Str(Math.Abs(sygp) - 1), 2) & ".jpg")
 						Else
 							imgPartner.Image = bitmapR(sygp - 1)
 						End If
@@ -223,7 +223,7 @@ Partial Public Class frmTarot
 						'wróżka odwrócona, karta z walorem ujemnym:narysuj kartę odwróconą.
 						If taliaTarota = "P" Then
 							imgPartner.Image = New Bitmap(Application.StartupPath & _
-							  "\Tarot\" & "Arkan" & VB.Right(Str(Math.Abs(sygp) - 1), 2) & "o.jpg")
+							  "/Tarot/" & "Arkan" & VB.Right(Str(Math.Abs(sygp) - 1), 2) & "o.jpg")
 						Else
 							imgPartner.Image = bitmapRo(Math.Abs(sygp) - 1)
 						End If
@@ -254,7 +254,7 @@ Partial Public Class frmTarot
 				If tar(l) > 0 Or Not chkWspak.Checked Then
 					If taliaTarota = "P" Then
 						sygnif(j - 1).Image = New Bitmap(Application.StartupPath & _
-						  "\Tarot\" & "Arkan" & VB.Right(Str(Math.Abs(tar(l)) - 1), 2) & ".jpg")
+						  "/Tarot/" & "Arkan" & VB.Right(Str(Math.Abs(tar(l)) - 1), 2) & ".jpg")
 					Else
 						sygnif(j - 1).Image = bitmapR(tar(l) - 1)
 					End If
@@ -262,7 +262,7 @@ Partial Public Class frmTarot
 					'wróżka odwrócona, karta z walorem ujemnym:narysuj kartę odwróconą.
 					If taliaTarota = "P" Then
 						sygnif(j - 1).Image = New Bitmap(Application.StartupPath & _
-						  "\Tarot\" & "Arkan" & VB.Right(Str(Math.Abs(tar(l)) - 1), 2) & "o.jpg")
+						  "/Tarot/" & "Arkan" & VB.Right(Str(Math.Abs(tar(l)) - 1), 2) & "o.jpg")
 					Else
 						sygnif(j - 1).Image = bitmapRo(Math.Abs(tar(l)) - 1)
 					End If

@@ -203,7 +203,7 @@ Partial Public Class frmTarot
             If taliaTarota = "P" Then
                 ' The "P" deck reads its back from disk for every card. The Bitmap constructor
                 ' throws if Tarot\Rewers.jpg is missing under the startup folder.
-                imgTasuj(h - 1).Image = CType(New Bitmap(Application.StartupPath & "\Tarot\Rewers.jpg"), Image)
+                imgTasuj(h - 1).Image = CType(New Bitmap(Application.StartupPath & "/Tarot/Rewers.jpg"), Image)
             Else
                 ' bitmapT is assigned in UłóżKolejno, so for the other decks that routine must
                 ' have run first.
@@ -928,7 +928,7 @@ Partial Public Class frmTarot
         If sygk > 0 Then
             If taliaTarota = "P" Then
                 Dim d As String =
-                        (Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(sygk) - 1), 2) & ".jpg")
+                        (Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(sygk) - 1), 2) & ".jpg")
                 frmArkan.imgArkan.Image = New Bitmap(d)
             Else
                 frmArkan.imgArkan.Image = bitmapR(sygk - 1)
@@ -938,7 +938,7 @@ Partial Public Class frmTarot
             If taliaTarota = "P" Then
                 ' Reversed cards use the same file name with an "o" before the extension.
                 Dim dr As String =
-                        (Application.StartupPath & "\Tarot\Arkan" & Strings.Right(Str(Math.Abs(sygk) - 1), 2) & "o.jpg")
+                        (Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(sygk) - 1), 2) & "o.jpg")
                 frmArkan.imgArkan.Image = New Bitmap(dr)
             Else
                 ' bitmapR and bitmapRo are indexed from 0, one below the card number.

@@ -336,13 +336,13 @@ Partial Public Class frmTarot
             ' holds.
             If tar(l) > 0 Then
                 If taliaTarota = "P" Then
-                    grafika1.DrawImage(New Bitmap(Application.StartupPath & "\Tarot\" & "Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
+                    grafika1.DrawImage(New Bitmap(Application.StartupPath & "/Tarot/" & "Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
                 Else
                     grafika1.DrawImage(bitmapT, l1, 0, szerokosckart * skalaY, 175 * skalaY)
                 End If
             Else
                 If taliaTarota = "P" Then
-                    grafika1.DrawImage(New Bitmap(Application.StartupPath & "\Tarot\" & "Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
+                    grafika1.DrawImage(New Bitmap(Application.StartupPath & "/Tarot/" & "Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
                 Else
                     grafika1.DrawImage(bitmapT, l1, 0, szerokosckart * skalaY, 175 * skalaY)
                 End If

@@ -4,7 +4,6 @@ Partial Public Class frmTarot
     Inherits System.Windows.Forms.Form
 
     Private Sub Tarot_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        MdiParent = frmEzo
         ' This resets the session state every time the form loads: no layout, no significators,
         ' and no deck shuffled or mixed.
         zet = 1
@@ -267,14 +266,14 @@ Partial Public Class frmTarot
                     ' A positive sygn means upright. The file index is one less than the card
                     ' number. Str puts a leading space on non-negative numbers, so index 4 gives
                     ' "Arkan 4.jpg" with a space, and index 12 gives "Arkan12.jpg".
-                    imgSygnifikator.Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath() & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygn) - 1), 2) & ".jpg")
+                    imgSygnifikator.Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath() & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygn) - 1), 2) & ".jpg")
                     'Polska talia Tarota tu konieczne odjęcie o 1
                 Else
                     imgSygnifikator.Image = bitmapR(sygn - 1)
                 End If
             Else
                 If taliaTarota = "P" Then     'gdy karta odwrócona (rewers)
-                    imgSygnifikator.Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath() & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygn) - 1), 2) & "o.jpg")
+                    imgSygnifikator.Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath() & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygn) - 1), 2) & "o.jpg")
                     'tu konieczne odjęcie o 1 także dla wartości ujemnych bezwzględnych
                 Else
                     ' A reversed card keeps its number as a negative value. For example, -5 picks
@@ -333,13 +332,13 @@ Partial Public Class frmTarot
 
             If sygk > 0 Then
                 If taliaTarota = "P" Then
-                    imgUkład.Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath() & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygk) - 1), 2) & ".jpg")
+                    imgUkład.Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath() & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygk) - 1), 2) & ".jpg")
                 Else
                     imgUkład.Image = bitmapR(sygk - 1)
                 End If
             Else
                 If taliaTarota = "P" Then
-                    imgUkład.Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath() & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygk) - 1), 2) & "o.jpg")
+                    imgUkład.Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath() & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygk) - 1), 2) & "o.jpg")
                     'tu konieczne odjęcie o 1
                 Else
                     imgUkład.Image = bitmapRo(Abs(sygk) - 1)
@@ -376,14 +375,14 @@ Partial Public Class frmTarot
 
             If sygp > 0 Then
                 If taliaTarota = "P" Then     'gdy karta
-                    imgPartner.Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath() & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygp) - 1), 2) & ".jpg")
+                    imgPartner.Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath() & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygp) - 1), 2) & ".jpg")
                 Else
                     'partner uzupełnia własny a nie ogólnego sygnifikatora
                     imgSygnifikator.Image = bitmapR(sygp - 1)
                 End If
             Else
                 If taliaTarota = "P" Then     'gdy karta odwrócona (rewers)
-                    imgPartner.Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath() & "\Tarot\Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygp) - 1), 2) & "o.jpg")
+                    imgPartner.Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath() & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygp) - 1), 2) & "o.jpg")
                     'tu konieczne odjęcie o 1 także dla wartości ujemnych bezwzględnych
                 Else
                     'partner uzupełnia własny a nie ogólnego sygnifikatora

@@ -116,7 +116,7 @@ Partial Public Class frmTarot
                 sygn = Math.Abs(sygn)
                 If taliaTarota = "P" Then
                     ' Card numbers are 1-based, and the image for card n is index n - 1.
-                    Me.imgSygnifikator.Image = New System.Drawing.Bitmap(Application.StartupPath & "\Tarot\" & "Arkan" & VB.Right(Str(sygn - 1), 2) + ".jpg")
+                    Me.imgSygnifikator.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Tarot/" & "Arkan" & VB.Right(Str(sygn - 1), 2) + ".jpg")
                 Else
                     Me.imgSygnifikator.Image = bitmapR(sygn - 1)
                 End If
@@ -130,7 +130,7 @@ Partial Public Class frmTarot
             If sygp < 0 Then
                 sygp = Math.Abs(sygp)
                 If taliaTarota = "P" Then
-                    Me.imgPartner.Image = New System.Drawing.Bitmap(Application.StartupPath & "\Tarot\" & "Arkan" & VB.Right(Str(sygp - 1), 2) + ".jpg")
+                    Me.imgPartner.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Tarot/" & "Arkan" & VB.Right(Str(sygp - 1), 2) + ".jpg")
                 Else
                     Me.imgPartner.Image = bitmapR(sygp - 1)
                 End If
@@ -140,7 +140,7 @@ Partial Public Class frmTarot
             If sygk < 0 Then
                 sygk = Math.Abs(sygk)
                 If taliaTarota = "P" Then
-                    Me.imgUkład.Image = New System.Drawing.Bitmap(Application.StartupPath & "\Tarot\" & "Arkan" & VB.Right(Str(sygk - 1), 2) + ".jpg")
+                    Me.imgUkład.Image = New System.Drawing.Bitmap(Application.StartupPath & "/Tarot/" & "Arkan" & VB.Right(Str(sygk - 1), 2) + ".jpg")
                 Else
                     Me.imgUkład.Image = bitmapR(sygk - 1)
                 End If
@@ -266,7 +266,7 @@ Partial Public Class frmTarot
                 ' A separate reverse image is used only for deck "P". Other decks draw the same
                 ' back image for both orientations.
                 If taliaTarota = "P" Then
-                    graf.DrawImage(New System.Drawing.Bitmap(Application.StartupPath & "\Tarot\Rewerso.jpg"), CInt(l1), 0, CInt(100 * skalaY), CInt(175 * skalaY))
+                    graf.DrawImage(New System.Drawing.Bitmap(Application.StartupPath & "/Tarot/Rewerso.jpg"), CInt(l1), 0, CInt(100 * skalaY), CInt(175 * skalaY))
                 Else
                     graf.DrawImage(bitmapT, CInt(l1), 0, CInt(szerokosckart * skalaY), CInt(175 * skalaY))
                 End If
@@ -364,7 +364,7 @@ Partial Public Class frmTarot
                 graf.DrawImage(bitmapT, CInt(l1), 0, CInt(szerokosckart * skalaY), CInt(175 * skalaY))
             Else
                 If taliaTarota = "P" Then
-                    graf.DrawImage(New System.Drawing.Bitmap(Application.StartupPath & "\Tarot\Rewerso.jpg"), CInt(l1), 0, CInt(100 * skalaY), CInt(175 * skalaY))
+                    graf.DrawImage(New System.Drawing.Bitmap(Application.StartupPath & "/Tarot/Rewerso.jpg"), CInt(l1), 0, CInt(100 * skalaY), CInt(175 * skalaY))
                 Else
                     graf.DrawImage(bitmapT, CInt(l1), 0, CInt(szerokosckart * skalaY), CInt(175 * skalaY))
                 End If
@@ -381,7 +381,7 @@ Partial Public Class frmTarot
                 graf.DrawImage(bitmapT, CInt(l1), 0, CInt(szerokosckart * skalaY), CInt(175 * skalaY))
             Else
                 If taliaTarota = "P" Then
-                    graf.DrawImage(New System.Drawing.Bitmap(Application.StartupPath & "\Tarot\Rewerso.jpg"), CInt(l1), 0, CInt(100 * skalaY), CInt(175 * skalaY))
+                    graf.DrawImage(New System.Drawing.Bitmap(Application.StartupPath & "/Tarot/Rewerso.jpg"), CInt(l1), 0, CInt(100 * skalaY), CInt(175 * skalaY))
                 Else
                     graf.DrawImage(bitmapT, CInt(l1), 0, CInt(szerokosckart * skalaY), CInt(175 * skalaY))
                 End If

@@ -51,12 +51,12 @@ Partial Public Class frmTarot
                     ' szerokosckart. Both widths use skalaY, like the height, so the aspect ratio
                     ' holds.
                     If taliaTarota = "P" Then
-                        g.DrawImage(New Bitmap(Application.StartupPath & "\Tarot\Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
+                        g.DrawImage(New Bitmap(Application.StartupPath & "/Tarot/Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
                     Else : g.DrawImage(bitmapT, l1, 0, szerokosckart * skalaY, 175 * skalaY)
                     End If
                 Else
                     If taliaTarota = "P" Then
-                        g.DrawImage(New Bitmap(Application.StartupPath & "\Tarot\Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
+                        g.DrawImage(New Bitmap(Application.StartupPath & "/Tarot/Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
                     Else : g.DrawImage(bitmapT, l1, 0, szerokosckart * skalaY, 175 * skalaY)
                     End If
                 End If
@@ -72,7 +72,7 @@ Partial Public Class frmTarot
                     g.DrawImage(bitmapT, l1, 0, szerokosckart * skalaY, 175 * skalaY)
                 Else
                     If taliaTarota = "P" Then
-                        g.DrawImage(New Bitmap(Application.StartupPath & "\Tarot\Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
+                        g.DrawImage(New Bitmap(Application.StartupPath & "/Tarot/Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
                     Else : g.DrawImage(bitmapT, l1, 0, szerokosckart * skalaY, 175 * skalaY)
                     End If
                 End If
@@ -159,7 +159,7 @@ Partial Public Class frmTarot
                     g.DrawImage(bitmapT, l1, 0, szerokosckart * skalaY, 175 * skalaY)
                 Else
                     If taliaTarota = "P" Then
-                        g.DrawImage(New Bitmap(Application.StartupPath & "\Tarot\Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
+                        g.DrawImage(New Bitmap(Application.StartupPath & "/Tarot/Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
                     Else : g.DrawImage(bitmapT, l1, 0, szerokosckart * skalaY, 175 * skalaY)
                     End If
                 End If
@@ -174,7 +174,7 @@ Partial Public Class frmTarot
                     g.DrawImage(bitmapT, l1, 0, szerokosckart * skalaY, 175 * skalaY)
                 Else
                     If taliaTarota = "P" Then
-                        g.DrawImage(New Bitmap(Application.StartupPath & "\Tarot\Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
+                        g.DrawImage(New Bitmap(Application.StartupPath & "/Tarot/Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
                     Else : g.DrawImage(bitmapT, l1, 0, szerokosckart * skalaY, 175 * skalaY)
                     End If
                 End If
@@ -189,7 +189,7 @@ Partial Public Class frmTarot
                     g.DrawImage(bitmapT, l1, 0, szerokosckart * skalaY, 175 * skalaY)
                 Else
                     If taliaTarota = "P" Then
-                        g.DrawImage(New Bitmap(Application.StartupPath & "\Tarot\Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
+                        g.DrawImage(New Bitmap(Application.StartupPath & "/Tarot/Rewerso.jpg"), l1, 0, 100 * skalaY, 175 * skalaY)
                     Else : g.DrawImage(bitmapT, l1, 0, szerokosckart * skalaY, 175 * skalaY)
                     End If
                 End If

@@ -265,8 +265,10 @@ Partial Public Class frmTarot
             ' Drops the five-character count suffix: "Duże Arkana [ 2]" becomes "Duże Arkana".
             układTarota = Mid(cboUkład.Text, 1, Len(cboUkład.Text) - 5)
 
-            frmEzo.Hide()
+            ' frmTarot is hidden before frmEzo: hidden while frmEzo is hidden it stays on screen
+            ' under Mono.
             Me.Hide()
+            frmEzo.Hide()
 
             Call wpiszTytuł()
 

@@ -263,6 +263,9 @@ Partial Public Class frmUstawienia
             Me.Hide()
             frmEzo.MenuEzo1.Hide()
             tloTar = False
+            ' Made an MDI child before it is shown: under Mono a form that becomes one in its Load
+            ' leaves a stray window behind, whose messages reach it after it is closed.
+            frmBarwyKlas.MdiParent = frmEzo
             frmBarwyKlas.Show()
             frmEzo.Show()
         End If
@@ -275,6 +278,7 @@ Partial Public Class frmUstawienia
             Me.Hide()
             frmEzo.MenuEzo1.Hide()
             tloTar = True
+            frmBarwy.MdiParent = frmEzo
             frmBarwy.Show()
             frmEzo.Show()
         End If

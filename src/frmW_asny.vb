@@ -32,6 +32,13 @@ Public Class frmWłasny
         wlasny = False
     End Sub
 
+    Public Sub New()
+        InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages.
+        MdiParent = frmEzo
+    End Sub
+
     Private Sub frmWłasny_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' Makes the panel an MDI child of frmEzo, so Top = 0 in Activated is measured within
@@ -170,6 +177,9 @@ Public Class frmWłasny
     Private Sub vscTalia_ValueChanged(sender As Object, e As EventArgs) Handles vscTalia.ValueChanged
         Dim j As Integer
 
+        ' Mono raises ValueChanged already in InitializeComponent, when Minimum lifts the value to 1,
+        ' before Load has set the range of the deck; the panel has no card to show then.
+        If Not IsHandleCreated Then Exit Sub
         If liczbaPaska < vscTalia.Value Then
             For j = liczbaPaska + 1 To maxPaska
                 If tarwla(j) = False Then

@@ -12,8 +12,13 @@ Public Class frmWłasnyRuny
     Private Sub frmWłasnyRuny_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         wlasny = False
     End Sub
-    Private Sub frmWłasnyRuny_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Public Sub New()
+        InitializeComponent()
+        ' The parent is set before the window exists: Mono gives a shown form a new window when it
+        ' gets its parent and leaves the old one behind.
         Me.MdiParent = frmEzo 'Child frmEzo jest laczony okno frmWlasnyRuny
+    End Sub
+    Private Sub frmWłasnyRuny_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         minPaska = 1
         maxPaska = 24
         vscTalia.Minimum = minPaska

@@ -1,69 +1,315 @@
+''' <summary>
+''' Playing-card readings (Karty klasyczne): the reading from frmEzo's menu to the layout, its
+''' saving, redrawing and deleting, the archive of readings, the demo's refusals and the user's own
+''' layout in frmWłasny. Each test starts and ends at frmEzo's main menu.
+''' </summary>
 Public Class KartyTest
 
+    ''' <summary>A click on a picture box, as the user's click raises it.</summary>
     Shared Sub Klik(c As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
-    Shared Sub Wejdz(c As Control)
+
+    ''' <summary>The pointer entering a card, which shows it large in frmKarta.</summary>
+    Shared Sub Najedz(c As Control)
         GetType(Control).GetMethod("OnMouseEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    Shared Sub Log(s As String)
-        Console.WriteLine(s)
+    Shared Function Karta(f As Form, nazwa As String) As PictureBox
+        Return CType(f.Controls.Find(nazwa, True).First(), PictureBox)
+    End Function
+
+    Shared Function Rekordy() As Integer
+        Return CInt(FileLen(Sciezka("Archiwum\Karty.dat")) / Len(Karty))
+    End Function
+
+    ''' <summary>
+    ''' Runs the test from the main menu with the pointer out of the program's windows (so that no
+    ''' card under a resting pointer opens frmKarta by itself) and returns what the program's
+    ''' message loop threw meanwhile.
+    ''' </summary>
+    Shared Function OdMenu(test As Action) As List(Of String)
+        ZaSprawdzeniem.Start()
+        Dim bledy As New List(Of String)
+        Dim obsluga As New Threading.ThreadExceptionEventHandler(Sub(s, e) bledy.Add(e.Exception.ToString()))
+        AddHandler Application.ThreadException, obsluga
+        Try
+            Cursor.Position = New Point(Screen.PrimaryScreen.Bounds.Width - 1, Screen.PrimaryScreen.Bounds.Height - 1)
+            Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled AndAlso Forms.frmEzo.Opacity = 1, 30))
+            test()
+        Finally
+            Forms.frmEzo.mnuMenu.PerformClick()
+            Czekaj(Function() Forms.frmEzo.MenuEzo1.Visible AndAlso Forms.frmEzo.Opacity = 1, 30)
+            RemoveHandler Application.ThreadException, obsluga
+        End Try
+        Return bledy
+    End Function
+
+    ''' <summary>frmEzo -> Karty klasyczne: the card window, once frmEzo has faded in.</summary>
+    Shared Function OtworzKarty() As frmKarty
+        Forms.frmEzo.mnuKarty.PerformClick()
+        Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1, 30))
+        Return Forms.frmKarty
+    End Function
+
+    ''' <summary>Mixes, shuffles, cuts and folds the deck: the steps the code asks for before laying out.</summary>
+    Shared Sub Tasuj(f As frmKarty)
+        f.cmdMieszaj.PerformClick()
+        Assert.StartsWith(" Karty zostały przemieszane", f.txtUwagi.Text)
+        f.cmdTasuj.PerformClick()
+        Assert.StartsWith(" Karty zostały przetasowane", f.txtUwagi.Text)
+        f.cmdPrzełóż2.PerformClick()
+        Assert.Equal(" Karty zostały przełożone", f.txtUwagi.Text)
+        f.cmdZłóż.PerformClick()
+        Assert.Equal(" Karty zostały złożone", f.txtUwagi.Text)
     End Sub
 
     <Fact>
-    Sub Probny()
+    Sub Rozklad_z_talii_32_i_24_kart_konczy_sie_ukladem_kart()
+        Dim bledy = OdMenu(
+            Sub()
+                Dim f = OtworzKarty()
+
+                ' The 32-card deck (the standard setting) and "Cztery rzędy", which takes no
+                ' significator: drawn at random (Losuj), one card at a time, into frmKarty4.
+                Assert.True(f.opt32.Checked)
+                f.cboUkład.SelectedIndex = f.cboUkład.Items.IndexOf("Cztery rzędy [0]")
+                f.txtPytanie.Text = "Czy zdam egzamin?"
+                Tasuj(f)
+                Assert.Empty(Komunikaty(Sub() f.cmdRozkład.PerformClick()))
+                Assert.True(Forms.frmKarty4.Visible)
+                Assert.Contains("U K Ł A D   C Z T E R Y   R Z Ę D Y", Forms.frmEzo.Text)
+                For n = 1 To 32
+                    Forms.frmEzo.mnuLosuj.PerformClick()
+                Next
+                Assert.True(Czekaj(Function() Not Forms.frmCiagnijKarty.Visible, 10))
+                Assert.Equal(32, Len(kartki) / 3)
+                For n = 0 To 31
+                    Assert.NotNull(Karta(Forms.frmKarty4, "imgKarta" & n).Image)
+                Next
+                Assert.True(Forms.frmEzo.mnuZapisz.Visible)
+                ' One card large in frmKarta.
+                index = 0
+                Najedz(Forms.frmKarty4.imgKarta0)
+                Assert.True(Forms.frmKarta.Visible)
+                Assert.Contains(kar(Math.Abs(tarup(0)) - 1), Forms.frmKarta.Text)
+
+                ' Następny: the next reading, from the 24-card deck and "Drzewo życia", whose
+                ' significator is chosen in frmKarty2 and whose cards are drawn one by one
+                ' (Ciągnij) from frmCiagnijKarty into frmKarty3.
+                Forms.frmEzo.mnuNastepny.PerformClick()
+                Assert.True(f.Visible)
+                Komunikaty(Sub() f.opt24.Checked = True)
+                Assert.Equal("24", talia)
+                f.cboUkład.SelectedIndex = f.cboUkład.Items.IndexOf("Drzewo życia [2]")
+                f.txtPytanie.Text = "Czy wyjade w tym roku?"
+                Assert.True(f.optWybór.Checked)
+                f.cmdWybór.PerformClick()
+                Assert.True(Forms.frmKarty2.Visible)
+                Klik(Forms.frmKarty2.imgKarta5)
+                Assert.Equal(21S, syg)
+                Assert.True(f.chkSygnifikator.Checked)
+                Assert.Equal(21S, tar(24))
+                Tasuj(f)
+                Assert.Empty(Komunikaty(Sub() f.cmdRozkład.PerformClick()))
+                Assert.True(Forms.frmKarty3.Visible)
+                Forms.frmEzo.mnuCiagnij.PerformClick()
+                Dim c = Forms.frmCiagnijKarty
+                Assert.True(c.Visible)
+                For n = 1 To 10
+                    Klik(Karta(c, "imgTasuj" & (2 * n)))
+                Next
+                Assert.True(Czekaj(Function() Not c.Visible, 10))
+                Assert.Equal(11, Len(kartki) / 3)
+                Assert.Equal(" 21", Left(kartki, 3))
+                Assert.Equal(21S, tarup(10))
+                For Each slot In {10, 9, 2, 18, 3, 19, 11, 4, 20, 12, 13}
+                    Assert.NotNull(Karta(Forms.frmKarty3, "imgKarta" & slot).Image)
+                Next
+                Assert.True(Forms.frmEzo.mnuZapisz.Visible)
+                index = 10
+                Najedz(Forms.frmKarty3.imgKarta10)
+                Assert.True(Forms.frmKarta.Visible)
+                Assert.Contains(kar(20), Forms.frmKarta.Text)
+                Assert.NotNull(Forms.frmKarta.imgKarta.Image)
+            End Sub)
+        Assert.Empty(bledy)
+    End Sub
+
+    <Fact>
+    Sub Zapisany_rozklad_jest_w_archiwum_odtwarza_sie_i_usuwa()
+        Dim bledy = OdMenu(
+            Sub()
+                ' A 32-card "Drzewo życia" with its significator chosen in frmKarty0, drawn in
+                ' turn (Kolejne) by frmCiagnijKarty's timer.
+                Dim f = OtworzKarty()
+                Assert.True(f.opt32.Checked)
+                f.cboUkład.SelectedIndex = f.cboUkład.Items.IndexOf("Drzewo życia [2]")
+                f.txtPytanie.Text = "Czy dostane prace?"
+                f.cmdWybór.PerformClick()
+                Assert.True(Forms.frmKarty0.Visible)
+                Klik(Forms.frmKarty0.imgKarta9)
+                Assert.Equal(6S, syg)
+                Tasuj(f)
+                Assert.Empty(Komunikaty(Sub() f.cmdRozkład.PerformClick()))
+                Forms.frmEzo.mnuKolejne.PerformClick()
+                Assert.True(Czekaj(Function() Forms.frmEzo.mnuWykresl.Visible, 60))
+                Dim rozklad = kartki
+                Assert.Equal(11, Len(rozklad) / 3)
+
+                ' Zapisz: one record more in Archiwum\Karty.dat.
+                Dim przed = Rekordy()
+                Assert.Equal({"Czy na pewno chcesz zapisać rozkład kart do archiwum ?", "Rozkład Kart tradycyjnych został zapisany w archiwum"},
+                             Komunikaty(Sub() Forms.frmEzo.mnuZapisz.PerformClick(), DialogResult.Yes))
+                Assert.Equal(przed + 1, Rekordy())
+                Assert.False(Forms.frmEzo.mnuZapisz.Visible)
+
+                ' Archiwum -> Karty klasyczne lists it; its last row is this reading.
+                Forms.frmEzo.mnuMenu.PerformClick()
+                Forms.frmEzo.mnuArch_Karty.PerformClick()
+                Dim a = Forms.frmArch_Karty
+                Assert.True(a.Visible)
+                Assert.Equal(przed + 1, a.dgvArchiwum.Rows.Count)
+                a.BindingNavigatorMoveLastIndex.PerformClick()
+                Assert.Equal((przed + 1).ToString, a.BindingNavigatorCurrentIndex.Text)
+                Assert.Equal("Czy dostane prace?", a.txtPytanie.Text)
+                Assert.Equal("Drzewo życia", a.lblUkład.Text)
+                Assert.Equal("kolejne", a.lblWybor.Text)
+                Assert.Equal("S - " & kar(5), a.lblTarot0.Text)
+                Assert.True(a.ImgTarot10.Visible)
+                Assert.False(a.ImgTarot11.Visible)
+
+                ' Odtwórz redraws it in frmKarty3 with the saved cards.
+                Forms.frmEzo.mnuOdtwórz.PerformClick()
+                Assert.True(Forms.frmKarty3.Visible)
+                Assert.Contains("DRZEWO ŻYCIA   Pytanie: Czy dostane prace?", Forms.frmEzo.Text)
+                Assert.Equal(rozklad, String.Concat({10, 9, 2, 18, 3, 19, 11, 4, 20, 12, 13}.Select(Function(n) Space(3 - Len(tarup(n).ToString)) & tarup(n).ToString)))
+
+                ' Usuń rozkład kart deletes it from the archive again.
+                Forms.frmEzo.mnuMenu.PerformClick()
+                Forms.frmEzo.mnuArch_Karty.PerformClick()
+                a = Forms.frmArch_Karty
+                a.BindingNavigatorMoveLastIndex.PerformClick()
+                Dim pytania = Komunikaty(Sub() Forms.frmEzo.mnuUsunDew.PerformClick(), DialogResult.Yes)
+                Assert.StartsWith("Czy na pewno chcesz usunąć rozkład kart klasycznych " & vbCrLf & (przed + 1).ToString & ". Drzewo życia z dnia ", pytania.Single())
+                Assert.Equal(przed, Rekordy())
+            End Sub)
+        Assert.Empty(bledy)
+    End Sub
+
+    <Fact>
+    Sub Archiwum_kart_pokazuje_i_przechodzi_miedzy_rozkladami()
+        ' Two readings written as mnuZapisz writes them: 32 cards of "Cztery rzędy" (shown by
+        ' name only) and 7 cards of "Podkowa" from the 24-card deck (shown as pictures).
         ZaSprawdzeniem.Start()
-        Dim bledy As New List(Of String)
-        AddHandler Application.ThreadException, Sub(s, e)
-                                                   If bledy.Count < 3 Then Log("THREADEXC " & e.Exception.ToString())
-                                                   bledy.Add("x")
-                                               End Sub
-        Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled, 30))
-        Dim krok = Sub(nazwa As String, a As Action)
-                       Try
-                           Dim msg = Komunikaty(a)
-                           Log(nazwa & ": " & String.Join("|", msg) & " uwagi=" & Forms.frmKarty.txtUwagi.Text & " lj=" & lj & " li=" & li & " lt=" & lt & " lz=" & lz & " syg=" & syg & " zloz=" & zloz & " talia=" & talia)
-                       Catch ex As Exception
-                           Log(nazwa & " WYJATEK " & ex.ToString())
-                       End Try
-                   End Sub
-        krok("menu", Sub() Forms.frmEzo.mnuKarty.PerformClick())
-        Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1, 30))
-        Dim f = Forms.frmKarty
-        Log("opt32=" & f.opt32.Checked & " items=" & String.Join(";", f.cboUkład.Items.Cast(Of Object)))
-        krok("ukl", Sub() f.cboUkład.SelectedIndex = f.cboUkład.Items.IndexOf("Drzewo życia [2]"))
-        krok("pyt", Sub() f.txtPytanie.Text = "Czy zdam egzamin?")
-        krok("wybor", Sub() f.cmdWybór.PerformClick())
-        Log("karty0 visible " & Forms.frmKarty0.Visible)
-        Czekaj(Function() False, 2)
-        Log("po czekaj bledy=" & bledy.Count)
-        'krok("wejdz5", Sub() Wejdz(Forms.frmKarty0.imgKarta5))
-        Log("karta visible " & Forms.frmKarta.Visible & " " & Forms.frmKarta.Text)
-        krok("klik5", Sub() Klik(Forms.frmKarty0.imgKarta5))
-        For n = 1 To 3
-            Try
-                Application.DoEvents()
-                Log("doevents ok " & n & " bledy=" & bledy.Count)
-            Catch ex As Exception
-                Log("doevents " & n & " " & ex.ToString())
-            End Try
-        Next
-        krok("mieszaj", Sub() f.cmdMieszaj.PerformClick())
-        krok("tasuj", Sub() f.cmdTasuj.PerformClick())
-        krok("zloz", Sub() f.cmdZłóż.PerformClick())
-        krok("rozloz", Sub() f.cmdRozkład.PerformClick())
-        Log("karty3 " & Forms.frmKarty3.Visible & " kolejne " & Forms.frmEzo.mnuKolejne.Visible)
-        krok("kolejne", Sub() Forms.frmEzo.mnuKolejne.PerformClick())
-        Czekaj(Function() Not Forms.frmCiagnijKarty.Visible, 60)
-        Log("kartki=" & kartki & " ikk=" & ikk & " zapisz=" & Forms.frmEzo.mnuZapisz.Visible)
-        krok("wejdzK3", Sub() Wejdz(Forms.frmKarty3.imgKarta0))
-        Log("karta visible " & Forms.frmKarta.Visible & " " & Forms.frmKarta.Text)
-        Dim przed = FileLen(Sciezka("Archiwum\Karty.dat"))
-        krok("zapisz", Sub() Forms.frmEzo.mnuZapisz.PerformClick())
-        Log("dlug " & przed & " -> " & FileLen(Sciezka("Archiwum\Karty.dat")))
-        Application.DoEvents()
-        Log("bledy: " & String.Join(vbLf, bledy))
+        Dim plik = Sciezka("Archiwum\Karty.dat")
+        Dim dawny = IO.File.ReadAllBytes(plik)
+        Dim przed = Rekordy()
+        Dim cztery = String.Concat(Enumerable.Range(1, 32).Select(Function(n) Space(3 - Len((-n).ToString)) & (-n).ToString))
+        Dim nr = FreeFile()
+        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Karty))
+        FilePut(nr, New KartyInfo(Space(4 - Len((przed + 1).ToString)) & (przed + 1).ToString, "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", " 0", "3", "L", "B", cztery), przed + 1)
+        FilePut(nr, New KartyInfo(Space(4 - Len((przed + 2).ToString)) & (przed + 2).ToString, "Drugie pytanie" & Space(50), "02.03.2025  12:13", "12", "2", "C", "B", "  1 -2  3 -4  5 -6  7"), przed + 2)
+        FileClose(nr)
+        Try
+            Dim bledy = OdMenu(
+                Sub()
+                    Forms.frmEzo.mnuArch_Karty.PerformClick()
+                    Dim a = Forms.frmArch_Karty
+                    Assert.Equal(przed + 2, a.dgvArchiwum.Rows.Count)
+                    Assert.Equal(przed + 2, a.ToolStripArchiwum.Items.Count)
+
+                    a.BindingNavigatorMoveLastIndex.PerformClick()
+                    Assert.Equal((przed + 2).ToString, a.BindingNavigatorCurrentIndex.Text)
+                    Assert.Equal("Drugie pytanie", a.txtPytanie.Text)
+                    Assert.Equal("Podkowa", a.lblUkład.Text)
+                    Assert.Equal("ciągnięte", a.lblWybor.Text)
+                    Assert.True(a.Panel12.Visible)
+                    Assert.Equal("2 - " & kar(1) & " (odwr.)", a.lblTarot1.Text)
+                    Assert.True(a.ImgTarot6.Visible)
+                    Assert.False(a.ImgTarot7.Visible)
+
+                    a.BindingNavigatorMovePreviousIndex.PerformClick()
+                    Assert.True(a.BindingNavigatorMovePreviousIndex.Enabled)
+                    Assert.Equal((przed + 1).ToString, a.BindingNavigatorCurrentIndex.Text)
+                    Assert.Equal("Pierwsze pytanie", a.txtPytanie.Text)
+                    Assert.Equal("Cztery rzędy", a.lblUkład.Text)
+                    Assert.Equal("losowane", a.lblWybor.Text)
+                    Assert.True(a.Panel32.Visible)
+                    Assert.Equal("32 - " & kar(31) & " (odwr.)", a.lblKarta31.Text)
+
+                    a.BindingNavigatorMoveNextIndex.PerformClick()
+                    Assert.Equal("Drugie pytanie", a.txtPytanie.Text)
+                    ' The list above the cards picks a reading too.
+                    a.ToolStripArchiwum.SelectedItem = a.ToolStripArchiwum.Items.Cast(Of String).Single(Function(t) t.EndsWith("  [" & (przed + 1) & "]"))
+                    Assert.Equal("Pierwsze pytanie", a.txtPytanie.Text)
+                End Sub)
+            Assert.Empty(bledy)
+        Finally
+            IO.File.WriteAllBytes(plik, dawny)
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Wersja_demo_odmawia_innych_rozkladow_i_rozkladu_bez_pytania()
+        Dim bledy = OdMenu(
+            Sub()
+                Dim f = OtworzKarty()
+                Assert.True(f.opt32.Checked)
+                ' A layout outside the demo's four is refused, and the first one comes back.
+                Assert.Equal({"W wersji Demo można wykonać tylko cztery przykładowe rozkłady: Cztery rzędy, Drzewo życia, Podkowa i Wróżba z jednej karty"},
+                             Komunikaty(Sub() f.cboUkład.SelectedIndex = f.cboUkład.Items.IndexOf("Krzyż celtycki [7]")))
+                Assert.Equal("Cztery rzędy [0]", f.cboUkład.Text)
+                ' So are the user's own layouts of 32 cards.
+                Assert.Equal({"W wersji Demo nie można tworzyć własnych rozkładów kart"},
+                             Komunikaty(Sub() f.cboRozkład.SelectedIndex = f.cboRozkład.Items.IndexOf("Rozkłady Użytkownika z 32 kart")))
+                Assert.Equal("Rozkłady Ezoteryka z 32 kart", f.cboRozkład.Text)
+                ' An allowed layout without a question is not laid out.
+                f.txtPytanie.Text = Nothing
+                Assert.Equal({"Nie zadano pytania na które oczekuje się odpowiedzi"}, Komunikaty(Sub() f.cmdRozkład.PerformClick()))
+                Assert.True(f.Visible)
+            End Sub)
+        Assert.Empty(bledy)
+    End Sub
+
+    <Fact>
+    Sub Rozklad_wlasny_ukladany_z_panelu_frmWlasny()
+        Dim w As frmWłasny = Nothing
+        Dim bledy = OdMenu(
+            Sub()
+                ' The 52-card deck, "Podkowa" and "Zapisz swój rozkład kart": the layout is laid
+                ' out empty and the user puts in the cards of frmWłasny, slot by slot.
+                Dim f = OtworzKarty()
+                f.opt52.Checked = True
+                Assert.Equal("52", talia)
+                f.cboUkład.SelectedIndex = f.cboUkład.Items.IndexOf("Podkowa [12]")
+                f.txtPytanie.Text = "Co mnie czeka?"
+                f.optZapis.Checked = True
+                Assert.Equal("Zapisz swój rozkład kart", f.cmdRozkład.Text)
+                Assert.Empty(Komunikaty(Sub() f.cmdRozkład.PerformClick()))
+                w = Forms.frmWłasny
+                Assert.True(Forms.frmKarty3.Visible)
+                Assert.True(w.Visible)
+                Assert.Equal("52", w.lblKarty.Text)
+                ' The code itself lays the empty slots out in turn (Kolejne).
+                Assert.True(Czekaj(Function() Forms.frmEzo.mnuWykresl.Visible, 30))
+                Assert.Equal("W", los)
+                Assert.False(Forms.frmEzo.mnuZapisz.Enabled)
+                ' Each click on an empty slot puts in the panel's card; the panel moves on to
+                ' the next free card.
+                Dim sloty = {8, 9, 10, 3, 12, 13, 14}
+                For Each slot In sloty
+                    index = CShort(slot)
+                    Klik(Karta(Forms.frmKarty3, "imgKarta" & slot))
+                    Assert.NotNull(Karta(Forms.frmKarty3, "imgKarta" & slot).Image)
+                Next
+                Assert.Equal(8, w.vscTalia.Value)
+                Assert.Equal("  1  2  3  4  5  6  7", kartki)
+                Assert.True(Forms.frmEzo.mnuZapisz.Enabled)
+            End Sub)
+        Assert.Empty(bledy)
+        ' Menu closes the panel with the reading.
+        Assert.True(w.IsDisposed)
     End Sub
 
 End Class

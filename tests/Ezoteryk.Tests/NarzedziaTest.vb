@@ -1,108 +1,64 @@
 Imports System.IO
+Imports System.Runtime.InteropServices
 
 ''' <summary>
-''' Jobs 21 to 26: conversion of old readings, backup, the editor, settings, help and the end.
+''' Jobs 21 to 26: conversion of old readings, backup and its reading back, the editor, settings,
+''' help and the end of work.
 ''' </summary>
 Public Class NarzedziaTest
+    Implements IDisposable
 
-    ''' <summary>A fixed-width field of an old record: text cut or padded with spaces.</summary>
+    ''' <summary>What the message loop raised while the test ran (Application.ThreadException).</summary>
+    Private ReadOnly bledy As New List(Of Exception)
+    Private ReadOnly zapiszBlad As Threading.ThreadExceptionEventHandler = Sub(s, e) bledy.Add(e.Exception)
+
+    Sub New()
+        AddHandler Application.ThreadException, zapiszBlad
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a form that became an MDI child in its own Load leaves a stray window when it
+    ''' is closed, and the messages of that window reach the disposed form: without a handler
+    ''' Mono would end the application for it. Anything else the loop raised is a fault.
+    ''' </summary>
+    Sub Dispose() Implements IDisposable.Dispose
+        RemoveHandler Application.ThreadException, zapiszBlad
+        Assert.Empty(bledy.Where(Function(b) TypeOf b IsNot ObjectDisposedException))
+    End Sub
+
+    ''' <summary>
+    ''' Waits until frmEzo's fade is over and its menu is enabled, as a user would before choosing
+    ''' from it (a fade still running would take a later "meta" as the end of work).
+    ''' </summary>
+    Shared Function MenuGotowe() As Boolean
+        Return Czekaj(Function() Not Forms.frmEzo.Timer1.Enabled AndAlso Forms.frmEzo.MenuEzo1.Enabled, 30)
+    End Function
+
+    ''' <summary>A fixed-width field of an old record: the text cut or padded with spaces.</summary>
     Shared Function Pole(tekst As String, dlugosc As Integer) As String
         Return Left(tekst & Space(dlugosc), dlugosc)
     End Function
 
-    Shared Sub Zapisz(plik As String, ParamArray rekordy As String())
+    ''' <summary>Writes records of an old archive, one byte a character, beside the program.</summary>
+    Shared Sub ZapiszStare(plik As String, ParamArray rekordy As String())
         File.WriteAllText(Sciezka(plik), String.Concat(rekordy), Text.Encoding.ASCII)
     End Sub
 
-    ''' <summary>The questions an archive form lists in its grid (column 1).</summary>
-    Shared Function Pytania(siatka As DataGridView) As List(Of String)
-        Return siatka.Rows.Cast(Of DataGridViewRow).Where(Function(w) Not w.IsNewRow).Select(Function(w) Trim(CStr(w.Cells(1).Value))).ToList()
-    End Function
-
-    Shared Function Archiwa(pozycja As ToolStripMenuItem, forma As Func(Of Form)) As List(Of String)
-        Dim siatka As DataGridView = Nothing
-        Dim teksty = Komunikaty(Sub()
-                                    pozycja.PerformClick()
-                                    siatka = CType(forma().Controls.Find("dgvArchiwum", True)(0), DataGridView)
-                                End Sub)
-        Dim wynik = Pytania(siatka)
+    ''' <summary>
+    ''' Opens an archive from frmEzo's menu, returns the questions its grid lists and goes back to
+    ''' the menu as the program's Menu item does.
+    ''' </summary>
+    Shared Function Archiwum(pozycja As ToolStripMenuItem, forma As Func(Of Form)) As List(Of String)
+        pozycja.PerformClick()
+        Dim siatka = CType(forma().Controls.Find("dgvArchiwum", True)(0), DataGridView)
+        Dim pytania = siatka.Rows.Cast(Of DataGridViewRow).Where(Function(w) Not w.IsNewRow).Select(Function(w) Trim(CStr(w.Cells(1).Value))).ToList()
         Forms.frmEzo.mnuMenu.PerformClick()
-        Return wynik
+        Return pytania
     End Function
-
-    <Fact>
-    Sub Konwersja_dywinacji_w_wersji_demo_jest_nieczynna()
-        ZaSprawdzeniem.Start()
-        Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled, 30))
-        Dim stary = Sciezka("Archiwum\Runy.txt")
-        Zapisz("Archiwum\Runy.txt", Pole("Czy dojade?", 97) & Pole("01.02.2003  10:15", 17) & "01" & Pole("01+02+03+", 54))
-        Try
-            Dim teksty = Komunikaty(Sub() Forms.frmEzo.mnuKonwersjaDew.PerformClick())
-            Assert.False(Forms.frmEzo.mnuKonwersjaDew.Enabled)
-            Assert.Empty(teksty)
-            Assert.True(File.Exists(stary))
-        Finally
-            File.Delete(stary)
-        End Try
-    End Sub
-
-    <Fact>
-    Sub Konwersja_starych_dywinacji_do_obecnych_rekordow()
-        ZaSprawdzeniem.Start()
-        Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled, 30))
-        Dim archiwum = Sciezka("Archiwum")
-        Dim zapas = Path.Combine(Path.GetTempPath(), "e17_archiwum_" & Process.GetCurrentProcess().Id)
-        My.Computer.FileSystem.CopyDirectory(archiwum, zapas, True)
-        Dim konwersja = GetType(frmEzo).GetMethod("mnuKonwersjaDew_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Try
-            For Each plik In {"Tarot.dat", "Runy.dat", "Iching.dat", "Tarot1.dat", "Runy1.dat", "Iching1.dat"}
-                File.Delete(Path.Combine(archiwum, plik))
-            Next
-            ' Astrolog 3.7: Icing.txt (120 B), Runy.txt (170 B), Tarot.txt (271 B).
-            Zapisz("Archiwum\Icing.txt",
-                   Pole("Czy zmienic prace?", 97) & "12.03.2001  14:25" & "km1245",
-                   Pole("Czy wyjechac?", 97) & "13.03.2001  09:05" & "zg0263")
-            Zapisz("Archiwum\Runy.txt",
-                   Pole("Czy zdam egzamin?", 97) & "01.02.2003  10:15" & "01" & Pole("05+", 54),
-                   Pole("Czy kupic dom?", 97) & "02.02.2003  11:20" & "02" & Pole("01+02+03+", 54))
-            Zapisz("Archiwum\Tarot.txt",
-                   Pole("Czy wygram sprawe?", 97) & "04.05.2002 16:40" & "01000000000" & "02" & Pole("12+03+07+", 145),
-                   Pole("Czy to dobry czas?", 97) & "05.05.2002 17:45" & "01000000000" & "03" & Pole("01+02+03+04+05+", 145))
-            Dim teksty = Komunikaty(Sub() konwersja.Invoke(Forms.frmEzo, {Nothing, EventArgs.Empty}))
-            Console.WriteLine(String.Join(vbLf, teksty))
-            Assert.False(File.Exists(Path.Combine(archiwum, "roboczy.dat")))
-            Assert.Equal(2 * 91, FileLen(Path.Combine(archiwum, "Iching.dat")))
-            Assert.Equal(2 * 125, FileLen(Path.Combine(archiwum, "Runy.dat")))
-            Assert.Equal(2 * 228, FileLen(Path.Combine(archiwum, "Tarot.dat")))
-            Console.WriteLine(String.Join("|", Archiwa(Forms.frmEzo.mnuArch_Icing, Function() Forms.frmArch_YiJing)))
-            Console.WriteLine(String.Join("|", Archiwa(Forms.frmEzo.mnuArch_Tarot, Function() Forms.frmArch_Tarot)))
-            Console.WriteLine(String.Join("|", Archiwa(Forms.frmEzo.mnuArch_Runy, Function() Forms.frmArch_Runy)))
-
-            ' Ezoteryk 1.0 - 1.2: the short Runy.dat (123 B) and Tarot.dat (227 B).
-            File.Delete(Path.Combine(archiwum, "Runy.dat"))
-            File.Delete(Path.Combine(archiwum, "Tarot.dat"))
-            Zapisz("Archiwum\Runy.dat",
-                   "   1" & Pole("Czy spotkam przyjaciela?", 64) & "06.06.2006  12:00" & "01" & Pole("04 ", 36),
-                   "   2" & Pole("Czy wyzdrowieje?", 64) & "07.06.2006  13:00" & "02" & Pole("01 02 03 ", 36))
-            Zapisz("Archiwum\Tarot.dat",
-                   "   1" & Pole("Czy zdobede prace?", 64) & "08.08.2008 08:08" & "01" & "02" & "C " & "L" & "B" & Pole("12 03 07 ", 135),
-                   "   2" & Pole("Czy sie pogodzimy?", 64) & "09.08.2008 09:09" & "01" & "03" & "C " & "L" & "B" & Pole("01 02 03 04 05 ", 135))
-            teksty = Komunikaty(Sub() konwersja.Invoke(Forms.frmEzo, {Nothing, EventArgs.Empty}))
-            Console.WriteLine(String.Join(vbLf, teksty))
-            Assert.Equal(2 * 125, FileLen(Path.Combine(archiwum, "Runy.dat")))
-            Assert.Equal(2 * 228, FileLen(Path.Combine(archiwum, "Tarot.dat")))
-            Console.WriteLine(String.Join("|", Archiwa(Forms.frmEzo.mnuArch_Tarot, Function() Forms.frmArch_Tarot)))
-            Console.WriteLine(String.Join("|", Archiwa(Forms.frmEzo.mnuArch_Runy, Function() Forms.frmArch_Runy)))
-        Finally
-            Directory.Delete(archiwum, True)
-            My.Computer.FileSystem.CopyDirectory(zapas, archiwum, True)
-            Directory.Delete(zapas, True)
-        End Try
-    End Sub
 
     ''' <summary>
-    ''' Answers a file dialog of Mono's as a user does: types the file name and presses Open/Save
-    ''' once the dialog shows.
+    ''' Runs akcja and answers Mono's file dialog as a user does: types the file name and presses
+    ''' Open or Save once the dialog shows. Returns the texts of the message boxes meanwhile.
     ''' </summary>
     Shared Function WybierzPlik(okno As FileDialog, nazwa As String, akcja As Action) As List(Of String)
         Dim pole = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(okno)
@@ -125,8 +81,8 @@ Public Class NarzedziaTest
     End Function
 
     ''' <summary>
-    ''' Runs akcja and answers with OK each dialog window that opens meanwhile (colour, font, page
-    ''' setup, print preview); returns the names of their types.
+    ''' Runs akcja and closes with OK each dialog window that opens meanwhile (font, colour, print,
+    ''' print preview); returns the names of their types.
     ''' </summary>
     Shared Function Okna(akcja As Action) As List(Of String)
         Dim nazwy As New List(Of String)
@@ -149,43 +105,351 @@ Public Class NarzedziaTest
         Return nazwy
     End Function
 
+    ''' <summary>Main's reading of ustaw.txt: the 23 settings in order.</summary>
+    Shared Sub CzytajUstawienia()
+        iDruk_num = FreeFile()
+        FileOpen(iDruk_num, Sciezka("ustaw.txt"), OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
+        For n = 1 To 23
+            Input(iDruk_num, iDruk(n))
+        Next
+        FileClose(iDruk_num)
+    End Sub
+
+    <DllImport("libc")> Shared Function dup(fd As Integer) As Integer
+    End Function
+    <DllImport("libc")> Shared Function dup2(fd As Integer, fd2 As Integer) As Integer
+    End Function
+    <DllImport("libc")> Shared Function open(sciezka As String, flagi As Integer) As Integer
+    End Function
+    <DllImport("libc")> Shared Function close(fd As Integer) As Integer
+    End Function
+
+    <Fact>
+    Sub Konwersja_dywinacji_w_wersji_demo_jest_nieczynna()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        Dim stary = Sciezka("Archiwum\Runy.txt")
+        ZapiszStare("Archiwum\Runy.txt", Pole("Czy zdam egzamin?", 97) & "01.02.2003  10:15" & "01" & Pole("05+", 54))
+        Try
+            ' The demo leaves the menu item disabled: a click converts nothing and says nothing.
+            Dim teksty = Komunikaty(Sub() Forms.frmEzo.mnuKonwersjaDew.PerformClick())
+            Assert.False(Forms.frmEzo.mnuKonwersjaDew.Enabled)
+            Assert.Empty(teksty)
+            Assert.Equal(170, FileLen(stary))
+        Finally
+            File.Delete(stary)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The conversion the full version's menu item runs (mnuKonwersjaDew_Click; the demo disables
+    ''' the item), on two readings of each old kind; the archives list the converted readings.
+    ''' </summary>
+    <Fact>
+    Sub Konwersja_starych_dywinacji_do_obecnych_rekordow()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        Dim folder = Sciezka("Archiwum")
+        Dim zapas = Path.Combine(Path.GetTempPath(), "e17_archiwum_" & Process.GetCurrentProcess().Id)
+        My.Computer.FileSystem.CopyDirectory(folder, zapas, True)
+        Dim konwersja = Sub() GetType(frmEzo).GetMethod("mnuKonwersjaDew_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.frmEzo, {Nothing, EventArgs.Empty})
+        Try
+            For Each nazwa In {"Tarot.dat", "Runy.dat", "Iching.dat", "Tarot1.dat", "Runy1.dat", "Iching1.dat"}
+                File.Delete(Path.Combine(folder, nazwa))
+            Next
+            ' Ezoteryk 1.0 - 1.2: Runy.dat of 123-byte records and Tarot.dat of 227.
+            ZapiszStare("Archiwum\Runy.dat",
+                        "   1" & Pole("Czy spotkam przyjaciela?", 64) & "06.06.2006  12:00" & "01" & Pole("04 ", 36),
+                        "   2" & Pole("Czy wyzdrowieje?", 64) & "07.06.2006  13:00" & "02" & Pole("01 02 03 ", 36))
+            ZapiszStare("Archiwum\Tarot.dat",
+                        "   1" & Pole("Czy zdobede prace?", 64) & "08.08.2008 08:08" & "01" & "02" & "C " & "L" & "B" & Pole("12 03 07 ", 135),
+                        "   2" & Pole("Czy sie pogodzimy?", 64) & "09.08.2008 09:09" & "01" & "03" & "C " & "L" & "B" & Pole("01 02 03 04 05 ", 135))
+            Dim teksty = Komunikaty(konwersja)
+            Assert.Contains("Przekonwertowano plik Runy.dat", teksty)
+            Assert.Contains("Przekonwertowano plik Tarot.dat" & vbCrLf & "do długości rekordu 228 bajtów, uwzględniający wybór talii Tarota." & vbCrLf & "Zakończono konwersję baz dywinacyjnych", teksty)
+            Dim tarot = Archiwum(Forms.frmEzo.mnuArch_Tarot, Function() Forms.frmArch_Tarot)
+            Assert.Contains("Czy zdobede prace?", tarot)
+            Assert.Contains("Czy sie pogodzimy?", tarot)
+            Dim runy = Archiwum(Forms.frmEzo.mnuArch_Runy, Function() Forms.frmArch_Runy)
+            Assert.Contains("Czy spotkam przyjaciela?", runy)
+            Assert.Contains("Czy wyzdrowieje?", runy)
+
+            ' Astrolog 3.7: Icing.txt of 120-byte records, Runy.txt of 170, Tarot.txt of 271. The
+            ' Runy.dat and Tarot.dat just converted become Runy1.dat and Tarot1.dat.
+            ZapiszStare("Archiwum\Icing.txt",
+                        Pole("Czy zmienic prace?", 97) & "12.03.2001  14:25" & "km1245",
+                        Pole("Czy wyjechac?", 97) & "13.03.2001  09:05" & "zg0263")
+            ZapiszStare("Archiwum\Runy.txt",
+                        Pole("Czy zdam egzamin?", 97) & "01.02.2003  10:15" & "01" & Pole("05+", 54),
+                        Pole("Czy kupic dom?", 97) & "02.02.2003  11:20" & "02" & Pole("01+02+03+", 54))
+            ZapiszStare("Archiwum\Tarot.txt",
+                        Pole("Czy wygram sprawe?", 97) & "04.05.2002 16:40" & "01000000000" & "02" & Pole("12+03+07+", 145),
+                        Pole("Czy to dobry czas?", 97) & "05.05.2002 17:45" & "01000000000" & "03" & Pole("01+02+03+04+05+", 145))
+            teksty = Komunikaty(konwersja)
+            Assert.Contains("Przekonwertowano plik Icing.txt jako Iching.dat", teksty)
+            Assert.Contains("Istniejący plik Runy.dat zmieniono na Runy1.dat", teksty)
+            Assert.Contains("Przekonwertowano plik Runy.txt jako Runy.dat", teksty)
+            Assert.Contains("Istniejący plik Tarot.dat zmieniono na Tarot1.dat", teksty)
+            Assert.Contains("Przekonwertowano plik Tarot.txt jako Tarot.dat" & vbCrLf & "Zakończono konwersję baz dywinacyjnych", teksty)
+            Assert.False(File.Exists(Path.Combine(folder, "roboczy.dat")))
+            Assert.False(File.Exists(Path.Combine(folder, "Icing.txt")))
+            Dim yiJing = Archiwum(Forms.frmEzo.mnuArch_Icing, Function() Forms.frmArch_YiJing)
+            Assert.Contains("Czy zmienic prace?", yiJing)
+            Assert.Contains("Czy wyjechac?", yiJing)
+            tarot = Archiwum(Forms.frmEzo.mnuArch_Tarot, Function() Forms.frmArch_Tarot)
+            Assert.Contains("Czy wygram sprawe?", tarot)
+            Assert.Contains("Czy to dobry czas?", tarot)
+            runy = Archiwum(Forms.frmEzo.mnuArch_Runy, Function() Forms.frmArch_Runy)
+            Assert.Contains("Czy zdam egzamin?", runy)
+            Assert.Contains("Czy kupic dom?", runy)
+        Finally
+            Directory.Delete(folder, True)
+            My.Computer.FileSystem.CopyDirectory(zapas, folder, True)
+            Directory.Delete(zapas, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Archiwizacja_wczytanie_z_Backup_i_brak_folderu_zewnetrznego()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        Dim opis = Sciezka("Opisy/Kopia testowa.txt")
+        File.WriteAllText(opis, "kopia")
+        ' A Backup folder with data in it makes the program ask first whether to overwrite it.
+        If Directory.Exists(Sciezka("Backup")) Then Directory.Delete(Sciezka("Backup"), True)
+        Try
+            Forms.frmEzo.mnuBackupZapis.PerformClick()
+            Dim b = Forms.frmBackup
+            Assert.Contains("Kopia testowa.txt", b.lstOpisy.Items.Cast(Of String))
+            ' No copy to the outside folder.
+            Dim teksty = Komunikaty(Sub() b.cmdZapisz.PerformClick(), DialogResult.No)
+            Assert.Equal({"Czy chcesz zarchiwizować dane również w folderze zewnętrznym?",
+                          "Dane ezoteryczne zostały zarchiwizowane w folderze " & Sciezka("Backup")}, teksty)
+            Assert.Equal("kopia", File.ReadAllText(Sciezka("Backup/Opisy/Kopia testowa.txt")))
+            Assert.True(File.Exists(Sciezka("Backup/Archiwum/Tarot.dat")))
+            b.cmdExit.PerformClick()
+            Assert.True(MenuGotowe())
+
+            ' Read back from Backup, without keeping the current files in Kopia.
+            File.Delete(opis)
+            teksty = Komunikaty(Sub() Forms.frmEzo.mnuBackupWczyt.PerformClick(), DialogResult.No)
+            Assert.Equal("Przekopiowano pliki archiwizacyjne z folderu Backup do folderów programu Ezoteryk", teksty.Last())
+            Assert.Equal("kopia", File.ReadAllText(opis))
+
+            teksty = Komunikaty(Sub() Forms.frmEzo.mnuTransferDanych.PerformClick())
+            Assert.Equal({"Brak, folderu zewnętrznego C:\Ezoteryk_Kopia_Danych"}, teksty)
+        Finally
+            File.Delete(opis)
+        End Try
+    End Sub
+
     <Fact>
     Sub Edytor_pisze_zamienia_zapisuje_otwiera_i_wysyla_do_Worda()
         ZaSprawdzeniem.Start()
-        Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled, 30))
+        Assert.True(MenuGotowe())
+        Dim plik = Sciezka("Opisy/Nowak Jan.txt").Replace("\", "/")
+        Dim word = Sciezka("Opisy_Word/Nowak Jan.docx")
+        File.Delete(plik)
+        File.Delete(word)
         Forms.frmEzo.mnuEdytor.PerformClick()
         Dim e = Forms.frmEdytor
         Assert.True(e.Visible)
         e.mnuFileNew.PerformClick()
         e.RichTextBox1.Text = "Ala ma kota. Kot ma Ale."
+
         e.mnuEditRename.PerformClick()
         e.txtFind.Text = "ma"
         e.txtRename.Text = "lubi"
-        Console.WriteLine(String.Join("|", Komunikaty(Sub() e.cmdRenameAll.PerformClick())))
-        Console.WriteLine(e.RichTextBox1.Text)
+        Assert.Equal({"Dokonano 2 zmiany."}, Komunikaty(Sub() e.cmdRenameAll.PerformClick()))
+        Assert.Equal("Ala lubi kota. Kot lubi Ale.", e.RichTextBox1.Text)
         e.mnuEditFind.PerformClick()
         e.txtFind.Text = "lubi"
-        Console.WriteLine(String.Join("|", Komunikaty(Sub() e.cmdFindAll.PerformClick())))
-        Dim plikOpisu = Sciezka("Opisy/Nowak Jan.txt").Replace("\", "/")
-        File.Delete(plikOpisu)
-        Console.WriteLine(String.Join("|", WybierzPlik(e.SaveFileDialog1, plikOpisu, Sub() e.mnuFileSaveAs.PerformClick())))
-        Console.WriteLine(File.Exists(plikOpisu) & " " & If(File.Exists(plikOpisu), File.ReadAllText(plikOpisu), ""))
+        Assert.Equal({"Znaleziono 2 miejsca z szukanym tekstem"}, Komunikaty(Sub() e.cmdFindAll.PerformClick()))
+
+        WybierzPlik(e.SaveFileDialog1, plik, Sub() e.mnuFileSaveAs.PerformClick())
+        Assert.Equal("Ala lubi kota. Kot lubi Ale.", File.ReadAllText(plik).TrimEnd())
         e.mnuFileNew.PerformClick()
-        Console.WriteLine(String.Join("|", WybierzPlik(e.OpenFileDialog1, plikOpisu, Sub() e.mnuFileOpen.PerformClick())))
-        Console.WriteLine("po otwarciu: " & e.RichTextBox1.Text & " osoba=" & osobabior)
-        Console.WriteLine(String.Join("|", Komunikaty(Sub() e.mnuWord.PerformClick())))
-        Console.WriteLine(String.Join("|", Directory.GetFiles(Sciezka("Opisy_Word"))))
+        WybierzPlik(e.OpenFileDialog1, plik, Sub() e.mnuFileOpen.PerformClick())
+        Assert.Equal("Ala lubi kota. Kot lubi Ale.", e.RichTextBox1.Text.TrimEnd())
+
+        Dim teksty = Komunikaty(Sub() e.mnuWord.PerformClick())
+        Assert.StartsWith("Opis interpretacyjny karty numerologicznej osoby Jan Nowak został zapisany w pliku ", Assert.Single(teksty))
+        Assert.Equal("Ala lubi kota. Kot lubi Ale.", File.ReadAllText(word).TrimEnd())
+
+        ' Clipboard, the standard font and colours, the font and colour dialogs, preview and print.
         e.RichTextBox1.SelectAll()
         e.mnuEditCopy.PerformClick()
-        Console.WriteLine("schowek: " & Clipboard.GetText())
-        Console.WriteLine("podglad " & String.Join("|", Okna(Sub() e.mnuFilePreview.PerformClick())))
-        Console.WriteLine("strona " & String.Join("|", Okna(Sub() e.mnuUstawienia.PerformClick())))
-        Console.WriteLine("czcionka " & String.Join("|", Okna(Sub() e.mnuFont.PerformClick())))
-        Console.WriteLine("kolor " & String.Join("|", Okna(Sub() e.mnuKolorTła.PerformClick())))
+        Assert.Equal(e.RichTextBox1.Text, Clipboard.GetText())
         e.mnuDomyuśłne.PerformClick()
-        Console.WriteLine("druk " & String.Join("|", Okna(Sub() e.mnuFilePrint.PerformClick())))
+        Assert.Equal(Color.White, e.RichTextBox1.BackColor)
+        Assert.Contains("DialogForm", Okna(Sub() e.mnuFont.PerformClick()))
+        Assert.Contains("DialogForm", Okna(Sub() e.mnuKolorTekstu.PerformClick()))
+        Assert.Contains("PrintPreviewDialog", Okna(Sub() e.mnuFilePreview.PerformClick()))
+        Assert.Contains("DialogForm", Okna(Sub() e.mnuFilePrint.PerformClick()))
+
         e.mnuFileExit.PerformClick()
-        Console.WriteLine(Czekaj(Function() Forms.frmEzo.MenuEzo1.Visible AndAlso Not e.Visible, 30))
+        Assert.True(Czekaj(Function() Not e.Visible AndAlso Not Forms.frmEzo.Timer1.Enabled AndAlso Forms.frmEzo.MenuEzo1.Visible, 30))
+        File.Delete(plik)
+    End Sub
+
+    <Fact>
+    Sub Edytor_otwiera_opis_osoby_przykladowej_a_o_tekst_zrodlowy_odpowiada_brakiem_pliku()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        ' The numerology chart leaves these for its person: Kowalski Klaudiusz, born 14.04.1985.
+        l0 = 1 : ybior = 1985 : mbior = 4 : dbior = 14
+        Forms.frmEzo.mnuEdytor.PerformClick()
+        Dim e = Forms.frmEdytor
+        Assert.Equal(File.ReadAllText(Sciezka("Opisy/Kowalski Klaudiusz.txt")).Replace(vbCr, "").TrimEnd(), e.RichTextBox1.Text.Replace(vbCr, "").TrimEnd())
+        Assert.True(e.optMezczyzna.Checked)
+        Assert.False(e.optKobieta.Enabled)
+
+        ' The source texts (Interpre) are not shipped: asking for one gets the code's own answer.
+        e.mnuNumer.PerformClick()
+        Assert.Equal(633, e.cboNumer.Items.Count)
+        Dim teksty = Komunikaty(Sub() e.cboNumer.SelectedIndex = 0)
+        Assert.StartsWith("Błąd nr 76 ", Assert.Single(teksty))
+        Assert.Contains("Droga.num", teksty(0))
+
+        e.mnuFileExit.PerformClick()
+        Assert.False(e.Visible)
+        ' błąd() showed the chart window behind the menu, with nothing drawn in it: closed.
+        Forms.frm1.Close()
+        l0 = 0
+    End Sub
+
+    <Fact>
+    Sub Ustawienia_zapisane_wracaja_przy_nastepnym_starcie()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        Dim ustaw = Sciezka("ustaw.txt")
+        Dim bylo = File.ReadAllText(ustaw)
+        Try
+            Forms.frmEzo.mnuWlasne.PerformClick()
+            Dim u = Forms.frmUstawienia
+            Assert.True(u.Visible)
+            ' Background 4 for tarot (frmBarwy) and for cards (frmBarwyKlas), the slow tarot pace.
+            u.cmdTarotKolor.PerformClick()
+            Assert.True(Forms.frmBarwy.Visible)
+            Forms.frmBarwy.cmdKolor4.PerformClick()
+            Forms.frmBarwy.cmdAkceptuj.PerformClick()
+            Assert.True(u.Visible)
+            Assert.Equal("Wybór koloru tła rozkładów Tarota: 4", u.cmdTarotKolor.Text)
+            u.cmdKartyKolor.PerformClick()
+            Assert.True(Forms.frmBarwyKlas.Visible)
+            Forms.frmBarwyKlas.cmdKolor4.PerformClick()
+            Forms.frmBarwyKlas.cmdAkceptuj.PerformClick()
+            Assert.True(u.Visible)
+            u.optWT.Checked = True
+            Assert.Empty(Komunikaty(Sub() u.cmdAkceptuj.PerformClick()))
+            Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Visible AndAlso Not u.Visible, 10))
+            Dim zmienione = bylo.TrimEnd().Split(","c)
+            zmienione(5) = "W" : zmienione(6) = "4" : zmienione(9) = "4"
+            Assert.Equal(String.Join(",", zmienione), File.ReadAllText(ustaw).TrimEnd())
+
+            ' The next start: ustaw.txt read as Main reads it, then Main's settings step.
+            tczas = 0 : tlo = 0 : tloK = 0
+            CzytajUstawienia()
+            ZaSprawdzeniem.Ustawienia()
+            Assert.Equal(4.0!, tczas)
+            Assert.Equal(CByte(4), tlo)
+            Assert.Equal(CByte(4), tloK)
+            Assert.Equal(Color.FromArgb(0, 0, 64), wybraneTlo)
+
+            ' Standard settings put back the program's own choices (tarot background 3, pace N; the
+            ' diamond is the list's first, as its handler forces it).
+            Forms.frmEzo.mnuUstawNasze.PerformClick()
+            Forms.frmUstawienia.cmdAkceptuj.PerformClick()
+            Assert.Equal("N,S,N,N,C,N,3,D,N,1,3,N,N,V,T,K,T,D,T,T,L,T,T", File.ReadAllText(ustaw).TrimEnd())
+        Finally
+            File.WriteAllText(ustaw, bylo)
+            CzytajUstawienia()
+            ZaSprawdzeniem.Ustawienia()
+            ' Accepting leaves the settings' title over the menu; back to the menu proper.
+            wczytajMenu()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Pomoc_opis_programu_o_programie_i_rozdzielczosc()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        Dim bylo = wyraz
+
+        ' Opis programu: Shell starts pomoc.bat, which writes the description on the standard
+        ' output it inherits (here a file of the test's).
+        Dim wyjscie = Path.GetTempFileName()
+        Try
+            Dim plik = open(wyjscie, 1)
+            Dim stdout = dup(1)
+            dup2(plik, 1)
+            Try
+                Forms.frmEzo.mnuInstrukcja.PerformClick()
+            Finally
+                dup2(stdout, 1)
+                close(stdout)
+                close(plik)
+            End Try
+            Assert.True(Czekaj(Function() File.ReadAllText(wyjscie).Contains("EZOTERYK 2.0 DEMO - opis programu"), 10))
+        Finally
+            File.Delete(wyjscie)
+        End Try
+
+        ' O Programie shows the licence data as odczyt leaves them (empty behind this check).
+        Forms.frmEzo.mnuInfo.PerformClick()
+        Dim o = Forms.frmOProgramie
+        Assert.True(o.Visible)
+        Assert.Equal("UŻYTKOWNIK:" & vbCrLf & "Wersja 2.0 " & vbCrLf & "Nr programu: 0" & vbCrLf & "Data zakupu programu: " & vbCrLf & "Nr klucza USB: ", o.lblUzytkownik.Text)
+        o.OKButton.PerformClick()
+        Assert.True(Czekaj(Function() Not o.Visible, 30))
+        ' OK left wyraz "meta", which a fade of frmEzo started later by a test would take for Koniec.
+        wyraz = bylo
+
+        ' Odczyt rozdzielczości: the screen as the stand-in of GetDeviceCaps reads it.
+        Dim teksty = Komunikaty(Sub() Forms.frmEzo.mnuOdczytPixeli.PerformClick())
+        Assert.Equal({"Rozdzielczość pionowa ekranu: " & Screen.PrimaryScreen.Bounds.Height & " pixeli" & vbCrLf &
+                      "Rozdzielczość pozioma ekranu: " & Screen.PrimaryScreen.Bounds.Width & " pixeli" & vbCrLf &
+                      "Skala 100 %"}, teksty)
+    End Sub
+
+    ''' <summary>
+    ''' Koniec ends the process (End), so the program runs in a second process, in a copy of the
+    ''' program's folder: there this same test, seeing EZOTERYK_KONIEC, starts and chooses Koniec.
+    ''' The first process then looks at what the end left behind.
+    ''' </summary>
+    <Fact>
+    Sub Koniec_zapisuje_Spisy_i_usuwa_pliki_tymczasowe()
+        If Environment.GetEnvironmentVariable("EZOTERYK_KONIEC") = "1" Then
+            ZaSprawdzeniem.Start()
+            Assert.True(MenuGotowe())
+            ' A setting changed but not accepted: without a right plik.dat it is not saved.
+            iDruk(6) = "W"
+            Forms.frmEzo.mnuExit.PerformClick()
+            Czekaj(Function() False, 60)
+            Assert.Fail("Koniec did not end the program")
+        End If
+
+        Dim kopia = Path.Combine(Path.GetTempPath(), "e17_koniec_" & Process.GetCurrentProcess().Id)
+        My.Computer.FileSystem.CopyDirectory(Application.StartupPath, kopia, True)
+        Try
+            File.Delete(Path.Combine(kopia, "Osoby/Spisy.txt"))
+            File.WriteAllText(Path.Combine(kopia, "biezacy.dat"), "")
+            Dim ustawienia = File.ReadAllText(Path.Combine(kopia, "ustaw.txt"))
+            Dim start As New ProcessStartInfo("mono", "xunit.console.exe Ezoteryk.Tests.dll -noappdomain -method Ezoteryk.NarzedziaTest.Koniec_zapisuje_Spisy_i_usuwa_pliki_tymczasowe") With {
+                .WorkingDirectory = kopia, .UseShellExecute = False, .RedirectStandardOutput = True}
+            start.EnvironmentVariables("EZOTERYK_KONIEC") = "1"
+            Using program = Process.Start(start)
+                Dim wynik = program.StandardOutput.ReadToEnd()
+                Assert.True(program.WaitForExit(120000))
+                Assert.True(program.ExitCode = 0, wynik)
+            End Using
+            Assert.Equal({"Osoby"}, File.ReadAllLines(Path.Combine(kopia, "Osoby/Spisy.txt")))
+            Assert.Empty(Directory.GetFiles(kopia, "druk*.prn"))
+            Assert.False(File.Exists(Path.Combine(kopia, "biezacy.dat")))
+            Assert.Equal(ustawienia, File.ReadAllText(Path.Combine(kopia, "ustaw.txt")))
+        Finally
+            Directory.Delete(kopia, True)
+        End Try
     End Sub
 
 End Class

@@ -1,90 +1,265 @@
+''' <summary>
+''' Runy (jobs 13-15): frmEzo -> Runy opens frmRuny; a question and a layout the demo allows are
+''' cast, the runes the user clicks are shown in frmRuny1/2/3 (one large in frmKamien), Zapisz
+''' saves them to Archiwum\Runy.dat, and Archiwum -> Runy lists, redraws and deletes them.
+''' </summary>
 Public Class RunyTest
 
-    Shared Sub Klik(c As Control)
+    ''' <summary>Errors raised in the program's message loop while a test runs.</summary>
+    Private ReadOnly bledy As New List(Of String)
+
+    Private Sub Blad(sender As Object, e As Threading.ThreadExceptionEventArgs)
+        bledy.Add(e.Exception.ToString())
+    End Sub
+
+    ''' <summary>A click on a picture, as the user's mouse gives it (the handlers are private).</summary>
+    Private Shared Sub Klik(c As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    Shared Sub Log(s As String)
-        Console.WriteLine(s)
+    ''' <summary>The mouse entering a control.</summary>
+    Private Shared Sub Wejdz(c As Control)
+        GetType(Control).GetMethod("OnMouseEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    Shared Sub krok(nazwa As String, a As Action, Optional odp As DialogResult = DialogResult.OK)
+    ''' <summary>The mouse entering a control and moving over it.</summary>
+    Private Shared Sub Najedz(c As Control)
+        Wejdz(c)
+        GetType(Control).GetMethod("OnMouseMove", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0)})
+    End Sub
+
+    ''' <summary>Runs a step as the user makes it and lets the program's events run after it.</summary>
+    Private Shared Function Krok(akcja As Action, Optional odpowiedz As DialogResult = DialogResult.OK) As List(Of String)
+        Dim teksty = Komunikaty(akcja, odpowiedz)
+        Czekaj(Function() False, 0)
+        Return teksty
+    End Function
+
+    Private Shared Function Rekordy() As Integer
+        Return If(IO.File.Exists(Sciezka("Archiwum\Runy.dat")), CInt(FileLen(Sciezka("Archiwum\Runy.dat")) \ 125), 0)
+    End Function
+
+    ''' <summary>The picture the program shows for one signed three-character rune field.</summary>
+    Private Shared Function Obrazek(pole As String) As String
+        Dim n = CShort(pole)
+        Return "Runa" & Strings.Right(Str(Math.Abs(n)), 2) & If(n < 0, "o", "") & ".jpg"
+    End Function
+
+    Private kultura As Globalization.CultureInfo
+
+    ''' <summary>
+    ''' From the menu: Runy, as frmEzo's menu opens it. The program runs on a Polish system: the VB
+    ''' runtime writes the archive's fixed-length texts in the ANSI code page of the current culture
+    ''' (1250 for pl-PL), so a question with Polish letters comes back as typed.
+    ''' </summary>
+    Private Function Runy() As frmRuny
+        ZaSprawdzeniem.Start()
+        AddHandler Application.ThreadException, AddressOf Blad
+        kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pl-PL")
+        Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled, 30))
         Try
-            Dim msg = Komunikaty(a, odp)
-            Log(nazwa & ": " & String.Join("|", msg) & " forma=" & forma & " horoskop=" & horoskop & " j=" & j & " k=" & k & " tekst=" & Forms.frmEzo.Text)
-        Catch ex As Exception
-            Log(nazwa & " WYJATEK " & ex.ToString())
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuRuny.PerformClick()))
+            Assert.True(Forms.frmRuny.Visible)
+            Assert.Equal("Zadaj pytanie, wpisz je do okienka tekstowego i wybierz układ run", Forms.frmRuny.txtUwagi.Text)
+        Catch
+            Menu()
+            Throw
+        End Try
+        Return Forms.frmRuny
+    End Function
+
+    ''' <summary>Back to the menu, as the user leaves (also after a failed step).</summary>
+    Private Sub Menu()
+        Krok(Sub() Forms.frmEzo.mnuMenu.PerformClick())
+        RemoveHandler Application.ThreadException, AddressOf Blad
+        Threading.Thread.CurrentThread.CurrentCulture = kultura
+    End Sub
+
+    ''' <summary>
+    ''' One casting: the question typed in, the layout chosen, Rozłóż runy, then a click on ile of
+    ''' the 24 runes laid face down. Returns the picked runes as the program keeps them (runkiarch).
+    ''' </summary>
+    Private Shared Function Rzut(f As frmRuny, pytanie As String, uklad As String, ile As Integer, uwagi As String) As String
+        Krok(Sub()
+                 f.txtPytanie.Focus()
+                 f.txtPytanie.Text = pytanie
+                 f.cmdRozloz.Focus()
+             End Sub)
+        Assert.Empty(Krok(Sub() f.cboUkłady.SelectedIndex = f.cboUkłady.Items.IndexOf(uklad)))
+        Assert.Empty(Krok(Sub() f.cmdRozloz.PerformClick()))
+        Assert.Equal(uwagi, f.txtUwagi.Text)
+        Dim lezace = f.Controls.OfType(Of PictureBox).Where(Function(p) p.Visible AndAlso p.Name.StartsWith("imgRuna")).ToList()
+        Assert.Equal(24, lezace.Count)
+        For n = 0 To ile - 1
+            Dim runa = lezace(n)
+            Assert.Empty(Krok(Sub() Klik(runa)))
+        Next
+        Assert.False(f.Visible)
+        Assert.Equal(3 * ile, Len(runkiarch))
+        Return runkiarch
+    End Function
+
+    <Fact>
+    Sub Rzut_dwoma_ukladami_pokazuje_wybrane_runy_a_jedna_duza()
+        Dim f = Runy()
+        Try
+            Dim runki = Rzut(f, "Czy zdam egzamin?", "Trzy Norny [ 2]", 3, "Wybierz trzy runy z 24 wyłożonych, klikając w nie myszą")
+            Dim r1 = Forms.frmRuny1
+            Assert.True(r1.Visible)
+            Assert.Equal("Runy1", forma)
+            Assert.Equal("Pytanie: Czy zdam egzamin?", r1.lblPytanie.Text)
+            Assert.Equal("TRZY NORNY", r1.lblUkład.Text)
+            Assert.Equal("1 - " & runukł(2, 1), r1.lblRuna0.Text)
+            For Each obraz In {r1.imgRuna0, r1.imgRuna1, r1.imgRuna2}
+                Assert.NotNull(obraz.Image)
+            Next
+            Assert.EndsWith("/Runy/" & Obrazek(Mid(runki, 4, 3)), runka(1))
+            ' The mouse over the second rune shows it large in frmKamien; onto the form, it goes.
+            Krok(Sub() Najedz(r1.imgRuna1))
+            Dim druga = CShort(Mid(runki, 4, 3))
+            Assert.True(Forms.frmKamien.Visible)
+            Assert.Equal(runa0(Math.Abs(druga)) & If(druga < 0, " (odwr.)", ""), Forms.frmKamien.lblNazwa.Text)
+            Assert.NotNull(Forms.frmKamien.imgKamien.Image)
+            Krok(Sub() Wejdz(r1))
+            Assert.False(Forms.frmKamien.Visible)
+
+            ' Następny: the next casting, with another layout.
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick()))
+            Assert.True(f.Visible)
+            Assert.Equal("Runy", forma)
+            Rzut(f, "Czy wyjadę?", "Chusta Eddy [ 5]", 4, "Wybierz cztery runy z 24 wyłożonych, klikając w nie myszą")
+            Dim r2 = Forms.frmRuny2
+            Assert.True(r2.Visible)
+            Assert.Equal("CHUSTA EDDY", r2.lblUkład.Text)
+            For Each obraz In {r2.imgRuna0, r2.imgRuna1, r2.imgRuna2, r2.imgRuna3}
+                Assert.NotNull(obraz.Image)
+            Next
+            Assert.Empty(bledy)
+        Finally
+            Menu()
         End Try
     End Sub
 
     <Fact>
-    Sub Probny()
-        ZaSprawdzeniem.Start()
-        AddHandler Application.ThreadException, Sub(s, e) Log("THREADEXC " & e.Exception.ToString())
-        Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled, 30))
-        krok("menu", Sub() Forms.frmEzo.mnuRuny.PerformClick())
-        Czekaj(Function() Forms.frmEzo.Opacity = 1, 30)
-        Dim f = Forms.frmRuny
-        Log("runy vis=" & f.Visible & " items=" & f.cboUkłady.Items.Count & " uwagi=" & f.txtUwagi.Text)
-        krok("pyt", Sub() f.txtPytanie.Text = "Czy zdam egzamin?")
-        krok("ukl", Sub() f.cboUkłady.SelectedIndex = f.cboUkłady.Items.IndexOf("Trzy Norny [ 2]"))
-        krok("rozloz", Sub() f.cmdRozloz.PerformClick())
-        Dim widoczne = f.Controls.OfType(Of PictureBox).Where(Function(p) p.Visible AndAlso p.Name.StartsWith("imgRuna")).ToList()
-        Log("widoczne " & widoczne.Count & " uwagi=" & f.txtUwagi.Text)
-        For n = 0 To 2
-            Dim p = widoczne(n)
-            krok("klik " & p.Name, Sub() Klik(p))
-        Next
-        Log("runy1 vis=" & Forms.frmRuny1.Visible & " runka0=" & runka(0) & " runkiarch=[" & runkiarch & "]")
-        Application.DoEvents()
-        Dim przed = If(IO.File.Exists(Sciezka("Archiwum\Runy.dat")), FileLen(Sciezka("Archiwum\Runy.dat")), -1)
-        krok("zapisz", Sub() Forms.frmEzo.mnuZapisz.PerformClick())
-        Log("dlug " & przed & " -> " & FileLen(Sciezka("Archiwum\Runy.dat")))
-        Application.DoEvents()
-        Dim wid = Function(c As Control) CBool(GetType(Control).GetField("is_visible", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(c))
-        Log("A runy isvis=" & wid(Forms.frmRuny) & " runy1 isvis=" & wid(Forms.frmRuny1))
-        Forms.frmEzo.Hide()
-        Log("B runy isvis=" & wid(Forms.frmRuny) & " runy1 isvis=" & wid(Forms.frmRuny1))
-        Forms.frmRuny.Show()
-        Log("C runy isvis=" & wid(Forms.frmRuny) & " runy1 isvis=" & wid(Forms.frmRuny1))
-        Forms.frmRuny1.Close()
-        Log("D runy isvis=" & wid(Forms.frmRuny))
-        Forms.frmEzo.Show()
-        Log("E runy isvis=" & wid(Forms.frmRuny) & " vis=" & Forms.frmRuny.Visible)
-        Exit Sub
-        f = Forms.frmRuny
-        krok("pyt2", Sub() f.txtPytanie.Text = "Czy wyjadę?")
-        krok("ukl2", Sub() f.cboUkłady.SelectedIndex = f.cboUkłady.Items.IndexOf("Chusta Eddy [ 5]"))
-        krok("rozloz2", Sub() f.cmdRozloz.PerformClick())
-        widoczne = f.Controls.OfType(Of PictureBox).Where(Function(p) p.Visible AndAlso p.Name.StartsWith("imgRuna")).ToList()
-        Log("widoczne " & widoczne.Count & " uwagi=" & f.txtUwagi.Text)
-        For n = 0 To 3
-            Dim p = widoczne(n)
-            krok("klik " & p.Name, Sub() Klik(p))
-        Next
-        Log("runy2 vis=" & Forms.frmRuny2.Visible & " runka0=" & runka(0) & " runkiarch=[" & runkiarch & "]")
-        krok("zapisz2", Sub() Forms.frmEzo.mnuZapisz.PerformClick(), DialogResult.Yes)
-        Log("dlug -> " & FileLen(Sciezka("Archiwum\Runy.dat")))
-        krok("menu2", Sub() Forms.frmEzo.mnuMenu.PerformClick())
-        krok("archiwum", Sub() Forms.frmEzo.mnuArch_Runy.PerformClick())
-        Dim a = Forms.frmArch_Runy
-        Log("arch vis=" & a.Visible & " rows=" & a.dgvArchiwum.Rows.Count & " combo=" & a.ToolStripArchiwum.Items.Count & " pyt=" & a.txtPytanie.Text & " ukl=" & a.lblDewinacja.Text & " cur=" & a.BindingNavigatorCurrentIndex.Text)
-        krok("ostatni", Sub() a.BindingNavigatorMoveLastIndex.PerformClick())
-        Log("arch pyt=" & a.txtPytanie.Text & " ukl=" & a.lblDewinacja.Text & " cur=" & a.BindingNavigatorCurrentIndex.Text & " en=" & a.BindingNavigatorMovePreviousIndex.Enabled)
-        krok("poprz", Sub() a.BindingNavigatorMovePreviousIndex.PerformClick())
-        Log("arch pyt=" & a.txtPytanie.Text & " ukl=" & a.lblDewinacja.Text & " cur=" & a.BindingNavigatorCurrentIndex.Text & " en=" & a.BindingNavigatorMoveNextIndex.Enabled)
-        krok("nast", Sub() a.BindingNavigatorMoveNextIndex.PerformClick())
-        Log("arch pyt=" & a.txtPytanie.Text & " ukl=" & a.lblDewinacja.Text & " cur=" & a.BindingNavigatorCurrentIndex.Text)
-        krok("odtworz", Sub() Forms.frmEzo.mnuOdtwórz.PerformClick())
-        Log("runy2 vis=" & Forms.frmRuny2.Visible & " runy1 vis=" & Forms.frmRuny1.Visible & " runka0=" & runka(0))
-        krok("wykresl", Sub() Forms.frmEzo.mnuWykresl.PerformClick())
-        krok("menu3", Sub() Forms.frmEzo.mnuMenu.PerformClick())
-        krok("archiwum2", Sub() Forms.frmEzo.mnuArch_Runy.PerformClick())
-        a = Forms.frmArch_Runy
-        Log("arch vis=" & a.Visible & " rows=" & a.dgvArchiwum.Rows.Count)
-        krok("ostatni2", Sub() a.BindingNavigatorMoveLastIndex.PerformClick())
-        krok("usun", Sub() Forms.frmEzo.mnuUsunDew.PerformClick(), DialogResult.Yes)
-        Log("arch vis=" & a.Visible & " rows=" & a.dgvArchiwum.Rows.Count & " dlug=" & FileLen(Sciezka("Archiwum\Runy.dat")))
+    Sub Futhark_starszy_pokazuje_24_runy_a_najechana_duza()
+        Dim f = Runy()
+        Try
+            Assert.Empty(Krok(Sub() f.cboUkłady.SelectedIndex = f.cboUkłady.Items.IndexOf("Futhark starszy [ 0]")))
+            Assert.Empty(Krok(Sub() f.cmdRozloz.PerformClick()))
+            Dim r0 = Forms.frmRuny0
+            Assert.True(r0.Visible)
+            Assert.Equal("Runy0", forma)
+            Assert.Equal(24, k)
+            Assert.EndsWith("F U T H A R K   S T A R S Z Y", Forms.frmEzo.Text)
+            ' The sixth rune (index 5) under the mouse: KENAZ with its meaning and picture.
+            Krok(Sub() Najedz(r0.imgRuna5))
+            Assert.True(Forms.frmKamien.Visible)
+            Assert.Equal(runa0(6), Forms.frmKamien.lblNazwa.Text)
+            Assert.Equal(runa0a(6), Forms.frmKamien.lblKamien.Text)
+            Assert.NotNull(Forms.frmKamien.imgKamien.Image)
+            Krok(Sub() Wejdz(r0))
+            Assert.False(Forms.frmKamien.Visible)
+            Assert.Empty(bledy)
+        Finally
+            Menu()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Zapisany_rzut_archiwum_pokazuje_odtwarza_i_usuwa()
+        Dim przed = Rekordy()
+        Dim f = Runy()
+        Try
+            Dim runki1 = Rzut(f, "Czy kupię dom?", "Pięć run [ 7]", 5, "Wybierz pięć run z 24 wyłożonych, klikając w nie myszą")
+            Assert.True(Forms.frmRuny3.Visible)
+            Assert.NotNull(Forms.frmRuny3.imgRuna4.Image)
+            ' Zapisz adds the reading to Archiwum\Runy.dat (created by the first one).
+            Assert.Equal({"Czy na pewno chcesz zapisać rozkład run do archiwum ?", "Układ Run został zapisany w archiwum"},
+                         Krok(Sub() Forms.frmEzo.mnuZapisz.PerformClick(), DialogResult.Yes))
+            Assert.Equal(przed + 1, Rekordy())
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick()))
+            Rzut(f, "Czy wygram?", "Runa Odyna [ 1]", 1, "Wybierz jedną runę z 24 wyłożonych, klikając w nią myszą")
+            Assert.True(Forms.frmRuny1.Visible)
+            Krok(Sub() Forms.frmEzo.mnuZapisz.PerformClick(), DialogResult.Yes)
+            Assert.Equal(przed + 2, Rekordy())
+            Krok(Sub() Forms.frmEzo.mnuMenu.PerformClick())
+
+            ' Archiwum -> Runy lists them; the navigator moves between them and stays usable.
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuArch_Runy.PerformClick()))
+            Dim a = Forms.frmArch_Runy
+            Assert.True(a.Visible)
+            Assert.Equal(przed + 2, a.dgvArchiwum.Rows.Count)
+            Krok(Sub() a.BindingNavigatorMoveLastIndex.PerformClick())
+            Assert.Equal("Czy wygram?", a.txtPytanie.Text)
+            Assert.Equal("Runa Odyna", a.lblDewinacja.Text)
+            Assert.Equal((przed + 2).ToString, a.BindingNavigatorCurrentIndex.Text)
+            Krok(Sub() a.BindingNavigatorMovePreviousIndex.PerformClick())
+            Assert.Equal("Czy kupię dom?", a.txtPytanie.Text)
+            Assert.Equal("Pięć run", a.lblDewinacja.Text)
+            Assert.Equal((przed + 1).ToString, a.BindingNavigatorCurrentIndex.Text)
+            Assert.True(a.BindingNavigatorMovePreviousIndex.Enabled AndAlso a.BindingNavigatorMoveNextIndex.Enabled)
+            Assert.Equal("1 - " & runa0(Math.Abs(CShort(Mid(runki1, 1, 3)))) & If(CShort(Mid(runki1, 1, 3)) < 0, " (odwr.)", ""), a.lblRuna0.Text)
+            Assert.True(a.imgRuna4.Visible)
+            Assert.False(a.imgRuna5.Visible)
+
+            ' Odtwórz redraws it from the archive.
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuOdtwórz.PerformClick()))
+            Dim r3 = Forms.frmRuny3
+            Assert.True(r3.Visible)
+            Assert.Equal("Pytanie: Czy kupię dom?", r3.lblPytanie.Text)
+            Assert.Equal("PIĘĆ RUN", r3.lblUkład.Text)
+            For n = 0 To 4
+                Assert.EndsWith("/Runy/" & Obrazek(Mid(runki1, 3 * n + 1, 3)), runka(n))
+            Next
+            Assert.NotNull(r3.imgRuna4.Image)
+            Krok(Sub() Forms.frmEzo.mnuMenu.PerformClick())
+
+            ' Usuń układ Run deletes the reading shown.
+            Krok(Sub() Forms.frmEzo.mnuArch_Runy.PerformClick())
+            a = Forms.frmArch_Runy
+            Krok(Sub() a.BindingNavigatorMoveLastIndex.PerformClick())
+            Dim pytania = Krok(Sub() Forms.frmEzo.mnuUsunDew.PerformClick(), DialogResult.Yes)
+            Assert.StartsWith("Czy na pewno chcesz usunąć układ run " & (przed + 2).ToString, Assert.Single(pytania))
+            Assert.Equal(przed + 1, Rekordy())
+            Assert.Equal(przed + 1, a.dgvArchiwum.Rows.Count)
+            Assert.Equal("Czy kupię dom?", a.txtPytanie.Text)
+            Assert.Empty(bledy)
+        Finally
+            Menu()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Demo_odmawia_innych_ukladow_i_wlasnych_rozkladow()
+        Dim f = Runy()
+        Try
+            Assert.Equal({"W wersji Demo można wyświetlić Futhark starszy i wykonać tylko cztery przykładowe rozkłady: Runa Odyna, Trzy Norny, Chusta Eddy i Pięć run"},
+                         Krok(Sub() f.cboUkłady.SelectedIndex = f.cboUkłady.Items.IndexOf("Trzy runy I [ 3]")))
+            Assert.Equal(f.cboUkłady.Items(0).ToString, f.cboUkłady.Text)
+            ' The user's own layouts: refused, and the own-casting choice (frmWłasnyRuny) stays off.
+            Assert.Equal({"W wersji Demo nie można tworzyć własnych rozkładów run"},
+                         Krok(Sub() f.cboRozkłady.SelectedIndex = f.cboRozkłady.Items.IndexOf("Rozkłady run Użytkownika")))
+            Assert.Equal("Rozkłady run Ezoteryka", f.cboRozkłady.Text)
+            Assert.False(f.optZapis.Enabled)
+            Assert.Empty(bledy)
+        Finally
+            Menu()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Bez_pytania_runy_nie_sa_rozkladane()
+        Dim f = Runy()
+        Try
+            Krok(Sub() f.cboUkłady.SelectedIndex = f.cboUkłady.Items.IndexOf("Trzy Norny [ 2]"))
+            Assert.Equal({"Nie zostało zadane pytanie, na które oczekujesz odpowiedzi"}, Krok(Sub() f.cmdRozloz.PerformClick()))
+            Assert.True(f.Visible)
+            Assert.Empty(f.Controls.OfType(Of PictureBox).Where(Function(p) p.Visible AndAlso p.Name.StartsWith("imgRuna")))
+            Assert.Empty(bledy)
+        Finally
+            Menu()
+        End Try
     End Sub
 
 End Class

@@ -1,61 +1,231 @@
+''' <summary>
+''' The tarot reading (frmEzo -> Tarot), its saving, redrawing and deleting (Zapisz, Odtwórz, Usuń
+''' Dywinację) and its archive (Archiwum), run as frmEzo joins them: the menu items and buttons
+''' are clicked and the program's own code does the rest. Each test starts and ends at the main
+''' menu, with the deck setting it found.
+''' </summary>
 Public Class TarotTest
 
-    Shared Sub Klik(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    ''' <summary>A click on a card picture, as the mouse gives it.</summary>
+    Private Shared Sub Kliknij(karta As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(karta, {EventArgs.Empty})
     End Sub
 
-    Shared Sub Log(s As String)
-        Console.WriteLine(s)
+    ''' <summary>The pointer entering a card picture.</summary>
+    Private Shared Sub Najedz(karta As Control)
+        GetType(Control).GetMethod("OnMouseEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(karta, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The forms of the tarot reading and of its archive.</summary>
+    Private Shared ReadOnly Tarotowe As String() = {"frmTarot", "FrmUklad", "frmSygni", "frmArkan", "frmCiagnij", "frmArch_Tarot"}
+
+    Private Shared Function Zapisane() As Long
+        Return FileLen(Sciezka("Archiwum\Tarot.dat")) \ 228
+    End Function
+
+    ''' <summary>
+    ''' Opens frmTarot from the menu with the deck setting (Ustawienia: P, L or Z) and the chosen
+    ''' part of the deck, and runs akcja; any exception the program raises meanwhile in its event
+    ''' handlers fails the test. The program runs on a Polish system: the VB runtime writes the
+    ''' archive's fixed-length texts in the ANSI code page of the current culture (1250 for
+    ''' pl-PL). Setting and culture are given back at the end.
+    ''' </summary>
+    Private Shared Sub WTarocie(talia As String, akcja As Action(Of frmTarot))
+        ZaSprawdzeniem.Start()
+        Dim bledy As New List(Of String)
+        Dim zlap As Threading.ThreadExceptionEventHandler =
+            Sub(s, e)
+                ' A window that a closed form of another job left behind under Mono gets messages
+                ' for its disposed form: that job's own test answers for it.
+                Dim obcy = TryCast(e.Exception, ObjectDisposedException)
+                If obcy Is Nothing OrElse Tarotowe.Any(Function(n) obcy.ObjectName.StartsWith("Ezoteryk." & n)) Then bledy.Add(e.Exception.ToString())
+            End Sub
+        Dim ustawienie = iDruk(21)
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        AddHandler Application.ThreadException, zlap
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pl-PL")
+        Try
+            Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled, 30))
+            taliaTarota = talia : iDruk(21) = talia
+            Forms.frmEzo.mnuTarot.PerformClick()
+            Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1, 30))
+            Forms.frmTarot.optDuże.Checked = True
+            akcja(Forms.frmTarot)
+            Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled, 30))
+        Finally
+            taliaTarota = ustawienie : iDruk(21) = ustawienie
+            Threading.Thread.CurrentThread.CurrentCulture = kultura
+            RemoveHandler Application.ThreadException, zlap
+        End Try
+        Assert.Empty(bledy)
+    End Sub
+
+    ''' <summary>
+    ''' Nowa sesja; the significators that a reading before left in a form still open are put back
+    ''' with the program's "Ten układ nie wymaga wyboru sygnifikatora", answered as a user would.
+    ''' </summary>
+    Private Shared Sub NowaSesja(t As frmTarot)
+        Komunikaty(Sub() t.cmdNowaSesja.PerformClick())
+        Assert.Equal("Talia Tarota [ 0]", t.cboRozkład.Text)
     End Sub
 
     <Fact>
-    Sub Probny()
-        ZaSprawdzeniem.Start()
-        Dim bledy As New List(Of String)
-        AddHandler Application.ThreadException, Sub(s, e)
-                                                    If bledy.Count < 5 Then Log("THREADEXC " & e.Exception.ToString().Substring(0, 1500))
-                                                    bledy.Add(e.Exception.Message)
-                                                End Sub
-        Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled, 30))
-        Log("ezo bounds " & Forms.frmEzo.Bounds.ToString() & " screen " & Screen.PrimaryScreen.Bounds.ToString() & " cursor " & Cursor.Position.ToString())
-        Cursor.Position = New Point(Screen.PrimaryScreen.Bounds.Width - 1, Screen.PrimaryScreen.Bounds.Height - 1)
-        Forms.frmEzo.mnuTarot.PerformClick()
-        Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1, 30))
-        Dim t = Forms.frmTarot
-        Dim msg As List(Of String)
-        Dim krok = Sub(nazwa As String, a As Action)
-                       Try
-                           msg = Komunikaty(a)
-                           Log(nazwa & ": " & String.Join("|", msg) & " uwagi=" & t.txtUwagi.Text & " lj=" & lj & " li=" & li & " lt=" & lt & " lz=" & lz & " sygn=" & sygn & " zloz=" & zloz & " vis=" & t.Visible & " can=" & t.cmdMieszaj.CanSelect & " en=" & t.cmdMieszaj.Enabled & " op=" & Forms.frmEzo.Opacity & " ezovis=" & Forms.frmEzo.Visible)
-                       Catch ex As Exception
-                           Log(nazwa & " WYJATEK " & ex.ToString())
-                       End Try
-                   End Sub
-        krok("nowa", Sub() t.cmdNowaSesja.PerformClick())
-        krok("rozk", Sub() t.cboRozkład.SelectedIndex = 1)
-        krok("ukl", Sub() t.cboUkład.SelectedIndex = t.cboUkład.Items.IndexOf("Cztery karty [ 2]"))
-        krok("pyt", Sub() t.txtPytanie.Text = "Czy zdam egzamin?")
-        krok("wybor0", Sub() t.cmdWybór0.PerformClick())
-        Log("sygni0a visible " & Forms.frmSygni0a.Visible)
-        krok("klik5", Sub() Klik(Forms.frmSygni0a.ImgTarot5))
-        Log("mdi " & (t.MdiParent Is Forms.frmEzo) & " sygmdi " & (Forms.frmSygni0a.MdiParent Is Forms.frmEzo))
-        krok("mieszaj", Sub() t.cmdMieszaj.PerformClick())
-        krok("tasuj", Sub() t.cmdTasuj.PerformClick())
-        krok("przeloz2", Sub() t.cmdPrzełóż2.PerformClick())
-        krok("zloz", Sub() t.cmdZłóż.PerformClick())
-        krok("rozloz", Sub() t.cmdRozkład.PerformClick())
-        Log("uklad2 " & Forms.FrmUklad2.Visible & " kolejne " & Forms.frmEzo.mnuKolejne.Visible)
-        krok("kolejne", Sub() Forms.frmEzo.mnuKolejne.PerformClick())
-        Czekaj(Function() ikk > 0, 30)
-        Log("kartki=" & kartki & " ikk=" & ikk & " i=" & i & " tas=" & String.Join(",", Enumerable.Range(1, 6).Select(Function(n) tas(n))) & " tarup=" & String.Join(",", Enumerable.Range(0, 10).Select(Function(n) tarup(n))))
-        Dim u = Forms.FrmUklad2
-        Log("imgs " & String.Join(",", {u.ImgTarot0, u.ImgTarot1, u.ImgTarot2, u.ImgTarot3, u.ImgTarot4, u.ImgTarot5, u.ImgTarot6, u.ImgTarot7, u.ImgTarot8, u.ImgTarot9}.Select(Function(p) If(p.Image Is Nothing, "-", "X") & If(p.Visible, "v", "h"))))
-        Log("menu zapisz=" & Forms.frmEzo.mnuZapisz.Visible & " odtworz=" & Forms.frmEzo.mnuOdtwórz.Visible & " usun=" & Forms.frmEzo.mnuUsunDew.Visible)
-        krok("enter", Sub() GetType(Control).GetMethod("OnMouseEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(u.ImgTarot1, {EventArgs.Empty}))
-        Log("arkan " & Forms.frmArkan.Visible & " " & Forms.frmArkan.Text & " / " & Forms.frmArkan.lblZnaczenie.Text)
-        krok("zapisz", Sub() Forms.frmEzo.mnuZapisz.PerformClick())
-        Log("tarot.dat " & FileLen(Sciezka("Archiwum\Tarot.dat")))
-        Log("bledy: " & String.Join(vbLf, bledy.Distinct()))
+    Sub Cztery_karty_z_sygnifikatorem_z_Arkanow_ulozone_kolejno_i_karta_w_powiekszeniu()
+        WTarocie("L",
+            Sub(t)
+                NowaSesja(t)
+                t.cboRozkład.SelectedItem = "Rozkłady ogólne [ 1]"
+                t.cboUkład.SelectedItem = "Cztery karty [ 2]"
+                t.txtPytanie.Text = "Czy zdam egzamin na prawo jazdy?"
+
+                ' The significator picked from the major arcana in frmSygni0a.
+                t.optSygnifikator.Checked = True
+                t.cmdWybór0.PerformClick()
+                Assert.True(Forms.frmSygni0a.Visible)
+                Kliknij(Forms.frmSygni0a.ImgTarot5)
+                Assert.True(t.Visible)
+                Assert.Equal(6, Math.Abs(sygn))
+                Assert.NotNull(t.imgSygnifikator.Image)
+
+                t.cmdMieszaj.PerformClick()
+                Assert.Equal(" Karty zostały przemieszane", t.txtUwagi.Text)
+                t.cmdTasuj.PerformClick()
+                Assert.Equal(" Karty zostały przetasowane", t.txtUwagi.Text)
+                t.cmdPrzełóż2.PerformClick()
+                Assert.Equal(" Karty zostały przełożone", t.txtUwagi.Text)
+                t.cmdZłóż.PerformClick()
+                Assert.Equal(" Karty zostały złożone", t.txtUwagi.Text)
+                Assert.Empty(Komunikaty(Sub() t.cmdRozkład.PerformClick()))
+
+                ' Kolejne: frmCiagnij's timer lays the four cards after the significator and
+                ' closes the window.
+                Dim u = Forms.FrmUklad2
+                Assert.True(u.Visible)
+                Forms.frmEzo.mnuKolejne.PerformClick()
+                Assert.True(Czekaj(Function() ikk = 5, 30))
+                Assert.Equal(5, Trim(kartki).Split({" "c, "-"c}, StringSplitOptions.RemoveEmptyEntries).Length)
+                Assert.Equal(sygn, CInt(Left(kartki, 3)))
+                Dim karty = {u.ImgTarot0, u.ImgTarot1, u.ImgTarot2, u.ImgTarot3, u.ImgTarot4, u.ImgTarot5, u.ImgTarot6, u.ImgTarot7, u.ImgTarot8, u.ImgTarot9}
+                Assert.Equal({2, 5, 6, 8, 9}, Enumerable.Range(0, 10).Where(Function(n) karty(n).Visible AndAlso karty(n).Image IsNot Nothing))
+
+                ' The pointer on the significator's place shows it large in frmArkan.
+                Najedz(u.ImgTarot2)
+                Assert.True(Forms.frmArkan.Visible)
+                Assert.NotNull(Forms.frmArkan.imgArkan.Image)
+                Assert.Contains(ark(Math.Abs(sygn) - 1), Forms.frmArkan.Text)
+
+                Forms.frmEzo.mnuMenu.PerformClick()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub Milosc_z_dwoma_sygnifikatorami_zapisana_w_archiwum_odtworzona_i_usunieta()
+        Const pytanie = "Czy ta znajomość przetrwa lato?"
+        WTarocie("P",
+            Sub(t)
+                NowaSesja(t)
+                t.cboRozkład.SelectedItem = "Uczucia [ 3]"
+                t.cboUkład.SelectedItem = "Miłość [ 9]"
+                t.txtPytanie.Text = pytanie
+
+                ' Own and partner's significators, each chosen from three drawn cards in
+                ' frmSygni1; the deck is shuffled before each draw.
+                t.optLosowanie.Checked = True
+                t.cmdTasuj.PerformClick()
+                t.optSygnifikator.Checked = True
+                t.cmdWybór1a.PerformClick()
+                Kliknij(Forms.frmSygni1.imgSyg0)
+                t.cmdTasuj.PerformClick()
+                t.optPartner.Checked = True
+                t.cmdWybór1a.PerformClick()
+                Kliknij(Forms.frmSygni1.imgSyg2)
+                Assert.True(sygn <> 0 And sygp <> 0)
+                Assert.Equal(2, lz)
+
+                t.cmdMieszaj.PerformClick()
+                t.cmdTasuj.PerformClick()
+                t.cmdPrzełóż3.PerformClick()
+                t.cmdZłóż.PerformClick()
+                Assert.Empty(Komunikaty(Sub() t.cmdRozkład.PerformClick()))
+                Assert.True(Forms.FrmUklad3.Visible)
+
+                ' Ciągnij: each click on a card of the fan draws it, until the spread is full.
+                Forms.frmEzo.mnuCiagnij.PerformClick()
+                Dim c = Forms.frmCiagnij
+                For n = 1 To 8
+                    Kliknij(c.Controls.Cast(Of Control).Last(Function(p) p.Visible AndAlso p.Name.StartsWith("img", StringComparison.OrdinalIgnoreCase)))
+                Next
+                Assert.False(c.Visible)
+                Assert.Equal(10, ikk)
+                Dim rozklad = kartki
+
+                Dim przed = Zapisane()
+                Assert.Contains("Rozkład Tarota został zapisany w archiwum", Komunikaty(Sub() Forms.frmEzo.mnuZapisz.PerformClick(), DialogResult.Yes))
+                Assert.Equal(przed + 1, Zapisane())
+
+                ' Archiwum lists it; Odtwórz lays the same cards again.
+                Forms.frmEzo.mnuArch.PerformClick()
+                Dim a = Forms.frmArch_Tarot
+                Assert.True(a.Visible)
+                Assert.Equal(przed + 1, a.dgvArchiwum.Rows.Count)
+                a.BindingNavigatorMoveLastIndex.PerformClick()
+                Assert.Equal(pytanie, a.txtPytanie.Text)
+                Assert.Equal(Trim(rozklad), Trim(Tarot.kartkiInfo))
+                Forms.frmEzo.mnuOdtwórz.PerformClick()
+                Dim u = Forms.FrmUklad3
+                Assert.True(u.Visible)
+                Assert.Contains("Pytanie: " & pytanie, Forms.frmEzo.Text)
+                ' The cards come one a tick of frmCiagnij's timer.
+                Dim polozone = Function() Enumerable.Range(0, 21).Select(Function(n) CType(u.Controls.Find("ImgTarot" & n, True)(0), PictureBox)).Count(Function(p) p.Visible AndAlso p.Image IsNot Nothing)
+                Assert.True(Czekaj(Function() polozone() = 10 And ikk = 10, 60))
+
+                ' Usuń Dywinację takes it out of the archive again.
+                Forms.frmEzo.mnuArch.PerformClick()
+                a = Forms.frmArch_Tarot
+                a.BindingNavigatorMoveLastIndex.PerformClick()
+                Dim teksty = Komunikaty(Sub() Forms.frmEzo.mnuUsunDew.PerformClick(), DialogResult.Yes)
+                Assert.StartsWith("Czy na pewno chcesz usunąć rozkład Tarota", teksty(0))
+                Assert.Equal(przed, Zapisane())
+                If przed = 0 Then
+                    ' The last reading gone, the archive closes itself and the main menu returns.
+                    Assert.Equal("Archiwum rozkładów Tarota jest puste", teksty(1))
+                Else
+                    Assert.Equal(przed, a.dgvArchiwum.Rows.Count)
+                    Forms.frmEzo.mnuMenu.PerformClick()
+                End If
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub Demo_odmawia_rozkladu_spoza_czterech_przykladowych()
+        WTarocie("L",
+            Sub(t)
+                NowaSesja(t)
+                ' The theme "Praca" holds none of the demo's spreads: its first spread is refused and
+                ' both lists go back to the major arcana.
+                Dim teksty = Komunikaty(Sub() t.cboRozkład.SelectedItem = "Praca [ 4]")
+                Assert.Equal({"W wersji Demo można wyświetlić Duże Arkana (Talia Tarota) i wykonać tylko cztery przykładowe rozkłady: Cztery karty (Rozkłady ogólne), Tajemnica Najwyższej Kapłanki (Dowolny problem), Miłość (Uczucia) i Wróżba z jednej karty (Wróżby)"}, teksty)
+                Assert.Equal("Talia Tarota [ 0]", t.cboRozkład.Text)
+                Assert.Equal("Duże Arkana [ 2]", t.cboUkład.Text)
+                t.cmdExit.PerformClick()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub Bez_pytania_karty_nie_zostaja_rozlozone()
+        WTarocie("L",
+            Sub(t)
+                NowaSesja(t)
+                t.cboRozkład.SelectedItem = "Wrózby  [16]"
+                t.cboUkład.SelectedItem = "Wróżba z jednej karty [ 1]"
+                t.cmdMieszaj.PerformClick()
+                t.cmdTasuj.PerformClick()
+                t.cmdZłóż.PerformClick()
+                Assert.Equal({"Nie zadano pytania, na które oczekuje się odpowiedzi"}, Komunikaty(Sub() t.cmdRozkład.PerformClick()))
+                Assert.True(t.Visible)
+                Assert.False(Forms.FrmUklad1.Visible)
+                t.cmdExit.PerformClick()
+            End Sub)
     End Sub
 
 End Class

@@ -53,7 +53,7 @@ Module ZaSprawdzeniem
                 spistemat(spistem) = IO.Path.GetFileNameWithoutExtension(plik)
             End If
         Next
-        spistemat(0) = If(IO.File.Exists(Sciezka("Osoby\Spisy.txt")), IO.File.ReadAllLines(Sciezka("Osoby\Spisy.txt"))(0).Trim, "osoby")
+        spistemat(0) = If(IO.File.Exists(Sciezka("Osoby\Spisy.txt")), IO.File.ReadAllLines(Sciezka("Osoby\Spisy.txt"))(0).Trim, "Osoby")
         spistemOld = spistem
 
         ' The designed spreads that the readings offer.
@@ -131,6 +131,8 @@ Module ZaSprawdzeniem
         ' What a passed porownaj leaves behind.
         sprawdz = True
         fal = 0
+        ' frmEzo fades in as at a real start; a job begins once it is fully shown.
+        Czekaj(Function() Forms.frmEzo.Opacity = 1, 30)
     End Sub
 
     ''' <summary>The settings step of Main: what each iDruk entry turns into.</summary>

@@ -1,0 +1,296 @@
+Imports System.IO
+
+''' <summary>
+''' Jobs 18 to 20: from a result window frmEzo's menu prints it (Druk, the printer icon), saves it
+''' through the PDF printer (PDF), as a picture (Obraz) or in a copy window (Kopia); Archiwum ->
+''' Lista sporządzonych kopii ekranowych (frmKopie) lists and deletes the saved files; Excel is
+''' the archives' export. The printer is CUPS's cups-pdf queue "PDF", the only and so the default
+''' printer here (.ci/run). With the standard settings (zapisPDF) the program prints to the file
+''' it names in Obrazy_Pdf, and CUPS's PDF printer gets the job too.
+''' </summary>
+Public Class DrukTest
+
+    ''' <summary>Starts behind the licence check and waits for the main menu.</summary>
+    Private Shared Function Menu() As frmEzo
+        ZaSprawdzeniem.Start()
+        Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1 AndAlso Forms.frmEzo.MenuEzo1.Visible, 30))
+        Return Forms.frmEzo
+    End Function
+
+    ''' <summary>
+    ''' Numerologia -> Analiza numerologiczna: the individual chart of a person of the demo's list
+    ''' (born 14 March 1879), drawn on frm1.
+    ''' </summary>
+    Private Shared Sub KartaNumerologiczna(ezo As frmEzo)
+        ezo.mnuNumer.PerformClick()
+        ezo.mnuNumInd.PerformClick()
+        Dim f = Forms.frmNumer
+        f.optKartaIndywidualna.Checked = True
+        f.txtPłeć.Text = "m"
+        f.txtImię1.Text = "Albert"
+        f.txtNazwisko.Text = "Einstein"
+        f.txtPodpis.Text = "Albert Einstein"
+        f.Data.Value = New Date(1879, 3, 14)
+        f.cmdWykreślKartęNum.PerformClick()
+        Assert.True(Forms.frm1.Visible)
+        ' A paint run to its end clears wloz.
+        Assert.True(Czekaj(Function() Not wloz, 20))
+    End Sub
+
+    ''' <summary>
+    ''' Tarot: a spread of four cards from the major arcana with a significator, laid out on
+    ''' FrmUklad2.
+    ''' </summary>
+    Private Shared Sub RozkladTarota(ezo As frmEzo)
+        ezo.mnuTarot.PerformClick()
+        Assert.True(Czekaj(Function() ezo.Opacity = 1, 30))
+        Dim t = Forms.frmTarot
+        t.optDuże.Checked = True
+        t.cmdNowaSesja.PerformClick()
+        t.cboRozkład.SelectedItem = "Rozkłady ogólne [ 1]"
+        t.cboUkład.SelectedItem = "Cztery karty [ 2]"
+        t.txtPytanie.Text = "Czy zdam egzamin"
+        t.optSygnifikator.Checked = True
+        t.cmdWybór0.PerformClick()
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.frmSygni0a.ImgTarot5, {EventArgs.Empty})
+        t.cmdMieszaj.PerformClick()
+        t.cmdTasuj.PerformClick()
+        t.cmdPrzełóż2.PerformClick()
+        t.cmdZłóż.PerformClick()
+        t.cmdRozkład.PerformClick()
+        Assert.True(Forms.FrmUklad2.Visible)
+        ' Kolejne: frmCiagnij's timer lays the four cards after the significator.
+        ezo.mnuKolejne.PerformClick()
+        Assert.True(Czekaj(Function() ikk = 5, 30))
+    End Sub
+
+    ''' <summary>Where cups-pdf writes: Out in /etc/cups/cups-pdf.conf (its default ${HOME}/PDF).</summary>
+    Private Shared Function FolderCupsPdf() As String
+        Dim folder = "${HOME}/PDF"
+        For Each linia As String In File.ReadAllLines("/etc/cups/cups-pdf.conf")
+            If linia.StartsWith("Out ") Then folder = linia.Substring(4).Trim()
+        Next
+        Return folder.Replace("${HOME}", Environment.GetEnvironmentVariable("HOME"))
+    End Function
+
+    ''' <summary>
+    ''' Runs a print and returns the file the program named in its message, after checking that
+    ''' the file is there and that the PDF printer wrote a PDF of the job. The print dialog, if one
+    ''' opens, is answered with its OK button, and each message with OK.
+    ''' </summary>
+    Private Shared Function Wydruk(druk As Action, komunikat As String) As String
+        Dim start = Now.AddSeconds(-1)
+        Dim zegar As New Timer With {.Interval = 200}
+        AddHandler zegar.Tick,
+            Sub()
+                For Each okno As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If okno.Visible AndAlso okno.Text = "Print" AndAlso okno.AcceptButton IsNot Nothing Then
+                        okno.AcceptButton.PerformClick()
+                    End If
+                Next
+            End Sub
+        zegar.Start()
+        Dim teksty As List(Of String)
+        Try
+            teksty = Komunikaty(druk)
+        Finally
+            zegar.Dispose()
+        End Try
+        Assert.Equal(1, teksty.Count)
+        Assert.StartsWith(komunikat, teksty(0))
+        Dim plik = teksty(0).Substring(komunikat.Length)
+        Assert.StartsWith(Sciezka("Obrazy_Pdf").Replace("\", "/") & "/", plik)
+        Assert.EndsWith(".pdf", plik)
+        Assert.True(File.Exists(plik))
+        Assert.True(File.GetLastWriteTime(plik) >= start)
+        ' The job reached CUPS's PDF printer, which makes a whole PDF of it.
+        Assert.True(Czekaj(Function() Directory.GetFiles(FolderCupsPdf(), "*.pdf").Any(
+                               Function(p)
+                                   Dim tresc = File.ReadAllText(p)
+                                   Return File.GetLastWriteTime(p) >= start AndAlso tresc.StartsWith("%PDF") AndAlso tresc.TrimEnd().EndsWith("%%EOF")
+                               End Function), 30))
+        Return plik
+    End Function
+
+    <Fact>
+    Sub Druk_karty_numerologicznej_na_drukarce_PDF()
+        Dim ezo = Menu()
+        Try
+            KartaNumerologiczna(ezo)
+            Assert.True(ezo.mnuDruk.Visible)
+            Dim plik = Wydruk(Sub() ezo.mnuDruk.PerformClick(), "Obraz formularza zapisano w pliku ")
+            Assert.EndsWith("/Numerologia_Karta indywidualna_Albert Einstein_" & DrogaŻycia.ToString & ".pdf", plik)
+        Finally
+            Komunikaty(Sub() ezo.mnuMenu.PerformClick())
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Druk_rozkladu_Tarota_na_drukarce_PDF()
+        Dim ezo = Menu()
+        Try
+            RozkladTarota(ezo)
+            Assert.True(ezo.imgDruk.Visible And ezo.imgDruk.Enabled)
+            Dim plik = Wydruk(Sub() ezo.imgDruk.PerformClick(), "Obraz formularza zapisano w pliku ")
+            Assert.Contains("/Tarot_Rozkłady ogólne_Cztery karty_Czy zdam egzamin_", plik)
+        Finally
+            Komunikaty(Sub() ezo.mnuMenu.PerformClick())
+        End Try
+    End Sub
+
+    <Fact>
+    Sub PDF_zapisuje_karte_numerologiczna_w_Obrazy_Pdf()
+        Dim ezo = Menu()
+        Try
+            KartaNumerologiczna(ezo)
+            Assert.True(ezo.imgPDF.Visible And ezo.imgPDF.Enabled)
+            Wydruk(Sub() ezo.imgPDF.PerformClick(), "Wykreślony obraz zapisano w pliku ")
+        Finally
+            Komunikaty(Sub() ezo.mnuMenu.PerformClick())
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Obraz_zapisuje_obraz_okna_w_Obrazy()
+        Dim ezo = Menu()
+        Try
+            KartaNumerologiczna(ezo)
+            Const komunikat = "Obraz zapisano w pliku "
+            Dim teksty = Komunikaty(Sub() ezo.mnuObraz.PerformClick())
+            Assert.Equal(1, teksty.Count)
+            Assert.StartsWith(komunikat, teksty(0))
+            Dim plik = teksty(0).Substring(komunikat.Length)
+            Assert.Equal(Sciezka("Obrazy").Replace("\", "/") & "/Numerologia_Karta indywidualna_Albert Einstein_" & DrogaŻycia.ToString & ".png", plik)
+            Using obraz As New Bitmap(plik)
+                ' The window's picture: frm1's size, with the chart drawn on it.
+                Assert.Equal(Forms.frm1.Size, obraz.Size)
+                Dim barwy As New HashSet(Of Integer)
+                For x As Integer = 0 To obraz.Width - 1 Step 7
+                    For y As Integer = 0 To obraz.Height - 1 Step 7
+                        barwy.Add(obraz.GetPixel(x, y).ToArgb())
+                    Next
+                Next
+                Assert.True(barwy.Count > 2)
+            End Using
+        Finally
+            Komunikaty(Sub() ezo.mnuMenu.PerformClick())
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Kopia_otwiera_okno_z_tym_samym_rysunkiem()
+        Dim ezo = Menu()
+        Dim okno As Form = Nothing
+        Try
+            KartaNumerologiczna(ezo)
+            Dim teksty = Komunikaty(Sub() ezo.mnuKopia.PerformClick())
+            Assert.Empty(teksty)
+            Dim nr = kopia
+            okno = Application.OpenForms.OfType(Of frmMala).Single(Function(f) f.Text = nr & "   " & ezo.Text)
+            Assert.True(okno.Visible)
+            ' The copy replays the chart's drawing commands, kept for it in druk<nr>.prn.
+            Assert.True(Czekaj(Function() File.Exists(Sciezka("druk" & nr & ".prn")), 10))
+            Application.DoEvents()
+            Assert.Equal(File.ReadAllText(Sciezka("druk0.prn")), File.ReadAllText(Sciezka("druk" & nr & ".prn")))
+            Assert.Equal(Sciezka("Kopie ekranowe").Replace("\", "/") & "/Numerologia_Karta indywidualna_Albert Einstein_" & DrogaŻycia.ToString & ".pdf", kopiaHor(nr))
+        Finally
+            If okno IsNot Nothing Then okno.Close()
+            Komunikaty(Sub() ezo.mnuMenu.PerformClick())
+        End Try
+    End Sub
+
+    ''' <summary>A double click on the list, as the mouse gives it.</summary>
+    Private Shared Sub DwaKlikniecia(lista As DataGridView)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lista, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Archiwum -> Lista sporządzonych kopii ekranowych, then akcja on frmKopie, and back to the
+    ''' menu with its Menu button. Returns the messages shown, each answered with odpowiedz.
+    ''' </summary>
+    Private Shared Function ListaKopii(ezo As frmEzo, akcja As Action(Of frmKopie), odpowiedz As DialogResult) As List(Of String)
+        Return Komunikaty(Sub()
+                              ezo.mnuArchiwum.PerformClick()
+                              ezo.ListaToolStripMenuItem.PerformClick()
+                              Dim k = Forms.frmKopie
+                              Try
+                                  Assert.True(k.Visible)
+                                  akcja(k)
+                              Finally
+                                  k.cmdMenu.PerformClick()
+                              End Try
+                          End Sub, odpowiedz)
+    End Function
+
+    ''' <summary>The row of the file named nazwa (without its extension), made the current one.</summary>
+    Private Shared Function Wiersz(k As frmKopie, nazwa As String) As DataGridViewRow
+        Dim w = k.dgvTabela.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(1).Value) = nazwa)
+        k.dgvTabela.CurrentCell = w.Cells(0)
+        Return w
+    End Function
+
+    <Fact>
+    Sub Lista_kopii_pokazuje_obraz_i_usuwa_go()
+        Dim ezo = Menu()
+        ' A picture in Obrazy, as Obraz saves one.
+        Dim nazwa = "Obraz do usunięcia " & Process.GetCurrentProcess().Id
+        Dim plik = Sciezka("Obrazy\" & nazwa & ".png")
+        Using obraz As New Bitmap(40, 30)
+            obraz.Save(plik.Replace("\", "/"), Imaging.ImageFormat.Png)
+        End Using
+        Dim teksty = ListaKopii(ezo,
+            Sub(k)
+                k.optPng.Checked = True
+                Assert.Equal("png", Wiersz(k, nazwa).Cells(3).Value)
+                ' A double click shows the picture beside the list.
+                DwaKlikniecia(k.dgvTabela)
+                Assert.True(k.picObraz.Visible)
+                Assert.Equal(New Size(40, 30), k.picObraz.Image.Size)
+
+                k.cmdUsun.PerformClick()
+                Assert.False(File.Exists(plik))
+                Assert.DoesNotContain(k.dgvTabela.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(1).Value) = nazwa)
+            End Sub, DialogResult.Yes)
+        Assert.Equal({"Czy na pewno chcesz usunąć plik " & plik & " ?", "Usunieto plik " & plik}, teksty.Skip(teksty.Count - 2))
+    End Sub
+
+    <Fact>
+    Sub Lista_kopii_nie_pokazuje_pliku_PDF_jako_obrazu()
+        Dim ezo = Menu()
+        Dim nazwa = "Wydruk " & Process.GetCurrentProcess().Id
+        Dim plik = Sciezka("Obrazy_Pdf\" & nazwa & ".pdf")
+        File.WriteAllText(plik, "%PDF-1.4")
+        Try
+            Dim teksty = ListaKopii(ezo,
+                Sub(k)
+                    k.optPdf.Checked = True
+                    Assert.Equal("pdf", Wiersz(k, nazwa).Cells(3).Value)
+                    DwaKlikniecia(k.dgvTabela)
+                    Assert.False(k.picObraz.Visible)
+                End Sub, DialogResult.OK)
+            Assert.Equal("Wybrany plik nie jest bitmapą", teksty.Last())
+        Finally
+            File.Delete(plik)
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Excel_w_wersji_demo_jest_nieczynny()
+        Dim ezo = Menu()
+        Komunikaty(Sub()
+                       ezo.mnuArchiwum.PerformClick()
+                       ezo.mnuArch_Tarot.PerformClick()
+                   End Sub)
+        Try
+            Assert.True(Forms.frmArch_Tarot.Visible)
+            Assert.True(ezo.mnuExcel.Visible)
+            Assert.False(ezo.mnuExcel.Enabled)
+            Dim teksty = Komunikaty(Sub() ezo.mnuExcel.PerformClick(), DialogResult.Yes)
+            Assert.Empty(teksty)
+            Assert.False(File.Exists(Sciezka("Archiwum_Excel\Tarot.xlsx")))
+        Finally
+            Komunikaty(Sub() ezo.mnuMenu.PerformClick())
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,325 @@
+''' <summary>
+''' Projekt (jobs 16-17): frmEzo -> Projekt -> Tarot / Karty klasyczne / Runy open frmProjekt, where
+''' the user names a spread, places its cards or runes, gives each its meaning and saves it with
+''' Zapisz to Archiwum\Projekt*.dat; Archiwum -> Rozkłady projektowane (frmArch_Projekt) lists them
+''' by file, corrects and deletes them. The demo leaves those menu items disabled: the first test
+''' shows it, the others run the handlers the full version's items run (as NarzedziaTest does for
+''' the conversion), on spreads they design themselves.
+''' </summary>
+Public Class ProjektTest
+
+    ''' <summary>Errors raised in the program's message loop while a test runs.</summary>
+    Private ReadOnly bledy As New List(Of String)
+
+    Private Sub Blad(sender As Object, e As Threading.ThreadExceptionEventArgs)
+        bledy.Add(e.Exception.ToString())
+    End Sub
+
+    Private kultura As Globalization.CultureInfo
+
+    ''' <summary>
+    ''' A name no earlier run has used (the archives keep what other runs saved); a spread's name
+    ''' takes at most 24 characters.
+    ''' </summary>
+    Private Shared Function Nazwa(poczatek As String) As String
+        Return poczatek & " " & Now.ToString("HHmmssfff")
+    End Function
+
+    ''' <summary>
+    ''' Behind the licence check at the main menu, once frmEzo's fade is over. The program runs on
+    ''' a Polish system: the VB runtime writes the archives' fixed-length texts in the ANSI code
+    ''' page of the current culture (1250 for pl-PL).
+    ''' </summary>
+    Private Sub Otworz()
+        ZaSprawdzeniem.Start()
+        AddHandler Application.ThreadException, AddressOf Blad
+        kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pl-PL")
+        Forms.frmEzo.Show()
+        Assert.True(Czekaj(Function() Not Forms.frmEzo.Timer1.Enabled AndAlso Forms.frmEzo.MenuEzo1.Enabled, 30))
+    End Sub
+
+    ''' <summary>Back to the main menu (also after a failed step); no error may have been raised.</summary>
+    Private Sub Zamknij()
+        If Application.OpenForms.OfType(Of frmProjekt).Any() Then Krok(Sub() Forms.frmProjekt.cmdZamknij.PerformClick())
+        If forma <> "Menu" Then Krok(Sub() Forms.frmEzo.mnuMenu.PerformClick())
+        RemoveHandler Application.ThreadException, AddressOf Blad
+        Threading.Thread.CurrentThread.CurrentCulture = kultura
+        Assert.Empty(bledy)
+    End Sub
+
+    ''' <summary>Runs a step as the user makes it and lets the program's events run after it.</summary>
+    Private Shared Function Krok(akcja As Action, Optional odpowiedz As DialogResult = DialogResult.OK) As List(Of String)
+        Dim teksty = Komunikaty(akcja, odpowiedz)
+        Czekaj(Function() False, 0)
+        Return teksty
+    End Function
+
+    ''' <summary>The handler a frmEzo menu item runs in the full version (the demo disables the item).</summary>
+    Private Shared Sub Menu(handler As String)
+        GetType(frmEzo).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.frmEzo, {Nothing, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The focus leaving a control, as the user tabs out of it.</summary>
+    Private Shared Sub Opusc(c As Control)
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Projekt -> (handler): the name typed in, "no significator" for cards, then ile cards or runes
+    ''' placed with Wprowadź, moved right by the slider (position n at 100 * n + 18, 18 + gora) and
+    ''' given their meanings "(znaczenie) n" with Zaakceptuj. Returns the designer, ready for Zapisz.
+    ''' </summary>
+    Private Shared Function Projektuj(handler As String, uklad As String, ile As Integer, znaczenie As String, Optional gora As Integer = 0) As frmProjekt
+        Assert.Empty(Krok(Sub() Menu(handler)))
+        Dim p = Forms.frmProjekt
+        Assert.True(p.Visible)
+        Assert.Empty(Krok(Sub()
+                              p.txtNazwa.Text = uklad
+                              Opusc(p.txtNazwa)
+                          End Sub))
+        If horoskop <> "projektruny" Then Assert.Empty(Krok(Sub() p.cmdNie.PerformClick()))
+        For n = 1 To ile
+            Dim nr = n
+            Assert.Empty(Krok(Sub() p.cmdKarta.PerformClick()))
+            Assert.Empty(Krok(Sub()
+                                  p.hscPoziom.Value = 100 * nr
+                                  p.vscPion.Value = gora
+                                  p.txtZnaczenie.Text = znaczenie & " " & nr
+                                  p.cmdAkceptuj.PerformClick()
+                              End Sub))
+        Next
+        Return p
+    End Function
+
+    ''' <summary>The positions Zapisz stores for Projektuj's ile cards: Left and Top, 3 characters each.</summary>
+    Private Shared Function Polozenia(ile As Integer, gora As Integer) As String
+        Dim wynik = ""
+        For n = 1 To ile
+            wynik &= Right("  " & (100 * n + 18), 3) & Right("  " & (18 + gora), 3)
+        Next
+        Return wynik
+    End Function
+
+    ''' <summary>Record nr of an Archiwum\Projekt*.dat file, read with the program's structure.</summary>
+    Private Shared Function Rekord(Of T As Structure)(plik As String, nr As Integer) As T
+        Dim wynik As ValueType = New T()
+        Dim numer = FreeFile()
+        FileOpen(numer, Sciezka("Archiwum\" & plik), OpenMode.Random, OpenAccess.Read, OpenShare.Shared, Len(wynik))
+        Try
+            FileGet(numer, wynik, nr)
+        Finally
+            FileClose(numer)
+        End Try
+        Return CType(wynik, T)
+    End Function
+
+    Private Shared Function Rekordy(plik As String, dlugosc As Integer) As Integer
+        Return CInt(FileLen(Sciezka("Archiwum\" & plik)) \ dlugosc)
+    End Function
+
+    ''' <summary>The meaning of position n in a record's 64-character meaning fields.</summary>
+    Private Shared Function Sens(znaczenia As String, n As Integer) As String
+        Return Trim(Mid(znaczenia, 64 * n - 63, 64))
+    End Function
+
+    <Fact>
+    Sub Projekt_i_archiwum_projektow_w_wersji_demo_sa_nieczynne()
+        Otworz()
+        Try
+            Dim ezo = Forms.frmEzo
+            Dim okna = Application.OpenForms.Count
+            For Each pozycja In {ezo.mnuProjektTalia, ezo.mnuProjektDuze, ezo.mnuProjektMale, ezo.mnuProjektTalia24, ezo.mnuProjektTalia32, ezo.mnuProjektTalia52, ezo.mnuProjektRuny, ezo.BazaProjektówToolStripMenuItem}
+                Assert.False(pozycja.Enabled, pozycja.Text)
+                Assert.Empty(Krok(Sub() pozycja.PerformClick()))
+            Next
+            Assert.Equal(okna, Application.OpenForms.Count)
+            Assert.Equal("Menu", forma)
+        Finally
+            Zamknij()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Job 16: a spread of three Major Arcana and a spread of three runes designed and saved; each
+    ''' record holds its own positions and meanings, and the spread lists the readings use have
+    ''' them. The rune reading answers the user's layouts with the demo's refusal.
+    ''' </summary>
+    <Fact>
+    Sub Projektowanie_rozkladu_tarota_i_run_zapisuje_je_w_archiwum()
+        Otworz()
+        Try
+            Dim tarot = Nazwa("Krzyż")
+            Dim przed = Rekordy("ProjektTarotD.dat", 3200)
+            Dim p = Projektuj("mnuProjektDuze_Click", tarot, 3, "Przeszłość", 50)
+            Assert.Equal({"Zaprojektowany rozkład kart " & tarot & " został zapisany"}, Krok(Sub() p.cmdZapisz.PerformClick()))
+            Assert.Equal(przed + 1, Rekordy("ProjektTarotD.dat", 3200))
+            Dim t = Rekord(Of ProjektTarotDInfo)("ProjektTarotD.dat", przed + 1)
+            Assert.Equal(tarot, Trim(t.ukladkartInfo))
+            Assert.Equal(" 3", t.ilekartInfo)
+            Assert.Equal("d", t.taliakartInfo)
+            Assert.Equal("R", t.sygnifikInfo)
+            Assert.Equal(Polozenia(3, 50), Trim(t.kolejnekartyInfo))
+            Assert.Equal("Przeszłość 3", Sens(t.znaczeniekartInfo, 3))
+            Assert.Equal(tarot, projektTD(przed + 1))
+            ' Zapisz clears the designer for the next spread.
+            Assert.Equal("", p.txtNazwa.Text)
+            Krok(Sub() p.cmdZamknij.PerformClick())
+
+            Dim runy = Nazwa("Trzy drogi")
+            przed = Rekordy("ProjektRuny.dat", 3196)
+            p = Projektuj("mnuProjektRuny_Click", runy, 3, "Droga")
+            Assert.Equal({"Zaprojektowany rozkład run " & runy & " został zapisany"}, Krok(Sub() p.cmdZapisz.PerformClick()))
+            Assert.Equal(przed + 1, Rekordy("ProjektRuny.dat", 3196))
+            Dim r = Rekord(Of ProjektRunyInfo)("ProjektRuny.dat", przed + 1)
+            Assert.Equal(runy, Trim(r.ukladkartInfo))
+            Assert.Equal("P", r.sygnifikInfo)
+            Assert.Equal(Polozenia(3, 0), Trim(r.kolejnekartyInfo))
+            Assert.Equal("Droga 1", Sens(r.znaczeniekartInfo, 1))
+            Assert.Equal(runy, projektR(projektRmax))
+            Krok(Sub() p.cmdZamknij.PerformClick())
+
+            ' Runy: the demo refuses the user's rune layouts.
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuRuny.PerformClick()))
+            Assert.Equal({"W wersji Demo nie można tworzyć własnych rozkładów run"}, Krok(Sub() Forms.frmRuny.cboRozkłady.Text = "Rozkłady run Użytkownika"))
+            Assert.Equal("Rozkłady run Ezoteryka", Forms.frmRuny.cboRozkłady.Text)
+        Finally
+            Zamknij()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A designed spread of 24 classic cards is offered by the card reading (Karty, 24 kart,
+    ''' Rozkłady Użytkownika); the demo answers its choice with its own limit.
+    ''' </summary>
+    <Fact>
+    Sub Zaprojektowany_rozklad_24_kart_oferuja_karty_klasyczne()
+        Otworz()
+        Try
+            Dim uklad = Nazwa("Wachlarz")
+            Dim p = Projektuj("mnuTalia24Kart_Click", uklad, 3, "Sprawa")
+            Assert.Equal({"Zaprojektowany rozkład kart " & uklad & " został zapisany"}, Krok(Sub() p.cmdZapisz.PerformClick()))
+            Dim nr = Rekordy("ProjektKarty24.dat", 3200)
+            Krok(Sub() p.cmdZamknij.PerformClick())
+
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuKarty.PerformClick()))
+            Dim k = Forms.frmKarty
+            Krok(Sub() k.opt24.Checked = True)
+            Dim teksty = Krok(Sub() k.cboRozkład.Text = "Rozkłady Użytkownika z 24 kart")
+            Assert.Contains(uklad & " [" & nr & "]", k.cboUkład.Items.Cast(Of String))
+            Assert.Equal({"W wersji Demo można wykonać tylko cztery przykładowe rozkłady: Cztery rzędy, Drzewo życia, Podkowa i Wróżba z jednej karty"}, teksty)
+        Finally
+            Zamknij()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A name already given to a saved spread is refused when the user leaves the name field, also
+    ''' after another spread has been saved since.
+    ''' </summary>
+    <Fact>
+    Sub Nazwa_zapisanego_rozkladu_jest_odrzucana()
+        Otworz()
+        Try
+            Dim pierwszy = Nazwa("Krąg")
+            Dim p = Projektuj("mnuProjektRuny_Click", pierwszy, 3, "Krąg")
+            Krok(Sub() p.cmdZapisz.PerformClick())
+            Dim drugi = Nazwa("Gwiazda")
+            Krok(Sub()
+                     p.txtNazwa.Text = drugi
+                     Opusc(p.txtNazwa)
+                 End Sub)
+            For n = 1 To 3
+                Krok(Sub() p.cmdKarta.PerformClick())
+                Krok(Sub()
+                         p.txtZnaczenie.Text = "Promień"
+                         p.cmdAkceptuj.PerformClick()
+                     End Sub)
+            Next
+            Assert.Equal({"Zaprojektowany rozkład run " & drugi & " został zapisany"}, Krok(Sub() p.cmdZapisz.PerformClick()))
+
+            Dim teksty = Krok(Sub()
+                                  p.txtNazwa.Text = pierwszy
+                                  Opusc(p.txtNazwa)
+                              End Sub)
+            Assert.Equal({"Nazwa projektowanego rozkładu run już istnieje"}, teksty)
+            Assert.Equal("", p.txtNazwa.Text)
+        Finally
+            Zamknij()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Job 17: Rozkłady projektowane lists a designed tarot spread and rune spread by file; the
+    ''' tarot one is renamed (Korekta, Zapis) and the rune one deleted from the menu, together
+    ''' with the rune reading made with it.
+    ''' </summary>
+    <Fact>
+    Sub Archiwum_projektow_poprawia_i_usuwa_rozklady()
+        Otworz()
+        Try
+            Dim tarot = Nazwa("Podkowa")
+            Dim p = Projektuj("mnuProjektDuze_Click", tarot, 3, "Los")
+            Krok(Sub() p.cmdZapisz.PerformClick())
+            Krok(Sub() p.cmdZamknij.PerformClick())
+            Dim runy = Nazwa("Drzewo")
+            p = Projektuj("mnuProjektRuny_Click", runy, 4, "Gałąź")
+            Krok(Sub() p.cmdZapisz.PerformClick())
+            Krok(Sub() p.cmdZamknij.PerformClick())
+            Dim nrTarot = Rekordy("ProjektTarotD.dat", 3200)
+            Dim nrRuny = Rekordy("ProjektRuny.dat", 3196)
+
+            ' A rune reading made with the rune spread (the demo can't make one): layout nrRuny, "P".
+            Dim pytanie = Nazwa("Czy wyjadę?")
+            Dim nr = FreeFile()
+            FileOpen(nr, Sciezka("Archiwum\Runy.dat"), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 125)
+            Dim odczyty = CInt(LOF(nr) \ 125)
+            FilePut(nr, New RunyInfo(Right("   " & (odczyty + 1), 4), pytanie, "01.02.2025  10:00", Right(" " & nrRuny, 2), "W", "P", "  5 -3 12  7"), odczyty + 1)
+            FileClose(nr)
+
+            Assert.Empty(Krok(Sub() Menu("BazaProjektówToolStripMenuItem_Click")))
+            Dim a = Forms.frmArch_Projekt
+            Assert.True(a.Visible)
+
+            ' Tarot Arkana Duże: the last spread is the new one; Korekta and Zapis rename it.
+            Krok(Sub() a.cboBaza.Text = "Tarot Arkana Duże")
+            Assert.Equal(nrTarot, a.dgvArchiwum.Rows.Count)
+            Krok(Sub() a.BindingNavigatorMoveLastIndex.PerformClick())
+            Assert.Equal(tarot, a.txtUklad.Text)
+            Assert.Equal("3", a.lblIle.Text)
+            Assert.Equal("Los 1", a.txtZnaczenie.Text)
+            Assert.True(a.BindingNavigatorMovePreviousIndex.Enabled AndAlso a.BindingNavigatorMoveFirstIndex.Enabled)
+            Dim poprawiony = Nazwa("Nowa podkowa")
+            Assert.Empty(Krok(Sub()
+                                  a.cmdKorekta.PerformClick()
+                                  a.txtUklad.Text = poprawiony
+                                  a.cmdZapis.PerformClick()
+                              End Sub))
+            Dim t = Rekord(Of ProjektTarotDInfo)("ProjektTarotD.dat", nrTarot)
+            Assert.Equal(poprawiony, Trim(t.ukladkartInfo))
+            Assert.Equal("Los 1", Sens(t.znaczeniekartInfo, 1))
+            Assert.Equal("Los 3", Sens(t.znaczeniekartInfo, 3))
+            Assert.Equal(poprawiony, a.dgvArchiwum.Rows(nrTarot - 1).Cells(2).Value)
+
+            ' Runy: the new spread is deleted with the reading made with it.
+            Krok(Sub() a.cboBaza.Text = "Runy")
+            Krok(Sub() a.BindingNavigatorMoveLastIndex.PerformClick())
+            Assert.Equal(runy, a.txtUklad.Text)
+            Assert.True(Forms.frmEzo.mnuUsunDew.Visible)
+            Assert.Equal("Usuń rozkład run", Forms.frmEzo.mnuUsunDew.Text)
+            Dim dnia = a.lblDataproj.Text
+            Dim teksty = Krok(Sub() Forms.frmEzo.mnuUsunDew.PerformClick(), DialogResult.Yes)
+            Assert.Equal("Czy na pewno chcesz usunąć zaprojektowany rozkład run: " & runy & " z dnia " & dnia & vbCrLf & " - Rekord " & nrRuny & " ?", teksty(0))
+            Assert.Equal("Czy na pewno chcesz usunąć zapisane w archiwum, zaznaczone na czerwono rozkłady run wykonane według usuwanego projektu ( 1 )  ?", teksty(1))
+            Assert.Equal(nrRuny - 1, Rekordy("ProjektRuny.dat", 3196))
+            Assert.Equal(odczyty, Rekordy("Runy.dat", 125))
+            Assert.DoesNotContain(runy, projektR.Take(projektRmax + 1))
+            Assert.True(a.Visible)
+            ' The archive is the current form again: Menu and Usuń act on it.
+            Assert.Equal("Arch_Projekt", forma)
+        Finally
+            Zamknij()
+        End Try
+    End Sub
+
+End Class

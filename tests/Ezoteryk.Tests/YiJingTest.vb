@@ -1,0 +1,198 @@
+''' <summary>
+''' Yi Jing (jobs 8, 9, 10, 14 and 15) as frmEzo's menu joins it: Yi Jing opens frmIching in the
+''' chosen mode, Analiza opens frmIcing, Wykreśl draws on frm1, Zapisz writes Archiwum\Iching.dat
+''' and Archiwum -> Yi Jing lists and restores it. The demo offers only Zegar and Rzuty komputerowe.
+''' </summary>
+Public Class YiJingTest
+
+    ''' <summary>Starts behind the licence check and waits for the main menu.</summary>
+    Private Shared Function Menu() As frmEzo
+        ZaSprawdzeniem.Start()
+        Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled AndAlso Forms.frmEzo.MenuEzo1.Visible, 30))
+        Return Forms.frmEzo
+    End Function
+
+    ''' <summary>"Heksagram N NAZWA", as the forms write hexagram number n.</summary>
+    Private Shared Function Heksagram(n As Integer) As String
+        Return "Heksagram " & n.ToString & " " & hexa(n)
+    End Function
+
+    ''' <summary>Yi Jing -> Rzuty monetami -> Rzuty komputerowe: Timer2 throws the six lines.</summary>
+    Private Shared Function RzutyKomputerowe(ezo As frmEzo, pytanie As String) As frmIching
+        ezo.mnuIcing.PerformClick()
+        ezo.mnuDewRzutyKomp.PerformClick()
+        Dim f = Forms.frmIching
+        f.txtPytanie.Text = pytanie
+        f.cmdOK.PerformClick()
+        ' The button hides itself after the sixth throw.
+        Assert.True(Czekaj(Function() Not f.cmdOK.Visible, 30))
+        Return f
+    End Function
+
+    ''' <summary>Wykreśl: frm1 paints the reading (DewiDruk); a paint run to its end clears wloz.</summary>
+    Private Shared Sub Wykresl(ezo As frmEzo)
+        Assert.True(ezo.mnuWykresl.Visible And ezo.mnuWykresl.Enabled)
+        ezo.mnuWykresl.PerformClick()
+        Assert.True(Forms.frm1.Visible)
+        Assert.True(Czekaj(Function() Not wloz, 20))
+    End Sub
+
+    <Fact>
+    Sub Rzuty_komputerowe_daja_heksagram_Analiza_pokazuje_oba_a_frm1_go_rysuje()
+        Dim ezo = Menu()
+        Dim teksty = Komunikaty(
+            Sub()
+                Dim f = RzutyKomputerowe(ezo, "Czy warto?")
+                Assert.Equal(Heksagram(heks(tg, td)), f.lblHex.Text)
+                Assert.Equal("HEX." & heks(tgz, tdz).ToString, f.lblHexPo.Text)
+                For Each pole In {f.txtSuma1, f.txtSuma2, f.txtSuma3, f.txtSuma4, f.txtSuma5, f.txtSuma6}
+                    Assert.InRange(CInt(pole.Text), 6, 9)
+                Next
+
+                Assert.True(ezo.mnuAnaliza.Visible And ezo.mnuAnaliza.Enabled)
+                ezo.mnuAnaliza.PerformClick()
+                Dim a = Forms.frmIcing
+                Assert.True(a.Visible)
+                Assert.Equal(Heksagram(heks(tg, td)), a.lblHex.Text)
+                Assert.Equal(Heksagram(heks(tgz, tdz)), a.lblHexP.Text)
+
+                Wykresl(ezo)
+                ezo.mnuMenu.PerformClick()
+            End Sub)
+        Assert.Empty(teksty)
+        Assert.True(ezo.MenuEzo1.Visible)
+    End Sub
+
+    <Fact>
+    Sub Demo_zamyka_rzuty_inicjowane_i_tradycyjne_krwawnik_i_dywinacje_zegarowe()
+        Dim ezo = Menu()
+        Assert.True(ezo.mnuZegar.Enabled And ezo.mnuDewRzutyKomp.Enabled)
+        aw = Nothing
+        For Each pozycja In {ezo.mnuDewRzutyKompIni, ezo.mnuDewRzutyWla, ezo.mnuDewLiczKomp, ezo.mnuDewLiczWla, ezo.mnuDewZegar}
+            Assert.False(pozycja.Enabled)
+            pozycja.PerformClick()
+        Next
+        ' None of them opened frmIching in its mode.
+        Assert.Null(aw)
+        Assert.True(ezo.MenuEzo1.Visible)
+    End Sub
+
+    <Fact>
+    Sub Zegar_pokazuje_heksagram_chwili_i_frm1_go_rysuje()
+        Dim ezo = Menu()
+        Dim teksty = Komunikaty(
+            Sub()
+                ezo.mnuIcing.PerformClick()
+                ezo.mnuZegar.PerformClick()
+                Dim f = Forms.frmIching
+                ' Timer1 reads the clock and shows its hexagram and its one changing line.
+                Assert.True(Czekaj(Function() f.lblHex.Visible, 10))
+                Assert.Equal(Heksagram(heks(tgzeg, tdzeg)), f.lblHex.Text)
+                Assert.Equal("linia zmienna:" & Str(lz), f.lblZm.Text)
+                Wykresl(ezo)
+                ezo.mnuMenu.PerformClick()
+            End Sub)
+        Assert.Empty(teksty)
+        Assert.True(ezo.MenuEzo1.Visible)
+    End Sub
+
+    <Fact>
+    Sub Zapisana_dywinacja_jest_w_archiwum_i_z_niego_sie_odtwarza()
+        Dim ezo = Menu()
+        Dim archiwumIching = Sciezka("Archiwum\Iching.dat")
+        Dim ile = FileLen(archiwumIching) \ 91
+        Dim przed, po As Integer
+        Dim teksty = Komunikaty(
+            Sub()
+                RzutyKomputerowe(ezo, "Czy zmienic prace?")
+                przed = heks(tg, td) : po = heks(tgz, tdz)
+                Assert.True(ezo.mnuZapisz.Visible And ezo.mnuZapisz.Enabled)
+                ezo.mnuZapisz.PerformClick()
+            End Sub, DialogResult.Yes)
+        Assert.Equal({"Czy na pewno chcesz zapisać dywinację do archiwum ?", "Dywinacja została zapisana w archiwum"}, teksty)
+        Assert.Equal(ile + 1, FileLen(archiwumIching) \ 91)
+
+        teksty = Komunikaty(
+            Sub()
+                ezo.mnuMenu.PerformClick()
+                ezo.mnuArchiwum.PerformClick()
+                ezo.mnuArch_Icing.PerformClick()
+                Dim arch = Forms.frmArch_YiJing
+                Assert.True(arch.Visible)
+                Assert.Equal("z {" & (ile + 1).ToString & "}", arch.BindingNavigatorLastIndex.Text)
+                arch.BindingNavigatorMoveLastIndex.PerformClick()
+                Assert.Equal("Czy zmienic prace?", arch.txtPytanie.Text)
+                Assert.Equal("monety - rzuty komputerowe", arch.lblDewinacja.Text)
+                Assert.Equal("Hex." & przed.ToString & " " & hexa(przed), arch.lblHexPrzed.Text)
+                Assert.Equal("Hex." & po.ToString & " " & hexa(po), arch.lblHexPo.Text)
+
+                ' Odtwórz restores the reading into frmIcing, and Wykreśl draws it again.
+                ezo.mnuOdtwórz.PerformClick()
+                Dim a = Forms.frmIcing
+                Assert.True(a.Visible)
+                Assert.Equal(Heksagram(przed), a.lblHex.Text)
+                Assert.Equal(Heksagram(po), a.lblHexP.Text)
+                Wykresl(ezo)
+                ezo.mnuMenu.PerformClick()
+            End Sub)
+        Assert.Empty(teksty)
+        Assert.True(ezo.MenuEzo1.Visible)
+    End Sub
+
+    <Fact>
+    Sub Dywinacja_zegarowa_z_archiwum_przelacza_sie_przed_i_po_przemianie()
+        Dim ezo = Menu()
+        ' A clock divination as Zapisz writes it (the demo casts none): Tai (11) whose first line
+        ' changes, giving Sheng (46).
+        Dim nr = FreeFile()
+        FileOpen(nr, Sciezka("Archiwum\Iching.dat"), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(YiJing))
+        Dim ile = LOF(nr) \ 91
+        FilePut(nr, New YiJingInfo(Space(4 - Len(CStr(ile + 1))) & CStr(ile + 1), "Co przyniesie jutro?" & Space(44), "14.12.2025  10:30", "zg", "11", "46"), ile + 1)
+        FileClose(nr)
+
+        Dim teksty = Komunikaty(
+            Sub()
+                ezo.mnuArchiwum.PerformClick()
+                ezo.mnuArch_Icing.PerformClick()
+                Forms.frmArch_YiJing.BindingNavigatorMoveLastIndex.PerformClick()
+                Assert.Equal("zegar - czas komputerowy", Forms.frmArch_YiJing.lblDewinacja.Text)
+                ezo.mnuOdtwórz.PerformClick()
+                Dim f = Forms.frmIching
+                Assert.True(f.Visible)
+                Assert.Equal("Co przyniesie jutro?", f.txtPytanie.Text)
+                Assert.Equal(Heksagram(11), f.lblHex.Text)
+
+                Assert.True(ezo.mnuPo.Visible And ezo.mnuPo.Enabled)
+                ezo.mnuPo.PerformClick()
+                Assert.Equal(Heksagram(46), f.lblHex.Text)
+                Assert.True(ezo.mnuPrzed.Visible And ezo.mnuPrzed.Enabled And Not ezo.mnuPo.Visible)
+                ezo.mnuPrzed.PerformClick()
+                Assert.Equal(Heksagram(11), f.lblHex.Text)
+                Wykresl(ezo)
+                ezo.mnuMenu.PerformClick()
+            End Sub)
+        Assert.Empty(teksty)
+        Assert.True(ezo.MenuEzo1.Visible)
+    End Sub
+
+    <Fact>
+    Sub Bez_pytania_program_prosi_o_pytanie()
+        Dim ezo = Menu()
+        Dim f As frmIching = Nothing
+        Dim teksty = Komunikaty(
+            Sub()
+                ezo.mnuIcing.PerformClick()
+                ezo.mnuDewRzutyKomp.PerformClick()
+                f = Forms.frmIching
+                f.txtPytanie.Text = "   "
+                f.cmdOK.PerformClick()
+            End Sub)
+        Assert.Equal({"Nie zostało zadane pytanie dywinacyjne"}, teksty)
+        ' No throw began: the button still asks for the question and Timer2 does not run.
+        Assert.Equal("Zatwierdź pytanie", f.cmdOK.Text)
+        Assert.False(f.Timer2.Enabled)
+        ezo.mnuMenu.PerformClick()
+        Assert.True(ezo.MenuEzo1.Visible)
+    End Sub
+
+End Class
