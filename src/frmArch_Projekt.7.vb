@@ -8,9 +8,9 @@ Partial Public Class frmArch_Projekt
     Private Sub txtUklad_Leave(sender As Object, e As EventArgs) Handles txtUklad.Leave
 
         If cboBaza.Text = "Karty klasyczne 24" Then
-            ' Every deck's list is scanned from slot 1 up to projektTDmax, so slot 0 is never
+            ' Every deck's list is scanned from slot 1 up to its own max, so slot 0 is never
             ' compared.
-            For index As Byte = 1 To Deklar.projektTDmax
+            For index As Byte = 1 To Deklar.projektK24max
                 ' Only surrounding spaces are ignored, and case still counts.
                 If Deklar.projektK24(index) = Trim(txtUklad.Text) Then
                     MsgBox("Nazwa projektowanego rozkładu kart już istnieje", MsgBoxStyle.Exclamation, "Projektowanie własnego rozkładu kart klasycznych")
@@ -22,7 +22,7 @@ Partial Public Class frmArch_Projekt
                 End If
             Next index
         ElseIf cboBaza.Text = "Karty klasyczne 32" Then
-            For index As Byte = 1 To Deklar.projektTDmax
+            For index As Byte = 1 To Deklar.projektK32max
                 If Deklar.projektK32(index) = Trim(txtUklad.Text) Then
                     MsgBox("Nazwa projektowanego rozkładu kart już istnieje", MsgBoxStyle.Exclamation, "Projektowanie własnego rozkładu kart klasycznych")
                     txtUklad.Text = vbNullString
@@ -32,7 +32,7 @@ Partial Public Class frmArch_Projekt
             Next index
 
         ElseIf cboBaza.Text = "Karty klasyczne 52" Then
-            For index As Byte = 1 To Deklar.projektTDmax
+            For index As Byte = 1 To Deklar.projektK52max
                 If Deklar.projektK52(index) = Trim(txtUklad.Text) Then
                     MsgBox("Nazwa projektowanego rozkładu kart już istnieje", MsgBoxStyle.Exclamation, "Projektowanie własnego rozkładu kart klasycznych")
                     txtUklad.Text = vbNullString
@@ -52,7 +52,7 @@ Partial Public Class frmArch_Projekt
             Next index
 
         ElseIf cboBaza.Text = "Tarot Arkana Małe" Then
-            For index As Byte = 1 To Deklar.projektTDmax
+            For index As Byte = 1 To Deklar.projektTMmax
                 If Deklar.projektTM(index) = Trim(txtUklad.Text) Then
                     MsgBox("Nazwa projektowanego rozkładu kart już istnieje", MsgBoxStyle.Exclamation, "Projektowanie własnego rozkładu kart Tarota")
                     txtUklad.Text = vbNullString
@@ -62,7 +62,7 @@ Partial Public Class frmArch_Projekt
             Next index
 
         ElseIf cboBaza.Text = "Tarot Talia Tarota" Then
-            For index As Byte = 1 To Deklar.projektTDmax
+            For index As Byte = 1 To Deklar.projektTTmax
                 If Deklar.projektTT(index) = Trim(txtUklad.Text) Then
                     MsgBox("Nazwa projektowanego rozkładu kart już istnieje", MsgBoxStyle.Exclamation, "Projektowanie własnego rozkładu kart Tarota")
                     txtUklad.Text = vbNullString
@@ -72,7 +72,7 @@ Partial Public Class frmArch_Projekt
             Next index
 
         ElseIf cboBaza.Text = "Runy" Then
-            For index As Byte = 1 To Deklar.projektTDmax
+            For index As Byte = 1 To Deklar.projektRmax
                 If Deklar.projektR(index) = Trim(txtUklad.Text) Then
                     MsgBox("Nazwa projektowanego rozkładu run już istnieje", MsgBoxStyle.Exclamation, "Projektowanie własnego rozkładu run")
                     txtUklad.Text = vbNullString

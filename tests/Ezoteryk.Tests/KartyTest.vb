@@ -191,7 +191,9 @@ Public Class KartyTest
                 a = Forms.frmArch_Karty
                 a.BindingNavigatorMoveLastIndex.PerformClick()
                 Dim pytania = Komunikaty(Sub() Forms.frmEzo.mnuUsunDew.PerformClick(), DialogResult.Yes)
-                Assert.StartsWith("Czy na pewno chcesz usunąć rozkład kart klasycznych " & vbCrLf & (przed + 1).ToString & ". Drzewo życia z dnia ", pytania.Single())
+                Assert.StartsWith("Czy na pewno chcesz usunąć rozkład kart klasycznych " & vbCrLf & (przed + 1).ToString & ". Drzewo życia z dnia ", pytania(0))
+                ' The only reading deleted leaves an empty archive, and the code says so.
+                Assert.Equal(If(przed = 0, {"Archiwum rozkładów Kart klasycznych jest puste"}, {}), pytania.Skip(1))
                 Assert.Equal(przed, Rekordy())
             End Sub)
         Assert.Empty(bledy)

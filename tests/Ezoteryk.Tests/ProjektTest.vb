@@ -293,6 +293,7 @@ Public Class ProjektTest
             Assert.Empty(Krok(Sub()
                                   a.cmdKorekta.PerformClick()
                                   a.txtUklad.Text = poprawiony
+                                  Opusc(a.txtUklad)
                                   a.cmdZapis.PerformClick()
                               End Sub))
             Dim t = Rekord(Of ProjektTarotDInfo)("ProjektTarotD.dat", nrTarot)
