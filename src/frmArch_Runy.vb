@@ -316,9 +316,11 @@ Public Class frmArch_Runy
                 Runy2.pytanieInfo = Runy.pytanieInfo
                 Runy2.datanewInfo = Runy.datanewInfo
                 Runy2.ukladInfo = Runy.ukladInfo
+                Runy2.losInfo = Runy.losInfo
+                Runy2.sygnifikInfo = Runy.sygnifikInfo
                 Runy2.runkiInfo = Runy.runkiInfo
 
-                FilePut(fn, Runy, j)
+                FilePut(fn, Runy2, j)
             End If
         Next a
         dgvArchiwum.Rows.Clear()
@@ -342,8 +344,14 @@ Public Class frmArch_Runy
             For a As Short = 1 To LastRecord
                 FileGet(file_num, objR, a)
                 Runy = objR
-                dgvArchiwum.Rows.Add(Runy.idInfo, Runy.pytanieInfo, Runy.datanewInfo, Runy.ukladInfo)
+                ' The rows are listed as Load lists them: the layout by name, and the choice.
+                aw = Runy.ukladInfo
+                układyRun()
+                dgvArchiwum.Rows.Add(Runy.idInfo, Runy.pytanieInfo, Runy.datanewInfo, układRun, If(Runy.losInfo = "W", "własne", "losowane"))
             Next
+            ' The reading before the deleted one is shown (the first if it was the first); the old
+            ' row number may now be past the end.
+            If id > 1 Then ij = id - 1 Else ij = 1
             WyswietlRuny()
         End If
     End Sub

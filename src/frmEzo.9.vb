@@ -1547,7 +1547,6 @@ Partial Public Class frmEzo
                 frmArch_Projekt.dgvArchiwum.Rows.Clear()
                 ' With no designs left, every detail field is cleared and the panel is disabled.
                 If LastRecord = 0 Then
-                    frmArch_Projekt.cboBaza.Text = bazaadat
                     frmArch_Projekt.WyswietlKarty()
                     frmArch_Projekt.lblRecord.Text = Nothing
                     frmArch_Projekt.lblDataproj.Text = Nothing
@@ -1715,7 +1714,6 @@ Partial Public Class frmEzo
                     Next lp2
                     ' After a deletion the view returns to the first design.
                     ij = 1
-                    frmArch_Projekt.cboBaza.Text = bazaadat
                     frmArch_Projekt.WyswietlKarty()
                 End If
             End If

@@ -18,6 +18,14 @@ Public Class ProjektTest
     Private kultura As Globalization.CultureInfo
 
     ''' <summary>
+    ''' The archives the tests change and the spread lists read from them, as they were before the
+    ''' test: put back after it, so that runs don't pile up spreads (a reading keeps its spread's
+    ''' number in 2 characters).
+    ''' </summary>
+    Private ReadOnly pliki As New Dictionary(Of String, Byte())
+    Private listy As Object()
+
+    ''' <summary>
     ''' A name no earlier run has used (the archives keep what other runs saved); a spread's name
     ''' takes at most 24 characters.
     ''' </summary>
@@ -35,16 +43,27 @@ Public Class ProjektTest
         AddHandler Application.ThreadException, AddressOf Blad
         kultura = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pl-PL")
+        For Each plik In {"ProjektTarotD.dat", "ProjektRuny.dat", "ProjektKarty24.dat", "Runy.dat"}
+            pliki(plik) = If(IO.File.Exists(Sciezka("Archiwum\" & plik)), IO.File.ReadAllBytes(Sciezka("Archiwum\" & plik)), Nothing)
+        Next
+        listy = {projektTD, projektTDmax, projektR, projektRmax, projektK24, projektK24max}
         Forms.frmEzo.Show()
         Assert.True(Czekaj(Function() Not Forms.frmEzo.Timer1.Enabled AndAlso Forms.frmEzo.MenuEzo1.Enabled, 30))
     End Sub
 
-    ''' <summary>Back to the main menu (also after a failed step); no error may have been raised.</summary>
+    ''' <summary>
+    ''' Back to the main menu (also after a failed step) and to the archives as they were; no error
+    ''' may have been raised.
+    ''' </summary>
     Private Sub Zamknij()
         If Application.OpenForms.OfType(Of frmProjekt).Any() Then Krok(Sub() Forms.frmProjekt.cmdZamknij.PerformClick())
         If forma <> "Menu" Then Krok(Sub() Forms.frmEzo.mnuMenu.PerformClick())
         RemoveHandler Application.ThreadException, AddressOf Blad
         Threading.Thread.CurrentThread.CurrentCulture = kultura
+        For Each plik In pliki
+            If plik.Value Is Nothing Then IO.File.Delete(Sciezka("Archiwum\" & plik.Key)) Else IO.File.WriteAllBytes(Sciezka("Archiwum\" & plik.Key), plik.Value)
+        Next
+        projektTD = listy(0) : projektTDmax = listy(1) : projektR = listy(2) : projektRmax = listy(3) : projektK24 = listy(4) : projektK24max = listy(5)
         Assert.Empty(bledy)
     End Sub
 
@@ -250,9 +269,9 @@ Public Class ProjektTest
     End Sub
 
     ''' <summary>
-    ''' Job 17: Rozkłady projektowane lists a designed tarot spread and rune spread by file; the
-    ''' tarot one is renamed (Korekta, Zapis) and the rune one deleted from the menu, together
-    ''' with the rune reading made with it.
+    ''' Job 17: Rozkłady projektowane lists designed tarot and rune spreads by file; the tarot one
+    ''' is renamed (Korekta, Zapis) and the last rune one deleted from the menu, together with the
+    ''' rune reading made with it.
     ''' </summary>
     <Fact>
     Sub Archiwum_projektow_poprawia_i_usuwa_rozklady()
@@ -262,8 +281,21 @@ Public Class ProjektTest
             Dim p = Projektuj("mnuProjektDuze_Click", tarot, 3, "Los")
             Krok(Sub() p.cmdZapisz.PerformClick())
             Krok(Sub() p.cmdZamknij.PerformClick())
+            Dim zostaje = Nazwa("Korzeń")
+            p = Projektuj("mnuProjektRuny_Click", zostaje, 3, "Korzeń")
+            Krok(Sub() p.cmdZapisz.PerformClick())
             Dim runy = Nazwa("Drzewo")
-            p = Projektuj("mnuProjektRuny_Click", runy, 4, "Gałąź")
+            Krok(Sub()
+                     p.txtNazwa.Text = runy
+                     Opusc(p.txtNazwa)
+                 End Sub)
+            For n = 1 To 4
+                Krok(Sub() p.cmdKarta.PerformClick())
+                Krok(Sub()
+                         p.txtZnaczenie.Text = "Gałąź"
+                         p.cmdAkceptuj.PerformClick()
+                     End Sub)
+            Next
             Krok(Sub() p.cmdZapisz.PerformClick())
             Krok(Sub() p.cmdZamknij.PerformClick())
             Dim nrTarot = Rekordy("ProjektTarotD.dat", 3200)
@@ -315,7 +347,11 @@ Public Class ProjektTest
             Assert.Equal(nrRuny - 1, Rekordy("ProjektRuny.dat", 3196))
             Assert.Equal(odczyty, Rekordy("Runy.dat", 125))
             Assert.DoesNotContain(runy, projektR.Take(projektRmax + 1))
+            Assert.Equal(zostaje, projektR(projektRmax))
+            ' The archive stays on its file and lists the spreads left.
             Assert.True(a.Visible)
+            Assert.Equal("Runy", a.cboBaza.Text)
+            Assert.Equal(nrRuny - 1, a.dgvArchiwum.Rows.Count)
             ' The archive is the current form again: Menu and Usuń act on it.
             Assert.Equal("Arch_Projekt", forma)
         Finally

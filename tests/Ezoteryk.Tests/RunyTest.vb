@@ -224,6 +224,10 @@ Public Class RunyTest
             Assert.Equal(przed + 1, Rekordy())
             Assert.Equal(przed + 1, a.dgvArchiwum.Rows.Count)
             Assert.Equal("Czy kupię dom?", a.txtPytanie.Text)
+            ' The archive's own delete button removes the other one, now the last reading.
+            pytania = Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)
+            Assert.StartsWith("Czy na pewno chcesz usunąć dywinację " & (przed + 1).ToString, pytania(0))
+            Assert.Equal(przed, Rekordy())
             Assert.Empty(bledy)
         Finally
             Menu()
