@@ -22,19 +22,23 @@ Public Class DrukTest
     ''' (born 14 March 1879), drawn on frm1.
     ''' </summary>
     Private Shared Sub KartaNumerologiczna(ezo As frmEzo)
-        ezo.mnuNumer.PerformClick()
-        ezo.mnuNumInd.PerformClick()
-        Dim f = Forms.frmNumer
-        f.optKartaIndywidualna.Checked = True
-        f.txtPłeć.Text = "m"
-        f.txtImię1.Text = "Albert"
-        f.txtNazwisko.Text = "Einstein"
-        f.txtPodpis.Text = "Albert Einstein"
-        f.Data.Value = New Date(1879, 3, 14)
-        f.cmdWykreślKartęNum.PerformClick()
+        Dim teksty = Komunikaty(Sub()
+                                    ezo.mnuNumer.PerformClick()
+                                    ezo.mnuNumInd.PerformClick()
+                                    Dim f = Forms.frmNumer
+                                    f.optKartaIndywidualna.Checked = True
+                                    f.txtPłeć.Text = "m"
+                                    f.txtImię1.Text = "Albert"
+                                    f.txtNazwisko.Text = "Einstein"
+                                    f.txtPodpis.Text = "Albert Einstein"
+                                    f.Data.Value = New Date(1879, 3, 14)
+                                    f.cmdWykreślKartęNum.PerformClick()
+                                    ' A paint run to its end clears wloz.
+                                    Czekaj(Function() Not wloz, 20)
+                                End Sub)
+        Assert.Empty(teksty)
         Assert.True(Forms.frm1.Visible)
-        ' A paint run to its end clears wloz.
-        Assert.True(Czekaj(Function() Not wloz, 20))
+        Assert.False(wloz)
     End Sub
 
     ''' <summary>

@@ -131,6 +131,8 @@ Module ZaSprawdzeniem
         ' What a passed porownaj leaves behind.
         sprawdz = True
         fal = 0
+        ' The pointer rests in the screen's corner, off the windows, until a test moves it.
+        Cursor.Position = New Point(0, 0)
         ' frmEzo fades in as at a real start; a job begins once it is fully shown.
         Czekaj(Function() Forms.frmEzo.Opacity = 1, 30)
     End Sub
