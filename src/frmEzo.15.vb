@@ -120,6 +120,8 @@ Partial Public Class frmEzo
         Me.Hide()
         horoskop = "lista"
         Me.Hide() : MenuEzo1.Hide()
+        ' An MDI child before it is shown, as under Mono one made in its Load leaves a stray window.
+        frmKopie.MdiParent = Me
         frmKopie.Show()
         MyBase.Show()
         Cursor = Cursors.Default

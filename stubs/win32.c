@@ -40,10 +40,11 @@ GetDeviceCaps (void *hdc, int nIndex)
 }
 
 /*
- * Under Mono a window handle is its X window. The handle returned is a libgdiplus Graphics drawing
- * on the window's top-level X window (the window manager's frame, if there is one), so the
- * libgdiplus BitBlt reads the whole window from it, title bar and borders included. One such
- * Graphics is kept; the next call frees it, as the program never releases it.
+ * Under Mono a window handle is its client X window. The handle returned is a libgdiplus Graphics
+ * drawing on the window's whole X window, or on the window manager's frame around a top-level one
+ * (a frame's parent is the root), so the libgdiplus BitBlt reads the whole window from it, title
+ * bar and borders included; an MDI child is read from its own window, not from its parent's. One
+ * such Graphics is kept; the next call frees it, as the program never releases it.
  */
 void *
 GetWindowDC (void *hwnd)
@@ -54,11 +55,21 @@ GetWindowDC (void *hwnd)
 
 	if (!d)
 		return NULL;
-	while (XQueryTree (d, w, &root, &parent, &dzieci, &n)) {
+	for (int poziom = 0; poziom < 2 && XQueryTree (d, w, &root, &parent, &dzieci, &n); poziom++) {
+		Window dziadek = None;
 		if (dzieci)
 			XFree (dzieci);
 		if (parent == root || parent == None)
 			break;
+		/* Above the whole window only a window manager's frame. */
+		if (poziom == 1) {
+			if (!XQueryTree (d, parent, &root, &dziadek, &dzieci, &n))
+				break;
+			if (dzieci)
+				XFree (dzieci);
+			if (dziadek != root)
+				break;
+		}
 		w = parent;
 	}
 	if (okno)
