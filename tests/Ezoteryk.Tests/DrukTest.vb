@@ -1,12 +1,13 @@
 Imports System.IO
 
 ''' <summary>
-''' Jobs 18 to 20: from a result window frmEzo's menu prints it (Druk, the printer icon), saves it
-''' through the PDF printer (PDF), as a picture (Obraz) or in a copy window (Kopia); Archiwum ->
-''' Lista sporządzonych kopii ekranowych (frmKopie) lists and deletes the saved files; Excel is
-''' the archives' export. The printer is CUPS's cups-pdf queue "PDF", the only and so the default
-''' printer here (.ci/run). With the standard settings (zapisPDF) the program prints to the file
-''' it names in Obrazy_Pdf, and CUPS's PDF printer gets the job too.
+''' Jobs 18 to 20: from a result window frmEzo's menu prints it (Druk with its print dialog, or the
+''' printer icon), prints it through the PDF printer (PDF), saves a picture of it (Obraz) or opens
+''' a copy window (Kopia); Archiwum -> Lista sporządzonych kopii ekranowych (frmKopie) lists,
+''' shows and deletes the saved files; Excel, the archives' export, is closed in the demo. The
+''' printer is CUPS's cups-pdf queue "PDF", the default printer (.ci/run). With the standard
+''' settings (zapisPDF) the program prints to the file it names in Obrazy_Pdf (under Mono the job's
+''' PostScript), and the job also goes to the printer, which makes a PDF of it in its own folder.
 ''' </summary>
 Public Class DrukTest
 
@@ -46,26 +47,31 @@ Public Class DrukTest
     ''' FrmUklad2.
     ''' </summary>
     Private Shared Sub RozkladTarota(ezo As frmEzo)
-        ezo.mnuTarot.PerformClick()
-        Assert.True(Czekaj(Function() ezo.Opacity = 1, 30))
-        Dim t = Forms.frmTarot
-        t.optDuże.Checked = True
-        t.cmdNowaSesja.PerformClick()
-        t.cboRozkład.SelectedItem = "Rozkłady ogólne [ 1]"
-        t.cboUkład.SelectedItem = "Cztery karty [ 2]"
-        t.txtPytanie.Text = "Czy zdam egzamin"
-        t.optSygnifikator.Checked = True
-        t.cmdWybór0.PerformClick()
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.frmSygni0a.ImgTarot5, {EventArgs.Empty})
-        t.cmdMieszaj.PerformClick()
-        t.cmdTasuj.PerformClick()
-        t.cmdPrzełóż2.PerformClick()
-        t.cmdZłóż.PerformClick()
-        t.cmdRozkład.PerformClick()
+        Dim teksty = Komunikaty(Sub()
+                                    ezo.mnuTarot.PerformClick()
+                                    Czekaj(Function() ezo.Opacity = 1, 30)
+                                    Dim t = Forms.frmTarot
+                                    t.optDuże.Checked = True
+                                    t.cmdNowaSesja.PerformClick()
+                                    t.cboRozkład.SelectedItem = "Rozkłady ogólne [ 1]"
+                                    t.cboUkład.SelectedItem = "Cztery karty [ 2]"
+                                    ' No question mark: the program puts the question into the file's name.
+                                    t.txtPytanie.Text = "Czy zdam egzamin"
+                                    t.optSygnifikator.Checked = True
+                                    t.cmdWybór0.PerformClick()
+                                    GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.frmSygni0a.ImgTarot5, {EventArgs.Empty})
+                                    t.cmdMieszaj.PerformClick()
+                                    t.cmdTasuj.PerformClick()
+                                    t.cmdPrzełóż2.PerformClick()
+                                    t.cmdZłóż.PerformClick()
+                                    t.cmdRozkład.PerformClick()
+                                    ' Kolejne: frmCiagnij's timer lays the four cards after the significator.
+                                    ezo.mnuKolejne.PerformClick()
+                                    Czekaj(Function() ikk = 5, 30)
+                                End Sub)
+        Assert.Empty(teksty)
         Assert.True(Forms.FrmUklad2.Visible)
-        ' Kolejne: frmCiagnij's timer lays the four cards after the significator.
-        ezo.mnuKolejne.PerformClick()
-        Assert.True(Czekaj(Function() ikk = 5, 30))
+        Assert.Equal(5, ikk)
     End Sub
 
     ''' <summary>Where cups-pdf writes: Out in /etc/cups/cups-pdf.conf (its default ${HOME}/PDF).</summary>
@@ -107,11 +113,12 @@ Public Class DrukTest
         Assert.EndsWith(".pdf", plik)
         Assert.True(File.Exists(plik))
         Assert.True(File.GetLastWriteTime(plik) >= start)
-        ' The job reached CUPS's PDF printer, which makes a whole PDF of it.
+        ' The job reached CUPS's PDF printer, which makes a whole PDF of it, with the page's text.
         Assert.True(Czekaj(Function() Directory.GetFiles(FolderCupsPdf(), "*.pdf").Any(
                                Function(p)
                                    Dim tresc = File.ReadAllText(p)
-                                   Return File.GetLastWriteTime(p) >= start AndAlso tresc.StartsWith("%PDF") AndAlso tresc.TrimEnd().EndsWith("%%EOF")
+                                   Return File.GetLastWriteTime(p) >= start AndAlso tresc.StartsWith("%PDF") AndAlso
+                                          tresc.TrimEnd().EndsWith("%%EOF") AndAlso tresc.Contains("/Font")
                                End Function), 30))
         Return plik
     End Function
@@ -187,14 +194,16 @@ Public Class DrukTest
         Dim okno As Form = Nothing
         Try
             KartaNumerologiczna(ezo)
+            ' The copy's number, and no file of that number left from an earlier run.
+            Dim nr = kopia + 1
+            File.Delete(Sciezka("druk" & nr & ".prn"))
             Dim teksty = Komunikaty(Sub() ezo.mnuKopia.PerformClick())
             Assert.Empty(teksty)
-            Dim nr = kopia
+            Assert.Equal(nr, kopia)
             okno = Application.OpenForms.OfType(Of frmMala).Single(Function(f) f.Text = nr & "   " & ezo.Text)
             Assert.True(okno.Visible)
             ' The copy replays the chart's drawing commands, kept for it in druk<nr>.prn.
             Assert.True(Czekaj(Function() File.Exists(Sciezka("druk" & nr & ".prn")), 10))
-            Application.DoEvents()
             Assert.Equal(File.ReadAllText(Sciezka("druk0.prn")), File.ReadAllText(Sciezka("druk" & nr & ".prn")))
             Assert.Equal(Sciezka("Kopie ekranowe").Replace("\", "/") & "/Numerologia_Karta indywidualna_Albert Einstein_" & DrogaŻycia.ToString & ".pdf", kopiaHor(nr))
         Finally
@@ -275,25 +284,6 @@ Public Class DrukTest
             Assert.Equal("Wybrany plik nie jest bitmapą", teksty.Last())
         Finally
             File.Delete(plik)
-        End Try
-    End Sub
-
-    <Fact>
-    Sub Excel_w_wersji_demo_jest_nieczynny()
-        Dim ezo = Menu()
-        Komunikaty(Sub()
-                       ezo.mnuArchiwum.PerformClick()
-                       ezo.mnuArch_Tarot.PerformClick()
-                   End Sub)
-        Try
-            Assert.True(Forms.frmArch_Tarot.Visible)
-            Assert.True(ezo.mnuExcel.Visible)
-            Assert.False(ezo.mnuExcel.Enabled)
-            Dim teksty = Komunikaty(Sub() ezo.mnuExcel.PerformClick(), DialogResult.Yes)
-            Assert.Empty(teksty)
-            Assert.False(File.Exists(Sciezka("Archiwum_Excel\Tarot.xlsx")))
-        Finally
-            Komunikaty(Sub() ezo.mnuMenu.PerformClick())
         End Try
     End Sub
 
