@@ -209,6 +209,10 @@ Public Class DrukTest
         Finally
             If okno IsNot Nothing Then okno.Close()
             Komunikaty(Sub() ezo.mnuMenu.PerformClick())
+            ' The copies' files, which koniec would remove at the end of this session.
+            For n = 1 To kopia
+                File.Delete(Sciezka("druk" & n & ".prn"))
+            Next
         End Try
     End Sub
 
