@@ -277,11 +277,15 @@ Partial Public Class frmArch_Karty
                         kart.pytanieInfo = Karty.pytanieInfo
                         kart.datanewInfo = Karty.datanewInfo
                         kart.ukladInfo = Karty.ukladInfo
+                        kart.taliakartInfo = Karty.taliakartInfo
+                        kart.losInfo = Karty.losInfo
+                        kart.sygnifikInfo = Karty.sygnifikInfo
                         kart.kartkiInfo = Karty.kartkiInfo
-                        FilePut(file_temp, Karty, ji)
+                        FilePut(file_temp, kart, ji)
                     End If
                 Next i
                 dgvArchiwum.Rows.Clear()
+                ToolStripArchiwum.Items.Clear()
                 ' The archive must be closed before Kill can delete it and the working file can be
                 ' renamed over it.
                 FileClose(file_num)
@@ -303,8 +307,23 @@ Partial Public Class frmArch_Karty
                 For i As Int16 = 1 To LastRecord
                     FileGet(file_num, objK, i)
                     Karty = objK
-                    dgvArchiwum.Rows.Add(Karty.idInfo, Karty.pytanieInfo, Karty.datanewInfo, Karty.ukladInfo)
+                    ' The rows and the list are filled as Load fills them: the layout by name, and the
+                    ' choice.
+                    lj = Karty.ukladInfo
+                    If Karty.sygnifikInfo = "Y" Or Karty.sygnifikInfo = "U" Or Karty.sygnifikInfo = "R" Then
+                        If Karty.taliakartInfo = "2" Then układ = If(projektK24max < lj, Nothing, projektK24(lj))
+                        If Karty.taliakartInfo = "3" Then układ = If(projektK32max < lj, Nothing, projektK32(lj))
+                        If Karty.taliakartInfo = "5" Then układ = If(projektK52max < lj, Nothing, projektK52(lj))
+                    Else
+                        WczytajUkładyKart()
+                        układ = uka(lj)
+                    End If
+                    losik = If(Karty.losInfo = "C", "ciągnięte", If(Karty.losInfo = "L", "losowane", If(Karty.losInfo = "K", "kolejne", "własne")))
+                    dgvArchiwum.Rows.Add(Karty.idInfo, Karty.pytanieInfo, Karty.datanewInfo, układ, losik)
+                    If Trim(Karty.pytanieInfo) <> Nothing Then ToolStripArchiwum.Items.Add(Karty.datanewInfo + "  " + If(Asc(Karty.pytanieInfo) > 0, Trim(Karty.pytanieInfo) + "  ", "") + Trim(układ) + "  " + losik + "  [" + Trim(i.ToString) + "]")
                 Next i
+                ' The reading before the deleted one is shown (the first if it was the first).
+                If idi > 1 Then ij = idi - 1 Else ij = 1
                 WyswietlKarty()
 
             End If

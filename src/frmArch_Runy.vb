@@ -324,6 +324,7 @@ Public Class frmArch_Runy
             End If
         Next a
         dgvArchiwum.Rows.Clear()
+        ToolStripArchiwum.Items.Clear()
         ' Both files are closed first because an open file cannot be deleted or renamed.
         FileClose(file_num)
         file_num = 0
@@ -348,6 +349,7 @@ Public Class frmArch_Runy
                 aw = Runy.ukladInfo
                 układyRun()
                 dgvArchiwum.Rows.Add(Runy.idInfo, Runy.pytanieInfo, Runy.datanewInfo, układRun, If(Runy.losInfo = "W", "własne", "losowane"))
+                If Trim(Runy.pytanieInfo) <> vbNullString Then ToolStripArchiwum.Items.Add(Runy.datanewInfo & "  " & If(Asc(Runy.pytanieInfo) > 0, Trim(Runy.pytanieInfo) & "  ", "") & Trim(układRun) & "    [" & Trim(a.ToString) & "]")
             Next
             ' The reading before the deleted one is shown (the first if it was the first); the old
             ' row number may now be past the end.

@@ -406,6 +406,7 @@ Partial Public Class frmEzo
                     End If
                 Next lp
                 frmArch_Tarot.dgvArchiwum.Rows.Clear()
+                frmArch_Tarot.ToolStripArchiwum.Items.Clear()
                 FileClose(file_num)
                 FileClose(file_comit_T)
                 file_comit_T = 0
@@ -531,6 +532,7 @@ Partial Public Class frmEzo
                 Next lp
 
                 frmArch_Karty.dgvArchiwum.Rows.Clear()
+                frmArch_Karty.ToolStripArchiwum.Items.Clear()
                 FileClose(file_num)
                 FileClose(file_comit)
                 file_comit = 0

@@ -314,4 +314,59 @@ Public Class KartyTest
         Assert.True(w.IsDisposed)
     End Sub
 
+    <Fact>
+    Sub Usuniecie_z_archiwum_kart_przenumerowuje_rozklady_i_liste()
+        ' Three readings written as mnuZapisz writes them, in an archive of their own.
+        ZaSprawdzeniem.Start()
+        Dim plik = Sciezka("Archiwum\Karty.dat")
+        Dim dawny = IO.File.ReadAllBytes(plik)
+        Dim zapisane = {New KartyInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", "12", "2", "C", "B", "  1 -2  3 -4  5 -6  7"),
+                        New KartyInfo("   2", "Drugie pytanie" & Space(50), "02.03.2025  12:13", " 2", "3", "K", "S", "  6  9-10 11 12-13 14 15 16 17 18"),
+                        New KartyInfo("   3", "Trzecie pytanie" & Space(49), "03.04.2025  14:15", "12", "3", "L", "B", " -8  7  6  5  4  3  2")}
+        IO.File.WriteAllBytes(plik, {})
+        Dim nr = FreeFile()
+        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Karty))
+        For n = 0 To 2
+            FilePut(nr, zapisane(n), n + 1)
+        Next
+        FileClose(nr)
+        Dim trzy = IO.File.ReadAllBytes(plik)
+        Dim d = Len(Karty)
+        Try
+            Dim bledy = OdMenu(
+                Sub()
+                    Forms.frmEzo.mnuArch_Karty.PerformClick()
+                    Dim a = Forms.frmArch_Karty
+                    Assert.Equal("Pierwsze pytanie", a.txtPytanie.Text)
+                    ' The archive's own delete button takes out reading 1; the other two are
+                    ' renumbered 1 and 2 with all their fields, listed and shown as Load shows them.
+                    Assert.StartsWith("Czy na pewno chcesz usunąć dywinację 1", Assert.Single(Komunikaty(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)))
+                    Dim dwa = IO.File.ReadAllBytes(plik)
+                    Assert.Equal(2 * d, dwa.Length)
+                    For n = 1 To 2
+                        Assert.Equal("   " & n, Text.Encoding.ASCII.GetString(dwa, d * (n - 1), 4))
+                        Assert.Equal(trzy.Skip(d * n + 4).Take(d - 4), dwa.Skip(d * (n - 1) + 4).Take(d - 4))
+                    Next
+                    Assert.Equal({"   1|Drugie pytanie|Drzewo życia|kolejne", "   2|Trzecie pytanie|Podkowa|losowane"},
+                                 a.dgvArchiwum.Rows.Cast(Of DataGridViewRow).Select(Function(w) w.Cells(0).Value & "|" & Trim(w.Cells(1).Value) & "|" & w.Cells(3).Value & "|" & w.Cells(4).Value))
+                    Assert.Equal({"02.03.2025  12:13  Drugie pytanie  Drzewo życia  kolejne  [1]", "03.04.2025  14:15  Trzecie pytanie  Podkowa  losowane  [2]"}, a.ToolStripArchiwum.Items.Cast(Of String).OrderBy(Function(t) t))
+                    Assert.Equal("1", a.BindingNavigatorCurrentIndex.Text)
+                    Assert.Equal("Drugie pytanie", a.txtPytanie.Text)
+                    Assert.Equal("S - " & kar(5), a.lblTarot0.Text)
+                    a.BindingNavigatorMoveNextIndex.PerformClick()
+                    Assert.Equal("Trzecie pytanie", a.txtPytanie.Text)
+                    Assert.Equal("1 - " & kar(7) & " (odwr.)", a.lblTarot0.Text)
+
+                    ' Usuń rozkład kart takes out the reading shown; the list keeps only the other.
+                    Komunikaty(Sub() Forms.frmEzo.mnuUsunDew.PerformClick(), DialogResult.Yes)
+                    Assert.Equal(1, Rekordy())
+                    Assert.Equal({"02.03.2025  12:13  Drugie pytanie  Drzewo życia  kolejne  [1]"}, a.ToolStripArchiwum.Items.Cast(Of String))
+                    Assert.Equal("Drugie pytanie", a.txtPytanie.Text)
+                End Sub)
+            Assert.Empty(bledy)
+        Finally
+            IO.File.WriteAllBytes(plik, dawny)
+        End Try
+    End Sub
+
 End Class

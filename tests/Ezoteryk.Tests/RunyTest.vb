@@ -266,4 +266,35 @@ Public Class RunyTest
         End Try
     End Sub
 
+    <Fact>
+    Sub Usuniecie_przyciskiem_archiwum_run_zostawia_na_liscie_pozostale()
+        ' Three readings written as mnuZapisz writes them, in an archive of their own.
+        ZaSprawdzeniem.Start()
+        Dim plik = Sciezka("Archiwum\Runy.dat")
+        Dim dawny = If(IO.File.Exists(plik), IO.File.ReadAllBytes(plik), Nothing)
+        IO.File.WriteAllBytes(plik, {})
+        Dim nr = FreeFile()
+        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 125)
+        FilePut(nr, New RunyInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", " 2", "L", "E", "  1 -2  3"), 1)
+        FilePut(nr, New RunyInfo("   2", "Drugie pytanie" & Space(50), "02.03.2025  12:13", " 7", "L", "E", "  4  5 -6  7  8"), 2)
+        FilePut(nr, New RunyInfo("   3", "Trzecie pytanie" & Space(49), "03.04.2025  14:15", " 1", "L", "E", "  9"), 3)
+        FileClose(nr)
+        AddHandler Application.ThreadException, AddressOf Blad
+        Try
+            Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled, 30))
+            Krok(Sub() Forms.frmEzo.mnuArch_Runy.PerformClick())
+            Dim a = Forms.frmArch_Runy
+            Assert.Equal(3, a.ToolStripArchiwum.Items.Count)
+            ' The archive's delete button takes out reading 1; the list holds the other two, renumbered.
+            Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)
+            Assert.Equal(2, Rekordy())
+            Assert.Equal({"02.03.2025  12:13  Drugie pytanie  Pięć run    [1]", "03.04.2025  14:15  Trzecie pytanie  Runa Odyna    [2]"}, a.ToolStripArchiwum.Items.Cast(Of String).OrderBy(Function(t) t))
+            Assert.Empty(bledy)
+        Finally
+            Krok(Sub() Forms.frmEzo.mnuMenu.PerformClick())
+            RemoveHandler Application.ThreadException, AddressOf Blad
+            If dawny Is Nothing Then IO.File.Delete(plik) Else IO.File.WriteAllBytes(plik, dawny)
+        End Try
+    End Sub
+
 End Class

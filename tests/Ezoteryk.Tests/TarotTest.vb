@@ -228,4 +228,34 @@ Public Class TarotTest
             End Sub)
     End Sub
 
+    <Fact>
+    Sub Po_usunieciu_dywinacji_lista_archiwum_ma_tylko_pozostale()
+        ' Three readings of "Cztery karty" written as mnuZapisz writes them, in an archive of their own.
+        ZaSprawdzeniem.Start()
+        Dim plik = Sciezka("Archiwum\Tarot.dat")
+        Dim dawny = IO.File.ReadAllBytes(plik)
+        IO.File.WriteAllBytes(plik, {})
+        Dim nr = FreeFile()
+        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 228)
+        For Each n In {1, 2, 3}
+            FilePut(nr, New TarotInfo("   " & n, "Pytanie " & n & Space(55), "0" & n & ".02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P"), n)
+        Next
+        FileClose(nr)
+        Try
+            WTarocie("P",
+                Sub(t)
+                    Forms.frmEzo.mnuArch.PerformClick()
+                    Dim a = Forms.frmArch_Tarot
+                    Assert.Equal(3, a.ToolStripArchiwum.Items.Count)
+                    ' Usuń Dywinację takes out reading 1: the list holds the other two, renumbered, once each.
+                    Komunikaty(Sub() Forms.frmEzo.mnuUsunDew.PerformClick(), DialogResult.Yes)
+                    Assert.Equal(2, Zapisane())
+                    Assert.Equal({"Pytanie 2  Cztery karty    [1]", "Pytanie 3  Cztery karty    [2]"}, a.ToolStripArchiwum.Items.Cast(Of String).Select(Function(p) Mid(p, 20)).OrderBy(Function(p) p))
+                    Forms.frmEzo.mnuMenu.PerformClick()
+                End Sub)
+        Finally
+            IO.File.WriteAllBytes(plik, dawny)
+        End Try
+    End Sub
+
 End Class
