@@ -64,6 +64,7 @@ Partial Public Class frmEzo
             ' before/after items are hidden as well.
             mnuWykresl.Visible = False ' v.1.8
             mnuZapisz.Visible = False ' v.1.8
+            frmArch_Runy.MdiParent = Me
             frmArch_Runy.Show()
             Me.Show()
         ElseIf horoskop = "icing" Then

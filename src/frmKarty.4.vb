@@ -147,9 +147,8 @@ Partial Public Class frmKarty
                 lk = lt
                 Exit Sub
             End If
-            ' The significator takes the last slot, and lz = 1 keeps it out of the lt - lz cards
-            ' that are shuffled, reversed and cut.
-            tar(lt) = syg
+            ' The significator is moved to the last slot by the code that ticks this box, and lz = 1
+            ' keeps it out of the lt - lz cards that are shuffled, reversed and cut.
             lk = lt - 1
             lz = 1
 

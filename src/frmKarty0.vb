@@ -144,10 +144,10 @@ Public Class frmKarty0
         Deklar.lz = 1
         ' Moves the significator to the end of tar(1..32) and keeps the others in order. For
         ' example, if syg is at k = 2, entries 3..32 shift down one place and tar(32) gets syg.
-        ' This assumes syg appears in tar. If it does not, nothing shifts and tar(32) is simply
-        ' overwritten.
+        ' This assumes syg appears in tar, upright or reversed. If it does not, nothing shifts and
+        ' tar(32) is simply overwritten.
         For k As Int16 = 1 To Deklar.lt
-            If Deklar.tar(k) = Deklar.syg Then
+            If Math.Abs(Deklar.tar(k)) = Deklar.syg Then
 
                 For l As Int16 = k To Deklar.lt - 1
 

@@ -314,4 +314,28 @@ Public Class KartyTest
         Assert.True(w.IsDisposed)
     End Sub
 
+    <Fact>
+    Sub Wybrany_sygnifikator_wychodzi_z_talii_a_reszta_zostaje()
+        Dim bledy = OdMenu(
+            Sub()
+                ' The significator chosen in frmKarty0 for the 32-card deck, after mixing it
+                ' (until the card to be chosen lies reversed, as mixing leaves it half the time).
+                Dim f = OtworzKarty()
+                Assert.True(f.opt32.Checked)
+                For n = 1 To 50
+                    f.cmdMieszaj.PerformClick()
+                    If Array.IndexOf(tar, -6S, 1, 32) > 0 Then Exit For
+                Next
+                f.cmdWybór.PerformClick()
+                Assert.True(Forms.frmKarty0.Visible)
+                Klik(Forms.frmKarty0.imgKarta9)
+                Assert.Equal(6S, syg)
+                Assert.True(f.chkSygnifikator.Checked)
+                ' The 31 cards dealt from are every other card once; the significator lies apart.
+                Assert.Equal(Enumerable.Range(1, 32).Where(Function(n) n <> 6), tar.Skip(1).Take(31).Select(Function(n) CInt(Math.Abs(n))).OrderBy(Function(n) n))
+                Assert.Equal(6S, tar(32))
+            End Sub)
+        Assert.Empty(bledy)
+    End Sub
+
 End Class

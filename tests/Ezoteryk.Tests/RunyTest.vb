@@ -266,4 +266,40 @@ Public Class RunyTest
         End Try
     End Sub
 
+    <Fact>
+    Sub Archiwum_przy_odtworzonym_rzucie_pokazuje_kazdy_raz_i_odtwarza()
+        Dim przed = Rekordy()
+        Dim f = Runy()
+        Try
+            Rzut(f, "Czy zmienię pracę?", "Trzy Norny [ 2]", 3, "Wybierz trzy runy z 24 wyłożonych, klikając w nie myszą")
+            Krok(Sub() Forms.frmEzo.mnuZapisz.PerformClick(), DialogResult.Yes)
+            Assert.Equal(przed + 1, Rekordy())
+            Krok(Sub() Forms.frmEzo.mnuMenu.PerformClick())
+            Krok(Sub() Forms.frmEzo.mnuArch_Runy.PerformClick())
+            Krok(Sub() Forms.frmArch_Runy.BindingNavigatorMoveLastIndex.PerformClick())
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuOdtwórz.PerformClick()))
+            ' Archiwum, offered beside the redrawn reading, lists each reading once and redraws one.
+            Assert.True(Forms.frmEzo.mnuArch.Visible)
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuArch.PerformClick()))
+            Dim a = Forms.frmArch_Runy
+            Assert.True(a.Visible)
+            Assert.Equal(przed + 1, a.dgvArchiwum.Rows.Count)
+            Krok(Sub() a.BindingNavigatorMoveLastIndex.PerformClick())
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuOdtwórz.PerformClick()))
+            Assert.True(Forms.frmRuny1.Visible)
+            Assert.Equal("Pytanie: Czy zmienię pracę?", Forms.frmRuny1.lblPytanie.Text)
+            ' And back once more: still each reading once (Menu leaves from the archive).
+            Krok(Sub() Forms.frmEzo.mnuArch.PerformClick())
+            Assert.Equal(przed + 1, Forms.frmArch_Runy.dgvArchiwum.Rows.Count)
+            Assert.Empty(bledy)
+        Finally
+            Menu()
+            ' The reading made here leaves the archive as it was.
+            If Rekordy() > przed Then
+                Dim dane = IO.File.ReadAllBytes(Sciezka("Archiwum\Runy.dat"))
+                IO.File.WriteAllBytes(Sciezka("Archiwum\Runy.dat"), dane.Take(125 * przed).ToArray())
+            End If
+        End Try
+    End Sub
+
 End Class
