@@ -315,7 +315,7 @@ Partial Class frmBackup
 		Me.chkPdf.Name = "chkPdf"
 		Me.chkPdf.Size = New System.Drawing.Size(265, 26)
 		Me.chkPdf.TabIndex = 139
-		Me.chkPdf.Text = "Pliki pdf - folder Obrazy_pdf"
+		Me.chkPdf.Text = "Pliki pdf - folder Obrazy_Pdf"
 		Me.chkPdf.UseVisualStyleBackColor = False
 		'
 		'chkExcel

@@ -6,11 +6,12 @@ Public Class frmBackup
     ''' fields for the per-folder rules to apply.
     ''' </summary>
     Private sciezkaOsoby As String = Application.StartupPath + "\Osoby"
-    Private sciezkaKopia As String = "C:\Ezoteryk_Kopia_Danych"
+    ' On Windows Combine keeps the rooted C:\ path; where C: is no drive (Mono) it lies in the program's folder.
+    Private sciezkaKopia As String = Path.Combine(Application.StartupPath, "C:\Ezoteryk_Kopia_Danych")
     Private sciezkaOpisy As String = Application.StartupPath + "\Opisy"
     Private sciezkaWord As String = Application.StartupPath + "\Opisy_Word"
     Private sciezkaObrazy As String = Application.StartupPath + "\Obrazy"
-    Private sciezkaPdf As String = Application.StartupPath + "\Obrazy_pdf"
+    Private sciezkaPdf As String = Application.StartupPath + "\Obrazy_Pdf"
     Private sciezkaArchiwum As String = Application.StartupPath + "\Archiwum"
     Private sciezkaExcel As String = Application.StartupPath + "\Archiwum_Excel"
     Private sciezkaImiona As String = Application.StartupPath + "\Imiona_Word"
@@ -357,8 +358,8 @@ Public Class frmBackup
         If Not Directory.Exists(Application.StartupPath + "\Obrazy") Then
             My.Computer.FileSystem.CreateDirectory(Application.StartupPath + "\Obrazy")
         End If
-        If Not Directory.Exists(Application.StartupPath + "\Obrazy_pdf") Then
-            My.Computer.FileSystem.CreateDirectory(Application.StartupPath + "\Obrazy_pdf")
+        If Not Directory.Exists(Application.StartupPath + "\Obrazy_Pdf") Then
+            My.Computer.FileSystem.CreateDirectory(Application.StartupPath + "\Obrazy_Pdf")
         End If
         ' The default backup target is the Backup folder next to the program until the user picks
         ' another.
@@ -441,11 +442,11 @@ Public Class frmBackup
                 folder1 = "Obrazy"
             End If
         End If
-        If Not Dir(sciezkaZapisu + "\Obrazy_pdf\*.*") = Nothing And (chkObrazy.Checked Or chkPdf.Checked) Then
+        If Not Dir(sciezkaZapisu + "\Obrazy_Pdf\*.*") = Nothing And (chkObrazy.Checked Or chkPdf.Checked) Then
             If folder1 <> Nothing Then
-                folder1 = folder1 + ", Obrazy_pdf"
+                folder1 = folder1 + ", Obrazy_Pdf"
             Else
-                folder1 = "Obrazy_pdf"
+                folder1 = "Obrazy_Pdf"
             End If
         End If
         If Not Dir(sciezkaZapisu + "\Imiona_Word\*.*") = "" And chkImiona.Checked Then
@@ -513,8 +514,8 @@ Public Class frmBackup
             lblKopia.Refresh()
         End If
         If chkPdf.Checked = True Then
-            sciezka = sciezkaZapisu + "\Obrazy_pdf"
-            lblKopia.Text = "Kopiowanie plików pdf z folderu Obrazy_pdf"
+            sciezka = sciezkaZapisu + "\Obrazy_Pdf"
+            lblKopia.Text = "Kopiowanie plików pdf z folderu Obrazy_Pdf"
             lblKopia.Refresh()
             My.Computer.FileSystem.CopyDirectory(sciezkaPdf, sciezka, True)
         End If
@@ -538,7 +539,7 @@ Public Class frmBackup
                       MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Archiwizacja danych ezoterycznych") = MsgBoxResult.Yes Then
             lblKopia.Text = "Kopiowanie folderu Backup do zewnętrznego folderu C:\Ezoteryk_Kopia_Danych"
             lblKopia.Refresh()
-            If Not Directory.Exists("C:\Ezoteryk_Kopia_Danych") Then
+            If Not Directory.Exists(sciezkaKopia) Then
                 My.Computer.FileSystem.CreateDirectory(sciezkaKopia)
             End If
             ' The external folder is always C:\Ezoteryk_Kopia_Danych, whatever backup folder was

@@ -914,7 +914,7 @@ Public Class frmEdytor
     Private Sub cmdFindAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFindAll.Click
         iloscZmian = 0
         index = 0
-        RichTextBox1.SelectedText = ""
+        RichTextBox1.SelectionLength = 0
         RichTextBox1.BackColor = kolorTła
         temp = RichTextBox1.Text
         RichTextBox1.Text = ""
@@ -976,7 +976,7 @@ Public Class frmEdytor
     Private Sub cmdRenameAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRenameAll.Click
         index = 0
         iloscZmian = 0
-        RichTextBox1.SelectedText = ""
+        RichTextBox1.SelectionLength = 0
         RichTextBox1.BackColor = kolorTła
         temp = RichTextBox1.Text
         RichTextBox1.Text = ""

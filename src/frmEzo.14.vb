@@ -26,7 +26,7 @@ Partial Public Class frmEzo
         SourceDirOpisy = Application.StartupPath & "\Opisy"
         SourceDirOpisy_Word = Application.StartupPath & "\Opisy_Word"
         SourceDirObrazy = Application.StartupPath & "\Obrazy"
-        SourceDirObrazy_Pdf = Application.StartupPath & "\Obrazy_pdf"
+        SourceDirObrazy_Pdf = Application.StartupPath & "\Obrazy_Pdf"
         SourceDirImiona = Application.StartupPath & "\Imiona_Word"
         SourceDirNumerologia = Application.StartupPath & "\Numerologia"
         ' Backup sits next to the program folders, under the same startup path.
@@ -72,7 +72,7 @@ Partial Public Class frmEzo
             My.Computer.FileSystem.CopyDirectory(SourceDirOpisy, DestinationDirKopia + "\Opisy", True)
             My.Computer.FileSystem.CopyDirectory(SourceDirOpisy_Word, DestinationDirKopia + "\Opisy_Word", True)
             My.Computer.FileSystem.CopyDirectory(SourceDirObrazy, DestinationDirKopia + "\Obrazy", True)
-            My.Computer.FileSystem.CopyDirectory(SourceDirObrazy_Pdf, DestinationDirKopia + "\Obrazy_pdf", True)
+            My.Computer.FileSystem.CopyDirectory(SourceDirObrazy_Pdf, DestinationDirKopia + "\Obrazy_Pdf", True)
             My.Computer.FileSystem.CopyDirectory(SourceDirImiona, DestinationDirKopia + "\Imiona_Word", True)
             My.Computer.FileSystem.CopyDirectory(SourceDirNumerologia, DestinationDirKopia + "\Numerologia", True)
             MsgBox("Przekopiowano pliki programu Ezoteryk do folderu Kopia", MsgBoxStyle.Information,
@@ -116,9 +116,7 @@ Partial Public Class frmEzo
         If Not System.IO.Directory.Exists(SourceDirBackup + "\Obrazy_Pdf") Then
             My.Computer.FileSystem.CreateDirectory(SourceDirBackup + "\Obrazy_Pdf")
         Else
-            ' Windows paths ignore letter case, so Obrazy_pdf here and Obrazy_Pdf in the test
-            ' above name the same folder.
-            My.Computer.FileSystem.CopyDirectory(SourceDirBackup + "\Obrazy_pdf", SourceDirObrazy_Pdf, True)
+            My.Computer.FileSystem.CopyDirectory(SourceDirBackup + "\Obrazy_Pdf", SourceDirObrazy_Pdf, True)
         End If
         If Not System.IO.Directory.Exists(SourceDirBackup + "\Imiona_Word") Then
             My.Computer.FileSystem.CreateDirectory(SourceDirBackup + "\Imiona_Word")
@@ -188,7 +186,8 @@ Partial Public Class frmEzo
         'trzeba stworzyc odpowiedni folder na usb lub zewnetrzyj dysk np. o nazwisskiem Ezoteryka_Kopia_Danych 
         'na C:\ lub B:\ jako folder zewnetrzny kopia danych archoiwizacujnych
 
-        If Not System.IO.Directory.Exists("C:\Ezoteryk_Kopia_Danych") Then
+        ' Built as frmBackup builds it: on Windows C:\Ezoteryk_Kopia_Danych, under Mono in the program's folder.
+        If Not System.IO.Directory.Exists(System.IO.Path.Combine(Application.StartupPath, "C:\Ezoteryk_Kopia_Danych")) Then
             MsgBox("Brak, folderu zewnętrznego C:\Ezoteryk_Kopia_Danych", MsgBoxStyle.Exclamation, "Wczytywanie danych archiwizacyjnych")
             Exit Sub
         End If
@@ -214,19 +213,19 @@ Partial Public Class frmEzo
         Dim DestinationDirNumerologia As String
         Dim tekst As String
 
-        SourceDirDane = "C:\Ezoteryk_Kopia_Danych"                              'folder z danymi astrologa zewnetrzny
+        SourceDirDane = System.IO.Path.Combine(Application.StartupPath, "C:\Ezoteryk_Kopia_Danych")  'folder z danymi astrologa zewnetrzny
         DestinationDirKopia = Application.StartupPath & "\Kopia"                'folder kopi danych archiwizaji Astrologa
         'przekopiowanie aktualnych plików i katalogów archiwiznego Astrologa do folderu Kopia
 
-        SourceDirOsoby = "C:\Ezoteryk_Kopia_Danych\Osoby"                       'folder osoby zewnetrzye
-        SourceDirArchiwum = "C:\Ezoteryk_Kopia_Danych\Archiwum"                 'folder archiwum zwnsetrzne
-        SourceDirArchiwum_Excel = "C:\Ezoteryk_Kopia_Danych\Archiwum_Excel"     'folder excela zewnetrzy archiwum
-        SourceDirOpisy = "C:\Ezoteryk_Kopia_Danych\Opisy"                       'folder opisy zewnetrzny
-        SourceDirOpisy_Word = "C:\Ezoteryk_Kopia_Danych\Opisy_Word"             'folder opisy word zewnetrzny
-        SourceDirObrazy = "C:\Ezoteryk_Kopia_Danych\Obrazy"                     'folder obrazy zewnetrzne
-        SourceDirObrazy_Pdf = "C:\Ezoteryk_Kopia_Danych\Obrazy_PDF"             'folder obrazy pdfy zewnetrzny
-        SourceDirImiona = "C:\Ezoteryk_Kopia_Danych\Imiona_Word"               'folder imiona word zewnetrzy
-        SourceDirNumerologia = "C:\Ezoteryk_Kopia_Danych\Numerologia"           'folder numerologia zewnetrzy
+        SourceDirOsoby = SourceDirDane & "\Osoby"                       'folder osoby zewnetrzye
+        SourceDirArchiwum = SourceDirDane & "\Archiwum"                 'folder archiwum zwnsetrzne
+        SourceDirArchiwum_Excel = SourceDirDane & "\Archiwum_Excel"     'folder excela zewnetrzy archiwum
+        SourceDirOpisy = SourceDirDane & "\Opisy"                       'folder opisy zewnetrzny
+        SourceDirOpisy_Word = SourceDirDane & "\Opisy_Word"             'folder opisy word zewnetrzny
+        SourceDirObrazy = SourceDirDane & "\Obrazy"                     'folder obrazy zewnetrzne
+        SourceDirObrazy_Pdf = SourceDirDane & "\Obrazy_Pdf"             'folder obrazy pdfy zewnetrzny
+        SourceDirImiona = SourceDirDane & "\Imiona_Word"               'folder imiona word zewnetrzy
+        SourceDirNumerologia = SourceDirDane & "\Numerologia"           'folder numerologia zewnetrzy
 
 
         '-----------------  folderdocelowy obecny dla kopi plikow obecnych programii Ezoteryka
@@ -300,11 +299,11 @@ Partial Public Class frmEzo
                 Text = tekst + "      Kopiowanie pików folderu Obrazy do folderu Kopia"
                 My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\Obrazy", DestinationDirKopia + "\Obrazy", True)
             End If
-            If Not System.IO.Directory.Exists(DestinationDirKopia + "\Obrazy_PDF") Then
-                My.Computer.FileSystem.CreateDirectory(DestinationDirKopia + "\Obrazy_PDF")
+            If Not System.IO.Directory.Exists(DestinationDirKopia + "\Obrazy_Pdf") Then
+                My.Computer.FileSystem.CreateDirectory(DestinationDirKopia + "\Obrazy_Pdf")
             Else
-                Text = tekst + "      Kopiowanie pików folderu Obrazy_PDF do folderu Kopia"
-                My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\Obrazy_PDF", DestinationDirKopia + "\Obrazy_PDF", True)
+                Text = tekst + "      Kopiowanie pików folderu Obrazy_Pdf do folderu Kopia"
+                My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\Obrazy_Pdf", DestinationDirKopia + "\Obrazy_Pdf", True)
             End If
             If Not System.IO.Directory.Exists(DestinationDirKopia + "\Imiona_Word") Then
                 My.Computer.FileSystem.CreateDirectory(DestinationDirKopia + "\Imiona_Word")
@@ -365,9 +364,9 @@ Partial Public Class frmEzo
             My.Computer.FileSystem.CopyDirectory(SourceDirObrazy, Application.StartupPath + "\Obrazy", True)
         End If
 
-        If System.IO.Directory.Exists(Application.StartupPath & "\Obrazy_PDF") Then
-            Text = tekst + "      Kopiowanie pików archiwizacyjnych Astrologa do folderu Obrazy_PDF"
-            My.Computer.FileSystem.CopyDirectory(SourceDirObrazy_Pdf, Application.StartupPath + "\Obrazy_PDF", True)
+        If System.IO.Directory.Exists(Application.StartupPath & "\Obrazy_Pdf") Then
+            Text = tekst + "      Kopiowanie pików archiwizacyjnych Astrologa do folderu Obrazy_Pdf"
+            My.Computer.FileSystem.CopyDirectory(SourceDirObrazy_Pdf, Application.StartupPath + "\Obrazy_Pdf", True)
         End If
 
         If System.IO.Directory.Exists(Application.StartupPath & "\Imiona_Word") Then
@@ -386,8 +385,7 @@ Partial Public Class frmEzo
         ' Reopens the record file the same way as after the Backup restore, so LastRecord and
         ' CurrentRecord match the newly copied data.
         numerNum = CByte(FreeFile())    'ustala numer pliku do otwarcia
-        ' "osoby" and "Osoby" are the same folder on Windows.
-        bazadat = Application.StartupPath & "\osoby\" & spistemat(0) & ".dat"      'podaje nazwy tematu osoby archiwizowanej
+        bazadat = Application.StartupPath & "\Osoby\" & spistemat(0) & ".dat"      'podaje nazwy tematu osoby archiwizowanej
         FileOpen(numerNum, bazadat, OpenMode.Random, OpenAccess.ReadWrite,
                             OpenShare.Shared, 238)
         LastRecord = CShort(FileLen(bazadat) / 238)

@@ -209,37 +209,50 @@ Public Class NarzedziaTest
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Archiwizacja to Backup and to the external folder (under Mono a folder "C:" in the program's
+    ''' folder, cleaned up here), then Wczytanie from each: a description, a reading and a PDF picture
+    ''' come back.
+    ''' </summary>
     <Fact>
-    Sub Archiwizacja_wczytanie_z_Backup_i_brak_folderu_zewnetrznego()
+    Sub Archiwizacja_i_wczytanie_z_Backup_i_z_folderu_zewnetrznego()
         ZaSprawdzeniem.Start()
         Assert.True(MenuGotowe())
-        Dim opis = Sciezka("Opisy/Kopia testowa.txt")
-        File.WriteAllText(opis, "kopia")
+        Dim pliki = {"Opisy/Kopia testowa.txt", "Archiwum/Kopia testowa.dat", "Obrazy_Pdf/Kopia testowa.pdf"}
+        Array.ForEach(pliki, Sub(p) File.WriteAllText(Sciezka(p), p))
+        Dim usun = Sub() Array.ForEach(pliki, Sub(p) File.Delete(Sciezka(p)))
+        Dim wrocily = Sub() Array.ForEach(pliki, Sub(p) Assert.Equal(p, File.ReadAllText(Sciezka(p))))
         ' A Backup folder with data in it makes the program ask first whether to overwrite it.
         If Directory.Exists(Sciezka("Backup")) Then Directory.Delete(Sciezka("Backup"), True)
         Try
+            Dim teksty = Komunikaty(Sub() Forms.frmEzo.mnuTransferDanych.PerformClick())
+            Assert.Equal({"Brak, folderu zewnętrznego C:\Ezoteryk_Kopia_Danych"}, teksty)
+
             Forms.frmEzo.mnuBackupZapis.PerformClick()
             Dim b = Forms.frmBackup
-            Assert.Contains("Kopia testowa.txt", b.lstOpisy.Items.Cast(Of String))
-            ' No copy to the outside folder.
-            Dim teksty = Komunikaty(Sub() b.cmdZapisz.PerformClick(), DialogResult.No)
-            Assert.Equal({"Czy chcesz zarchiwizować dane również w folderze zewnętrznym?",
-                          "Dane ezoteryczne zostały zarchiwizowane w folderze " & Sciezka("Backup")}, teksty)
-            Assert.Equal("kopia", File.ReadAllText(Sciezka("Backup/Opisy/Kopia testowa.txt")))
-            Assert.True(File.Exists(Sciezka("Backup/Archiwum/Tarot.dat")))
+            Assert.Contains("Kopia testowa.pdf", b.lstPdf.Items.Cast(Of String))
+            ' The copy to the outside folder too.
+            teksty = Komunikaty(Sub() b.cmdZapisz.PerformClick(), DialogResult.Yes)
+            Assert.Equal("Czy chcesz zarchiwizować dane również w folderze zewnętrznym?", teksty(0))
+            Assert.StartsWith("Dane horoskopowe zostały zarchiwizowane w folderze " & Sciezka("Backup") & " i w zewnętrznym folderze ", teksty(1))
+            Array.ForEach(pliki, Sub(p) Assert.Equal(p, File.ReadAllText(Sciezka("Backup/" & p))))
             b.cmdExit.PerformClick()
             Assert.True(MenuGotowe())
 
-            ' Read back from Backup, without keeping the current files in Kopia.
-            File.Delete(opis)
+            ' Read back from Backup, then from the outside folder, without keeping the current files in Kopia.
+            usun()
             teksty = Komunikaty(Sub() Forms.frmEzo.mnuBackupWczyt.PerformClick(), DialogResult.No)
             Assert.Equal("Przekopiowano pliki archiwizacyjne z folderu Backup do folderów programu Ezoteryk", teksty.Last())
-            Assert.Equal("kopia", File.ReadAllText(opis))
-
-            teksty = Komunikaty(Sub() Forms.frmEzo.mnuTransferDanych.PerformClick())
-            Assert.Equal({"Brak, folderu zewnętrznego C:\Ezoteryk_Kopia_Danych"}, teksty)
+            wrocily()
+            usun()
+            teksty = Komunikaty(Sub() Forms.frmEzo.mnuTransferDanych.PerformClick(), DialogResult.No)
+            Assert.Equal("Przekopiowano pliki archiwizacyjne z folderu C:\Ezoteryk_Kopia_Danych", teksty.Last())
+            wrocily()
         Finally
-            File.Delete(opis)
+            usun()
+            For Each folder In {"Backup", "Kopia", "C:"}
+                If Directory.Exists(Sciezka(folder)) Then Directory.Delete(Sciezka(folder), True)
+            Next
         End Try
     End Sub
 
@@ -255,26 +268,30 @@ Public Class NarzedziaTest
         Dim e = Forms.frmEdytor
         Assert.True(e.Visible)
         e.mnuFileNew.PerformClick()
-        e.RichTextBox1.Text = "Ala ma kota. Kot ma Ale."
+        e.RichTextBox1.Text = "Ala ma kota. Kot ma Ale, ma psa i ma rybki."
 
-        e.mnuEditRename.PerformClick()
-        e.txtFind.Text = "ma"
-        e.txtRename.Text = "lubi"
-        Assert.Equal({"Dokonano 2 zmiany."}, Komunikaty(Sub() e.cmdRenameAll.PerformClick()))
-        Assert.Equal("Ala lubi kota. Kot lubi Ale.", e.RichTextBox1.Text)
+        ' A search, done twice, leaves the text as it was; the change then finds all four.
         e.mnuEditFind.PerformClick()
-        e.txtFind.Text = "lubi"
-        Assert.Equal({"Znaleziono 2 miejsca z szukanym tekstem"}, Komunikaty(Sub() e.cmdFindAll.PerformClick()))
+        e.txtFind.Text = "ma"
+        For Each raz In {1, 2}
+            Assert.Equal({"Znaleziono 4 miejsca z szukanym tekstem"}, Komunikaty(Sub() e.cmdFindAll.PerformClick()))
+        Next
+        Assert.Equal("Ala ma kota. Kot ma Ale, ma psa i ma rybki.", e.RichTextBox1.Text)
+        e.mnuEditRename.PerformClick()
+        e.txtRename.Text = "lubi"
+        Assert.Equal({"Dokonano 4 zmiany."}, Komunikaty(Sub() e.cmdRenameAll.PerformClick()))
+        Dim zmieniony = "Ala lubi kota. Kot lubi Ale, lubi psa i lubi rybki."
+        Assert.Equal(zmieniony, e.RichTextBox1.Text)
 
         WybierzPlik(e.SaveFileDialog1, plik, Sub() e.mnuFileSaveAs.PerformClick())
-        Assert.Equal("Ala lubi kota. Kot lubi Ale.", File.ReadAllText(plik).TrimEnd())
+        Assert.Equal(zmieniony, File.ReadAllText(plik).TrimEnd())
         e.mnuFileNew.PerformClick()
         WybierzPlik(e.OpenFileDialog1, plik, Sub() e.mnuFileOpen.PerformClick())
-        Assert.Equal("Ala lubi kota. Kot lubi Ale.", e.RichTextBox1.Text.TrimEnd())
+        Assert.Equal(zmieniony, e.RichTextBox1.Text.TrimEnd())
 
         Dim teksty = Komunikaty(Sub() e.mnuWord.PerformClick())
         Assert.StartsWith("Opis interpretacyjny karty numerologicznej osoby Jan Nowak został zapisany w pliku ", Assert.Single(teksty))
-        Assert.Equal("Ala lubi kota. Kot lubi Ale.", File.ReadAllText(word).TrimEnd())
+        Assert.Equal(zmieniony, File.ReadAllText(word).TrimEnd())
 
         ' Clipboard, the standard font and colours, the font and colour dialogs, preview and print.
         e.RichTextBox1.SelectAll()
