@@ -124,7 +124,7 @@ Public Class frmDruk
         ' prints to.
         PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
         If pdf Then
-            nazwaKataloguObrazow = Application.StartupPath & "\Obrazy_pdf"
+            nazwaKataloguObrazow = Application.StartupPath & "\Obrazy_Pdf"
         Else
             nazwaKataloguObrazow = Application.StartupPath & "\Obrazy"
         End If

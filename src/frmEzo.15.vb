@@ -64,7 +64,7 @@ Partial Public Class frmEzo
                         MsgBox("Wykreślony obraz zapisano w pliku " & sciezynka, MsgBoxStyle.Information, "Zapis do pliku PDF")
 
                     Else
-                        frm1.SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Obrazy_pdf\"
+                        frm1.SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Obrazy_Pdf\"
 
                         .PrinterSettings.PrintToFile = True
                         ' StandardPrintController prints without the progress dialog.
@@ -85,7 +85,7 @@ Partial Public Class frmEzo
                 If zapisPDF Then
                     sciezkaPDF()
                 Else
-                    frmDruk.SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Obrazy_pdf\"
+                    frmDruk.SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Obrazy_Pdf\"
                 End If
                 With frmDruk.PrintDocument1
                     .PrinterSettings.PrinterName = pdfname

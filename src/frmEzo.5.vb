@@ -144,7 +144,7 @@ Partial Public Class frmEzo
         ' ink and derives orientation from lupka.
         lup = lupka
         atrm = atrament
-        Dim sciezkaobrazu As String = Application.StartupPath & "\Obrazy_pdf\"
+        Dim sciezkaobrazu As String = Application.StartupPath & "\Obrazy_Pdf\"
 
         formDruk = "Karty_Tarot_Runy"
         atrament = Color.Black
@@ -190,7 +190,7 @@ Partial Public Class frmEzo
                     If pdf = True Then
                         .PrintController = New System.Drawing.Printing.StandardPrintController
                         frm1.SaveFileDialog1.Filter = "plik pdf (*.pdf)|*.pdf"
-                        frm1.SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Obrazy_pdf\"
+                        frm1.SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Obrazy_Pdf\"
                         .Print()
                     Else
                         .PrintController = New System.Drawing.Printing.StandardPrintController
@@ -215,7 +215,7 @@ Partial Public Class frmEzo
                         .PrintController = New System.Drawing.Printing.StandardPrintController
                         .PrinterSettings = frmDruk.PrintDialog1.PrinterSettings
                         frmDruk.SaveFileDialog1.Filter = "plik pdf (*.pdf)|*.pdf"
-                        frmDruk.SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Obrazy_pdf\"
+                        frmDruk.SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Obrazy_Pdf\"
                         .Print()
                     Else
                         .PrintController = New System.Drawing.Printing.StandardPrintController
@@ -276,7 +276,7 @@ Partial Public Class frmEzo
                         If pdf = True Then
                             .PrintController = New System.Drawing.Printing.StandardPrintController
                             frm1.SaveFileDialog1.Filter = "plik pdf (*.pdf)|*.pdf"
-                            frm1.SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Obrazy_pdf\"
+                            frm1.SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Obrazy_Pdf\"
                             .Print()
                         Else
                             .PrintController = New System.Drawing.Printing.StandardPrintController
@@ -300,7 +300,7 @@ Partial Public Class frmEzo
                         If pdf = True Then
                             .PrintController = New System.Drawing.Printing.StandardPrintController
                             frmDruk.SaveFileDialog1.Filter = "plik pdf (*.pdf)|*.pdf"
-                            frmDruk.SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Obrazy_pdf\"
+                            frmDruk.SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Obrazy_Pdf\"
                             .Print()
                         Else
                             .PrintController = New System.Drawing.Printing.StandardPrintController
