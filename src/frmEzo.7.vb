@@ -200,6 +200,9 @@ Partial Public Class frmEzo
             End If
 
         ElseIf forma = "Arch_Numer" Then
+            ' Its chart is a numerology one (frm1's menu and Powrót follow horoskop), as from
+            ' Analiza numerologiczna.
+            horoskop = "numer"
             spis2 = ""
             MenuForm.Hide()
             mnuNowaBaza.Visible = False

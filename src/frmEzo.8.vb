@@ -57,7 +57,8 @@ Partial Public Class frmEzo
                     ' Shown after frmEzo, as in mnuSpisImion_Click.
                     Me.Show() : frmSpisImion.Show()
                 Else
-                    frmNumer.Show()
+                    ' Shown after frmEzo, as the name list above.
+                    Me.Show() : frmNumer.Show()
                     ' In a single-line If both calls depend on l0 = 5, so numbers and element are
                     ' recalculated only then.
                     If l0 = 5 Then frmNumer.ObliczLiczby() : frmNumer.ObliczŻywioł()
@@ -90,7 +91,8 @@ Partial Public Class frmEzo
             odkryj = "powrót"
             menuHide()
             frmProgram.Close()
-            frmNumer.Show()
+            ' Shown after frmEzo: Mono leaves hidden a child shown again while its parent is hidden.
+            Me.Show() : frmNumer.Show()
         ElseIf frmIcing.Visible = True Then
             Me.Hide()
             frmIcing.Hide()

@@ -303,6 +303,15 @@ Partial Public Class frmNumer
 		l0 = 1
 		optKartaIndywidualna.Checked = True
 		ustawFormę()
+		' Opened by Odtwórz of the archive (frmEzo.7 marks it with odkryj): the person chosen there,
+		' record CurrentRecord of the current list, is chosen from cboNumer as a user would choose it.
+		If odkryj = "archiwum" Then
+			odkryj = Nothing
+			WczytSpisNumer() : numerWczyt = 1
+			For i = 0 To cboNumer.Items.Count - 1
+				If Strings.Right(cboNumer.Items(i).ToString, Len(CurrentRecord.ToString) + 3) = " [" & CurrentRecord.ToString & "]" Then cboNumer.SelectedIndex = i
+			Next
+		End If
 	End Sub
 	
 	Private Sub cboNumer_DropDown( _

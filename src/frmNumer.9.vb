@@ -215,6 +215,9 @@ Partial Public Class frmNumer
         wloz = True : frm1.Show() : aktywna = True
         'pokazanie formularza danych
         frmEzo.Show()
+        ' Under Mono frm1, once hidden (Powrót), stays hidden when shown while frmEzo is hidden: it
+        ' is shown again now, as in frmSpisImion.
+        frm1.Show()
     End Sub
 
     ''' <summary>

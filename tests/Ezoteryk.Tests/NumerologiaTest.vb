@@ -100,6 +100,72 @@ Public Class NumerologiaTest
     End Sub
 
     <Fact>
+    Sub Powrot_z_programu_zycia_wraca_do_danych_osoby()
+        Dim numer = Otworz()
+        Try
+            WybierzSpis(numer, "Demo")
+            numer.optProgramZycia.Checked = True
+            numer.cboNumer.SelectedIndex = 0
+            Assert.Empty(Komunikaty(Sub() numer.cmdWykreślKartęNum.PerformClick()))
+            Assert.True(Forms.frmProgram.Visible)
+
+            Forms.frmEzo.mnuPowrot.PerformClick()
+            Assert.True(numer.Visible)
+            Assert.Equal("Klaudiusz", numer.txtImię1.Text)
+        Finally
+            Forms.frmEzo.mnuMenu.PerformClick()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Po_powrocie_z_karty_druga_karta_jest_pokazana()
+        Dim numer = Otworz()
+        Try
+            WybierzSpis(numer, "Demo")
+            numer.cboNumer.SelectedIndex = 0
+            Assert.Empty(Komunikaty(Sub() numer.cmdWykreślKartęNum.PerformClick()))
+            Assert.True(Czekaj(Function() Forms.frm1.Visible AndAlso Not wloz, 10))
+
+            Forms.frmEzo.mnuPowrot.PerformClick()
+            Assert.True(numer.Visible)
+            Assert.Equal("Klaudiusz", numer.txtImię1.Text)
+
+            numer.cboNumer.SelectedIndex = 1
+            Assert.Empty(Komunikaty(Sub() numer.cmdWykreślKartęNum.PerformClick()))
+            Assert.True(Forms.frm1.Visible)
+            Assert.Contains("Imiona i nazwiska:  Marcelina Klaudia Malinowska", Wykreslone())
+        Finally
+            Forms.frmEzo.mnuMenu.PerformClick()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Odtworz_z_archiwum_wczytuje_wybrana_osobe()
+        ZaSprawdzeniem.Start()
+        Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1 And Forms.frmEzo.MenuEzo1.Enabled, 30))
+        Dim ezo = Forms.frmEzo
+        Try
+            ' Archiwum -> Numerologia: the Demo list, its last person, Odtwórz.
+            Assert.Empty(Komunikaty(Sub() ezo.mnuNumerologia.PerformClick()))
+            Dim archiwum = Forms.frmArch_Numer
+            Assert.Empty(Komunikaty(Sub() archiwum.cboBaza.SelectedIndex = archiwum.cboBaza.Items.IndexOf("Demo")))
+            archiwum.BindingNavigatorMoveLastIndex.PerformClick()
+            Assert.Empty(Komunikaty(Sub() ezo.mnuOdtwórz.PerformClick()))
+
+            Dim numer = Forms.frmNumer
+            Assert.True(numer.Visible)
+            Assert.Equal("Marcelina", numer.txtImię1.Text)
+            Assert.Empty(Komunikaty(Sub() numer.cmdWykreślKartęNum.PerformClick()))
+            Assert.True(Forms.frm1.Visible)
+            Assert.Contains("Imiona i nazwiska:  Marcelina Klaudia Malinowska", Wykreslone())
+            ezo.mnuPowrot.PerformClick()
+            Assert.True(numer.Visible)
+        Finally
+            ezo.mnuMenu.PerformClick()
+        End Try
+    End Sub
+
+    <Fact>
     Sub Karta_dla_daty_spoza_wersji_demo_jest_odmowiona()
         Dim numer = Otworz()
         Try

@@ -30,7 +30,8 @@ Module ZaSprawdzeniem
         runowy = Nothing
         sprawdz = False
 
-        druknum1 = FreeFile()
+        ' FreeFile counts the files of each assembly apart: the program's FreeFile never hands out 255.
+        druknum1 = 255
         FileOpen(druknum1, Sciezka("druk0.prn"), OpenMode.Output, OpenAccess.Write, OpenShare.Shared)
 
         ' The archives and the person list that Main creates when they are missing.
