@@ -383,14 +383,18 @@ Partial Public Class frmArch_Tarot
                     TarotInfo1.datanewInfo = Tarot.datanewInfo
                     TarotInfo1.rozkladInfo = Tarot.rozkladInfo
                     TarotInfo1.ukladInfo = Tarot.ukladInfo
+                    TarotInfo1.taliakartInfo = Tarot.taliakartInfo
+                    TarotInfo1.losInfo = Tarot.losInfo
                     TarotInfo1.sygnifikInfo = Tarot.sygnifikInfo
                     TarotInfo1.kartkiInfo = Tarot.kartkiInfo
-                    FilePut(fnumber, Tarot, ii)
+                    TarotInfo1.taliaLPZInfo = Tarot.taliaLPZInfo
+                    FilePut(fnumber, TarotInfo1, ii)
                 End If
             Next i
             ' Both files are closed before Kill and Rename, because Windows will not delete or
             ' rename a file that is still open.
             Me.dgvArchiwum.Rows.Clear()
+            Me.ToolStripArchiwum.Items.Clear()
             FileClose(file_num)
             file_num = 0
             FileClose(fnumber)
@@ -410,8 +414,27 @@ Partial Public Class frmArch_Tarot
                 For i = 1 To LastRecord
                     FileGet(file_num, objT, i)
                     Tarot = objT
-                    Me.dgvArchiwum.Rows.Add(New Object() {Tarot.idInfo, Tarot.pytanieInfo, Tarot.datanewInfo, Tarot.rozkladInfo, Tarot.ukladInfo})
+                    ' The rows and the list are filled as Load fills them: spread and layout by name,
+                    ' the choice and the deck.
+                    lj = Tarot.rozkladInfo
+                    li = Tarot.ukladInfo
+                    If lj < 17 Then
+                        If Tarot.taliakartInfo = "D" Then WczytajUkłady1() Else If Tarot.taliakartInfo = "M" Then WczytajUkłady1a() Else WczytajUkłady()
+                        układ = uk(lj, li)
+                        rozkład = uk(lj, 0)
+                    Else
+                        If Tarot.taliakartInfo = "C" Then układ = If(projektTTmax < li, Nothing, projektTT(li))
+                        If Tarot.taliakartInfo = "D" Then układ = If(projektTDmax < li, Nothing, projektTD(li))
+                        If Tarot.taliakartInfo = "M" Then układ = If(projektTMmax < li, Nothing, projektTM(li))
+                        rozkład = "Rozkłady projektowane"
+                    End If
+                    losik = If(Tarot.losInfo = "C", "ciągnięte", If(Tarot.losInfo = "L", "losowane", If(Tarot.losInfo = "K", "kolejne", If(Tarot.losInfo = "W", "własne", losik))))
+                    taliaLPZ = If(Tarot.taliaLPZInfo = "L" Or Tarot.taliaLPZInfo = "Z", Tarot.taliaLPZInfo, "P")
+                    Me.dgvArchiwum.Rows.Add(New Object() {Tarot.idInfo, Trim(Tarot.pytanieInfo), Tarot.datanewInfo, rozkład, układ, losik, taliaLPZ})
+                    If Trim(Tarot.pytanieInfo) <> Nothing Then Me.ToolStripArchiwum.Items.Add(Tarot.datanewInfo + "  " + If(Asc(Tarot.pytanieInfo) > 0, Trim(Tarot.pytanieInfo) + "  ", "") + Trim(rozkład) + "  " + Trim(układ) + "  " + losik + "  [" + Trim(i.ToString) + "]")
                 Next i
+                ' The reading before the deleted one is shown (the first if it was the first).
+                If xid > 1 Then ij = xid - 1 Else ij = 1
                 WyswietlKarty()
             End If
         End If

@@ -258,4 +258,48 @@ Public Class TarotTest
         End Try
     End Sub
 
+    <Fact>
+    Sub Usuniecie_przyciskiem_archiwum_przenumerowuje_rozklady_i_liste()
+        ' Three readings written as mnuZapisz writes them, in an archive of their own.
+        ZaSprawdzeniem.Start()
+        Dim plik = Sciezka("Archiwum\Tarot.dat")
+        Dim dawny = IO.File.ReadAllBytes(plik)
+        Dim zapisane = {New TarotInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P"),
+                        New TarotInfo("   2", "Drugie pytanie" & Space(50), "02.03.2025  12:13", " 3", " 9", "C", "C", "P", " 10 20 -3  4  5  6  7  8  9 11", "L"),
+                        New TarotInfo("   3", "Trzecie pytanie" & Space(49), "03.04.2025  14:15", "16", " 1", "D", "L", " ", "-15", "P")}
+        IO.File.WriteAllBytes(plik, {})
+        Dim nr = FreeFile()
+        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 228)
+        For n = 0 To 2
+            FilePut(nr, zapisane(n), n + 1)
+        Next
+        FileClose(nr)
+        Dim trzy = IO.File.ReadAllBytes(plik)
+        Try
+            WTarocie("P",
+                Sub(t)
+                    Forms.frmEzo.mnuArch.PerformClick()
+                    Dim a = Forms.frmArch_Tarot
+                    Assert.Equal("Pierwsze pytanie", a.txtPytanie.Text)
+                    ' The archive's own delete button takes out reading 1; the other two are
+                    ' renumbered 1 and 2 with all their fields, listed and shown as Load shows them.
+                    Assert.StartsWith("Czy na pewno chcesz usunąć dywinację 1", Assert.Single(Komunikaty(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)))
+                    Dim dwa = IO.File.ReadAllBytes(plik)
+                    Assert.Equal(2 * 228, dwa.Length)
+                    For n = 1 To 2
+                        Assert.Equal("   " & n, Text.Encoding.ASCII.GetString(dwa, 228 * (n - 1), 4))
+                        Assert.Equal(trzy.Skip(228 * n + 4).Take(224), dwa.Skip(228 * (n - 1) + 4).Take(224))
+                    Next
+                    Assert.Equal({"   1|Drugie pytanie|Uczucia|Miłość|ciągnięte|L", "   2|Trzecie pytanie|Wróżby|Wróżba z jednej karty|losowane|P"},
+                                 a.dgvArchiwum.Rows.Cast(Of DataGridViewRow).Select(Function(w) String.Join("|", {0, 1, 3, 4, 5, 6}.Select(Function(k) w.Cells(k).Value))))
+                    Assert.Equal({"02.03.2025  12:13  Drugie pytanie  Uczucia  Miłość  ciągnięte  [1]", "03.04.2025  14:15  Trzecie pytanie  Wróżby  Wróżba z jednej karty  losowane  [2]"}, a.ToolStripArchiwum.Items.Cast(Of String).OrderBy(Function(p) p))
+                    Assert.Equal("Drugie pytanie", a.txtPytanie.Text)
+                    Assert.Equal("S1 - " & ark(9), a.lblTarot0.Text)
+                    Forms.frmEzo.mnuMenu.PerformClick()
+                End Sub)
+        Finally
+            IO.File.WriteAllBytes(plik, dawny)
+        End Try
+    End Sub
+
 End Class
