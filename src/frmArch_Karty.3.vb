@@ -42,15 +42,8 @@ Partial Public Class frmArch_Karty
             End If
             ' The record count comes from the file size divided by the fixed record length. For
             ' example, 1200 bytes with 300-byte records gives 4.
+            ' An empty file is told of by mnuArch_Karty_Click, which then does not show the form.
             LastRecord = FileLen(Application.StartupPath + "\Archiwum\Karty.dat") / Len(Karty)
-            If LastRecord = 0 Then
-                MsgBox("Baza rozkładów kart klasycznych jest pusta", MsgBoxStyle.Information, "Archiwum Kart klasycznych")
-                frmEzo.Hide()
-                menuHide()
-                Me.Close()
-                frmEzo.MenuEzo1.Show()
-                Exit Sub
-            End If
             BindingNavigatorLastIndex.Text = "z {" + LastRecord.ToString + "}"
             FileOpen(file_num, Application.StartupPath + "\Archiwum\Karty.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Karty))
             dgvArchiwum.Rows.Clear()
@@ -126,12 +119,6 @@ Partial Public Class frmArch_Karty
 
             ij = 1
             WyswietlKarty()
-        Else
-            MsgBox("Baza rozkładów Kart klasycznych jest pusta", MsgBoxStyle.Information, "Archiwum Kart klasycznych")
-            frmEzo.Hide()
-            menuHide()
-            Me.Close()
-            frmEzo.MenuEzo1.Show()
         End If
     End Sub
 

@@ -119,16 +119,9 @@ Public Class frmArch_Runy
                 FileClose()
             End If
             ' The record count assumes 125-byte records, so a 1250-byte file gives 10 readings.
+            ' A missing or empty file is told of by mnuArch_Runy_Click, which then does not show the
+            ' form.
             LastRecord = FileLen(Application.StartupPath & "\Archiwum\Runy.dat") / 125
-            If LastRecord = 0 Then
-                MsgBox("Baza uładów Run jest pusta", vbOKOnly Or MsgBoxStyle.Information, "Archiwum Run")
-                frmEzo.Hide()
-                menuHide()
-                Me.Close()
-                frmEzo.MenuEzo1.Show()
-                frmEzo.Show()
-                Exit Sub
-            End If
             BindingNavigatorLastIndex.Text = "z {" & LastRecord.ToString & "}"
 
             FileOpen(file_num, Application.StartupPath & "\Archiwum\Runy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Runy))
@@ -173,13 +166,6 @@ Public Class frmArch_Runy
             ij = 1
             WyswietlRuny()
             wczytajRunyLocal()
-        Else
-            MsgBox("Baza uładów Run jest pusta", vbOKOnly Or MsgBoxStyle.Information, "Archiwum Run")
-            frmEzo.Hide()
-            menuHide()
-            Me.Close()
-            frmEzo.MenuEzo1.Show()
-            frmEzo.Show()
         End If
     End Sub
 

@@ -78,16 +78,8 @@ Partial Public Class frmArch_Tarot
             End If
             ' The record count is file length divided by record length, e.g. 2280 bytes / 228 =
             ' 10. The literal 228 in the delete handler must equal Len(Tarot).
+            ' An empty file is told of by mnuArch_Tarot_Click, which then does not show the form.
             LastRecord = FileLen(Application.StartupPath + "\Archiwum\Tarot.dat") / Len(Tarot)
-            ' An empty file closes the form before anything is added to the grid.
-            If LastRecord = 0 Then
-                MsgBox("Baza rozkładów Tarota jest pusta", MsgBoxStyle.Information, "Archiwum Tarota")
-                frmEzo.Hide()                           'inaczej jest ciągle widoczna Ramka 
-                menuHide()
-                Me.Close()
-                frmEzo.MenuEzo1.Show()
-                Exit Sub
-            End If
             BindingNavigatorLastIndex.Text = "z " + "{" + LastRecord.ToString + "}"
             ' The file stays open for the life of the form; the grid, combo and delete handlers
             ' all read from file_num.
@@ -191,12 +183,6 @@ Partial Public Class frmArch_Tarot
             WyswietlKarty()
             ' Geometry is captured only after Load has filled the controls.
             wczytajTarotLocal()
-        Else
-            MsgBox("Baza rozkładów Tarota jest pusta", MsgBoxStyle.Information + vbOKOnly, "Archiwum Tarota")
-            frmEzo.Hide()
-            menuHide()
-            Me.Close()
-            frmEzo.MenuEzo1.Show()
         End If
     End Sub
 

@@ -106,13 +106,6 @@ Public Class frmArch_YiJing
         imgHexG.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(tg.ToString) & ".jpg")
         imgHexD.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(td.ToString) & ".jpg")
         lblHexPrzed.Text = ("Hex." & Trim(hex.ToString) & " " & hexa(hex))
-        ' ih is True for the hexagram before change and False for the one after, matching the
-        ' MouseEnter handlers.
-        ih = True
-        Icing1.heksagramy()
-        ' This text is built only after Icing1.heksagramy() has run for the current hex. Every
-        ' MouseEnter handler keeps the same order.
-        txtHeksagram.Text = "Hex. " & Trim(hex.ToString) & " " & hexa(hex) & Chr(13) & Chr(10) & hexapl(hex) & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "Obraz:" & Chr(13) & Chr(10) & hex_tekst
 
         hexp = YiJing.hex_poInfo
 
@@ -133,6 +126,14 @@ Public Class frmArch_YiJing
         Next i
 
         Icing1.obliczLinieZmienne()
+        ' ih is True for the hexagram before change and False for the one after, matching the
+        ' MouseEnter handlers.
+        ih = True
+        Icing1.heksagramy()
+        ' This text is built only after obliczLinieZmienne and Icing1.heksagramy() have run for
+        ' this reading, so its changing lines are its own. Every MouseEnter handler keeps the same
+        ' order.
+        txtHeksagram.Text = "Hex. " & Trim(hex.ToString) & " " & hexa(hex) & Chr(13) & Chr(10) & hexapl(hex) & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "Obraz:" & Chr(13) & Chr(10) & hex_tekst
 
         imgHexpG.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(tgz.ToString) & ".jpg")
         imgHexpD.Image = New Bitmap(Application.StartupPath & "/Icing/TRIG" & Trim(tdz.ToString) & ".jpg")
@@ -183,19 +184,11 @@ Public Class frmArch_YiJing
             BindingNavigatorLastIndex.Enabled = False
             BindingNavigatorDeleteIndex.Enabled = True
 
+            ' An empty file is told of by mnuArch_Icing_Click, which then does not show the form.
             LastRecord = (FileLen(Application.StartupPath & "\Archiwum\Iching.dat") / 91)
 
-            If LastRecord = 0 Then
-                MsgBox("Baza dywinacji I Ching jest pusta", MsgBoxStyle.Information, "Archiwum I Ching")
-                frmEzo.Hide()
-                menuHide()
-                Me.Close()
-                frmEzo.MenuEzo1.Show()
-                Exit Sub
-            Else
-                frmEzo.mnuUsunDew.Visible = True
-                frmEzo.mnuUsunDew.Text = "Usuń dywinację"
-            End If
+            frmEzo.mnuUsunDew.Visible = True
+            frmEzo.mnuUsunDew.Text = "Usuń dywinację"
 
             ' FileClose() without arguments closes every file opened with FileOpen, and the
             ' existing number is then reused.
@@ -240,13 +233,6 @@ Public Class frmArch_YiJing
             WyswietlKarty()
             'zapamiętaj parametry kontrolek i przypisz wartości
             wczytajYiJingLocal()
-        Else
-            MsgBox("Baza dywinacji I Ching jest pusta", MsgBoxStyle.Information, "Archiwum I Ching")
-            frmEzo.Hide()
-            menuHide()
-            Me.Close()
-            frmEzo.MenuEzo1.Show()
-            frmEzo.Show()
         End If
     End Sub
 

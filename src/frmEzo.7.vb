@@ -146,6 +146,12 @@ Partial Public Class frmEzo
 
     Private Sub mnuArch_Icing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuArch_Icing.Click
         wyrazik = "menu"
+        ' An empty archive is told of before the form is shown, and frmEzo keeps its menu: a child
+        ' window closed in its own Load throws under Mono.
+        If Not IO.File.Exists(Application.StartupPath & "\Archiwum\Iching.dat") OrElse FileLen(Application.StartupPath & "\Archiwum\Iching.dat") < Len(YiJing) Then
+            MsgBox("Baza dywinacji I Ching jest pusta", MsgBoxStyle.Information, "Archiwum I Ching")
+            Exit Sub
+        End If
         MenuEzo1.Hide()
         Me.Hide()
         frmIcing.Hide()

@@ -83,6 +83,12 @@ Partial Public Class frmEzo
 #Region "Menu runy"
     Private Sub mnuArch_Runy_Click(sender As Object, e As EventArgs) Handles mnuArch_Runy.Click
         wyrazik = "menu"
+        ' A missing or empty archive is told of before the form is shown, and frmEzo keeps its menu:
+        ' a child window closed in its own Load throws under Mono.
+        If Not IO.File.Exists(Application.StartupPath & "\Archiwum\Runy.dat") OrElse FileLen(Application.StartupPath & "\Archiwum\Runy.dat") < Len(Runy) Then
+            MsgBox("Baza uładów Run jest pusta", vbOKOnly Or MsgBoxStyle.Information, "Archiwum Run")
+            Exit Sub
+        End If
         MenuEzo1.Hide()
         ' The form stays hidden while the menu is rebuilt and is shown again after the archive
         ' window opens.
@@ -99,6 +105,11 @@ Partial Public Class frmEzo
     End Sub
     Private Sub mnuArch_Tarot_Click(sender As Object, e As EventArgs) Handles mnuArch_Tarot.Click
         wyrazik = "menu"
+        ' An empty archive is told of before the form is shown, as in mnuArch_Runy_Click.
+        If Not IO.File.Exists(Application.StartupPath + "\Archiwum\Tarot.dat") OrElse FileLen(Application.StartupPath + "\Archiwum\Tarot.dat") < Len(Tarot) Then
+            MsgBox("Baza rozkładów Tarota jest pusta", MsgBoxStyle.Information, "Archiwum Tarota")
+            Exit Sub
+        End If
         MenuEzo1.Hide()
         Hide()
         MenuForm.BackColor = Color.FromArgb(209, 211, 212)

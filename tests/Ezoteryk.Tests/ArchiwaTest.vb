@@ -1,0 +1,103 @@
+''' <summary>
+''' The reading archives as frmEzo's Archiwum menu opens them: an empty archive (as shipped, or
+''' after its last reading is deleted) gives the program's message and leaves frmEzo on screen with
+''' its menu; the Yi Jing archive shows each reading with its own changing lines.
+''' </summary>
+Public Class ArchiwaTest
+
+    ''' <summary>
+    ''' Opens an archive from the menu with its file empty (or missing), answers the message and
+    ''' puts the file back; returns what the program said and what its message loop threw.
+    ''' </summary>
+    Private Shared Function Puste(plik As String, pozycja As Func(Of frmEzo, ToolStripMenuItem), Optional usun As Boolean = False) As List(Of String)
+        ZaSprawdzeniem.Start()
+        Dim ezo = Forms.frmEzo
+        Assert.True(Czekaj(Function() ezo.MenuEzo1.Enabled AndAlso ezo.MenuEzo1.Visible, 30))
+        Dim plikDat = Sciezka(plik)
+        Dim dawny = If(IO.File.Exists(plikDat), IO.File.ReadAllBytes(plikDat), Nothing)
+        Dim bledy As New List(Of String)
+        Dim obsluga As New Threading.ThreadExceptionEventHandler(Sub(s, e) bledy.Add(e.Exception.ToString()))
+        AddHandler Application.ThreadException, obsluga
+        Try
+            If usun Then IO.File.Delete(plikDat) Else IO.File.WriteAllBytes(plikDat, {})
+            Dim teksty = Komunikaty(
+                Sub()
+                    ezo.mnuArchiwum.PerformClick()
+                    pozycja(ezo).PerformClick()
+                    Czekaj(Function() False, 1)
+                End Sub)
+            ' Back at the menu: frmEzo shown with MenuEzo1, no archive window.
+            Assert.True(ezo.Visible)
+            Assert.True(ezo.MenuEzo1.Visible)
+            Assert.DoesNotContain(ezo.MdiChildren, Function(f) f.Visible)
+            Assert.Empty(bledy)
+            Return teksty
+        Finally
+            RemoveHandler Application.ThreadException, obsluga
+            If dawny Is Nothing Then IO.File.Delete(plikDat) Else IO.File.WriteAllBytes(plikDat, dawny)
+        End Try
+    End Function
+
+    <Fact>
+    Sub Puste_archiwum_Tarota_mowi_to_i_wraca_do_menu()
+        Assert.Equal({"Baza rozkładów Tarota jest pusta"}, Puste("Archiwum\Tarot.dat", Function(ezo) ezo.mnuArch_Tarot))
+    End Sub
+
+    <Fact>
+    Sub Puste_archiwum_kart_mowi_to_i_wraca_do_menu()
+        Assert.Equal({"Baza rozkładów kart klasycznych jest pusta"}, Puste("Archiwum\Karty.dat", Function(ezo) ezo.mnuArch_Karty))
+    End Sub
+
+    <Fact>
+    Sub Brak_i_puste_archiwum_run_mowi_to_i_wraca_do_menu()
+        ' As shipped Runy.dat is missing (the start creates none); after a delete it is empty.
+        Assert.Equal({"Baza uładów Run jest pusta"}, Puste("Archiwum\Runy.dat", Function(ezo) ezo.mnuArch_Runy, True))
+        Assert.Equal({"Baza uładów Run jest pusta"}, Puste("Archiwum\Runy.dat", Function(ezo) ezo.mnuArch_Runy))
+    End Sub
+
+    <Fact>
+    Sub Puste_archiwum_Yi_Jing_mowi_to_i_wraca_do_menu()
+        Assert.Equal({"Baza dywinacji I Ching jest pusta"}, Puste("Archiwum\Iching.dat", Function(ezo) ezo.mnuArch_Icing))
+    End Sub
+
+    <Fact>
+    Sub Archiwum_Yi_Jing_pokazuje_linie_zmienne_kazdej_dywinacji()
+        ZaSprawdzeniem.Start()
+        Dim ezo = Forms.frmEzo
+        Assert.True(Czekaj(Function() ezo.MenuEzo1.Enabled AndAlso ezo.MenuEzo1.Visible, 30))
+        Dim plikDat = Sciezka("Archiwum\Iching.dat")
+        Dim dawny = IO.File.ReadAllBytes(plikDat)
+        ' Two readings as Zapisz writes them: Tai (11) whose first line changes into Sheng (46),
+        ' then Dun (33) whose fifth line changes into Lü (56).
+        IO.File.WriteAllBytes(plikDat, {})
+        Dim nr = FreeFile()
+        FileOpen(nr, plikDat, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(YiJing))
+        FilePut(nr, New YiJingInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", "km", "11", "46"), 1)
+        FilePut(nr, New YiJingInfo("   2", "Drugie pytanie" & Space(50), "02.03.2025  12:13", "km", "33", "56"), 2)
+        FileClose(nr)
+        Dim linia = Function(hex As Integer, n As Integer) "Dodany osąd dla linii zmiennej:" & vbCrLf & "linia " & n.ToString & ": " & linos(hex, n)
+        Try
+            Dim teksty = Komunikaty(
+                Sub()
+                    ezo.mnuArchiwum.PerformClick()
+                    ezo.mnuArch_Icing.PerformClick()
+                    Dim a = Forms.frmArch_YiJing
+                    Assert.True(a.Visible)
+                    Assert.Contains(linia(11, 1), a.txtHeksagram.Text)
+                    ' The readings as the user picks them from the archive's list.
+                    Dim wybierz = Sub(n As Integer) a.ToolStripArchiwum.SelectedItem = a.ToolStripArchiwum.Items.Cast(Of String).Single(Function(w) w.EndsWith("[" & n.ToString & "]"))
+                    wybierz(2)
+                    Assert.Equal("Drugie pytanie", a.txtPytanie.Text)
+                    Assert.Contains(linia(33, 5), a.txtHeksagram.Text)
+                    wybierz(1)
+                    Assert.Equal("Pierwsze pytanie", a.txtPytanie.Text)
+                    Assert.Contains(linia(11, 1), a.txtHeksagram.Text)
+                End Sub)
+            Assert.Empty(teksty)
+        Finally
+            ezo.mnuMenu.PerformClick()
+            IO.File.WriteAllBytes(plikDat, dawny)
+        End Try
+    End Sub
+
+End Class
