@@ -129,7 +129,7 @@ Public Class frmKarty2
 
         ''''''''''''''''''''''''''''' USUWANIE SYGNIFIKATORA ''''''''''''''''''''''''''''''
         For i = 1 To lt
-            If tar(i) = syg Then
+            If Math.Abs(tar(i)) = syg Then
                 For a As Short = i To lt - 1
                     tar(a) = tar(a + 1)
                 Next

@@ -293,6 +293,7 @@ Public Class TarotTest
                     Assert.Equal({"   1|Drugie pytanie|Uczucia|Miłość|ciągnięte|L", "   2|Trzecie pytanie|Wróżby|Wróżba z jednej karty|losowane|P"},
                                  a.dgvArchiwum.Rows.Cast(Of DataGridViewRow).Select(Function(w) String.Join("|", {0, 1, 3, 4, 5, 6}.Select(Function(k) w.Cells(k).Value))))
                     Assert.Equal({"02.03.2025  12:13  Drugie pytanie  Uczucia  Miłość  ciągnięte  [1]", "03.04.2025  14:15  Trzecie pytanie  Wróżby  Wróżba z jednej karty  losowane  [2]"}, a.ToolStripArchiwum.Items.Cast(Of String).OrderBy(Function(p) p))
+                    Assert.Equal("1", a.BindingNavigatorCurrentIndex.Text)
                     Assert.Equal("Drugie pytanie", a.txtPytanie.Text)
                     Assert.Equal("S1 - " & ark(9), a.lblTarot0.Text)
                     Forms.frmEzo.mnuMenu.PerformClick()
