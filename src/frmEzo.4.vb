@@ -496,7 +496,9 @@ L0:
         l0 = 1
         Hide()
         MenuEzo1.Hide()
-        frmNumer.Show()
+        ' frmEzo is shown first: frmNumer left open behind the life programme's Menu is shown again,
+        ' and Mono leaves hidden a child shown again while its parent is hidden.
         Show()
+        frmNumer.Show()
     End Sub
 End Class

@@ -231,15 +231,16 @@ Partial Public Class frmEzo
                 ' Shown after frmEzo, as in mnuSpisImion_Click.
                 Me.Hide() : frm1.Hide() : aktywna = False : Me.Show() : frmSpisImion.Show()
             ElseIf l0 = 5 Then
-                frmNumer.Show()
+                ' frmNumer is shown after frmEzo here too, as in Powrót.
+                Me.Show() : frmNumer.Show()
                 frmNumer.txtInfo.Text = "Wpisz płeć dziecka lub wybierz płeć, nazwisko i datę urodzenia dziecka ze spisu danych numerologicznych"
             ElseIf l0 = 4 Then
                 ' progzyc is reset before frmProgram closes.
                 progzyc = 0
                 frmProgram.Close()
-                frmNumer.Show()
+                Me.Show() : frmNumer.Show()
             Else
-                frmNumer.Show()
+                Me.Show() : frmNumer.Show()
             End If
         End If
         Me.Show()

@@ -205,6 +205,8 @@ Partial Public Class frmEzo
                         FileOpen(numerNum, bazadat, vbRandom, OpenAccess.ReadWrite, OpenShare.Shared, Len(Numerol))
                         FileClose(numerNum)
                         numerNum = 0
+                        ' The empty working file goes too: left in Osoby it would be listed as a person list.
+                        Kill(Application.StartupPath & "\Osoby\roboczy.dat")
                         frmArch_Numer.dgvArchiwum.Rows.Clear()
                         frmArch_Numer.ToolStripArchiwum.Items.Clear()
                         frmArch_Numer.ToolStripArchiwum.Text = Nothing
@@ -228,14 +230,15 @@ Partial Public Class frmEzo
 
                         ' Characters 4, 5 and 6 of Uzywka choose which surname is shown, checked
                         ' in that order. CInt raises an error on a non-digit. If none of them is
-                        ' 1, n_informacja keeps the previous record's value, or the deleted
-                        ' person's name for the first record.
+                        ' 1, the first surname is used, as the archive's Load shows it.
                         If CInt(Mid(Numerol.Uzywka, 4, 1)) = 1 Then
                             n_informacja = Trim(Numerol.Nazwisko1)
                         ElseIf CInt(Mid(Numerol.Uzywka, 5, 1)) = 1 Then
                             n_informacja = Trim(Numerol.Nazwisko2)
                         ElseIf CInt(Mid(Numerol.Uzywka, 6, 1)) = 1 Then
                             n_informacja = Trim(Numerol.Nazwisko3)
+                        Else
+                            n_informacja = Trim(Numerol.Nazwisko1)
                         End If
                         ' Trim removes only spaces, so a name field that starts with a zero
                         ' character is replaced by 25 spaces to make it display as blank. Asc
@@ -264,8 +267,10 @@ Partial Public Class frmEzo
                             frmArch_Numer.dgvArchiwum.Rows.Add(lp, Numerol.Plec, n_informacja, Trim(Numerol.Imie1), Trim(Numerol.Imie2), _
                             Trim(Numerol.Nazwisko2), file_temp, Trim(Numerol.Podpis), Numerol.DŻ, Numerol.LD, Numerol.LR, Numerol.CE, Numerol.LM, Numerol.OP, Numerol.PR)
                         End If
-                        ' The tool strip text is overwritten for every record and ends with the
-                        ' last one. The bracketed number is CurrentRecord, not lp.
+                        ' The tool strip's list gets every person again, as the archive's Load fills
+                        ' it; its text is overwritten for every record and ends with the last one.
+                        ' The bracketed number is CurrentRecord, not lp.
+                        frmArch_Numer.ToolStripArchiwum.Items.Add(n_informacja & " " & Trim(Numerol.Imie1) & " " & Trim(Numerol.Imie2) & " " & file_temp & "  [" & Trim(lp.ToString) & "]")
                         frmArch_Numer.ToolStripArchiwum.Text = n_informacja & " " & Trim(Numerol.Imie1) & " " & Trim(Numerol.Imie2) & " " & file_temp & "  [" & Trim(CurrentRecord.ToString) & "]"
                     Next lp
                     ' The person before the deleted one is shown next. Deleting the first person

@@ -44,8 +44,10 @@ Partial Public Class frmNumer
         ' Other handlers use l0 to pick the prompt from wyrnum and to decide whether to recompute.
         ' 8 matches neither 5 nor 7, so while it is set, edits in this form zero the contents.
         l0 = 8
-        frmSpisImion.Show()
+        ' frmEzo is shown before the list, as in mnuSpisImion_Click: Mono leaves hidden a child shown
+        ' again while its parent is hidden.
         frmEzo.Show()
+        frmSpisImion.Show()
 
     End Sub
 

@@ -518,6 +518,8 @@ Partial Public Class frmNumer
 		' go to cboNumer. ustawFormę decides again whether the chart is offered for this list.
 		spistemat(0) = cboSpisy.Text
 		SchowajOsobęNum()
+		' The persons of the list chosen before go: an empty list leaves cboNumer as WczytSpisNumer finds it.
+		cboNumer.Items.Clear()
 		WczytSpisNumer()
 		numerWczyt = 1
 		ustawFormę()

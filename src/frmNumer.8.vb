@@ -228,6 +228,8 @@ Partial Public Class frmNumer
     ''' </summary>
     Private Sub cmdUsuńDane_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdUsuńDane.Click
         Dim robNum, ile As Short
+        ' The person's name is kept here: clearing the form below recounts the numbers through wyraz.
+        Dim osoba As String
         If numerWczyt = 0 Or numerNum = 0 Or ObecnyRecord > OstatniRecord Then
             txtInfo.Text = "Wybierz z numerologicznego spisu osobę, którą chcesz usunąć"
             Beep()
@@ -235,8 +237,8 @@ Partial Public Class frmNumer
         End If
         FileGet(numerNum, objN, ObecnyRecord)
         Numerol = objN
-        wyraz = Trim(Numerol.Imie1) & " " & Trim(Numerol.Nazwisko1)
-        If MsgBox("Czy na pewno chcesz usunąć osobę " & wyraz & " ze spisu " & UCase(spistemat(0)) & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Numerologiczny spis osób") <> MsgBoxResult.Yes Then Exit Sub
+        osoba = Trim(Numerol.Imie1) & " " & Trim(Numerol.Nazwisko1)
+        If MsgBox("Czy na pewno chcesz usunąć osobę " & osoba & " ze spisu " & UCase(spistemat(0)) & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Numerologiczny spis osób") <> MsgBoxResult.Yes Then Exit Sub
         robNum = FreeFile()
         FileOpen(robNum, Application.StartupPath & "\Osoby\roboczy.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
         ile = 0
@@ -253,8 +255,10 @@ Partial Public Class frmNumer
         Kill(bazadat)
         Rename(Application.StartupPath & "\Osoby\roboczy.dat", bazadat)
         SchowajOsobęNum()
+        ' The list is read anew: once its last person is gone, none is left to choose.
+        cboNumer.Items.Clear()
         WczytSpisNumer()
-        txtInfo.Text = "Osoba " & wyraz & " została usunięta ze spisu " & UCase(spistemat(0))
+        txtInfo.Text = "Osoba " & osoba & " została usunięta ze spisu " & UCase(spistemat(0))
     End Sub
 
 End Class

@@ -26,13 +26,13 @@ Partial Public Class frmSpisImion
     End Sub
 
     Private Sub cmdPowrót_Click(sender As Object, e As EventArgs) Handles cmdPowrót.Click
-        ' frmEzo is hidden with this form and shown after frmNumer, so it comes back as the active
-        ' window.
+        ' frmEzo is hidden with this form and shown before frmNumer: Mono leaves hidden a child shown
+        ' again while its parent is hidden.
         Me.Hide()
         frmEzo.Hide()
 
-        frmNumer.Show()
         frmEzo.Show()
+        frmNumer.Show()
     End Sub
 
     Private Sub cmdLista_Click(sender As Object, e As EventArgs) Handles cmdLista.Click

@@ -116,6 +116,27 @@ Public Class ImionaTest
     End Sub
 
     <Fact>
+    Sub SpisImion_z_analizy_numerologicznej_i_z_powrotem()
+        ZaSprawdzeniem.Start()
+        Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1 AndAlso Forms.frmEzo.MenuEzo1.Enabled, 30))
+        Forms.frmEzo.mnuNumInd.PerformClick()
+        Dim n = Forms.frmNumer
+        Try
+            ' The data form's Spis Imion and the list's Zamknij, twice: each shows the other form.
+            For i = 1 To 2
+                n.cmdPrzeglądaj.PerformClick()
+                Assert.True(Czekaj(Function() Forms.frmSpisImion.Visible, 5))
+                Forms.frmSpisImion.cmdPowrót.PerformClick()
+                Assert.True(n.Visible)
+                Assert.False(Forms.frmSpisImion.Visible)
+            Next
+        Finally
+            n.cmdZamknij.PerformClick()
+            Forms.frmSpisImion.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Sub AnalizujImie_innego_imienia_demo_odmawia()
         Dim f = Otworz()
         Try

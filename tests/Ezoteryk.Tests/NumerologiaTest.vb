@@ -118,6 +118,53 @@ Public Class NumerologiaTest
     End Sub
 
     <Fact>
+    Sub Nastepny_i_Menu_z_programu_zycia_pokazuja_dane_osoby()
+        Dim numer = Otworz()
+        Try
+            WybierzSpis(numer, "Demo")
+            numer.optProgramZycia.Checked = True
+            numer.cboNumer.SelectedIndex = 0
+            Assert.Empty(Komunikaty(Sub() numer.cmdWykreślKartęNum.PerformClick()))
+            Assert.True(Forms.frmEzo.mnuNastepny.Visible)
+            Forms.frmEzo.mnuNastepny.PerformClick()
+            Assert.True(numer.Visible)
+
+            ' Menu leaves the data form open behind the programme; Analiza numerologiczna shows it.
+            Assert.Empty(Komunikaty(Sub() numer.cmdWykreślKartęNum.PerformClick()))
+            Forms.frmEzo.mnuMenu.PerformClick()
+            Assert.Same(numer, Otworz())
+        Finally
+            Forms.frmEzo.mnuMenu.PerformClick()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub UsunDane_usuwa_wybrana_osobe_az_spis_jest_pusty()
+        Dim numer = Otworz()
+        ' The list Osoby (made empty at the start) gets the two persons of Demo.
+        IO.File.Copy(Sciezka("Osoby\Demo.dat"), Sciezka("Osoby\Osoby.dat"), True)
+        Try
+            WybierzSpis(numer, "Osoby")
+            numer.cboNumer.SelectedIndex = 1
+            Assert.Equal({"Czy na pewno chcesz usunąć osobę Marcelina Malinowska ze spisu OSOBY ?"},
+                         Komunikaty(Sub() numer.cmdUsuńDane.PerformClick(), DialogResult.Yes))
+            Assert.Equal("Osoba Marcelina Malinowska została usunięta ze spisu OSOBY", numer.txtInfo.Text)
+            numer.cboNumer.SelectedIndex = 0
+            Komunikaty(Sub() numer.cmdUsuńDane.PerformClick(), DialogResult.Yes)
+            Assert.Equal(0, FileLen(Sciezka("Osoby\Osoby.dat")))
+            Assert.Empty(numer.cboNumer.Items)
+
+            ' Another list and back: the empty list offers none of the other's persons.
+            WybierzSpis(numer, "Demo")
+            WybierzSpis(numer, "Osoby")
+            Assert.Empty(numer.cboNumer.Items)
+        Finally
+            IO.File.WriteAllBytes(Sciezka("Osoby\Osoby.dat"), {})
+            numer.cmdZamknij.PerformClick()
+        End Try
+    End Sub
+
+    <Fact>
     Sub Po_powrocie_z_karty_druga_karta_jest_pokazana()
         Dim numer = Otworz()
         Try
@@ -161,6 +208,35 @@ Public Class NumerologiaTest
             ezo.mnuPowrot.PerformClick()
             Assert.True(numer.Visible)
         Finally
+            ezo.mnuMenu.PerformClick()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Usun_osobe_w_archiwum_odswieza_liste_osob()
+        ' The list Osoby gets the two persons of Demo; no surname of Kowalski is marked as in use.
+        Dim demo = IO.File.ReadAllBytes(Sciezka("Osoby\Demo.dat"))
+        demo(235) = AscW("0"c)
+        IO.File.WriteAllBytes(Sciezka("Osoby\Osoby.dat"), demo)
+        ZaSprawdzeniem.Start()
+        Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1 And Forms.frmEzo.MenuEzo1.Enabled, 30))
+        Dim ezo = Forms.frmEzo
+        Try
+            Assert.Empty(Komunikaty(Sub() ezo.mnuNumerologia.PerformClick()))
+            Dim archiwum = Forms.frmArch_Numer
+            Assert.Empty(Komunikaty(Sub() archiwum.cboBaza.SelectedIndex = archiwum.cboBaza.Items.IndexOf("Osoby")))
+            archiwum.BindingNavigatorMoveLastIndex.PerformClick()
+            Komunikaty(Sub() ezo.mnuUsunDew.PerformClick(), DialogResult.Yes)
+            ' The grid and the navigator's list hold the person left, as the archive lists it.
+            Assert.Equal("Kowalski", archiwum.dgvArchiwum.Rows(0).Cells("nazwisko").Value)
+            Assert.Equal({"Kowalski Klaudiusz Arkadiusz 14.04.1985  [1]"}, archiwum.ToolStripArchiwum.Items.Cast(Of String))
+
+            ' The last person goes: no working file is left in Osoby to be taken for a list.
+            Komunikaty(Sub() ezo.mnuUsunDew.PerformClick(), DialogResult.Yes)
+            Assert.Equal(0, FileLen(Sciezka("Osoby\Osoby.dat")))
+            Assert.False(IO.File.Exists(Sciezka("Osoby\roboczy.dat")))
+        Finally
+            IO.File.WriteAllBytes(Sciezka("Osoby\Osoby.dat"), {})
             ezo.mnuMenu.PerformClick()
         End Try
     End Sub
