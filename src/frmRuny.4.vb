@@ -154,6 +154,7 @@ Partial Public Class frmRuny
         ' skipped and los records "W" instead of "L".
         wlasny = optZapis.Checked
         archiwum = False
+        zapis = False
         If wlasny = True Then
             los = "W"
         Else

@@ -123,6 +123,9 @@ Public Class RunyTest
             Assert.NotNull(Forms.frmKamien.imgKamien.Image)
             Krok(Sub() Wejdz(r1))
             Assert.False(Forms.frmKamien.Visible)
+            ' Wykreśl shows the reading in frm1, a child of frmEzo as the next casting needs it.
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuWykresl.PerformClick()))
+            Assert.True(Forms.frm1.Visible)
 
             ' Następny: the next casting, with another layout.
             Assert.Empty(Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick()))
@@ -322,6 +325,12 @@ Public Class RunyTest
             ' And back once more: still each reading once (Menu leaves from the archive).
             Krok(Sub() Forms.frmEzo.mnuArch.PerformClick())
             Assert.Equal(przed + 1, Forms.frmArch_Runy.dgvArchiwum.Rows.Count)
+            ' Odtwórz, Menu and a new casting: that one is offered for saving.
+            Krok(Sub() Forms.frmEzo.mnuOdtwórz.PerformClick())
+            Krok(Sub() Forms.frmEzo.mnuMenu.PerformClick())
+            Krok(Sub() Forms.frmEzo.mnuRuny.PerformClick())
+            Rzut(Forms.frmRuny, "Czy wyjadę?", "Runa Odyna [ 1]", 1, "Wybierz jedną runę z 24 wyłożonych, klikając w nią myszą")
+            Assert.True(Forms.frmEzo.mnuZapisz.Visible AndAlso Forms.frmEzo.mnuZapisz.Enabled)
             Assert.Empty(bledy)
         Finally
             Menu()
