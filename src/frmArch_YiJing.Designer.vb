@@ -368,19 +368,21 @@ Partial Class frmArch_YiJing
         '
         'BindingNavigator1
         '
+        ' The navigator has no BindingSource and owns none of its buttons: the form's handlers move
+        ' between the records, and under Mono a navigator that owns them disables them at each click.
         Me.BindingNavigator1.AddNewItem = Nothing
         Me.BindingNavigator1.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.BindingNavigator1.CountItem = Me.BindingNavigatorLastIndex
-        Me.BindingNavigator1.DeleteItem = Me.BindingNavigatorDeleteIndex
+        Me.BindingNavigator1.CountItem = Nothing
+        Me.BindingNavigator1.DeleteItem = Nothing
         Me.BindingNavigator1.Dock = System.Windows.Forms.DockStyle.None
         Me.BindingNavigator1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstIndex, Me.BindingNavigatorMovePreviousIndex, Me.BindingNavigatorSeparator, Me.BindingNavigatorCurrentIndex, Me.BindingNavigatorLastIndex, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextIndex, Me.BindingNavigatorMoveLastIndex, Me.BindingNavigatorSeparator2, Me.BindingNavigatorDeleteIndex, Me.ToolStripArchiwum})
         Me.BindingNavigator1.Location = New System.Drawing.Point(12, 290)
-        Me.BindingNavigator1.MoveFirstItem = Me.BindingNavigatorMoveFirstIndex
-        Me.BindingNavigator1.MoveLastItem = Me.BindingNavigatorMoveLastIndex
-        Me.BindingNavigator1.MoveNextItem = Me.BindingNavigatorMoveNextIndex
-        Me.BindingNavigator1.MovePreviousItem = Me.BindingNavigatorMovePreviousIndex
+        Me.BindingNavigator1.MoveFirstItem = Nothing
+        Me.BindingNavigator1.MoveLastItem = Nothing
+        Me.BindingNavigator1.MoveNextItem = Nothing
+        Me.BindingNavigator1.MovePreviousItem = Nothing
         Me.BindingNavigator1.Name = "BindingNavigator1"
-        Me.BindingNavigator1.PositionItem = Me.BindingNavigatorCurrentIndex
+        Me.BindingNavigator1.PositionItem = Nothing
         Me.BindingNavigator1.Size = New System.Drawing.Size(964, 25)
         Me.BindingNavigator1.TabIndex = 175
         Me.BindingNavigator1.Text = "BindingNavigator1"

@@ -357,6 +357,7 @@ Public Class frmArch_YiJing
             ' Both files are closed before Kill and Rename, because an open handle would block
             ' deleting or renaming them.
             dgvArchiwum.Rows.Clear()
+            ToolStripArchiwum.Items.Clear()
             FileClose(file_num)
             file_num = 0
             FileClose(ili)
@@ -365,11 +366,12 @@ Public Class frmArch_YiJing
             Kill(Application.StartupPath & "\Archiwum\Iching.dat")
 
             ' When no record is left, the archive file has already been removed and the form
-            ' closes without reopening it.
+            ' closes without reopening it; the main menu comes back in place of the archive's menu
+            ' (its Odtwórz and Usuń would still reach the deleted reading).
             If id = 0 Then 'pusty zbiór
                 MsgBox("Archiwum dywinacji jest puste", MsgBoxStyle.Exclamation, "Archiwum dywinacji")
                 frmEzo.Show()
-                Me.Close()
+                Me.Close() : wczytajMenu()
             Else
 
                 Rename(Application.StartupPath & "\roboczy.dat", Application.StartupPath & "\Archiwum\Iching.dat")
@@ -389,6 +391,9 @@ Public Class frmArch_YiJing
 
                     dgvArchiwum.Rows.Add(YiJing.idInfo, YiJing.pytanieInfo, YiJing.datanewInfo, dewinacja, YiJing.hex_przedInfo & "   " &
                         hexa(YiJing.hex_przedInfo), YiJing.hex_poInfo & "   " & hexa(YiJing.hex_poInfo))
+                    ' The list is refilled as Load fills it.
+                    If Trim(YiJing.pytanieInfo) <> vbNullString Then ToolStripArchiwum.Items.Add(YiJing.datanewInfo & "  " & If(Asc(YiJing.pytanieInfo) > 0, Trim(YiJing.pytanieInfo) & "  ", "") & Trim(dewinacja) & "  " & YiJing.hex_przedInfo &
+                        "  " & hexa(CByte(YiJing.hex_przedInfo)) & "  " & YiJing.hex_poInfo & "  " & hexa(CByte(YiJing.hex_poInfo)) & "  [" & Trim(i.ToString) & "]")
 
                 Next i
 

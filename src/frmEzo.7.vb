@@ -19,11 +19,12 @@ Partial Public Class frmEzo
             frm1.Width = Me.Width - 20 + 2 * lupka
             frm1.Height = Me.Height - 70 + 2 * lupka
             ' An MDI child before it is shown (as in mnuZegar_Click): made one in its Load, under
-            ' Mono the closed form still gets its old window's messages.
+            ' Mono the closed form still gets its old window's messages. Shown after this form:
+            ' Mono leaves hidden a child shown again while its parent is hidden (a second Wykreśl).
             frm1.MdiParent = Me
+            Me.Show()
             frm1.Show()
             aktywna = True
-            Me.Show()
             Exit Sub
         End If
 
@@ -35,9 +36,9 @@ Partial Public Class frmEzo
             frm1.Width = Me.Width - 20 + 2 * lupka
             frm1.Height = Me.Height - 70 + 2 * lupka
             frm1.MdiParent = Me
+            Me.Show()
             frm1.Show()
             aktywna = True
-            Me.Show()
             Exit Sub
         End If
 

@@ -32,7 +32,9 @@ Partial Public Class frmEzo
                     mnuPrzed.Visible = (przemiana And aw = "zg")
                     mnuPrzed.Enabled = (przemiana And aw = "zg")
                 ElseIf forma = "Icing" Then
-                    frmIcing.Show()
+                    ' Mono raises no Activated for the analysis, which stayed the active child behind
+                    ' the chart, so its handler, which gives it its menu (Powrót), is called here.
+                    frmIcing.Show() : frmIcing.frmIcing_Activated(Nothing, Nothing)
                 End If
                 mnuInterpretuj.Visible = opisicing
                 mnuInterpretuj.Enabled = (aw <> "ze")
@@ -95,8 +97,10 @@ Partial Public Class frmEzo
             Me.Show() : frmNumer.Show()
         ElseIf frmIcing.Visible = True Then
             Me.Hide()
+            ' Shown after this form, and frmIcing hidden then, as in mnuAnalizuj_Click: Mono leaves
+            ' a child as it was when shown or hidden while its parent is hidden.
+            Me.Show() : frmIching.Show()
             frmIcing.Hide()
-            frmIching.Show()
             mnuAnaliza.Visible = (aw <> "ze")
             mnuAnaliza.Enabled = (aw <> "ze")
             mnuPo.Visible = (Not przemiana And aw = "zg")

@@ -172,7 +172,7 @@ Public Class frmIcing
     ''' Runs on every activation, so the layout table, both hexagrams, all images and the menu
     ''' states are rebuilt each time the form gets focus.
     ''' </summary>
-    Private Sub frmIcing_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
+    Friend Sub frmIcing_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
         Dim obr As PictureBox() = {imgLin1, imgLin2, imgLin3, imgLin4, imgLin5, imgLin6}
         ' Pinned to the top-left corner on every activation.
         Me.Top = 0 : Me.Left = 0

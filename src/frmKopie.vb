@@ -494,11 +494,13 @@ B:
         End If
 
         ktora = CByte(dgvTabela.CurrentRow.Cells.Item("colLp").Value)
-        nazwa = dgvTabela.Rows(ktora - 1).Cells(3).Value.ToString
+        ' The chosen row itself: rows can be re-sorted by clicking a header, so its shown number
+        ' is not its position.
+        nazwa = dgvTabela.CurrentRow.Cells(3).Value.ToString
 
         If (nazwa = "png") Or (nazwa = "bmp") Or (nazwa = "jpg") _
             Or (nazwa = "gif") Then
-            nazwa = Application.StartupPath + nazwaL + dgvTabela.Rows(ktora - 1).Cells(1).Value.ToString + "." + nazwa
+            nazwa = Application.StartupPath + nazwaL + dgvTabela.CurrentRow.Cells(1).Value.ToString + "." + nazwa
             If MsgBox("Czy na pewno chcesz usunąć plik " + nazwa + " ?",
                  vbYesNo + vbQuestion, "Usuwanie karty nuerologicznej lub formularza") = vbYes Then
                 ' The preview and the bitmap must be released first, otherwise Kill fails on the
@@ -517,7 +519,7 @@ B:
                 MsgBox("Usunieto plik " + nazwa, vbInformation, "Usuwanie karty nuerologicznej lub formularza")
             End If
         ElseIf (nazwa = "pdf") Then
-            nazwa = Application.StartupPath + nazwaL + dgvTabela.Rows(ktora - 1).Cells(1).Value.ToString + "." + nazwa
+            nazwa = Application.StartupPath + nazwaL + dgvTabela.CurrentRow.Cells(1).Value.ToString + "." + nazwa
             If MsgBox("Czy na pewno chcesz usunąć plik " + nazwa + " ?",
                  vbYesNo + vbQuestion, "Usuwanie karty nuerologicznej lub formularza") = vbYes Then
                 kopiaDruk(ktora) = False
@@ -525,8 +527,8 @@ B:
                 Call wczytajListe()
                 MsgBox("Usunieto plik " + nazwa, vbInformation, "Usuwanie karty nuerologicznej lub formularza")
             End If
-        ElseIf (nazwa = ".db") And (dgvTabela.Rows(ktora - 1).Cells(1).Value.ToString = "Thumbs") Then
-            nazwa = Application.StartupPath + nazwaL + dgvTabela.Rows(ktora - 1).Cells(1).Value.ToString + nazwa
+        ElseIf (nazwa = ".db") And (dgvTabela.CurrentRow.Cells(1).Value.ToString = "Thumbs") Then
+            nazwa = Application.StartupPath + nazwaL + dgvTabela.CurrentRow.Cells(1).Value.ToString + nazwa
             Kill(nazwa)
             Call wczytajListe()
         ElseIf Trim(nazwa) = vbNullString Then

@@ -249,15 +249,20 @@ Public Class DrukTest
     <Fact>
     Sub Lista_kopii_pokazuje_obraz_i_usuwa_go()
         Dim ezo = Menu()
-        ' A picture in Obrazy, as Obraz saves one.
+        ' Two pictures in Obrazy, as Obraz saves them.
         Dim nazwa = "Obraz do usunięcia " & Process.GetCurrentProcess().Id
         Dim plik = Sciezka("Obrazy\" & nazwa & ".png")
-        Using obraz As New Bitmap(40, 30)
-            obraz.Save(plik.Replace("\", "/"), Imaging.ImageFormat.Png)
-        End Using
+        Dim drugi = Sciezka("Obrazy\" & nazwa & " drugi.png")
+        For Each obrazek As String In {plik, drugi}
+            Using obraz As New Bitmap(40, 30)
+                obraz.Save(obrazek.Replace("\", "/"), Imaging.ImageFormat.Png)
+            End Using
+        Next
         Dim teksty = ListaKopii(ezo,
             Sub(k)
                 k.optPng.Checked = True
+                ' Sorted by the user (a click on the header), the chosen row is what Usuń deletes.
+                k.dgvTabela.Sort(k.dgvTabela.Columns(1), System.ComponentModel.ListSortDirection.Descending)
                 Assert.Equal("png", Wiersz(k, nazwa).Cells(3).Value)
                 ' A double click shows the picture beside the list.
                 DwaKlikniecia(k.dgvTabela)
@@ -266,6 +271,8 @@ Public Class DrukTest
 
                 k.cmdUsun.PerformClick()
                 Assert.False(File.Exists(plik))
+                Assert.True(File.Exists(drugi))
+                File.Delete(drugi)
                 Assert.DoesNotContain(k.dgvTabela.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(1).Value) = nazwa)
             End Sub, DialogResult.Yes)
         Assert.Equal({"Czy na pewno chcesz usunąć plik " & plik & " ?", "Usunieto plik " & plik}, teksty.Skip(teksty.Count - 2))

@@ -57,6 +57,16 @@ Public Class YiJingTest
                 Assert.Equal(Heksagram(heks(tgz, tdz)), a.lblHexP.Text)
 
                 Wykresl(ezo)
+                ' Powrót from the chart gives the analysis back with its own menu, a second
+                ' Wykreśl draws again, and Powrót from the analysis gives the throws back.
+                ezo.mnuPowrot.PerformClick()
+                Assert.True(a.Visible And ezo.mnuPowrot.Visible And Not ezo.mnuAnaliza.Visible)
+                Wykresl(ezo)
+                ezo.mnuPowrot.PerformClick()
+                ezo.mnuPowrot.PerformClick()
+                Assert.True(Czekaj(Function() Not a.Visible, 2))
+                Assert.True(Forms.frmIching.Visible)
+                Assert.True(ezo.mnuAnaliza.Visible)
                 ezo.mnuMenu.PerformClick()
             End Sub)
         Assert.Empty(teksty)
@@ -173,6 +183,46 @@ Public Class YiJingTest
             End Sub)
         Assert.Empty(teksty)
         Assert.True(ezo.MenuEzo1.Visible)
+    End Sub
+
+    <Fact>
+    Sub Archiwum_przechodzi_po_dywinacjach_i_usuwa_je_do_ostatniej()
+        Dim ezo = Menu()
+        Dim plikDat = Sciezka("Archiwum\Iching.dat")
+        Dim dawny = IO.File.ReadAllBytes(plikDat)
+        IO.File.WriteAllBytes(plikDat, {})
+        Dim nr = FreeFile()
+        FileOpen(nr, plikDat, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(YiJing))
+        For Each n As Integer In {1, 2, 3}
+            FilePut(nr, New YiJingInfo("   " & n.ToString, "Pytanie " & n.ToString & Space(55), "0" & n.ToString & ".02.2025  10:11", "km", "11", "46"), n)
+        Next
+        FileClose(nr)
+        Dim lista = Function() Forms.frmArch_YiJing.ToolStripArchiwum.Items.Cast(Of String).Select(Function(w) Strings.Left(w, 28)).ToArray()
+        Try
+            Dim teksty = Komunikaty(
+                Sub()
+                    ezo.mnuArchiwum.PerformClick()
+                    ezo.mnuArch_Icing.PerformClick()
+                    Dim a = Forms.frmArch_YiJing
+                    ' The navigator's buttons stay in use and show the reading's number.
+                    a.BindingNavigatorMoveNextIndex.PerformClick()
+                    a.BindingNavigatorMoveNextIndex.PerformClick()
+                    Assert.Equal("Pytanie 3", a.txtPytanie.Text)
+                    Assert.Equal("3", a.BindingNavigatorCurrentIndex.Text)
+                    Assert.True(a.BindingNavigatorMovePreviousIndex.Enabled And a.BindingNavigatorDeleteIndex.Enabled)
+                    ' Usuń dywinację, then the navigator's delete: the list follows the archive.
+                    ezo.mnuUsunDew.PerformClick()
+                    Assert.Equal({"01.02.2025  10:11  Pytanie 1", "02.02.2025  10:11  Pytanie 2"}, lista())
+                    a.BindingNavigatorDeleteIndex.PerformClick()
+                    Assert.Equal({"01.02.2025  10:11  Pytanie 1"}, lista())
+                    ' The last one deleted: the main menu comes back instead of the archive's.
+                    a.BindingNavigatorDeleteIndex.PerformClick()
+                    Assert.True(ezo.MenuEzo1.Visible And Not ezo.MenuForm.Visible)
+                End Sub, DialogResult.Yes)
+            Assert.Equal("Archiwum dywinacji jest puste", teksty.Last())
+        Finally
+            IO.File.WriteAllBytes(plikDat, dawny)
+        End Try
     End Sub
 
     <Fact>
