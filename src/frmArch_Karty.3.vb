@@ -284,7 +284,7 @@ Partial Public Class frmArch_Karty
                 If ji = 0 Then
                     MsgBox("Archiwum dywinacji jest puste", MsgBoxStyle.Exclamation, "Archiwum dywinacji")
                     frmEzo.Show()
-                    Me.Close()
+                    Me.Close() : wczytajMenu()
                     Exit Sub
                 End If
                 Rename(Application.StartupPath + "\roboczy.dat", Application.StartupPath + "\Archiwum\Karty.dat")

@@ -322,7 +322,7 @@ Public Class frmArch_Runy
         If j = 0 Then
             MsgBox("Archiwum dywinacji jest puste", vbExclamation, "Archiwum dywinacji")
             frmEzo.Show()
-            Me.Close()
+            Me.Close() : wczytajMenu()
         Else
             Rename(Application.StartupPath & "\roboczy.dat", Application.StartupPath & "\Archiwum\Runy.dat")
             LastRecord = FileLen(Application.StartupPath & "\Archiwum\Runy.dat") / 125

@@ -362,6 +362,10 @@ Public Class KartyTest
                     Assert.Equal(1, Rekordy())
                     Assert.Equal({"02.03.2025  12:13  Drugie pytanie  Drzewo życia  kolejne  [1]"}, a.ToolStripArchiwum.Items.Cast(Of String))
                     Assert.Equal("Drugie pytanie", a.txtPytanie.Text)
+                    ' The delete button takes out the last one: the archive is empty, the main menu back.
+                    Assert.Contains("Archiwum dywinacji jest puste", Komunikaty(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes))
+                    Assert.True(Forms.frmEzo.MenuEzo1.Visible)
+                    Assert.False(Forms.frmEzo.MenuForm.Visible)
                 End Sub)
             Assert.Empty(bledy)
         Finally

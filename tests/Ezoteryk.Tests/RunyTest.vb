@@ -292,6 +292,11 @@ Public Class RunyTest
             Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)
             Assert.Equal(2, Rekordy())
             Assert.Equal({"02.03.2025  12:13  Drugie pytanie  Pięć run    [1]", "03.04.2025  14:15  Trzecie pytanie  Runa Odyna    [2]"}, a.ToolStripArchiwum.Items.Cast(Of String).OrderBy(Function(t) t))
+            ' The last delete empties the archive and brings back the main menu.
+            Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)
+            Assert.Contains("Archiwum dywinacji jest puste", Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes))
+            Assert.True(Forms.frmEzo.MenuEzo1.Visible)
+            Assert.False(Forms.frmEzo.MenuForm.Visible)
             Assert.Empty(bledy)
         Finally
             Krok(Sub() Forms.frmEzo.mnuMenu.PerformClick())
