@@ -390,6 +390,8 @@ Partial Public Class frmArch_Tarot
             Kill(Application.StartupPath + "\Archiwum\Tarot.dat")     'usunięcie oryginału
             If ii = 0 Then
                 MsgBox("Archiwum dywinacji jest puste", MsgBoxStyle.Exclamation, "Archiwum dywinacji")
+                ' The main menu returns in place of the archive's, as after Usuń Dywinację.
+                frmEzo.MenuForm.Hide() : frmEzo.MenuEzo1.Show()
                 frmEzo.Show()
                 Me.Close()
             Else

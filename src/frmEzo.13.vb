@@ -56,6 +56,8 @@ Partial Public Class frmEzo
         ' Reading mode and design mode of the same kind reopen the same archive.
         If horoskop = "tarot" Or horoskop = "projekttarot" Then     ' v.1.3
             Call powrotTarot()
+            ' The reading's hidden frmTarot is closed too, so that Tarot from the menu begins anew.
+            frmTarot.Close()
             frmArch_Tarot.MdiParent = Me
             frmArch_Tarot.Show()
             Me.Show()

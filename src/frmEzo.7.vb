@@ -136,6 +136,7 @@ Partial Public Class frmEzo
 
         frm1.Width = Me.Width - 20 + 2 * lupka
         frm1.Height = Me.Height - 70 + 2 * lupka
+        frm1.MdiParent = Me
         frm1.Show()
         aktywna = True
         Me.Show()

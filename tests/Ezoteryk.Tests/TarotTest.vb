@@ -16,8 +16,8 @@ Public Class TarotTest
         GetType(Control).GetMethod("OnMouseEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(karta, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>The forms of the tarot reading and of its archive.</summary>
-    Private Shared ReadOnly Tarotowe As String() = {"frmTarot", "FrmUklad", "frmSygni", "frmArkan", "frmCiagnij", "frmArch_Tarot"}
+    ''' <summary>The forms of the tarot reading, of its chart and of its archive.</summary>
+    Private Shared ReadOnly Tarotowe As String() = {"frmTarot", "FrmUklad", "frmSygni", "frmArkan", "frmCiagnij", "frmArch_Tarot", "frm1"}
 
     Private Shared Function Zapisane() As Long
         Return FileLen(Sciezka("Archiwum\Tarot.dat")) \ 228
@@ -197,6 +197,39 @@ Public Class TarotTest
     End Sub
 
     <Fact>
+    Sub Po_wykresie_i_archiwum_Tarot_z_menu_zaczyna_od_nowa()
+        WTarocie("P",
+            Sub(t)
+                NowaSesja(t)
+                t.cboRozkład.SelectedItem = "Wrózby  [16]"
+                t.cboUkład.SelectedItem = "Wróżba z jednej karty [ 1]"
+                t.txtPytanie.Text = "Czy wyjadę w tym roku?"
+                t.cmdMieszaj.PerformClick()
+                t.cmdTasuj.PerformClick()
+                t.cmdZłóż.PerformClick()
+                t.cmdRozkład.PerformClick()
+                Forms.frmEzo.mnuLosuj.PerformClick()
+                ' The chart and back: frm1 is an MDI child before its first Show, so its window is
+                ' made once (made again, under Mono the closed form gets the old one's messages).
+                Dim okna = 0
+                AddHandler Forms.frm1.HandleCreated, Sub() okna += 1
+                Forms.frmEzo.mnuWykresl.PerformClick()
+                Assert.True(Forms.frm1.Visible)
+                Assert.Equal(1, okna)
+                Forms.frmEzo.mnuPowrot.PerformClick()
+                ' Then the archive and the menu: the next Tarot opens a new session, not the last
+                ' reading's.
+                Forms.frmEzo.mnuArch.PerformClick()
+                Forms.frmEzo.mnuMenu.PerformClick()
+                Forms.frmEzo.mnuTarot.PerformClick()
+                Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1, 30))
+                Assert.Equal("", Forms.frmTarot.txtPytanie.Text)
+                Assert.Equal("Talia Tarota [ 0]", Forms.frmTarot.cboRozkład.Text)
+                Forms.frmTarot.cmdExit.PerformClick()
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub Demo_odmawia_rozkladu_spoza_czterech_przykladowych()
         WTarocie("L",
             Sub(t)
@@ -296,7 +329,10 @@ Public Class TarotTest
                     Assert.Equal("1", a.BindingNavigatorCurrentIndex.Text)
                     Assert.Equal("Drugie pytanie", a.txtPytanie.Text)
                     Assert.Equal("S1 - " & ark(9), a.lblTarot0.Text)
-                    Forms.frmEzo.mnuMenu.PerformClick()
+                    ' The last two deleted, the archive closes and the main menu returns.
+                    Komunikaty(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)
+                    Assert.Contains("Archiwum dywinacji jest puste", Komunikaty(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes))
+                    Assert.True(Forms.frmEzo.MenuEzo1.Visible And Not Forms.frmEzo.MenuForm.Visible)
                 End Sub)
         Finally
             IO.File.WriteAllBytes(plik, dawny)
