@@ -391,7 +391,8 @@ Partial Public Class frmArch_Tarot
             If ii = 0 Then
                 MsgBox("Archiwum dywinacji jest puste", MsgBoxStyle.Exclamation, "Archiwum dywinacji")
                 frmEzo.Show()
-                Me.Close()
+                ' The main menu returns in place of the archive's, as after Usuń Dywinację.
+                Me.Close() : wczytajMenu()
             Else
                 Rename(Application.StartupPath + "\roboczy.dat", Application.StartupPath + "\Archiwum\Tarot.dat")
                 LastRecord = FileLen(Application.StartupPath + "\Archiwum\Tarot.dat") / 228
