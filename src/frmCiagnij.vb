@@ -64,6 +64,7 @@ Public Class frmCiagnij
             ciagnij = False
             menuShow()
             frmEzo.mnuArch.Visible = True
+            frmEzo.mnuObraz.Enabled = True : frmEzo.imgDruk.Enabled = True : frmEzo.imgPDF.Enabled = True
             Me.Close()
             Exit Sub
         End If

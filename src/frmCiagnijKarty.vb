@@ -52,6 +52,7 @@ Public Class frmCiagnijKarty
             ciagnij = False
             menuShow()
             frmEzo.mnuArch.Visible = True
+            frmEzo.mnuObraz.Enabled = True : frmEzo.imgDruk.Enabled = True : frmEzo.imgPDF.Enabled = True
             Me.Close()
             Exit Sub
         End If

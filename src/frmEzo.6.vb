@@ -396,6 +396,8 @@ Partial Public Class frmEzo
                 ikk = i
             End If
             mnuLosuj.Enabled = False : menuShow() : mnuArch.Visible = True : ciagnij = False
+            ' The spread is laid out: picture, print and PDF are offered, as after Kolejne.
+            mnuObraz.Enabled = True : imgDruk.Enabled = True : imgPDF.Enabled = True
             If horoskop = "tarot" Or horoskop = "projekttarot" Then
                 frmCiagnij.Close()
             Else

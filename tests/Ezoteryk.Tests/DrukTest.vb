@@ -44,9 +44,9 @@ Public Class DrukTest
 
     ''' <summary>
     ''' Tarot: a spread of four cards from the major arcana with a significator, laid out on
-    ''' FrmUklad2.
+    ''' FrmUklad2 by Kolejne, or drawn one by one at random (Losuj).
     ''' </summary>
-    Private Shared Sub RozkladTarota(ezo As frmEzo)
+    Private Shared Sub RozkladTarota(ezo As frmEzo, Optional losuj As Boolean = False)
         Dim teksty = Komunikaty(Sub()
                                     ezo.mnuTarot.PerformClick()
                                     Czekaj(Function() ezo.Opacity = 1, 30)
@@ -66,7 +66,13 @@ Public Class DrukTest
                                     t.cmdZłóż.PerformClick()
                                     t.cmdRozkład.PerformClick()
                                     ' Kolejne: frmCiagnij's timer lays the four cards after the significator.
-                                    ezo.mnuKolejne.PerformClick()
+                                    If losuj Then
+                                        For n = 1 To 4
+                                            ezo.mnuLosuj.PerformClick()
+                                        Next
+                                    Else
+                                        ezo.mnuKolejne.PerformClick()
+                                    End If
                                     Czekaj(Function() ikk = 5, 30)
                                 End Sub)
         Assert.Empty(teksty)
@@ -144,6 +150,19 @@ Public Class DrukTest
             Assert.True(ezo.imgDruk.Visible And ezo.imgDruk.Enabled)
             Dim plik = Wydruk(Sub() ezo.imgDruk.PerformClick(), "Obraz formularza zapisano w pliku ")
             Assert.Contains("/Tarot_Rozkłady ogólne_Cztery karty_Czy zdam egzamin_", plik)
+        Finally
+            Komunikaty(Sub() ezo.mnuMenu.PerformClick())
+        End Try
+    End Sub
+
+    <Fact>
+    Sub PDF_rozkladu_Tarota_rozlozonego_przez_Losuj()
+        Dim ezo = Menu()
+        Try
+            RozkladTarota(ezo, True)
+            ' As after Kolejne, the laid spread can be saved as a picture, printed and made a PDF.
+            Assert.True(ezo.mnuObraz.Enabled And ezo.imgDruk.Enabled And ezo.imgPDF.Enabled)
+            Wydruk(Sub() ezo.imgPDF.PerformClick(), "Obraz formularza zapisano w pliku ")
         Finally
             Komunikaty(Sub() ezo.mnuMenu.PerformClick())
         End Try
