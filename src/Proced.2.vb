@@ -13,6 +13,8 @@ Partial Module Proced
         ' last two digits (2024 gives "24"). Every other part takes the two characters of ng
         ' starting at 2*n+1, so month 3 reads characters 7 and 8.
         Dim dat As String = Right(Now.Year, 2) & Mid(ng, 2 * Now.Month + 1, 2) & Mid(ng, 2 * Now.Day + 1, 2) & "_" & Mid(ng, 2 * Now.Hour + 1, 2) & Mid(ng, 2 * Now.Minute + 1, 2) & Mid(ng, 2 * Now.Second + 1, 2)
+        ' The question goes into the file name without its "?", which a file name can't hold.
+        Dim pytanie As String = Replace(pytanko, "?", "")
         ' Folder priority: a Word save wins over a screen copy, which wins over PDF. Anything else
         ' goes to the image folder.
         If zapisDOC Then
@@ -153,7 +155,7 @@ Partial Module Proced
                     End If
                 Else
                     sciezynka = sciezynka & Trim(frmKarty.cboRozkład.Text) & "_" & _
-                                Trim(Left(frmKarty.cboUkład.Text, Len(Trim(frmKarty.cboUkład.Text)) - 4)) & "_" & pytanko & "_" & dat
+                                Trim(Left(frmKarty.cboUkład.Text, Len(Trim(frmKarty.cboUkład.Text)) - 4)) & "_" & pytanie & "_" & dat
                 End If
             ElseIf Left(forma, 5) = "Tarot" Or Left(forma, 5) = "Uklad" Or Left(forma, 5) = "Sygni" Then
                 sciezynka = sciezynka & "Tarot_"
@@ -171,7 +173,7 @@ Partial Module Proced
                 Else
                     sciezynka = sciezynka & Left(frmTarot.cboRozkład.Text, Len(Trim(frmTarot.cboRozkład.Text)) - 5) & "_" & _
                                 Left(frmTarot.cboUkład.Text, Len(Trim(frmTarot.cboUkład.Text)) - 5) & "_" & _
-                                pytanko & "_" & dat
+                                pytanie & "_" & dat
                 End If
             ElseIf Left(forma, 4) = "Runy" Then
                 sciezynka = sciezynka & "Runy_"
@@ -186,7 +188,7 @@ Partial Module Proced
                     End If
                 Else
                     sciezynka = sciezynka & Left(frmRuny.cboUkłady.Text, Len(Trim(frmRuny.cboUkłady.Text)) - 5) & "_" & _
-                                pytanko & "_" & dat
+                                pytanie & "_" & dat
                 End If
             ElseIf Left(forma, 5) = "Arch_" Then
                 sciezynka = sciezynka & "Archiwum_"

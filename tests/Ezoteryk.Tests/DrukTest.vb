@@ -55,8 +55,8 @@ Public Class DrukTest
                                     t.cmdNowaSesja.PerformClick()
                                     t.cboRozkład.SelectedItem = "Rozkłady ogólne [ 1]"
                                     t.cboUkład.SelectedItem = "Cztery karty [ 2]"
-                                    ' No question mark: the program puts the question into the file's name.
-                                    t.txtPytanie.Text = "Czy zdam egzamin"
+                                    ' The program puts the question into the file's name, without its "?".
+                                    t.txtPytanie.Text = "Czy zdam egzamin?"
                                     t.optSygnifikator.Checked = True
                                     t.cmdWybór0.PerformClick()
                                     GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.frmSygni0a.ImgTarot5, {EventArgs.Empty})
