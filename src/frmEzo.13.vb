@@ -77,6 +77,8 @@ Partial Public Class frmEzo
             Me.Show()
         ElseIf horoskop = "icing" Then
             Call powrotIcing()
+            ' An MDI child before it is shown, as in mnuArch_Icing_Click.
+            frmArch_YiJing.MdiParent = Me
             frmArch_YiJing.Show()
             mnuZapisz.Visible = False
             mnuWykresl.Visible = False

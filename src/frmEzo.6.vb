@@ -466,6 +466,9 @@ Partial Public Class frmEzo
 
         MsgBox("W wersji Demo trygramy indywidualnee obliczane są tylko dla roku 1985, a tranzytowe dla roku 2025", MsgBoxStyle.Information, "Ezoteryk 2.0_Demo   Numerologiq chińska")
         Me.Hide() : MenuEzo1.Hide() : MenuChi.Visible = True : mnuTranzyty.Visible = True : mnuRadix.Visible = True : mnuObrazChi.Visible = True
+        ' An MDI child before it is shown: made one in its Load, under Mono the closed form still
+        ' gets its old window's messages.
+        frmChi.MdiParent = Me
         frmChi.Show() : horoskop = "chi" : Me.Show()
 
     End Sub
