@@ -34,7 +34,7 @@ Partial Module Proced
                 For i3 = 1 To 4
                     ' Str puts a leading space before positive numbers, so Right(..., 2) gives
                     ' "Runa 5w.jpg" for rune 5 and "Runa17w.jpg" for rune 17.
-                    sciezka = Application.StartupPath & "\Runy\Runa" & Right(Str(4 * (i2 - 1) + i3), 2) & "w.jpg"
+                    sciezka = Application.StartupPath & "/Runy/Runa" & Right(Str(4 * (i2 - 1) + i3), 2) & "w.jpg"
                     hObraz(sciezka, 25 * i2 - 15, 20 * i3 - 5, 0.4!, graph)
                     hlocate(25 * i2 + 5, 20 * i3 - Len(runa(4 * (i2 - 1) + i3)) + 1)
                     If lupka Then fnhcsrlin = fnhcsrlin - 102.4 * (skalaY - skalaX) + 2 * skalaY

@@ -141,54 +141,64 @@ Partial Module Proced
                 End If
             ElseIf Left(forma, 5) = "Karty" Then
                 sciezynka = sciezynka & "Karty klasyczne_"
+                ' A reading restored from the archive takes its names from what Odtwórz left (talia,
+                ' układTarota): frmKarty's lists don't show it (empty, or a new list's first entry).
+                If archiwum Then
+                    sciezynka = sciezynka & "Rozkłady Ezoteryka z " & talia & " kart_" & układTarota
+                Else
+                    ' The last four characters " [n]" are cut off using the trimmed length, then
+                    ' the outer Trim is applied.
+                    sciezynka = sciezynka & Trim(frmKarty.cboRozkład.Text) & "_" & _
+                                Trim(Left(frmKarty.cboUkład.Text, Len(Trim(frmKarty.cboUkład.Text)) - 4))
+                End If
                 If aktywna Then
                     If pdf Or kopiaakt > 0 Then
-                        ' The last four characters are cut off using the trimmed length, then the
-                        ' outer Trim is applied. A text shorter than four characters gives Left a
-                        ' negative length, which raises ArgumentException.
-                        sciezynka = sciezynka & Trim(frmKarty.cboRozkład.Text) & "_" & _
-                                    Trim(Left(frmKarty.cboUkład.Text, Len(Trim(frmKarty.cboUkład.Text)) - 4)) & "_" & _
-                                    dat
+                        sciezynka = sciezynka & "_" & dat
                     Else
-                        sciezynka = sciezynka & Trim(frmKarty.cboRozkład.Text) & "_" & _
-                                    Trim(Left(frmKarty.cboUkład.Text, Len(Trim(frmKarty.cboUkład.Text)) - 4)) & "_wykreśl " & dat
+                        sciezynka = sciezynka & "_wykreśl " & dat
                     End If
                 Else
-                    sciezynka = sciezynka & Trim(frmKarty.cboRozkład.Text) & "_" & _
-                                Trim(Left(frmKarty.cboUkład.Text, Len(Trim(frmKarty.cboUkład.Text)) - 4)) & "_" & pytanie & "_" & dat
+                    sciezynka = sciezynka & "_" & pytanie & "_" & dat
                 End If
             ElseIf Left(forma, 5) = "Tarot" Or Left(forma, 5) = "Uklad" Or Left(forma, 5) = "Sygni" Then
                 sciezynka = sciezynka & "Tarot_"
+                ' A reading restored from the archive takes its names from uk (lj, li), as the
+                ' archive shows them: frmTarot's lists don't show it (they are empty then).
+                If archiwum Then
+                    sciezynka = sciezynka & uk(lj, 0) & "_" & układTarota
+                Else
+                    ' Tarot names drop five trailing characters " [ n]" and keep any remaining
+                    ' spaces, as no outer Trim is applied.
+                    sciezynka = sciezynka & Left(frmTarot.cboRozkład.Text, Len(Trim(frmTarot.cboRozkład.Text)) - 5) & "_" & _
+                                Left(frmTarot.cboUkład.Text, Len(Trim(frmTarot.cboUkład.Text)) - 5)
+                End If
                 If aktywna Then
                     If pdf Or kopiaakt > 0 Then
-                        ' Tarot names drop five trailing characters and keep any remaining spaces,
-                        ' as no outer Trim is applied. The same negative-length rule holds for
-                        ' short texts.
-                        sciezynka = sciezynka & Left(frmTarot.cboRozkład.Text, Len(Trim(frmTarot.cboRozkład.Text)) - 5) & "_" & _
-                                    Left(frmTarot.cboUkład.Text, Len(Trim(frmTarot.cboUkład.Text)) - 5) & "_" & dat
+                        sciezynka = sciezynka & "_" & dat
                     Else
-                        sciezynka = sciezynka & Left(frmTarot.cboRozkład.Text, Len(Trim(frmTarot.cboRozkład.Text)) - 5) & "_" & _
-                                    Left(frmTarot.cboUkład.Text, Len(Trim(frmTarot.cboUkład.Text)) - 5) & "_wykreśl " & dat
+                        sciezynka = sciezynka & "_wykreśl " & dat
                     End If
                 Else
-                    sciezynka = sciezynka & Left(frmTarot.cboRozkład.Text, Len(Trim(frmTarot.cboRozkład.Text)) - 5) & "_" & _
-                                Left(frmTarot.cboUkład.Text, Len(Trim(frmTarot.cboUkład.Text)) - 5) & "_" & _
-                                pytanie & "_" & dat
+                    sciezynka = sciezynka & "_" & pytanie & "_" & dat
                 End If
             ElseIf Left(forma, 4) = "Runy" Then
                 sciezynka = sciezynka & "Runy_"
+                ' A reading restored from the archive takes its layout's name as the archive shows
+                ' it (układRun); frmRuny's list doesn't show it. Otherwise the list's text
+                ' is cut the same way as Tarot, five characters with no outer Trim.
+                If archiwum Then
+                    sciezynka = sciezynka & układRun
+                Else
+                    sciezynka = sciezynka & Left(frmRuny.cboUkłady.Text, Len(Trim(frmRuny.cboUkłady.Text)) - 5)
+                End If
                 If aktywna Then
                     If pdf Or kopiaakt > 0 Then
-                        ' Rune layout names are cut the same way as Tarot, five characters with no
-                        ' outer Trim.
-                        sciezynka = sciezynka & Left(frmRuny.cboUkłady.Text, Len(Trim(frmRuny.cboUkłady.Text)) - 5) & "_" & _
-                                    dat
+                        sciezynka = sciezynka & "_" & dat
                     Else
-                        sciezynka = sciezynka & Left(frmRuny.cboUkłady.Text, Len(Trim(frmRuny.cboUkłady.Text)) - 5) & "_wykreśl " & dat
+                        sciezynka = sciezynka & "_wykreśl " & dat
                     End If
                 Else
-                    sciezynka = sciezynka & Left(frmRuny.cboUkłady.Text, Len(Trim(frmRuny.cboUkłady.Text)) - 5) & "_" & _
-                                pytanie & "_" & dat
+                    sciezynka = sciezynka & "_" & pytanie & "_" & dat
                 End If
             ElseIf Left(forma, 5) = "Arch_" Then
                 sciezynka = sciezynka & "Archiwum_"

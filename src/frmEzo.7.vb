@@ -137,11 +137,12 @@ Partial Public Class frmEzo
 
         frm1.Width = Me.Width - 20 + 2 * lupka
         frm1.Height = Me.Height - 70 + 2 * lupka
-        ' An MDI child before it is shown, as in the I Ching branches above.
+        ' An MDI child before it is shown, and shown after this form, as in the I Ching branches
+        ' above (a second Wykreśl left it hidden).
         frm1.MdiParent = Me
+        Me.Show()
         frm1.Show()
         aktywna = True
-        Me.Show()
     End Sub
 
 

@@ -168,6 +168,51 @@ Public Class DrukTest
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A reading alone in its archive file (written as mnuZapisz writes it), restored by Archiwum
+    ''' -> Tarot/Karty/Runy and Odtwórz, then printed as the user prints it: the file takes the
+    ''' reading's own spread and layout names, as a reading laid anew names it.
+    ''' </summary>
+    Private Shared Sub DrukOdtworzonego(archiwum As ToolStripMenuItem, plik As String, rekord As ValueType, druk As ToolStripItem, nazwa As String)
+        Dim ezo = Forms.frmEzo
+        plik = Sciezka("Archiwum\" & plik)
+        Dim dawny = If(File.Exists(plik), File.ReadAllBytes(plik), Nothing)
+        File.WriteAllBytes(plik, {})
+        Dim nr = FreeFile()
+        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(rekord))
+        FilePut(nr, rekord, 1)
+        FileClose(nr)
+        Try
+            Assert.Empty(Komunikaty(Sub() archiwum.PerformClick()))
+            Assert.Empty(Komunikaty(Sub() ezo.mnuOdtwórz.PerformClick()))
+            Assert.Contains(nazwa, Wydruk(Sub() druk.PerformClick(), "Obraz formularza zapisano w pliku "))
+        Finally
+            Komunikaty(Sub() ezo.mnuMenu.PerformClick())
+            If dawny Is Nothing Then File.Delete(plik) Else File.WriteAllBytes(plik, dawny)
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Druk_odtworzonego_rozkladu_Tarota()
+        Dim ezo = Menu()
+        DrukOdtworzonego(ezo.mnuArch_Tarot, "Tarot.dat", New TarotInfo("   1", "Czy zdam egzamin?" & Space(47), "01.02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P"),
+                         ezo.imgDruk, "/Tarot_Rozkłady ogólne_Cztery karty_Czy zdam egzamin_")
+    End Sub
+
+    <Fact>
+    Sub Druk_odtworzonego_rozkladu_kart()
+        Dim ezo = Menu()
+        DrukOdtworzonego(ezo.mnuArch_Karty, "Karty.dat", New KartyInfo("   1", "Czy zdam egzamin?" & Space(47), "01.02.2025  10:11", "12", "2", "C", "B", "  1 -2  3 -4  5 -6  7"),
+                         ezo.mnuDruk, "/Karty klasyczne_Rozkłady Ezoteryka z 24 kart_Podkowa_Czy zdam egzamin_")
+    End Sub
+
+    <Fact>
+    Sub PDF_odtworzonego_rzutu_run()
+        Dim ezo = Menu()
+        DrukOdtworzonego(ezo.mnuArch_Runy, "Runy.dat", New RunyInfo("   1", "Czy zdam egzamin?" & Space(47), "01.02.2025  10:11", " 2", "L", "E", "  1 -2  3"),
+                         ezo.imgPDF, "/Runy_Trzy Norny_Czy zdam egzamin_")
+    End Sub
+
     <Fact>
     Sub PDF_zapisuje_karte_numerologiczna_w_Obrazy_Pdf()
         Dim ezo = Menu()

@@ -347,4 +347,30 @@ Public Class RunyTest
         End Try
     End Sub
 
+    <Fact>
+    Sub Wykresl_rzutu_z_runa_odwrocona_i_Futharku_rysuje_je_w_frm1()
+        Dim f = Runy()
+        Try
+            ' Cast until a reversed rune is among the five: its chart picture is "Runa …ow.jpg".
+            Do Until Rzut(f, "Czy zdam egzamin?", "Pięć run [ 7]", 5, "Wybierz pięć run z 24 wyłożonych, klikając w nie myszą").Contains("-")
+                Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick())
+            Loop
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuWykresl.PerformClick()))
+            ' frm1 draws the reading in its own time: a picture it can't load throws in its Paint,
+            ' which Mono turns into "Form must be MdiChild" on the message loop.
+            Czekaj(Function() False, 3)
+            Assert.True(Forms.frm1.Visible)
+            ' Futhark starszy's chart (its 24 pictures) as well.
+            Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick())
+            Krok(Sub() f.cboUkłady.SelectedIndex = f.cboUkłady.Items.IndexOf("Futhark starszy [ 0]"))
+            Krok(Sub() f.cmdRozloz.PerformClick())
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuWykresl.PerformClick()))
+            Czekaj(Function() False, 3)
+            Assert.True(Forms.frm1.Visible)
+            Assert.Empty(bledy)
+        Finally
+            Menu()
+        End Try
+    End Sub
+
 End Class
