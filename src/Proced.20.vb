@@ -78,6 +78,9 @@ Partial Module Proced
         frmEzo.Show()
     End Sub
     Sub OdtwórzRuny()
+        ' The first touch of frmRuny below (j 3, 7, 8) loads it, and its Load sets j and układ to
+        ' its list's first layout: the restored ones are kept and put back after it.
+        Dim jOdt As Short = j, układOdt As String = układ
         frmEzo.mnuArch.Visible = archiwum
         ' wpiszTytuł must run first, because the suffix below is appended to the title it sets.
         wpiszTytuł()
@@ -244,6 +247,7 @@ Partial Module Proced
         ElseIf j > 20 Then
             MsgBox("Niezidentyfikowany rozkład run", MsgBoxStyle.Exclamation, "Wybór rozkładu run")
         End If
+        j = jOdt : układ = układOdt
         i = 0
     End Sub
     Sub OdtworzTarot()

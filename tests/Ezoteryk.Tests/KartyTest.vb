@@ -183,6 +183,8 @@ Public Class KartyTest
                 Forms.frmEzo.mnuOdtwórz.PerformClick()
                 Assert.True(Forms.frmKarty3.Visible)
                 Assert.Contains("DRZEWO ŻYCIA   Pytanie: Czy dostane prace?", Forms.frmEzo.Text)
+                ' Once its cards are dealt (one a tick), picture, print and PDF are offered, as for tarot.
+                Assert.True(Czekaj(Function() Forms.frmEzo.imgDruk.Enabled AndAlso Forms.frmEzo.imgPDF.Enabled AndAlso Forms.frmEzo.mnuObraz.Enabled, 30))
                 Assert.Equal(rozklad, String.Concat({10, 9, 2, 18, 3, 19, 11, 4, 20, 12, 13}.Select(Function(n) Space(3 - Len(tarup(n).ToString)) & tarup(n).ToString)))
 
                 ' Usuń rozkład kart deletes it from the archive again.

@@ -373,4 +373,33 @@ Public Class RunyTest
         End Try
     End Sub
 
+    <Fact>
+    Sub Odtworzenie_pieciu_run_przed_otwarciem_frmRuny_pokazuje_swoj_uklad()
+        ' One "Pięć run" reading in an archive of its own, restored while frmRuny is not (or no
+        ' longer) made: the restore's first touch of it loads it.
+        ZaSprawdzeniem.Start()
+        Forms.frmRuny = Nothing
+        Dim plik = Sciezka("Archiwum\Runy.dat")
+        Dim dawny = If(IO.File.Exists(plik), IO.File.ReadAllBytes(plik), Nothing)
+        IO.File.WriteAllBytes(plik, {})
+        Dim nr = FreeFile()
+        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 125)
+        FilePut(nr, New RunyInfo("   1", "Czy kupię dom?" & Space(50), "01.02.2025  10:11", " 7", "L", "E", "  4  5 -6  7  8"), 1)
+        FileClose(nr)
+        AddHandler Application.ThreadException, AddressOf Blad
+        Try
+            Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled, 30))
+            Krok(Sub() Forms.frmEzo.mnuArch_Runy.PerformClick())
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuOdtwórz.PerformClick()))
+            Assert.True(Forms.frmRuny3.Visible)
+            Assert.Equal("PIĘĆ RUN", Forms.frmRuny3.lblUkład.Text)
+            Assert.False(Forms.frmRuny3.imgRuna5.Visible)
+            Assert.Empty(bledy)
+        Finally
+            Krok(Sub() Forms.frmEzo.mnuMenu.PerformClick())
+            RemoveHandler Application.ThreadException, AddressOf Blad
+            If dawny Is Nothing Then IO.File.Delete(plik) Else IO.File.WriteAllBytes(plik, dawny)
+        End Try
+    End Sub
+
 End Class
