@@ -224,8 +224,9 @@ Partial Public Class frmUstawienia
             szerokosckart = 100
         End If
         iDruk(21) = taliaTarota
-        ' Runs on every accept, even when the deck did not change.
+        ' Runs on every accept, even when the deck did not change: names and pictures of the deck.
         WczytajArkana1()
+        If taliaTarota <> "P" Then wczytajBitmapyR()
         If chkPodliczby.Checked = True Then
             iDruk(22) = "T"
         Else

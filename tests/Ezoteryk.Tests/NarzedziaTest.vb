@@ -357,11 +357,14 @@ Public Class NarzedziaTest
             Forms.frmBarwyKlas.cmdKolor4.PerformClick()
             Forms.frmBarwyKlas.cmdAkceptuj.PerformClick()
             Assert.True(u.Visible)
-            u.optWT.Checked = True
+            ' And the Złoty Tarot deck: its pictures are the ones a tarot reading lays out now.
+            u.optWT.Checked = True : u.optZłoty.Checked = True
             Assert.Empty(Komunikaty(Sub() u.cmdAkceptuj.PerformClick()))
             Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Visible AndAlso Not u.Visible, 10))
+            Assert.NotNull(bitmapR(0))
+            Assert.Same(bitmapZ(0), bitmapR(0))
             Dim zmienione = bylo.TrimEnd().Split(","c)
-            zmienione(5) = "W" : zmienione(6) = "4" : zmienione(9) = "4"
+            zmienione(5) = "W" : zmienione(6) = "4" : zmienione(9) = "4" : zmienione(20) = "Z"
             Assert.Equal(String.Join(",", zmienione), File.ReadAllText(ustaw).TrimEnd())
 
             ' The next start: ustaw.txt read as Main reads it, then Main's settings step.
