@@ -141,8 +141,9 @@ Partial Public Class frmRuny
             End If
 		End If
 
-        ' Random and own spreads both need a question, so nothing is dealt while the box is empty.
-        If txtPytanie.Text = vbNullString Then
+        ' Random and own spreads both need a question, so nothing is dealt while the box is empty
+        ' or holds only spaces (saved blank, the reading would be missing from the archive's list).
+        If Trim(txtPytanie.Text) = vbNullString Then
             MsgBox("Nie zostało zadane pytanie, na które oczekujesz odpowiedzi", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Układ run " & UCase(cboUkłady.Text))
             txtPytanie.Focus()
             wlasny = False

@@ -138,6 +138,10 @@ Public Class KartyTest
 
     <Fact>
     Sub Zapisany_rozklad_jest_w_archiwum_odtwarza_sie_i_usuwa()
+        ' On a Polish system (code page 1250) a question of the field's full 64 characters with
+        ' Polish letters comes back as typed.
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pl-PL")
         Dim bledy = OdMenu(
             Sub()
                 ' A 32-card "Drzewo życia" with its significator chosen in frmKarty0, drawn in
@@ -145,7 +149,7 @@ Public Class KartyTest
                 Dim f = OtworzKarty()
                 Assert.True(f.opt32.Checked)
                 f.cboUkład.SelectedIndex = f.cboUkład.Items.IndexOf("Drzewo życia [2]")
-                f.txtPytanie.Text = "Czy dostane prace?"
+                f.txtPytanie.Text = "ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę"
                 f.cmdWybór.PerformClick()
                 Assert.True(Forms.frmKarty0.Visible)
                 Klik(Forms.frmKarty0.imgKarta9)
@@ -172,7 +176,7 @@ Public Class KartyTest
                 Assert.Equal(przed + 1, a.dgvArchiwum.Rows.Count)
                 a.BindingNavigatorMoveLastIndex.PerformClick()
                 Assert.Equal((przed + 1).ToString, a.BindingNavigatorCurrentIndex.Text)
-                Assert.Equal("Czy dostane prace?", a.txtPytanie.Text)
+                Assert.Equal("ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę", a.txtPytanie.Text)
                 Assert.Equal("Drzewo życia", a.lblUkład.Text)
                 Assert.Equal("kolejne", a.lblWybor.Text)
                 Assert.Equal("S - " & kar(5), a.lblTarot0.Text)
@@ -182,7 +186,7 @@ Public Class KartyTest
                 ' Odtwórz redraws it in frmKarty3 with the saved cards.
                 Forms.frmEzo.mnuOdtwórz.PerformClick()
                 Assert.True(Forms.frmKarty3.Visible)
-                Assert.Contains("DRZEWO ŻYCIA   Pytanie: Czy dostane prace?", Forms.frmEzo.Text)
+                Assert.Contains("DRZEWO ŻYCIA   Pytanie: ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę", Forms.frmEzo.Text)
                 ' Once its cards are dealt (one a tick), picture, print and PDF are offered, as for tarot.
                 Assert.True(Czekaj(Function() Forms.frmEzo.imgDruk.Enabled AndAlso Forms.frmEzo.imgPDF.Enabled AndAlso Forms.frmEzo.mnuObraz.Enabled, 30))
                 Assert.Equal(rozklad, String.Concat({10, 9, 2, 18, 3, 19, 11, 4, 20, 12, 13}.Select(Function(n) Space(3 - Len(tarup(n).ToString)) & tarup(n).ToString)))
@@ -198,6 +202,7 @@ Public Class KartyTest
                 Assert.Equal(If(przed = 0, {"Archiwum rozkładów Kart klasycznych jest puste"}, {}), pytania.Skip(1))
                 Assert.Equal(przed, Rekordy())
             End Sub)
+        Threading.Thread.CurrentThread.CurrentCulture = kultura
         Assert.Empty(bledy)
     End Sub
 

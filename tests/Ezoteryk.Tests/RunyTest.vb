@@ -174,7 +174,7 @@ Public Class RunyTest
         Dim przed = Rekordy()
         Dim f = Runy()
         Try
-            Dim runki1 = Rzut(f, "Czy kupię dom?", "Pięć run [ 7]", 5, "Wybierz pięć run z 24 wyłożonych, klikając w nie myszą")
+            Dim runki1 = Rzut(f, "ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę", "Pięć run [ 7]", 5, "Wybierz pięć run z 24 wyłożonych, klikając w nie myszą")
             Assert.True(Forms.frmRuny3.Visible)
             Assert.NotNull(Forms.frmRuny3.imgRuna4.Image)
             ' Zapisz adds the reading to Archiwum\Runy.dat (created by the first one).
@@ -198,7 +198,7 @@ Public Class RunyTest
             Assert.Equal("Runa Odyna", a.lblDewinacja.Text)
             Assert.Equal((przed + 2).ToString, a.BindingNavigatorCurrentIndex.Text)
             Krok(Sub() a.BindingNavigatorMovePreviousIndex.PerformClick())
-            Assert.Equal("Czy kupię dom?", a.txtPytanie.Text)
+            Assert.Equal("ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę", a.txtPytanie.Text)
             Assert.Equal("Pięć run", a.lblDewinacja.Text)
             Assert.Equal((przed + 1).ToString, a.BindingNavigatorCurrentIndex.Text)
             Assert.True(a.BindingNavigatorMovePreviousIndex.Enabled AndAlso a.BindingNavigatorMoveNextIndex.Enabled)
@@ -210,7 +210,7 @@ Public Class RunyTest
             Assert.Empty(Krok(Sub() Forms.frmEzo.mnuOdtwórz.PerformClick()))
             Dim r3 = Forms.frmRuny3
             Assert.True(r3.Visible)
-            Assert.Equal("Pytanie: Czy kupię dom?", r3.lblPytanie.Text)
+            Assert.Equal("Pytanie: ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę", r3.lblPytanie.Text)
             Assert.Equal("PIĘĆ RUN", r3.lblUkład.Text)
             For n = 0 To 4
                 Assert.EndsWith("/Runy/" & Obrazek(Mid(runki1, 3 * n + 1, 3)), runka(n))
@@ -226,7 +226,7 @@ Public Class RunyTest
             Assert.StartsWith("Czy na pewno chcesz usunąć układ run " & (przed + 2).ToString, Assert.Single(pytania))
             Assert.Equal(przed + 1, Rekordy())
             Assert.Equal(przed + 1, a.dgvArchiwum.Rows.Count)
-            Assert.Equal("Czy kupię dom?", a.txtPytanie.Text)
+            Assert.Equal("ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę", a.txtPytanie.Text)
             ' The archive's own delete button removes the other one, now the last reading.
             pytania = Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)
             Assert.StartsWith("Czy na pewno chcesz usunąć dywinację " & (przed + 1).ToString, pytania(0))
@@ -260,6 +260,8 @@ Public Class RunyTest
         Dim f = Runy()
         Try
             Krok(Sub() f.cboUkłady.SelectedIndex = f.cboUkłady.Items.IndexOf("Trzy Norny [ 2]"))
+            ' Spaces alone are no question either, as for Tarot and cards.
+            f.txtPytanie.Text = "   "
             Assert.Equal({"Nie zostało zadane pytanie, na które oczekujesz odpowiedzi"}, Krok(Sub() f.cmdRozloz.PerformClick()))
             Assert.True(f.Visible)
             Assert.Empty(f.Controls.OfType(Of PictureBox).Where(Function(p) p.Visible AndAlso p.Name.StartsWith("imgRuna")))
@@ -384,7 +386,7 @@ Public Class RunyTest
         IO.File.WriteAllBytes(plik, {})
         Dim nr = FreeFile()
         FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 125)
-        FilePut(nr, New RunyInfo("   1", "Czy kupię dom?" & Space(50), "01.02.2025  10:11", " 7", "L", "E", "  4  5 -6  7  8"), 1)
+        FilePut(nr, New RunyInfo("   1", "ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę" & Space(50), "01.02.2025  10:11", " 7", "L", "E", "  4  5 -6  7  8"), 1)
         FileClose(nr)
         AddHandler Application.ThreadException, AddressOf Blad
         Try

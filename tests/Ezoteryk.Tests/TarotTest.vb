@@ -120,7 +120,7 @@ Public Class TarotTest
 
     <Fact>
     Sub Milosc_z_dwoma_sygnifikatorami_zapisana_w_archiwum_odtworzona_i_usunieta()
-        Const pytanie = "Czy ta znajomość przetrwa lato?"
+        Const pytanie = "ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę"
         WTarocie("P",
             Sub(t)
                 NowaSesja(t)

@@ -109,12 +109,16 @@ Public Class YiJingTest
     <Fact>
     Sub Zapisana_dywinacja_jest_w_archiwum_i_z_niego_sie_odtwarza()
         Dim ezo = Menu()
+        ' On a Polish system (code page 1250) a question of the field's full 64 characters with
+        ' Polish letters comes back as typed.
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pl-PL")
         Dim archiwumIching = Sciezka("Archiwum\Iching.dat")
         Dim ile = FileLen(archiwumIching) \ 91
         Dim przed, po As Integer
         Dim teksty = Komunikaty(
             Sub()
-                RzutyKomputerowe(ezo, "Czy zmienic prace?")
+                RzutyKomputerowe(ezo, "ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę")
                 przed = heks(tg, td) : po = heks(tgz, tdz)
                 Assert.True(ezo.mnuZapisz.Visible And ezo.mnuZapisz.Enabled)
                 ezo.mnuZapisz.PerformClick()
@@ -131,7 +135,7 @@ Public Class YiJingTest
                 Assert.True(arch.Visible)
                 Assert.Equal("z {" & (ile + 1).ToString & "}", arch.BindingNavigatorLastIndex.Text)
                 arch.BindingNavigatorMoveLastIndex.PerformClick()
-                Assert.Equal("Czy zmienic prace?", arch.txtPytanie.Text)
+                Assert.Equal("ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę", arch.txtPytanie.Text)
                 Assert.Equal("monety - rzuty komputerowe", arch.lblDewinacja.Text)
                 Assert.Equal("Hex." & przed.ToString & " " & hexa(przed), arch.lblHexPrzed.Text)
                 Assert.Equal("Hex." & po.ToString & " " & hexa(po), arch.lblHexPo.Text)
@@ -142,9 +146,11 @@ Public Class YiJingTest
                 Assert.True(a.Visible)
                 Assert.Equal(Heksagram(przed), a.lblHex.Text)
                 Assert.Equal(Heksagram(po), a.lblHexP.Text)
+                Assert.Equal("ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę", a.txtPytanie.Text)
                 Wykresl(ezo)
                 ezo.mnuMenu.PerformClick()
             End Sub)
+        Threading.Thread.CurrentThread.CurrentCulture = kultura
         Assert.Empty(teksty)
         Assert.True(ezo.MenuEzo1.Visible)
     End Sub
