@@ -48,78 +48,83 @@ Partial Public Class frmArch_Karty
             FileOpen(file_num, Application.StartupPath + "\Archiwum\Karty.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Karty))
             dgvArchiwum.Rows.Clear()
 
-            For i As Int16 = 1 To LastRecord
-
-                FileGet(file_num, objK, i)
-                Karty = objK
-
-                ' The id is right-aligned to four characters, so "7" becomes "   7". Space fails
-                ' on a negative count, so longer ids raise an error here.
-                id = Space(4 - Len(Trim(Karty.idInfo))) + Trim(Karty.idInfo)
-                dataproj = Karty.datanewInfo
-                pytanko = Trim(Karty.pytanieInfo)
-                taliakart = Karty.taliakartInfo
-                los = Karty.losInfo
-                lj = Karty.ukladInfo
-
-                ' Codes Y, U and R take the spread name from the table for the deck size. Any
-                ' other code uses the uka table.
-                If Karty.sygnifikInfo = "Y" Or Karty.sygnifikInfo = "U" Or Karty.sygnifikInfo = "R" Then
-
-                    If taliakart = "2" Then
-                        ' An index past the table end is reported, and the row is still added with
-                        ' an empty spread.
-                        If projektK24max < lj Then MsgBox("Błąd indexu rozkładu projektowanego - rekord " + i.ToString, MsgBoxStyle.Exclamation, "Talia 24 kart klasycznych") : układ = Nothing Else układ = projektK24(lj)
-                    ElseIf taliakart = "3" Then
-                        If projektK32max < lj Then MsgBox("Błąd indexu rozkładu projektowanego - rekord " + i.ToString, MsgBoxStyle.Exclamation, "Talia 32 kart klasycznych") : układ = Nothing Else układ = projektK32(lj)
-                    ElseIf taliakart = "5" Then 'układ 52 kart
-                        If projektK52max < lj Then MsgBox("Błąd indexu rozkładu projektowanego - rekord " + i.ToString, MsgBoxStyle.Exclamation, "Talia 52 kart klasycznych") : układ = Nothing Else układ = projektK52(lj)
-                    End If
-                    ' Counts three-character groups in kartkiInfo, rounded up. Ten characters give
-                    ' 4 and nine give 3.
-                    k = Len(Trim(Karty.kartkiInfo))
-                    If k / 3 = Int(k / 3) Then
-                        k = k / 3
-                    Else
-                        k = Int(k / 3) + 1
-                    End If
-                Else
-                    WczytajUkładyKart()
-                    układ = uka(lj)
-                End If
-
-                ' C, L and K are mapped to labels. Any other code, including a blank one, is shown
-                ' as "własne".
-                If los = "C" Then
-                    losik = "ciągnięte"
-                ElseIf los = "L" Then
-                    losik = "losowane"
-                ElseIf los = "K" Then
-                    losik = "kolejne"
-                Else
-                    losik = "własne"
-                End If
-
-                dgvArchiwum.Rows.Add(id, pytanko, dataproj, układ, losik)
-
-                ' Only records with a non-blank question reach the list. A question starting with
-                ' Chr(0) is left out of the entry text.
-                If Trim(Karty.pytanieInfo) <> Nothing Then
-
-                    If Asc(Karty.pytanieInfo) > 0 Then
-                        ' The trailing "[record]" is parsed back by
-                        ' ToolStripArchiwum_SelectedIndexChanged and must stay last.
-                        ToolStripArchiwum.Items.Add(Karty.datanewInfo + "  " + Trim(Karty.pytanieInfo) + "  " + Trim(układ) + "  " + losik + "  [" + Trim(i.ToString) + "]")
-                    Else
-                        ToolStripArchiwum.Items.Add(Karty.datanewInfo + "  " + Trim(układ) + "  " + losik + "  [" + Trim(i.ToString) + "]")
-                    End If
-
-                End If
-            Next i
+            WypelnijArchiwum()
 
             ij = 1
             WyswietlKarty()
         End If
+    End Sub
+
+    ''' <summary>Fills the grid and the list from the open archive (file_num), a row and an entry a reading.</summary>
+    Private Sub WypelnijArchiwum()
+        For i As Int16 = 1 To LastRecord
+
+            FileGet(file_num, objK, i)
+            Karty = objK
+
+            ' The id is right-aligned to four characters, so "7" becomes "   7". Space fails
+            ' on a negative count, so longer ids raise an error here.
+            id = Space(4 - Len(Trim(Karty.idInfo))) + Trim(Karty.idInfo)
+            dataproj = Karty.datanewInfo
+            pytanko = Trim(Karty.pytanieInfo)
+            taliakart = Karty.taliakartInfo
+            los = Karty.losInfo
+            lj = Karty.ukladInfo
+
+            ' Codes Y, U and R take the spread name from the table for the deck size. Any
+            ' other code uses the uka table.
+            If Karty.sygnifikInfo = "Y" Or Karty.sygnifikInfo = "U" Or Karty.sygnifikInfo = "R" Then
+
+                If taliakart = "2" Then
+                    ' An index past the table end is reported, and the row is still added with
+                    ' an empty spread.
+                    If projektK24max < lj Then MsgBox("Błąd indexu rozkładu projektowanego - rekord " + i.ToString, MsgBoxStyle.Exclamation, "Talia 24 kart klasycznych") : układ = Nothing Else układ = projektK24(lj)
+                ElseIf taliakart = "3" Then
+                    If projektK32max < lj Then MsgBox("Błąd indexu rozkładu projektowanego - rekord " + i.ToString, MsgBoxStyle.Exclamation, "Talia 32 kart klasycznych") : układ = Nothing Else układ = projektK32(lj)
+                ElseIf taliakart = "5" Then 'układ 52 kart
+                    If projektK52max < lj Then MsgBox("Błąd indexu rozkładu projektowanego - rekord " + i.ToString, MsgBoxStyle.Exclamation, "Talia 52 kart klasycznych") : układ = Nothing Else układ = projektK52(lj)
+                End If
+                ' Counts three-character groups in kartkiInfo, rounded up. Ten characters give
+                ' 4 and nine give 3.
+                k = Len(Trim(Karty.kartkiInfo))
+                If k / 3 = Int(k / 3) Then
+                    k = k / 3
+                Else
+                    k = Int(k / 3) + 1
+                End If
+            Else
+                WczytajUkładyKart()
+                układ = uka(lj)
+            End If
+
+            ' C, L and K are mapped to labels. Any other code, including a blank one, is shown
+            ' as "własne".
+            If los = "C" Then
+                losik = "ciągnięte"
+            ElseIf los = "L" Then
+                losik = "losowane"
+            ElseIf los = "K" Then
+                losik = "kolejne"
+            Else
+                losik = "własne"
+            End If
+
+            dgvArchiwum.Rows.Add(id, pytanko, dataproj, układ, losik)
+
+            ' Only records with a non-blank question reach the list. A question starting with
+            ' Chr(0) is left out of the entry text.
+            If Trim(Karty.pytanieInfo) <> Nothing Then
+
+                If Asc(Karty.pytanieInfo) > 0 Then
+                    ' The trailing "[record]" is parsed back by
+                    ' ToolStripArchiwum_SelectedIndexChanged and must stay last.
+                    ToolStripArchiwum.Items.Add(Karty.datanewInfo + "  " + Trim(Karty.pytanieInfo) + "  " + Trim(układ) + "  " + losik + "  [" + Trim(i.ToString) + "]")
+                Else
+                    ToolStripArchiwum.Items.Add(Karty.datanewInfo + "  " + Trim(układ) + "  " + losik + "  [" + Trim(i.ToString) + "]")
+                End If
+
+            End If
+        Next i
     End Sub
 
     ''' <summary>
@@ -291,24 +296,7 @@ Partial Public Class frmArch_Karty
                 LastRecord = FileLen(Application.StartupPath + "\Archiwum\Karty.dat") / Len(Karty)
                 file_num = FreeFile()
                 FileOpen(file_num, Application.StartupPath + "\Archiwum\Karty.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Karty))
-                For i As Int16 = 1 To LastRecord
-                    FileGet(file_num, objK, i)
-                    Karty = objK
-                    ' The rows and the list are filled as Load fills them: the layout by name, and the
-                    ' choice.
-                    lj = Karty.ukladInfo
-                    If Karty.sygnifikInfo = "Y" Or Karty.sygnifikInfo = "U" Or Karty.sygnifikInfo = "R" Then
-                        If Karty.taliakartInfo = "2" Then układ = If(projektK24max < lj, Nothing, projektK24(lj))
-                        If Karty.taliakartInfo = "3" Then układ = If(projektK32max < lj, Nothing, projektK32(lj))
-                        If Karty.taliakartInfo = "5" Then układ = If(projektK52max < lj, Nothing, projektK52(lj))
-                    Else
-                        WczytajUkładyKart()
-                        układ = uka(lj)
-                    End If
-                    losik = If(Karty.losInfo = "C", "ciągnięte", If(Karty.losInfo = "L", "losowane", If(Karty.losInfo = "K", "kolejne", "własne")))
-                    dgvArchiwum.Rows.Add(Karty.idInfo, Karty.pytanieInfo, Karty.datanewInfo, układ, losik)
-                    If Trim(Karty.pytanieInfo) <> Nothing Then ToolStripArchiwum.Items.Add(Karty.datanewInfo + "  " + If(Asc(Karty.pytanieInfo) > 0, Trim(Karty.pytanieInfo) + "  ", "") + Trim(układ) + "  " + losik + "  [" + Trim(i.ToString) + "]")
-                Next i
+                WypelnijArchiwum()
                 ' The reading before the deleted one is shown (the first if it was the first).
                 If idi > 1 Then ij = idi - 1 Else ij = 1
                 WyswietlKarty()

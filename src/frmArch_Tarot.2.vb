@@ -84,99 +84,7 @@ Partial Public Class frmArch_Tarot
             ' The file stays open for the life of the form; the grid, combo and delete handlers
             ' all read from file_num.
             FileOpen(file_num, Application.StartupPath + "\Archiwum\Tarot.dat", OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Tarot))
-            Dim i As Short
-            For i = 1 To LastRecord
-                FileGet(file_num, objT, i)
-                Tarot = objT
-                id = Space(4 - Len(Trim(Tarot.idInfo))) + Trim(Tarot.idInfo)
-                lblDatanew.Text = Tarot.datanewInfo
-                txtPytanie.Text = Trim(Tarot.pytanieInfo)
-                lj = Tarot.rozkladInfo
-                li = Tarot.ukladInfo
-                taliakart = Tarot.taliakartInfo
-                los = Tarot.losInfo
-                taliaLPZ = Tarot.taliaLPZInfo
-                ' Any deck orientation other than P, L or Z is shown as P.
-                If taliaLPZ <> "P" And taliaLPZ <> "L" And taliaLPZ <> "Z" Then taliaLPZ = "P"
-                ' Layout numbers below 17 come from the built-in tables. Higher numbers index the
-                ' designed layouts and are bounded by projektT?max.
-                If lj < 17 Then                         'tylko dla zgodności wstecz z Ezoteryk_1995
-                    If taliakart = "C" Then
-                        WczytajUkłady()
-                    ElseIf taliakart = "D" Then
-                        WczytajUkłady1()
-                    ElseIf taliakart = "M" Then
-                        WczytajUkłady1a()
-                    Else
-                        WczytajUkłady()
-                        If uk(lj, li) <> Nothing Then
-                            talia = "C"
-                        End If
-                        If talia = " " Then
-                            WczytajUkłady1()
-                            If uk(lj, li) <> Nothing Then
-                                talia = "D"
-                            End If
-                        End If
-                        If talia = " " Then
-                            WczytajUkłady1a()
-                            If uk(lj, li) <> Nothing Then
-                                talia = "M"
-                            End If
-                        End If
-                    End If
-                    ' uk holds whichever table was loaded last, and column 0 of each row is the
-                    ' spread name.
-                    układ = uk(lj, li)
-                    rozkład = uk(lj, 0)
-                Else
-                    If taliakart = "C" Then
-                        If projektTTmax < li Then
-                            ' An out-of-range index is reported with the record number and leaves
-                            ' the layout empty; loading goes on with the next record.
-                            MsgBox("Błąd indexu rozkładu projektowanego - rekord " + i.ToString, MsgBoxStyle.Exclamation, "Talia Tarota")
-                            układ = Nothing
-                        Else
-                            układ = projektTT(li)
-                        End If
-                    ElseIf taliakart = "D" Then
-                        If projektTDmax < li Then
-                            MsgBox("Błąd indexu rozkładu projektowanego - rekord " + i.ToString, MsgBoxStyle.Exclamation, "Arkana Duże")
-                            układ = Nothing
-                        Else
-                            układ = projektTD(li)
-                        End If
-                    ElseIf taliakart = "M" Then
-                        If projektTMmax < li Then
-                            MsgBox("Błąd indexu rozkładu projektowanego - rekord " + i.ToString, MsgBoxStyle.Exclamation, "Arkana Małe")
-                            układ = Nothing
-                        Else
-                            układ = projektTM(li)
-                        End If
-                    End If
-                    rozkład = "Rozkłady projektowane"
-                End If
-                lblRozklad.Text = rozkład
-                lblUklad.Text = układ
-                If los = "C" Then losik = "ciągnięte"
-                If los = "L" Then losik = "losowane"
-                If los = "K" Then losik = "kolejne"
-                If los = "W" Then losik = "własne"
-                ' Values follow the grid column order lp, pytanie, data, rozkładkart, układkart,
-                ' losuj, autor, so taliaLPZ lands in autor.
-                Me.dgvArchiwum.Rows.Add(New Object() {id, Me.txtPytanie.Text, Me.lblDatanew.Text, Me.lblRozklad.Text, Me.lblUklad.Text, losik, taliaLPZ})
-                ' A blank question adds no combo entry. A question whose first character is Chr(0)
-                ' is listed without the question text.
-                If Trim(Tarot.pytanieInfo) <> Nothing Then
-                    If Asc(Tarot.pytanieInfo) > 0 Then
-                        ' Every combo entry must end in "[n]" with the record position, because
-                        ' ToolStripArchiwum_SelectedIndexChanged parses that suffix back.
-                        Me.ToolStripArchiwum.Items.Add(Tarot.datanewInfo + "  " + Trim(Tarot.pytanieInfo) + "  " + Trim(rozkład) + "  " + Trim(układ) + "  " + losik + "  " + "[" + Trim(i.ToString) + "]")
-                    Else
-                        Me.ToolStripArchiwum.Items.Add(Tarot.datanewInfo + "  " + Trim(rozkład) + "  " + Trim(układ) + "  " + losik + "  " + "[" + Trim(i.ToString) + "]")
-                    End If
-                End If
-            Next
+            WypelnijArchiwum()
             WczytajArkana1()
             ' ij is the 1-based grid row of the reading shown.
             ij = 1
@@ -184,6 +92,103 @@ Partial Public Class frmArch_Tarot
             ' Geometry is captured only after Load has filled the controls.
             wczytajTarotLocal()
         End If
+    End Sub
+
+    ''' <summary>Fills the grid and the list from the open archive (file_num), a row and an entry a reading.</summary>
+    Private Sub WypelnijArchiwum()
+        Dim i As Short
+        For i = 1 To LastRecord
+            FileGet(file_num, objT, i)
+            Tarot = objT
+            id = Space(4 - Len(Trim(Tarot.idInfo))) + Trim(Tarot.idInfo)
+            lblDatanew.Text = Tarot.datanewInfo
+            txtPytanie.Text = Trim(Tarot.pytanieInfo)
+            lj = Tarot.rozkladInfo
+            li = Tarot.ukladInfo
+            taliakart = Tarot.taliakartInfo
+            los = Tarot.losInfo
+            taliaLPZ = Tarot.taliaLPZInfo
+            ' Any deck orientation other than P, L or Z is shown as P.
+            If taliaLPZ <> "P" And taliaLPZ <> "L" And taliaLPZ <> "Z" Then taliaLPZ = "P"
+            ' Layout numbers below 17 come from the built-in tables. Higher numbers index the
+            ' designed layouts and are bounded by projektT?max.
+            If lj < 17 Then                         'tylko dla zgodności wstecz z Ezoteryk_1995
+                If taliakart = "C" Then
+                    WczytajUkłady()
+                ElseIf taliakart = "D" Then
+                    WczytajUkłady1()
+                ElseIf taliakart = "M" Then
+                    WczytajUkłady1a()
+                Else
+                    WczytajUkłady()
+                    If uk(lj, li) <> Nothing Then
+                        talia = "C"
+                    End If
+                    If talia = " " Then
+                        WczytajUkłady1()
+                        If uk(lj, li) <> Nothing Then
+                            talia = "D"
+                        End If
+                    End If
+                    If talia = " " Then
+                        WczytajUkłady1a()
+                        If uk(lj, li) <> Nothing Then
+                            talia = "M"
+                        End If
+                    End If
+                End If
+                ' uk holds whichever table was loaded last, and column 0 of each row is the
+                ' spread name.
+                układ = uk(lj, li)
+                rozkład = uk(lj, 0)
+            Else
+                If taliakart = "C" Then
+                    If projektTTmax < li Then
+                        ' An out-of-range index is reported with the record number and leaves
+                        ' the layout empty; loading goes on with the next record.
+                        MsgBox("Błąd indexu rozkładu projektowanego - rekord " + i.ToString, MsgBoxStyle.Exclamation, "Talia Tarota")
+                        układ = Nothing
+                    Else
+                        układ = projektTT(li)
+                    End If
+                ElseIf taliakart = "D" Then
+                    If projektTDmax < li Then
+                        MsgBox("Błąd indexu rozkładu projektowanego - rekord " + i.ToString, MsgBoxStyle.Exclamation, "Arkana Duże")
+                        układ = Nothing
+                    Else
+                        układ = projektTD(li)
+                    End If
+                ElseIf taliakart = "M" Then
+                    If projektTMmax < li Then
+                        MsgBox("Błąd indexu rozkładu projektowanego - rekord " + i.ToString, MsgBoxStyle.Exclamation, "Arkana Małe")
+                        układ = Nothing
+                    Else
+                        układ = projektTM(li)
+                    End If
+                End If
+                rozkład = "Rozkłady projektowane"
+            End If
+            lblRozklad.Text = rozkład
+            lblUklad.Text = układ
+            If los = "C" Then losik = "ciągnięte"
+            If los = "L" Then losik = "losowane"
+            If los = "K" Then losik = "kolejne"
+            If los = "W" Then losik = "własne"
+            ' Values follow the grid column order lp, pytanie, data, rozkładkart, układkart,
+            ' losuj, autor, so taliaLPZ lands in autor.
+            Me.dgvArchiwum.Rows.Add(New Object() {id, Me.txtPytanie.Text, Me.lblDatanew.Text, Me.lblRozklad.Text, Me.lblUklad.Text, losik, taliaLPZ})
+            ' A blank question adds no combo entry. A question whose first character is Chr(0)
+            ' is listed without the question text.
+            If Trim(Tarot.pytanieInfo) <> Nothing Then
+                If Asc(Tarot.pytanieInfo) > 0 Then
+                    ' Every combo entry must end in "[n]" with the record position, because
+                    ' ToolStripArchiwum_SelectedIndexChanged parses that suffix back.
+                    Me.ToolStripArchiwum.Items.Add(Tarot.datanewInfo + "  " + Trim(Tarot.pytanieInfo) + "  " + Trim(rozkład) + "  " + Trim(układ) + "  " + losik + "  " + "[" + Trim(i.ToString) + "]")
+                Else
+                    Me.ToolStripArchiwum.Items.Add(Tarot.datanewInfo + "  " + Trim(rozkład) + "  " + Trim(układ) + "  " + losik + "  " + "[" + Trim(i.ToString) + "]")
+                End If
+            End If
+        Next
     End Sub
 
     ''' <summary>
@@ -298,12 +303,7 @@ Partial Public Class frmArch_Tarot
                 ij = CurrentRecord
             Else
                 Dim i As Short
-                For i = 1 To LastRecord
-                    If CurrentRecord = dgvArchiwum.Item(0, (i - 1)).Value Then
-                        ij = i
-                        Exit For
-                    End If
-                Next i
+                WypelnijArchiwum()
             End If
             WyswietlKarty()
         End If
