@@ -147,25 +147,30 @@ Public Class frmArch_Runy
                     losik = "losowane"
                 End If
                 dgvArchiwum.Rows.Add(Runy.idInfo, Runy.pytanieInfo, Runy.datanewInfo, układRun, losik)
-                If Trim(Runy.pytanieInfo) <> vbNullString Then
-                    ' The question goes into the combo entry only when its first character is
-                    ' above code 0. Otherwise the entry shows just the date and the layout.
-                    If Asc(Runy.pytanieInfo) > 0 Then
-                        ' The "    [n]" suffix holds the file record number, which
-                        ' ToolStripArchiwum_SelectedIndexChanged parses back. The combo is Sorted,
-                        ' so its item order says nothing about record order, and this suffix
-                        ' format must be kept.
-                        ToolStripArchiwum.Items.Add(Runy.datanewInfo & "  " & Trim(Runy.pytanieInfo) & _
-                        "  " & Trim(układRun) & "    [" & Trim(a.ToString) & "]")
-                    Else
-                        ToolStripArchiwum.Items.Add(Runy.datanewInfo & "  " & Trim(układRun) & _
-                        "    [" & Trim(a.ToString) & "]")
-                    End If
-                End If
+                DodajDoListy(a)
             Next
             ij = 1
             WyswietlRuny()
             wczytajRunyLocal()
+        End If
+    End Sub
+
+    ''' <summary>Adds reading a (Runy, with its układRun) to the archive's list.</summary>
+    Private Sub DodajDoListy(a As Short)
+        If Trim(Runy.pytanieInfo) <> vbNullString Then
+            ' The question goes into the combo entry only when its first character is
+            ' above code 0. Otherwise the entry shows just the date and the layout.
+            If Asc(Runy.pytanieInfo) > 0 Then
+                ' The "    [n]" suffix holds the file record number, which
+                ' ToolStripArchiwum_SelectedIndexChanged parses back. The combo is Sorted,
+                ' so its item order says nothing about record order, and this suffix
+                ' format must be kept.
+                ToolStripArchiwum.Items.Add(Runy.datanewInfo & "  " & Trim(Runy.pytanieInfo) & _
+                "  " & Trim(układRun) & "    [" & Trim(a.ToString) & "]")
+            Else
+                ToolStripArchiwum.Items.Add(Runy.datanewInfo & "  " & Trim(układRun) & _
+                "    [" & Trim(a.ToString) & "]")
+            End If
         End If
     End Sub
 
@@ -335,7 +340,7 @@ Public Class frmArch_Runy
                 aw = Runy.ukladInfo
                 układyRun()
                 dgvArchiwum.Rows.Add(Runy.idInfo, Runy.pytanieInfo, Runy.datanewInfo, układRun, If(Runy.losInfo = "W", "własne", "losowane"))
-                If Trim(Runy.pytanieInfo) <> vbNullString Then ToolStripArchiwum.Items.Add(Runy.datanewInfo & "  " & If(Asc(Runy.pytanieInfo) > 0, Trim(Runy.pytanieInfo) & "  ", "") & Trim(układRun) & "    [" & Trim(a.ToString) & "]")
+                DodajDoListy(a)
             Next
             ' The reading before the deleted one is shown (the first if it was the first); the old
             ' row number may now be past the end.

@@ -214,25 +214,30 @@ Public Class frmArch_YiJing
                 ' conversion throws.
                 dgvArchiwum.Rows.Add(YiJing.idInfo, YiJing.pytanieInfo, YiJing.datanewInfo, dewinacja,
                                          YiJing.hex_przedInfo & "  " & hexa(CByte(YiJing.hex_przedInfo)), YiJing.hex_poInfo & "  " & hexa(CByte(YiJing.hex_poInfo)))
-                ' Trim does not strip Chr(0), so a question padded with nulls passes the first
-                ' test. The second test lists such records without the question.
-                If Trim(YiJing.pytanieInfo) <> vbNullString Then
-                    If Asc(YiJing.pytanieInfo) > 0 Then
-
-                        ToolStripArchiwum.Items.Add(YiJing.datanewInfo & "  " & Trim(YiJing.pytanieInfo) & "  " & Trim(dewinacja) & "  " & YiJing.hex_przedInfo &
-                    "  " & hexa(CByte(YiJing.hex_przedInfo)) & "  " & YiJing.hex_poInfo & "  " & hexa(CByte(YiJing.hex_poInfo)) & "  [" & Trim(i.ToString) & "]")
-
-                    Else
-                        ToolStripArchiwum.Items.Add(YiJing.datanewInfo & "  " & Trim(dewinacja) & "  " & YiJing.hex_przedInfo &
-                    "  " & hexa(CByte(YiJing.hex_przedInfo)) & "  " & YiJing.hex_poInfo & "  " & hexa(CByte(YiJing.hex_poInfo)) & "  [" & Trim(i.ToString) & "]")
-
-                    End If
-                End If
+                DodajDoListy(i)
             Next i
             ij = 1
             WyswietlKarty()
             'zapamiętaj parametry kontrolek i przypisz wartości
             wczytajYiJingLocal()
+        End If
+    End Sub
+
+    ''' <summary>Adds reading i (YiJing, with its dewinacja) to the archive's list.</summary>
+    Friend Sub DodajDoListy(i As Short)
+        ' Trim does not strip Chr(0), so a question padded with nulls passes the first
+        ' test. The second test lists such records without the question.
+        If Trim(YiJing.pytanieInfo) <> vbNullString Then
+            If Asc(YiJing.pytanieInfo) > 0 Then
+
+                ToolStripArchiwum.Items.Add(YiJing.datanewInfo & "  " & Trim(YiJing.pytanieInfo) & "  " & Trim(dewinacja) & "  " & YiJing.hex_przedInfo &
+            "  " & hexa(CByte(YiJing.hex_przedInfo)) & "  " & YiJing.hex_poInfo & "  " & hexa(CByte(YiJing.hex_poInfo)) & "  [" & Trim(i.ToString) & "]")
+
+            Else
+                ToolStripArchiwum.Items.Add(YiJing.datanewInfo & "  " & Trim(dewinacja) & "  " & YiJing.hex_przedInfo &
+            "  " & hexa(CByte(YiJing.hex_przedInfo)) & "  " & YiJing.hex_poInfo & "  " & hexa(CByte(YiJing.hex_poInfo)) & "  [" & Trim(i.ToString) & "]")
+
+            End If
         End If
     End Sub
 
@@ -392,8 +397,7 @@ Public Class frmArch_YiJing
                     dgvArchiwum.Rows.Add(YiJing.idInfo, YiJing.pytanieInfo, YiJing.datanewInfo, dewinacja, YiJing.hex_przedInfo & "   " &
                         hexa(YiJing.hex_przedInfo), YiJing.hex_poInfo & "   " & hexa(YiJing.hex_poInfo))
                     ' The list is refilled as Load fills it.
-                    If Trim(YiJing.pytanieInfo) <> vbNullString Then ToolStripArchiwum.Items.Add(YiJing.datanewInfo & "  " & If(Asc(YiJing.pytanieInfo) > 0, Trim(YiJing.pytanieInfo) & "  ", "") & Trim(dewinacja) & "  " & YiJing.hex_przedInfo &
-                        "  " & hexa(CByte(YiJing.hex_przedInfo)) & "  " & YiJing.hex_poInfo & "  " & hexa(CByte(YiJing.hex_poInfo)) & "  [" & Trim(i.ToString) & "]")
+                    DodajDoListy(i)
 
                 Next i
 

@@ -24,10 +24,7 @@ Partial Public Class frmEzo
         wyrazik = "menu"
         ' An empty archive is told of before the form is shown, and frmEzo keeps its menu: a child
         ' window closed in its own Load throws under Mono.
-        If Not IO.File.Exists(Application.StartupPath + "\Archiwum\Karty.dat") OrElse FileLen(Application.StartupPath + "\Archiwum\Karty.dat") < Len(Karty) Then
-            MsgBox("Baza rozkładów kart klasycznych jest pusta", MsgBoxStyle.Information, "Archiwum Kart klasycznych")
-            Exit Sub
-        End If
+        If PustaBaza("Karty", Len(Karty), "Baza rozkładów kart klasycznych jest pusta", "Archiwum Kart klasycznych") Then Exit Sub
         MenuEzo1.Hide()
         Me.Hide()
         ' The menu colour is set before the archive window is opened.

@@ -40,11 +40,8 @@ Partial Public Class frmEzo
             numerNum = 0
             If numerWczyt = 1 Then numerWczyt = 0
         End If
-        ' So are the archive browsed last (file_num) and the name lists: closed, their numbers freed.
-        For Each nr In {file_num, Imiona_mNum, Imiona_kNum, Bierzmo_mNUm, Bierzmo_kNum}
-            If nr > 0 Then FileClose(nr)
-        Next
-        file_num = 0 : Imiona_mNum = 0 : Imiona_kNum = 0 : Bierzmo_mNUm = 0 : Bierzmo_kNum = 0
+        ' So are the archive browsed last and the name lists.
+        ZamknijArchiwumIImiona()
 
         ' Every program folder is created if missing, because CopyDirectory into Kopia throws when
         ' its source folder does not exist.
@@ -183,6 +180,14 @@ Partial Public Class frmEzo
     End Sub
 
 #Region "Kopiowanie Danych do danego folderu plików archiwizacyjnych dla programu Ezoteryk"
+    ''' <summary>Closes the archive browsed last (file_num) and the name lists, and frees their numbers.</summary>
+    Private Sub ZamknijArchiwumIImiona()
+        For Each nr In {file_num, Imiona_mNum, Imiona_kNum, Bierzmo_mNUm, Bierzmo_kNum}
+            If nr > 0 Then FileClose(nr)
+        Next
+        file_num = 0 : Imiona_mNum = 0 : Imiona_kNum = 0 : Bierzmo_mNUm = 0 : Bierzmo_kNum = 0
+    End Sub
+
     ''' <summary>
     ''' Restores the program data folders from C:\Ezoteryk_Kopia_Danych. It first offers to save the
     ''' current folders and settings to Kopia, then reopens the record file.
@@ -256,11 +261,8 @@ Partial Public Class frmEzo
             FileClose(numerNum)
             numerNum = 0
         End If
-        ' So are the archive browsed last (file_num) and the name lists: closed, their numbers freed.
-        For Each nr In {file_num, Imiona_mNum, Imiona_kNum, Bierzmo_mNUm, Bierzmo_kNum}
-            If nr > 0 Then FileClose(nr)
-        Next
-        file_num = 0 : Imiona_mNum = 0 : Imiona_kNum = 0 : Bierzmo_mNUm = 0 : Bierzmo_kNum = 0
+        ' So are the archive browsed last and the name lists.
+        ZamknijArchiwumIImiona()
 
         If MsgBox("Przekopiowywane pliki archiwizacyjne z folderu Ezoteryk_Kopia_Danych mogą nadpisać obecne pliki Ezoteryka" + vbCrLf +
 "Czy chcesz zachować obecne pliki Ezoteryka w jego folderze Kopia?", MsgBoxStyle.Question + MsgBoxStyle.YesNo,

@@ -152,10 +152,7 @@ Partial Public Class frmEzo
         wyrazik = "menu"
         ' An empty archive is told of before the form is shown, and frmEzo keeps its menu: a child
         ' window closed in its own Load throws under Mono.
-        If Not IO.File.Exists(Application.StartupPath & "\Archiwum\Iching.dat") OrElse FileLen(Application.StartupPath & "\Archiwum\Iching.dat") < Len(YiJing) Then
-            MsgBox("Baza dywinacji I Ching jest pusta", MsgBoxStyle.Information, "Archiwum I Ching")
-            Exit Sub
-        End If
+        If PustaBaza("Iching", Len(YiJing), "Baza dywinacji I Ching jest pusta", "Archiwum I Ching") Then Exit Sub
         MenuEzo1.Hide()
         Me.Hide()
         frmIcing.Hide()

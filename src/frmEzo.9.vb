@@ -111,8 +111,7 @@ Partial Public Class frmEzo
                     ' CByte raises an error if a hexagram field is not numeric or is above 255.
                     frmArch_YiJing.dgvArchiwum.Rows.Add(YiJing.idInfo, YiJing.pytanieInfo, YiJing.datanewInfo, dewinacja, YiJing.hex_przedInfo & "   " & hexa(CByte(YiJing.hex_przedInfo)), YiJing.hex_poInfo & "   " & hexa(CByte(YiJing.hex_poInfo)))
                     ' The list is refilled as the archive's Load fills it.
-                    If Trim(YiJing.pytanieInfo) <> vbNullString Then frmArch_YiJing.ToolStripArchiwum.Items.Add(YiJing.datanewInfo & "  " & If(Asc(YiJing.pytanieInfo) > 0, Trim(YiJing.pytanieInfo) & "  ", "") & Trim(dewinacja) & "  " & YiJing.hex_przedInfo &
-                        "  " & hexa(CByte(YiJing.hex_przedInfo)) & "  " & YiJing.hex_poInfo & "  " & hexa(CByte(YiJing.hex_poInfo)) & "  [" & Trim(lp.ToString) & "]")
+                    frmArch_YiJing.DodajDoListy(lp)
                 Next lp
                 ' The record before the deleted one is shown next, so deleting 5 shows 4. Deleting
                 ' 1 shows the new record 1, which was formerly 2.

@@ -81,14 +81,21 @@ Partial Public Class frmEzo
     End Sub
 #End Region
 #Region "Menu runy"
+    ''' <summary>
+    ''' True when Archiwum\plik.dat is missing or holds no record of the given length, after the
+    ''' program's message (tekst, tytul) is given: the archive form is then not shown.
+    ''' </summary>
+    Private Function PustaBaza(plik As String, dlugosc As Integer, tekst As String, tytul As String) As Boolean
+        Dim sciezka As String = Application.StartupPath & "\Archiwum\" & plik & ".dat"
+        If IO.File.Exists(sciezka) AndAlso FileLen(sciezka) >= dlugosc Then Return False
+        MsgBox(tekst, MsgBoxStyle.Information, tytul)
+        Return True
+    End Function
     Private Sub mnuArch_Runy_Click(sender As Object, e As EventArgs) Handles mnuArch_Runy.Click
         wyrazik = "menu"
         ' A missing or empty archive is told of before the form is shown, and frmEzo keeps its menu:
         ' a child window closed in its own Load throws under Mono.
-        If Not IO.File.Exists(Application.StartupPath & "\Archiwum\Runy.dat") OrElse FileLen(Application.StartupPath & "\Archiwum\Runy.dat") < Len(Runy) Then
-            MsgBox("Baza uładów Run jest pusta", vbOKOnly Or MsgBoxStyle.Information, "Archiwum Run")
-            Exit Sub
-        End If
+        If PustaBaza("Runy", Len(Runy), "Baza uładów Run jest pusta", "Archiwum Run") Then Exit Sub
         MenuEzo1.Hide()
         ' The form stays hidden while the menu is rebuilt and is shown again after the archive
         ' window opens.
@@ -106,10 +113,7 @@ Partial Public Class frmEzo
     Private Sub mnuArch_Tarot_Click(sender As Object, e As EventArgs) Handles mnuArch_Tarot.Click
         wyrazik = "menu"
         ' An empty archive is told of before the form is shown, as in mnuArch_Runy_Click.
-        If Not IO.File.Exists(Application.StartupPath + "\Archiwum\Tarot.dat") OrElse FileLen(Application.StartupPath + "\Archiwum\Tarot.dat") < Len(Tarot) Then
-            MsgBox("Baza rozkładów Tarota jest pusta", MsgBoxStyle.Information, "Archiwum Tarota")
-            Exit Sub
-        End If
+        If PustaBaza("Tarot", Len(Tarot), "Baza rozkładów Tarota jest pusta", "Archiwum Tarota") Then Exit Sub
         MenuEzo1.Hide()
         Hide()
         MenuForm.BackColor = Color.FromArgb(209, 211, 212)
