@@ -885,8 +885,8 @@ Public Class frmEdytor
         End If
         ' Each pass selects the next match from index and moves index just past its start.
         ' Example: in "ab ab" LastIndexOf("ab") is 3. The passes hit 0, then 3, index becomes 4,
-        ' and the loop stops with both matches marked.
-        Do While index < RichTextBox1.Text.LastIndexOf(txtFind.Text)
+        ' and the loop stops with both matches marked. In "ab" alone the one pass hits 0.
+        Do While index <= RichTextBox1.Text.LastIndexOf(txtFind.Text)
 
             RichTextBox1.Select(RichTextBox1.Find(txtFind.Text, index, RichTextBox1.TextLength, 0), Len(txtFind.Text))
             RichTextBox1.SelectionBackColor = Color.Red
@@ -950,7 +950,7 @@ Public Class frmEdytor
 
             ' zmiana wyszukanego systemu na podświetlony
             Dim s As String = txtFind.Text
-            Do While index < RichTextBox1.Text.LastIndexOf(s)
+            Do While index <= RichTextBox1.Text.LastIndexOf(s)
                 RichTextBox1.Select(RichTextBox1.Find(s, index, RichTextBox1.TextLength, 0), Len(s))
                 RichTextBox1.SelectionBackColor = Color.Red
                 iloscZmian += 1

@@ -277,7 +277,12 @@ Public Class NarzedziaTest
             Assert.Equal({"Znaleziono 4 miejsca z szukanym tekstem"}, Komunikaty(Sub() e.cmdFindAll.PerformClick()))
         Next
         Assert.Equal("Ala ma kota. Kot ma Ale, ma psa i ma rybki.", e.RichTextBox1.Text)
+        ' A word found only at the start of the text, by both find buttons.
+        e.txtFind.Text = "Ala"
+        Assert.Equal({"Znaleziono 1 miejsce z szukanym tekstem"}, Komunikaty(Sub() e.cmdFindAll.PerformClick()))
         e.mnuEditRename.PerformClick()
+        Assert.Equal({"Zakończono przeszukiwanie tekstu."}, Komunikaty(Sub() e.cmdFind.PerformClick()))
+        e.txtFind.Text = "ma"
         e.txtRename.Text = "lubi"
         Assert.Equal({"Dokonano 4 zmiany."}, Komunikaty(Sub() e.cmdRenameAll.PerformClick()))
         Dim zmieniony = "Ala lubi kota. Kot lubi Ale, lubi psa i lubi rybki."
