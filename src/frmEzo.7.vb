@@ -11,7 +11,6 @@ Partial Public Class frmEzo
         ' The I Ching readings return here and skip the own-layout and archive-closing steps
         ' below.
         If forma = "Icing" Then
-            frmIcing.Hide()
             mnuPo.Visible = False
             mnuPrzed.Visible = False
             ' The start view is 20 px narrower and 70 px shorter than this window, plus 2 * lupka
@@ -20,16 +19,17 @@ Partial Public Class frmEzo
             frm1.Height = Me.Height - 70 + 2 * lupka
             ' An MDI child before it is shown (as in mnuZegar_Click): made one in its Load, under
             ' Mono the closed form still gets its old window's messages. Shown after this form:
-            ' Mono leaves hidden a child shown again while its parent is hidden (a second Wykreśl).
+            ' Mono leaves hidden a child shown again while its parent is hidden (a second Wykreśl),
+            ' and shown a child hidden then: the analysis is hidden after this form is shown.
             frm1.MdiParent = Me
             Me.Show()
+            frmIcing.Hide()
             frm1.Show()
             aktywna = True
             Exit Sub
         End If
 
         If forma = "Iching" Then
-            frmIching.Hide()
             mnuPo.Visible = False
             mnuPrzed.Visible = False
             mnuZapisz.Enabled = Not zapis
@@ -37,6 +37,7 @@ Partial Public Class frmEzo
             frm1.Height = Me.Height - 70 + 2 * lupka
             frm1.MdiParent = Me
             Me.Show()
+            frmIching.Hide()
             frm1.Show()
             aktywna = True
             Exit Sub

@@ -29,12 +29,16 @@ Public Class YiJingTest
         Return f
     End Function
 
-    ''' <summary>Wykreśl: frm1 paints the reading (DewiDruk); a paint run to its end clears wloz.</summary>
+    ''' <summary>
+    ''' Wykreśl: frm1 paints the reading (DewiDruk); a paint run to its end clears wloz. The chart
+    ''' is on screen, the throws and the analysis are not.
+    ''' </summary>
     Private Shared Sub Wykresl(ezo As frmEzo)
         Assert.True(ezo.mnuWykresl.Visible And ezo.mnuWykresl.Enabled)
         ezo.mnuWykresl.PerformClick()
         Assert.True(Forms.frm1.Visible)
         Assert.True(Czekaj(Function() Not wloz, 20))
+        Assert.True(Czekaj(Function() NaEkranie(Forms.frm1) And Not NaEkranie(Forms.frmIching) And Not NaEkranie(Forms.frmIcing), 5))
     End Sub
 
     <Fact>
@@ -49,6 +53,13 @@ Public Class YiJingTest
                     Assert.InRange(CInt(pole.Text), 6, 9)
                 Next
 
+                ' Wykreśl, Powrót to the throws and Wykreśl again: the chart each time.
+                Wykresl(ezo)
+                ezo.mnuPowrot.PerformClick()
+                Assert.True(Czekaj(Function() NaEkranie(f) And Not NaEkranie(Forms.frm1), 5))
+                Wykresl(ezo)
+                ezo.mnuPowrot.PerformClick()
+
                 Assert.True(ezo.mnuAnaliza.Visible And ezo.mnuAnaliza.Enabled)
                 ezo.mnuAnaliza.PerformClick()
                 Dim a = Forms.frmIcing
@@ -61,6 +72,7 @@ Public Class YiJingTest
                 ' Wykreśl draws again, and Powrót from the analysis gives the throws back.
                 ezo.mnuPowrot.PerformClick()
                 Assert.True(a.Visible And ezo.mnuPowrot.Visible And Not ezo.mnuAnaliza.Visible)
+                Assert.True(Czekaj(Function() NaEkranie(a), 5))
                 Wykresl(ezo)
                 ezo.mnuPowrot.PerformClick()
                 ezo.mnuPowrot.PerformClick()

@@ -239,4 +239,18 @@ Module ZaSprawdzeniem
         Return warunek()
     End Function
 
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (nazwa As IntPtr) As IntPtr
+    Private Declare Function XGetWindowAttributes Lib "libX11.so.6" (ekran As IntPtr, okno As IntPtr, atrybuty As Byte()) As Integer
+    Private ekranX As IntPtr
+
+    ''' <summary>
+    ''' Whether X shows the form's window (map_state IsViewable, at byte 92 of XWindowAttributes on
+    ''' 64-bit Linux): under Mono, Visible tells what the program asked for, not what is on screen.
+    ''' </summary>
+    Function NaEkranie(f As Form) As Boolean
+        If ekranX = IntPtr.Zero Then ekranX = XOpenDisplay(IntPtr.Zero)
+        Dim atrybuty(135) As Byte
+        Return XGetWindowAttributes(ekranX, f.Handle, atrybuty) <> 0 AndAlso BitConverter.ToInt32(atrybuty, 92) = 2
+    End Function
+
 End Module
