@@ -24,7 +24,7 @@ Partial Public Class frmEzo
         wyrazik = "menu"
         ' An empty archive is told of before the form is shown, and frmEzo keeps its menu: a child
         ' window closed in its own Load throws under Mono.
-        If PustaBaza("Karty", Len(Karty), "Baza rozkładów kart klasycznych jest pusta", "Archiwum Kart klasycznych") Then Exit Sub
+        If PustaBaza("karty") Then Exit Sub
         MenuEzo1.Hide()
         Me.Hide()
         ' The menu colour is set before the archive window is opened.
@@ -35,6 +35,9 @@ Partial Public Class frmEzo
 
     ' v.1.6 MENU COFNIJ
     Private Sub mnuArch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuArch.Click
+        ' The reading's archive empty, its message is given as by the Archiwum menu's items, and
+        ' the reading stays on screen with its menu.
+        If PustaBaza(horoskop) Then Exit Sub
         mnuArch.Visible = False
         wyrazik = "menu"
         ' Hiding frm1 and clearing aktywna go together, so the flag never stays True for a hidden

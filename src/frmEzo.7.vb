@@ -153,7 +153,7 @@ Partial Public Class frmEzo
         wyrazik = "menu"
         ' An empty archive is told of before the form is shown, and frmEzo keeps its menu: a child
         ' window closed in its own Load throws under Mono.
-        If PustaBaza("Iching", Len(YiJing), "Baza dywinacji I Ching jest pusta", "Archiwum I Ching") Then Exit Sub
+        If PustaBaza("icing") Then Exit Sub
         MenuEzo1.Hide()
         Me.Hide()
         frmIcing.Hide()

@@ -82,10 +82,25 @@ Partial Public Class frmEzo
 #End Region
 #Region "Menu runy"
     ''' <summary>
-    ''' True when Archiwum\plik.dat is missing or holds no record of the given length, after the
-    ''' program's message (tekst, tytul) is given: the archive form is then not shown.
+    ''' True when the archive of a kind of reading (horoskop, a designed spread's as its reading's)
+    ''' is missing or holds no record, after the program's message is given: the archive form is
+    ''' then not shown. Other kinds have no such archive: False.
     ''' </summary>
-    Private Function PustaBaza(plik As String, dlugosc As Integer, tekst As String, tytul As String) As Boolean
+    Private Function PustaBaza(rodzaj As String) As Boolean
+        Dim plik, tekst, tytul As String
+        Dim dlugosc As Integer
+        Select Case rodzaj
+            Case "tarot", "projekttarot"
+                plik = "Tarot" : dlugosc = Len(Tarot) : tekst = "Baza rozkładów Tarota jest pusta" : tytul = "Archiwum Tarota"
+            Case "karty", "projektkarty"
+                plik = "Karty" : dlugosc = Len(Karty) : tekst = "Baza rozkładów kart klasycznych jest pusta" : tytul = "Archiwum Kart klasycznych"
+            Case "runy", "projektruny"
+                plik = "Runy" : dlugosc = Len(Runy) : tekst = "Baza uładów Run jest pusta" : tytul = "Archiwum Run"
+            Case "icing"
+                plik = "Iching" : dlugosc = Len(YiJing) : tekst = "Baza dywinacji I Ching jest pusta" : tytul = "Archiwum I Ching"
+            Case Else
+                Return False
+        End Select
         Dim sciezka As String = Application.StartupPath & "\Archiwum\" & plik & ".dat"
         If IO.File.Exists(sciezka) AndAlso FileLen(sciezka) >= dlugosc Then Return False
         MsgBox(tekst, MsgBoxStyle.Information, tytul)
@@ -95,7 +110,7 @@ Partial Public Class frmEzo
         wyrazik = "menu"
         ' A missing or empty archive is told of before the form is shown, and frmEzo keeps its menu:
         ' a child window closed in its own Load throws under Mono.
-        If PustaBaza("Runy", Len(Runy), "Baza uładów Run jest pusta", "Archiwum Run") Then Exit Sub
+        If PustaBaza("runy") Then Exit Sub
         MenuEzo1.Hide()
         ' The form stays hidden while the menu is rebuilt and is shown again after the archive
         ' window opens.
@@ -113,7 +128,7 @@ Partial Public Class frmEzo
     Private Sub mnuArch_Tarot_Click(sender As Object, e As EventArgs) Handles mnuArch_Tarot.Click
         wyrazik = "menu"
         ' An empty archive is told of before the form is shown, as in mnuArch_Runy_Click.
-        If PustaBaza("Tarot", Len(Tarot), "Baza rozkładów Tarota jest pusta", "Archiwum Tarota") Then Exit Sub
+        If PustaBaza("tarot") Then Exit Sub
         MenuEzo1.Hide()
         Hide()
         MenuForm.BackColor = Color.FromArgb(209, 211, 212)

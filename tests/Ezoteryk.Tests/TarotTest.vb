@@ -198,35 +198,53 @@ Public Class TarotTest
 
     <Fact>
     Sub Po_wykresie_i_archiwum_Tarot_z_menu_zaczyna_od_nowa()
-        WTarocie("P",
-            Sub(t)
-                NowaSesja(t)
-                t.cboRozkład.SelectedItem = "Wrózby  [16]"
-                t.cboUkład.SelectedItem = "Wróżba z jednej karty [ 1]"
-                t.txtPytanie.Text = "Czy wyjadę w tym roku?"
-                t.cmdMieszaj.PerformClick()
-                t.cmdTasuj.PerformClick()
-                t.cmdZłóż.PerformClick()
-                t.cmdRozkład.PerformClick()
-                Forms.frmEzo.mnuLosuj.PerformClick()
-                ' The chart and back: frm1 is an MDI child before its first Show, so its window is
-                ' made once (made again, under Mono the closed form gets the old one's messages).
-                Dim okna = 0
-                AddHandler Forms.frm1.HandleCreated, Sub() okna += 1
-                Forms.frmEzo.mnuWykresl.PerformClick()
-                Assert.True(Forms.frm1.Visible)
-                Assert.Equal(1, okna)
-                Forms.frmEzo.mnuPowrot.PerformClick()
-                ' Then the archive and the menu: the next Tarot opens a new session, not the last
-                ' reading's.
-                Forms.frmEzo.mnuArch.PerformClick()
-                Forms.frmEzo.mnuMenu.PerformClick()
-                Forms.frmEzo.mnuTarot.PerformClick()
-                Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1, 30))
-                Assert.Equal("", Forms.frmTarot.txtPytanie.Text)
-                Assert.Equal("Talia Tarota [ 0]", Forms.frmTarot.cboRozkład.Text)
-                Forms.frmTarot.cmdExit.PerformClick()
-            End Sub)
+        ' The archive empty, as shipped, until this reading is saved.
+        ZaSprawdzeniem.Start()
+        Dim plik = Sciezka("Archiwum\Tarot.dat")
+        Dim dawny = IO.File.ReadAllBytes(plik)
+        IO.File.WriteAllBytes(plik, {})
+        Try
+            WTarocie("P",
+                Sub(t)
+                    NowaSesja(t)
+                    t.cboRozkład.SelectedItem = "Wrózby  [16]"
+                    t.cboUkład.SelectedItem = "Wróżba z jednej karty [ 1]"
+                    t.txtPytanie.Text = "Czy wyjadę w tym roku?"
+                    t.cmdMieszaj.PerformClick()
+                    t.cmdTasuj.PerformClick()
+                    t.cmdZłóż.PerformClick()
+                    t.cmdRozkład.PerformClick()
+                    Forms.frmEzo.mnuLosuj.PerformClick()
+                    ' The chart and back: frm1 is an MDI child before its first Show, so its window is
+                    ' made once (made again, under Mono the closed form gets the old one's messages).
+                    Dim okna = 0
+                    AddHandler Forms.frm1.HandleCreated, Sub() okna += 1
+                    Forms.frmEzo.mnuWykresl.PerformClick()
+                    Assert.True(Forms.frm1.Visible)
+                    Assert.Equal(1, okna)
+                    Forms.frmEzo.mnuPowrot.PerformClick()
+                    ' Archiwum with the archive empty gives the Archiwum menu's message and leaves the
+                    ' reading on screen with its menu.
+                    Dim widoczne = Function() Forms.frmEzo.MdiChildren.Where(Function(f) f.Visible).Select(Function(f) f.Name)
+                    Dim uklad = widoczne().ToList()
+                    Assert.Equal({"Baza rozkładów Tarota jest pusta"}, Komunikaty(Sub() Forms.frmEzo.mnuArch.PerformClick()))
+                    Assert.True(Forms.frmEzo.Visible And Forms.frmEzo.mnuArch.Visible)
+                    Assert.Equal(uklad, widoczne())
+                    ' Saved, the archive and the menu: the next Tarot opens a new session, not the last
+                    ' reading's.
+                    Komunikaty(Sub() Forms.frmEzo.mnuZapisz.PerformClick(), DialogResult.Yes)
+                    Forms.frmEzo.mnuArch.PerformClick()
+                    Assert.Contains("frmArch_Tarot", widoczne())
+                    Forms.frmEzo.mnuMenu.PerformClick()
+                    Forms.frmEzo.mnuTarot.PerformClick()
+                    Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1, 30))
+                    Assert.Equal("", Forms.frmTarot.txtPytanie.Text)
+                    Assert.Equal("Talia Tarota [ 0]", Forms.frmTarot.cboRozkład.Text)
+                    Forms.frmTarot.cmdExit.PerformClick()
+                End Sub)
+        Finally
+            IO.File.WriteAllBytes(plik, dawny)
+        End Try
     End Sub
 
     <Fact>
