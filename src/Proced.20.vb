@@ -56,7 +56,9 @@ Partial Module Proced
             frmEzo.Text = frmEzo.Text & "  - KARTY WŁASNE"
         End If
 
-        frmEzo.Hide()
+        ' frmEzo is shown before the layout: Mono leaves hidden a child shown again while its
+        ' parent is hidden (Powrót after Wykreśl).
+        frmEzo.Show()
 
         If horoskop = "projektkarty" Then
             trybOdczyt = True
@@ -75,7 +77,6 @@ Partial Module Proced
         frmEzo.mnuKolejne.Visible = False
         frmEzo.mnuLosuj.Visible = False
         frmEzo.mnuCiagnij.Visible = False
-        frmEzo.Show()
     End Sub
     Sub OdtwórzRuny()
         ' The first touch of frmRuny below (j 3, 7, 8) loads it, and its Load sets j and układ to
@@ -279,7 +280,8 @@ Partial Module Proced
             frmEzo.Text = frmEzo.Text & "  - KARTY WŁASNE"
         End If
 
-        frmEzo.Hide()
+        ' frmEzo is shown before the layout, as in OdtworzKarty.
+        frmEzo.Show()
 
         If horoskop = "projekttarot" Then
             trybOdczyt = True
@@ -296,7 +298,6 @@ Partial Module Proced
         frmEzo.mnuKolejne.Visible = False
         frmEzo.mnuLosuj.Visible = False
         frmEzo.mnuCiagnij.Visible = False
-        frmEzo.Show()
     End Sub
     Sub okrag(ByVal m As Single, ByVal n As Single, ByVal o As Single, ByVal barwa As Color, ByVal graph As Graphics)
         If o = 1 Then hgruba(2)

@@ -221,7 +221,8 @@ Partial Public Class frmEzo
                 frmProjekt.Close()
             End If
             los = Nothing : wlasny = False : odkryj = Nothing : archiwum = False : mnuArch.Visible = False
-            AktForm = 1 : powrotKarty() : frmKarty.Show()
+            ' frmEzo is shown before frmKarty, as for the runes above.
+            AktForm = 1 : powrotKarty() : Me.Show() : frmKarty.Show()
         ElseIf horoskop = "numer" Then
             AktForm = 1
             ' l0 selects which numerology screen to return to. 8 is set by mnuSpisImion_Click for

@@ -43,6 +43,9 @@ Partial Public Class frmEzo
             Exit Sub
         End If
 
+        ' Shown before the reading's form is hidden: Mono leaves on screen a child hidden while this
+        ' form is hidden (a second Wykreśl showed the reading over the chart).
+        Me.Show()
         If forma = "Numer" Then
             frmNumer.Hide()
         ElseIf horoskop = "runy" Then
@@ -141,7 +144,6 @@ Partial Public Class frmEzo
         ' An MDI child before it is shown, and shown after this form, as in the I Ching branches
         ' above (a second Wykreśl left it hidden).
         frm1.MdiParent = Me
-        Me.Show()
         frm1.Show()
         aktywna = True
     End Sub

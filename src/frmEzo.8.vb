@@ -43,7 +43,8 @@ Partial Public Class frmEzo
                 ' set.
                 mnuArch.Visible = (mnuZapisz.Visible And Not mnuZapisz.Enabled) Or archiwum
             ElseIf horoskop = "runy" Or horoskop = "projektruny" Then
-                OdtwórzRuny() : menuShow() : menuRuny()
+                ' The layout is shown after this form, as in OdtworzTarot.
+                Me.Show() : OdtwórzRuny() : menuShow() : menuRuny()
                 ' For project spreads, powWyk is cleared and powKar set. The same swap appears in
                 ' the tarot and cards branches.
                 If horoskop = "projektruny" And powWyk = True Then

@@ -304,8 +304,10 @@ Partial Public Class frmKarty
 
         pytanko = Trim(txtPytanie.Text)
 
-        frmEzo.Hide()
+        ' Hidden before frmEzo: hidden while frmEzo is hidden, Mono leaves it on screen over the
+        ' chart and the layout.
         Me.Hide()
+        frmEzo.Hide()
         wpiszTytuł()
         menuHide()
         kartki = Nothing

@@ -94,6 +94,16 @@ Public Class KartyTest
                 Assert.True(Forms.frmKarta.Visible)
                 Assert.Contains(kar(Math.Abs(tarup(0)) - 1), Forms.frmKarta.Text)
 
+                ' On screen: the chart at each Wykreśl, the spread after Powrót, the deck's window
+                ' at neither.
+                Dim uklad = Forms.frmKarty4
+                For Each raz In {1, 2}
+                    Forms.frmEzo.mnuWykresl.PerformClick()
+                    Assert.True(Czekaj(Function() NaEkranie(Forms.frm1) And Not NaEkranie(uklad) And Not NaEkranie(f), 5))
+                    Forms.frmEzo.mnuPowrot.PerformClick()
+                    Assert.True(Czekaj(Function() NaEkranie(uklad) And Not NaEkranie(Forms.frm1) And Not NaEkranie(f), 5))
+                Next
+
                 ' Następny: the next reading, from the 24-card deck and "Drzewo życia", whose
                 ' significator is chosen in frmKarty2 and whose cards are drawn one by one
                 ' (Ciągnij) from frmCiagnijKarty into frmKarty3.

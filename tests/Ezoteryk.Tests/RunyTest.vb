@@ -144,6 +144,11 @@ Public Class RunyTest
             ' Wykreśl shows the reading in frm1, a child of frmEzo as the next casting needs it.
             Assert.Empty(Krok(Sub() Forms.frmEzo.mnuWykresl.PerformClick()))
             Assert.True(Forms.frm1.Visible)
+            ' On screen: the runes after Powrót, the chart at each Wykreśl.
+            Krok(Sub() Forms.frmEzo.mnuPowrot.PerformClick())
+            Assert.True(Czekaj(Function() NaEkranie(r1) And Not NaEkranie(Forms.frm1), 5))
+            Krok(Sub() Forms.frmEzo.mnuWykresl.PerformClick())
+            Assert.True(Czekaj(Function() NaEkranie(Forms.frm1) And Not NaEkranie(r1), 5))
 
             ' Następny: the next casting, with another layout.
             Assert.Empty(Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick()))

@@ -222,6 +222,11 @@ Public Class TarotTest
                     Forms.frmEzo.mnuWykresl.PerformClick()
                     Assert.True(Forms.frm1.Visible)
                     Assert.Equal(1, okna)
+                    ' On screen: the spread after Powrót, the chart at each Wykreśl.
+                    Forms.frmEzo.mnuPowrot.PerformClick()
+                    Assert.True(Czekaj(Function() NaEkranie(Forms.FrmUklad1) And Not NaEkranie(Forms.frm1), 5))
+                    Forms.frmEzo.mnuWykresl.PerformClick()
+                    Assert.True(Czekaj(Function() NaEkranie(Forms.frm1) And Not NaEkranie(Forms.FrmUklad1), 5))
                     Forms.frmEzo.mnuPowrot.PerformClick()
                     ' Archiwum with the archive empty gives the Archiwum menu's message and leaves the
                     ' reading on screen with its menu.
