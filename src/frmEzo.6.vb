@@ -138,6 +138,9 @@ Partial Public Class frmEzo
             archiwum = False : Me.Hide() : frmIcing.Hide() : frmIching.Show() : Me.Show()
         ElseIf horoskop = "tarot" Or horoskop = "projekttarot" Then
             If wlasny Or los = "W" Then frmWłasny.Close()
+            ' A designed spread restored from the archive is closed, as for the cards below (left open
+            ' it stayed over frmTarot).
+            If horoskop = "projekttarot" Then frmProjekt.Close()
             los = Nothing : wlasny = False : odkryj = Nothing : archiwum = False : mnuArch.Visible = False
 
             powrotTarot()

@@ -31,6 +31,10 @@ Partial Public Class frmProjekt
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' A child window of frmEzo, set before its window exists: set in Load it recreates the
+        ' window, and under Mono the closed form then still gets the old window's messages (a
+        ' reading restored with a designed spread, after Następny had closed the one before).
+        MdiParent = frmEzo
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -359,4 +359,50 @@ Public Class ProjektTest
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Job 16: readings made with designed spreads (a card one, then a tarot one; the demo can't make
+    ''' them) restored from their archives show the spread, and Następny leaves the reading's form
+    ''' alone on screen; no error is raised on the way.
+    ''' </summary>
+    <Fact>
+    Sub Odtworzone_rozklady_projektowane_i_Nastepny()
+        Otworz()
+        Dim archiwa As New Dictionary(Of String, Byte())
+        For Each plik In {"Karty.dat", "Tarot.dat"}
+            archiwa(plik) = If(IO.File.Exists(Sciezka("Archiwum\" & plik)), IO.File.ReadAllBytes(Sciezka("Archiwum\" & plik)), Nothing)
+        Next
+        Try
+            Dim ezo = Forms.frmEzo
+            Dim p = Projektuj("mnuTalia24Kart_Click", Nazwa("Wachlarz"), 3, "Sprawa")
+            Krok(Sub() p.cmdZapisz.PerformClick())
+            Krok(Sub() p.cmdZamknij.PerformClick())
+            p = Projektuj("mnuProjektDuze_Click", Nazwa("Krzyż"), 3, "Los")
+            Krok(Sub() p.cmdZapisz.PerformClick())
+            Krok(Sub() p.cmdZamknij.PerformClick())
+            Dim nr = FreeFile()
+            IO.File.WriteAllBytes(Sciezka("Archiwum\Karty.dat"), {})
+            FileOpen(nr, Sciezka("Archiwum\Karty.dat"), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(New KartyInfo))
+            FilePut(nr, New KartyInfo("   1", "Czy zdam?" & Space(55), "01.02.2025  10:11", Right(" " & Rekordy("ProjektKarty24.dat", 3200), 2), "2", "L", "R", "  1 -2  3"), 1)
+            FileClose(nr)
+            IO.File.WriteAllBytes(Sciezka("Archiwum\Tarot.dat"), {})
+            FileOpen(nr, Sciezka("Archiwum\Tarot.dat"), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(New TarotInfo))
+            FilePut(nr, New TarotInfo("   1", "Czy zdam?" & Space(55), "01.02.2025  10:11", "17", Right(" " & Rekordy("ProjektTarotD.dat", 3200), 2), "D", "L", "R", "  1 -2  3", "P"), 1)
+            FileClose(nr)
+
+            For Each pozycja In {ezo.mnuArch_Karty, ezo.mnuArch_Tarot}
+                Assert.Empty(Krok(Sub() pozycja.PerformClick()))
+                Assert.Empty(Krok(Sub() ezo.mnuOdtwórz.PerformClick()))
+                Assert.True(NaEkranie(Forms.frmProjekt))
+                Assert.Empty(Krok(Sub() ezo.mnuNastepny.PerformClick()))
+                Assert.DoesNotContain(Application.OpenForms.OfType(Of frmProjekt), Function(f) NaEkranie(f))
+                Krok(Sub() ezo.mnuMenu.PerformClick())
+            Next
+        Finally
+            For Each plik In archiwa
+                If plik.Value Is Nothing Then IO.File.Delete(Sciezka("Archiwum\" & plik.Key)) Else IO.File.WriteAllBytes(Sciezka("Archiwum\" & plik.Key), plik.Value)
+            Next
+            Zamknij()
+        End Try
+    End Sub
+
 End Class
