@@ -169,6 +169,9 @@ Partial Public Class frmNumer
         ' its window.
         odkryj = "numer"
         Me.Hide()
+        ' Archiwum, left in the menu by a Yi Jing chart before Menu, is hidden: it has no branch for
+        ' numerology, and chosen from the chart it hid frmEzo and the chart, leaving no window.
+        frmEzo.mnuArch.Visible = False
         If optKartaIndywidualna.Checked And ksymena = False Then
             Imie1 = Trim(txtImię1.Text)
             ' The third surname takes priority, then the second, then the first. If no box

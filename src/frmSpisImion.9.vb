@@ -649,6 +649,9 @@ Partial Public Class frmSpisImion
             partra = ""
             Me.Hide()
             Call menuHide()
+            ' Archiwum, left in the menu by a Yi Jing chart before Menu (menuHide keeps it), is hidden:
+            ' the analysis has no archive, and chosen here it hid frmEzo and the analysis.
+            frmEzo.mnuArch.Visible = False
             frmEzo.Hide()
             wloz = True
             ' frm1's parent is set before its window exists: set in its Load, it recreates the

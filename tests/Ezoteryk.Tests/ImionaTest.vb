@@ -222,4 +222,33 @@ Public Class ImionaTest
         End Try
     End Sub
 
+    <Fact>
+    Sub AnalizujImie_po_wykresie_Yi_Jing_nie_ma_w_menu_Archiwum()
+        ZaSprawdzeniem.Start()
+        Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1 AndAlso Forms.frmEzo.MenuEzo1.Enabled, 30))
+        Dim ezo = Forms.frmEzo
+        ' A Yi Jing chart, not saved, offers Archiwum; Menu goes back to the main menu.
+        ezo.mnuIcing.PerformClick()
+        ezo.mnuDewRzutyKomp.PerformClick()
+        Forms.frmIching.txtPytanie.Text = "Czy warto?"
+        Forms.frmIching.cmdOK.PerformClick()
+        Assert.True(Czekaj(Function() Not Forms.frmIching.cmdOK.Visible, 30))
+        ezo.mnuWykresl.PerformClick()
+        Assert.True(Czekaj(Function() ezo.mnuArch.Visible AndAlso Not wloz, 20))
+        ezo.mnuMenu.PerformClick()
+
+        Dim f = Otworz()
+        Try
+            f.optAnalizaK.PerformClick()
+            Wybierz(f, "Marcelina")
+            Assert.Empty(Komunikaty(Sub() f.cmdAnaliza.PerformClick()))
+            Assert.True(Czekaj(Function() Forms.frm1.Visible AndAlso Not wloz, 10))
+            ' The analysis has no archive: Archiwum hid frmEzo and the analysis.
+            Assert.False(ezo.mnuArch.Visible)
+            ezo.mnuMenu.PerformClick()
+        Finally
+            Zamknij()
+        End Try
+    End Sub
+
 End Class

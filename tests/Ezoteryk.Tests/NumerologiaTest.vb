@@ -340,4 +340,32 @@ Public Class NumerologiaTest
         End Try
     End Sub
 
+    <Fact>
+    Sub Karta_po_wykresie_Yi_Jing_nie_ma_w_menu_Archiwum()
+        ZaSprawdzeniem.Start()
+        Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1 And Forms.frmEzo.MenuEzo1.Enabled, 30))
+        Dim ezo = Forms.frmEzo
+        ' A Yi Jing chart, not saved, offers Archiwum; Menu goes back to the main menu.
+        ezo.mnuIcing.PerformClick()
+        ezo.mnuDewRzutyKomp.PerformClick()
+        Forms.frmIching.txtPytanie.Text = "Czy warto?"
+        Forms.frmIching.cmdOK.PerformClick()
+        Assert.True(Czekaj(Function() Not Forms.frmIching.cmdOK.Visible, 30))
+        ezo.mnuWykresl.PerformClick()
+        Assert.True(Czekaj(Function() ezo.mnuArch.Visible AndAlso Not wloz, 20))
+        ezo.mnuMenu.PerformClick()
+
+        Dim numer = Otworz()
+        Try
+            WybierzSpis(numer, "Demo")
+            numer.cboNumer.SelectedIndex = 0
+            Assert.Empty(Komunikaty(Sub() numer.cmdWykreślKartęNum.PerformClick()))
+            Assert.True(Czekaj(Function() Forms.frm1.Visible AndAlso Not wloz, 10))
+            ' Numerology has no archive of charts: Archiwum hid frmEzo and the chart.
+            Assert.False(ezo.mnuArch.Visible)
+        Finally
+            ezo.mnuMenu.PerformClick()
+        End Try
+    End Sub
+
 End Class
