@@ -67,8 +67,6 @@ Partial Public Class frmEzo
             frmArch_YiJing.Close()
         ElseIf forma = "Karty" Then
             frmKarty.Close()
-        ElseIf forma = "Tarot" Then
-            frmTarot.Close()
         ElseIf forma = "Karty0" Then
             frmKarty0.Close()
         ElseIf forma = "Karty1" Then

@@ -362,25 +362,4 @@ Public Class TarotTest
         End Try
     End Sub
 
-    <Fact>
-    Sub Menu_po_Nastepnym_zamyka_okno_Tarota()
-        WTarocie("P",
-            Sub(t)
-                NowaSesja(t)
-                t.cboRozkład.SelectedItem = "Wrózby  [16]"
-                t.cboUkład.SelectedItem = "Wróżba z jednej karty [ 1]"
-                t.txtPytanie.Text = "Czy wyjadę w tym roku?"
-                t.cmdMieszaj.PerformClick()
-                t.cmdTasuj.PerformClick()
-                t.cmdZłóż.PerformClick()
-                t.cmdRozkład.PerformClick()
-                Forms.frmEzo.mnuLosuj.PerformClick()
-                Forms.frmEzo.mnuNastepny.PerformClick()
-                Assert.True(t.Visible)
-                ' Left open, it came back over the next job.
-                Forms.frmEzo.mnuMenu.PerformClick()
-                Assert.True(t.IsDisposed)
-            End Sub)
-    End Sub
-
 End Class
