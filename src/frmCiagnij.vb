@@ -122,8 +122,10 @@ Public Class frmCiagnij
             Pikcza(k - 1).Visible = True
             l1 = CShort(l1 + 10 * skalaY)
         Next k
-        ' tkczas is in seconds. The timer is started by KolejneClick, not here.
-        Timer1.Interval = CInt(1000 * tkczas)
+        ' tczas (the tarot's own speed of laying out, set in Ustawienia) is in seconds; tkczas
+        ' was used, the playing cards' speed, so the tarot's setting did nothing. The timer is
+        ' started by KolejneClick, not here.
+        Timer1.Interval = CInt(1000 * tczas)
         Me.Show()
         ' Resize does nothing until this flag is set, so it is set last.
         ckt = True

@@ -76,7 +76,9 @@ Partial Public Class frmEzo
             frmArch_Runy.Show()
             Me.Show()
         ElseIf horoskop = "icing" Then
-            Call powrotIcing()
+            ' Shown before the analysis is hidden: Mono leaves on screen a child hidden while this
+            ' form is hidden (the analysis stayed behind the archive, and Odtwórz left it stale).
+            Me.Show() : Call powrotIcing()
             ' An MDI child before it is shown, as in mnuArch_Icing_Click.
             frmArch_YiJing.MdiParent = Me
             frmArch_YiJing.Show()

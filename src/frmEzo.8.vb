@@ -68,24 +68,29 @@ Partial Public Class frmEzo
                     If l0 = 5 Then frmNumer.ObliczLiczby() : frmNumer.ObliczŻywioł()
                 End If
             ElseIf horoskop = "tarot" Or horoskop = "projekttarot" Then
-                OdtworzTarot() : menuShow()
+                ' A reading from the archive had its spread closed by Wykreśl: frmCiagnij's timer
+                ' lays it again and gives the menu at its end, as after Odtwórz (given here, Wykreśl
+                ' drew the spread half laid and the chart was left without Powrót).
+                OdtworzTarot() : If Not (archiwum And horoskop = "tarot") Then menuShow()
                 If horoskop = "projekttarot" And powWyk = True Then
                     powWyk = False
                     powKar = True
                 End If
                 mnuPowrot.Visible = False
-                mnuArch.Visible = True
+                mnuArch.Visible = Not (archiwum And horoskop = "tarot")
                 mnuObraz.Visible = True
                 imgDruk.Visible = True
                 imgPDF.Visible = True
             ElseIf horoskop = "karty" Or horoskop = "projektkarty" Then
-                OdtworzKarty() : menuShow()
+                ' The menu after frmCiagnijKarty's timer has laid a spread from the archive again,
+                ' as for the tarot above.
+                OdtworzKarty() : If Not (archiwum And horoskop = "karty") Then menuShow()
                 If horoskop = "projektkarty" And powWyk = True Then
                     powWyk = False
                     powKar = True
                 End If
                 mnuPowrot.Visible = False
-                mnuArch.Visible = True
+                mnuArch.Visible = Not (archiwum And horoskop = "karty")
                 mnuObraz.Visible = True
                 imgDruk.Visible = True
                 imgPDF.Visible = True

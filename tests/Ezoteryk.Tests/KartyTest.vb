@@ -414,4 +414,38 @@ Public Class KartyTest
         Assert.Empty(bledy)
     End Sub
 
+    <Fact>
+    Sub Powrot_z_wykresu_odtworzonego_rozkladu_daje_menu_gdy_karty_sa_juz_ulozone()
+        ' "Podkowa" from the 24-card deck, written as mnuZapisz writes it.
+        ZaSprawdzeniem.Start()
+        Dim plik = Sciezka("Archiwum\Karty.dat")
+        Dim dawny = IO.File.ReadAllBytes(plik)
+        Dim przed = Rekordy()
+        Dim nr = FreeFile()
+        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Karty))
+        FilePut(nr, New KartyInfo(Space(4 - Len((przed + 1).ToString)) & (przed + 1).ToString, "Drugie pytanie" & Space(50), "02.03.2025  12:13", "12", "2", "C", "B", "  1 -2  3 -4  5 -6  7"), przed + 1)
+        FileClose(nr)
+        Try
+            Dim bledy = OdMenu(
+                Sub()
+                    Dim ezo = Forms.frmEzo
+                    ezo.mnuArch_Karty.PerformClick()
+                    Forms.frmArch_Karty.BindingNavigatorMoveLastIndex.PerformClick()
+                    ezo.mnuOdtwórz.PerformClick()
+                    Assert.True(Czekaj(Function() ezo.mnuWykresl.Visible, 30))
+                    ezo.mnuWykresl.PerformClick()
+                    ' Powrót: the spread is laid again, and Wykreśl is offered once it is laid.
+                    ezo.mnuPowrot.PerformClick()
+                    Assert.False(ezo.mnuWykresl.Visible And Forms.frmCiagnijKarty.Timer1.Enabled)
+                    Assert.True(Czekaj(Function() ezo.mnuWykresl.Visible, 30))
+                    ezo.mnuWykresl.PerformClick()
+                    Assert.True(Czekaj(Function() NaEkranie(Forms.frm1), 5))
+                    Assert.True(ezo.mnuPowrot.Visible And Not ezo.mnuWykresl.Visible)
+                End Sub)
+            Assert.Empty(bledy)
+        Finally
+            IO.File.WriteAllBytes(plik, dawny)
+        End Try
+    End Sub
+
 End Class

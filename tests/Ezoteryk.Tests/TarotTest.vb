@@ -362,4 +362,31 @@ Public Class TarotTest
         End Try
     End Sub
 
+    <Fact>
+    Sub Kolejne_kladzie_karty_w_tempie_ustawionym_dla_Tarota()
+        ' Ustawienia: the tarot laid out fast, the playing cards slowly.
+        ZaSprawdzeniem.Start()
+        Dim tarot = tczas, karty = tkczas
+        tczas = 0.25! : tkczas = 4
+        Try
+            WTarocie("P",
+                Sub(t)
+                    NowaSesja(t)
+                    t.cboRozkład.SelectedItem = "Wrózby  [16]"
+                    t.cboUkład.SelectedItem = "Wróżba z jednej karty [ 1]"
+                    t.txtPytanie.Text = "Czy wyjadę w tym roku?"
+                    t.cmdMieszaj.PerformClick()
+                    t.cmdTasuj.PerformClick()
+                    t.cmdZłóż.PerformClick()
+                    t.cmdRozkład.PerformClick()
+                    Forms.frmEzo.mnuKolejne.PerformClick()
+                    Assert.Equal(250, Forms.frmCiagnij.Timer1.Interval)
+                    Assert.True(Czekaj(Function() ikk = 1, 10))
+                    Forms.frmEzo.mnuMenu.PerformClick()
+                End Sub)
+        Finally
+            tczas = tarot : tkczas = karty
+        End Try
+    End Sub
+
 End Class

@@ -263,4 +263,33 @@ Public Class YiJingTest
         Assert.True(ezo.MenuEzo1.Visible)
     End Sub
 
+    <Fact>
+    Sub Archiwum_z_analizy_nie_zostawia_jej_pod_archiwum_a_Odtworz_ja_pokazuje()
+        Dim ezo = Menu()
+        Dim plikDat = Sciezka("Archiwum\Iching.dat")
+        Dim dawny = IO.File.ReadAllBytes(plikDat)
+        Try
+            Dim teksty = Komunikaty(
+                Sub()
+                    RzutyKomputerowe(ezo, "Czy warto?")
+                    ezo.mnuZapisz.PerformClick()
+                    ezo.mnuAnaliza.PerformClick()
+                    ' Archiwum from the analysis: the archive on screen, the analysis gone from it.
+                    Assert.True(ezo.mnuArch.Visible)
+                    ezo.mnuArch.PerformClick()
+                    Assert.True(Czekaj(Function() NaEkranie(Forms.frmArch_YiJing) And Not NaEkranie(Forms.frmIcing), 5))
+                    ' Odtwórz gives the restored analysis with its menu, and Wykreśl its chart.
+                    ezo.mnuOdtwórz.PerformClick()
+                    Assert.True(Czekaj(Function() NaEkranie(Forms.frmIcing), 5))
+                    Assert.Equal("Icing", forma)
+                    Wykresl(ezo)
+                    ezo.mnuMenu.PerformClick()
+                End Sub, DialogResult.Yes)
+            Assert.Equal({"Czy na pewno chcesz zapisać dywinację do archiwum ?", "Dywinacja została zapisana w archiwum"}, teksty)
+            Assert.True(ezo.MenuEzo1.Visible)
+        Finally
+            IO.File.WriteAllBytes(plikDat, dawny)
+        End Try
+    End Sub
+
 End Class
