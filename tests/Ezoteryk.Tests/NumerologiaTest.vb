@@ -346,12 +346,7 @@ Public Class NumerologiaTest
         Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1 And Forms.frmEzo.MenuEzo1.Enabled, 30))
         Dim ezo = Forms.frmEzo
         ' A Yi Jing chart, not saved, offers Archiwum; Menu goes back to the main menu.
-        ezo.mnuIcing.PerformClick()
-        ezo.mnuDewRzutyKomp.PerformClick()
-        Forms.frmIching.txtPytanie.Text = "Czy warto?"
-        Forms.frmIching.cmdOK.PerformClick()
-        Assert.True(Czekaj(Function() Not Forms.frmIching.cmdOK.Visible, 30))
-        ezo.mnuWykresl.PerformClick()
+        WykresYiJing()
         Assert.True(Czekaj(Function() ezo.mnuArch.Visible AndAlso Not wloz, 20))
         ezo.mnuMenu.PerformClick()
 

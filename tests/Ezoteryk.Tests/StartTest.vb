@@ -75,12 +75,7 @@ Public Class StartTest
             DywinacjaYiJing(1)
             Assert.Empty(Bledy(
                 Sub()
-                    ezo.mnuIcing.PerformClick()
-                    ezo.mnuDewRzutyKomp.PerformClick()
-                    Forms.frmIching.txtPytanie.Text = "Czy warto?"
-                    Forms.frmIching.cmdOK.PerformClick()
-                    Assert.True(Czekaj(Function() Not Forms.frmIching.cmdOK.Visible, 30))
-                    ezo.mnuWykresl.PerformClick()
+                    WykresYiJing()
                     ' Archiwum from the chart, then Menu.
                     ezo.mnuArch.PerformClick()
                     Assert.True(Forms.frmArch_YiJing.Visible)

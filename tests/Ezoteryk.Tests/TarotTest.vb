@@ -69,6 +69,18 @@ Public Class TarotTest
         Assert.Equal("Talia Tarota [ 0]", t.cboRozkład.Text)
     End Sub
 
+    ''' <summary>"Wróżba z jednej karty" asked, mixed, shuffled and folded, then Rozłóż.</summary>
+    Private Shared Sub JednaKarta(t As frmTarot)
+        NowaSesja(t)
+        t.cboRozkład.SelectedItem = "Wrózby  [16]"
+        t.cboUkład.SelectedItem = "Wróżba z jednej karty [ 1]"
+        t.txtPytanie.Text = "Czy wyjadę w tym roku?"
+        t.cmdMieszaj.PerformClick()
+        t.cmdTasuj.PerformClick()
+        t.cmdZłóż.PerformClick()
+        t.cmdRozkład.PerformClick()
+    End Sub
+
     <Fact>
     Sub Cztery_karty_z_sygnifikatorem_z_Arkanow_ulozone_kolejno_i_karta_w_powiekszeniu()
         WTarocie("L",
@@ -206,14 +218,7 @@ Public Class TarotTest
         Try
             WTarocie("P",
                 Sub(t)
-                    NowaSesja(t)
-                    t.cboRozkład.SelectedItem = "Wrózby  [16]"
-                    t.cboUkład.SelectedItem = "Wróżba z jednej karty [ 1]"
-                    t.txtPytanie.Text = "Czy wyjadę w tym roku?"
-                    t.cmdMieszaj.PerformClick()
-                    t.cmdTasuj.PerformClick()
-                    t.cmdZłóż.PerformClick()
-                    t.cmdRozkład.PerformClick()
+                    JednaKarta(t)
                     Forms.frmEzo.mnuLosuj.PerformClick()
                     ' The chart and back: frm1 is an MDI child before its first Show, so its window is
                     ' made once (made again, under Mono the closed form gets the old one's messages).
@@ -371,14 +376,7 @@ Public Class TarotTest
         Try
             WTarocie("P",
                 Sub(t)
-                    NowaSesja(t)
-                    t.cboRozkład.SelectedItem = "Wrózby  [16]"
-                    t.cboUkład.SelectedItem = "Wróżba z jednej karty [ 1]"
-                    t.txtPytanie.Text = "Czy wyjadę w tym roku?"
-                    t.cmdMieszaj.PerformClick()
-                    t.cmdTasuj.PerformClick()
-                    t.cmdZłóż.PerformClick()
-                    t.cmdRozkład.PerformClick()
+                    JednaKarta(t)
                     Forms.frmEzo.mnuKolejne.PerformClick()
                     Assert.Equal(250, Forms.frmCiagnij.Timer1.Interval)
                     Assert.True(Czekaj(Function() ikk = 1, 10))

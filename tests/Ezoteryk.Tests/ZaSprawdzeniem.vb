@@ -239,6 +239,16 @@ Module ZaSprawdzeniem
         Return warunek()
     End Function
 
+    ''' <summary>Yi Jing -> Rzuty komputerowe: "Czy warto?", the six throws, then Wykreśl.</summary>
+    Sub WykresYiJing()
+        Forms.frmEzo.mnuIcing.PerformClick()
+        Forms.frmEzo.mnuDewRzutyKomp.PerformClick()
+        Forms.frmIching.txtPytanie.Text = "Czy warto?"
+        Forms.frmIching.cmdOK.PerformClick()
+        Assert.True(Czekaj(Function() Not Forms.frmIching.cmdOK.Visible, 30))
+        Forms.frmEzo.mnuWykresl.PerformClick()
+    End Sub
+
     Private Declare Function XOpenDisplay Lib "libX11.so.6" (nazwa As IntPtr) As IntPtr
     Private Declare Function XGetWindowAttributes Lib "libX11.so.6" (ekran As IntPtr, okno As IntPtr, atrybuty As Byte()) As Integer
     Private ekranX As IntPtr
