@@ -41,6 +41,10 @@ Partial Public Class frmEzo
             frmArch_Numer.Close()
         ElseIf forma = "Arch_Projekt" Then
             frmArch_Projekt.Close()
+        ElseIf forma = "Projekt" Then
+            ' A reading of a designed spread: left open, the next restore reused it without its
+            ' Load and Activated, and its chart drew nothing.
+            frmProjekt.Close()
         ElseIf forma = "Runy" Then
             frmRuny.Close()
         ElseIf forma = "Runy0" Then

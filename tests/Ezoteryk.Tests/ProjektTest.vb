@@ -395,12 +395,48 @@ Public Class ProjektTest
                 Assert.True(NaEkranie(Forms.frmProjekt))
                 Assert.Empty(Krok(Sub() ezo.mnuNastepny.PerformClick()))
                 Assert.DoesNotContain(Application.OpenForms.OfType(Of frmProjekt), Function(f) NaEkranie(f))
-                Krok(Sub() ezo.mnuMenu.PerformClick())
+                ' Następny hides Menu: the user leaves the new reading's form by its Zamknij.
+                Assert.False(ezo.mnuMenu.Visible)
+                Dim wyjscie = If(pozycja Is ezo.mnuArch_Karty, Forms.frmKarty.cmdExit, Forms.frmTarot.cmdExit)
+                Assert.True(wyjscie.Visible AndAlso wyjscie.Enabled)
+                Assert.Empty(Krok(Sub() wyjscie.PerformClick()))
+                Assert.Equal("Menu", forma)
             Next
         Finally
             For Each plik In archiwa
                 If plik.Value Is Nothing Then IO.File.Delete(Sciezka("Archiwum\" & plik.Key)) Else IO.File.WriteAllBytes(Sciezka("Archiwum\" & plik.Key), plik.Value)
             Next
+            Zamknij()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Odtworzony_tarot_projektowany_po_Menu_odtwarza_sie_i_rysuje_znowu()
+        Otworz()
+        Dim archiwum = If(IO.File.Exists(Sciezka("Archiwum\Tarot.dat")), IO.File.ReadAllBytes(Sciezka("Archiwum\Tarot.dat")), Nothing)
+        Try
+            Dim ezo = Forms.frmEzo
+            Dim p = Projektuj("mnuProjektDuze_Click", Nazwa("Krzyż"), 3, "Los")
+            Krok(Sub() p.cmdZapisz.PerformClick())
+            Krok(Sub() p.cmdZamknij.PerformClick())
+            Dim nr = FreeFile()
+            IO.File.WriteAllBytes(Sciezka("Archiwum\Tarot.dat"), {})
+            FileOpen(nr, Sciezka("Archiwum\Tarot.dat"), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(New TarotInfo))
+            FilePut(nr, New TarotInfo("   1", "Czy zdam?" & Space(55), "01.02.2025  10:11", "17", Right(" " & Rekordy("ProjektTarotD.dat", 3200), 2), "D", "L", "R", "  1 -2  3", "P"), 1)
+            FileClose(nr)
+            ' Restored, drawn and back, then Menu; restored and drawn again: the spread comes anew.
+            For Each raz In {1, 2}
+                Krok(Sub() ezo.mnuArch_Tarot.PerformClick())
+                Krok(Sub() ezo.mnuOdtwórz.PerformClick())
+                Assert.Equal("Projekt", forma)
+                Krok(Sub() ezo.mnuWykresl.PerformClick())
+                Assert.True(Czekaj(Function() Not wloz, 20))
+                Krok(Sub() ezo.mnuPowrot.PerformClick())
+                Assert.True(ezo.mnuMenu.Visible)
+                Krok(Sub() ezo.mnuMenu.PerformClick())
+            Next
+        Finally
+            If archiwum Is Nothing Then IO.File.Delete(Sciezka("Archiwum\Tarot.dat")) Else IO.File.WriteAllBytes(Sciezka("Archiwum\Tarot.dat"), archiwum)
             Zamknij()
         End Try
     End Sub
