@@ -134,6 +134,8 @@ Partial Public Class frmEzo
         MsgBox("Przekopiowano pliki archiwizacyjne z folderu Backup do folderów programu Ezoteryk", MsgBoxStyle.Information,
       "Kopiowanie archiwizacyjnych plików z folderu Backup Ezoteryka")
         Cursor = Cursors.Default
+        ' A list brought back from Backup is offered in the archive at once, not only after a restart.
+        SpisyOsob()
 
         '--------------------------- wczytywanie pliku archiwizacyjnego z folderu Backup ------------------
         'wczytywanie osoby pierwszej archiwizowanej (to tak prosto jest w numerze potem i bez petli, bo jeden plik archiwizowany ) (prawdziwe pliki sa archiwizowane w folderze osoby, ktore sa juz w Archiwum.exe sa prawdziwe a tu te wczytywane sa tylko numerycznie jako kopia archiwizyjna do odczytu
@@ -180,6 +182,24 @@ Partial Public Class frmEzo
     End Sub
 
 #Region "Kopiowanie Danych do danego folderu plików archiwizacyjnych dla programu Ezoteryk"
+    ''' <summary>
+    ''' Lists Osoby's person lists again as Main does at start (spistemat(1 to spistem); the list in
+    ''' use, spistemat(0), stays), so the lists a restore brought back are offered.
+    ''' </summary>
+    Private Sub SpisyOsob()
+        Dim licz As Byte
+        Dim pliki() As String = System.IO.Directory.GetFiles(Application.StartupPath & "\Osoby")
+        Array.Sort(pliki)
+        For Each plik As String In pliki
+            zet = FileLen(plik) / 238
+            If LCase(System.IO.Path.GetExtension(plik)) = ".dat" And zet = Int(zet) Then
+                licz = licz + 1
+                spistemat(licz) = System.IO.Path.GetFileNameWithoutExtension(plik)
+            End If
+        Next plik
+        spistem = licz
+    End Sub
+
     ''' <summary>Closes the archive browsed last (file_num) and the name lists, and frees their numbers.</summary>
     Private Sub ZamknijArchiwumIImiona()
         For Each nr In {file_num, Imiona_mNum, Imiona_kNum, Bierzmo_mNUm, Bierzmo_kNum}
@@ -393,6 +413,8 @@ Partial Public Class frmEzo
 
         MsgBox("Przekopiowano pliki archiwizacyjne z folderu C:\Ezoteryk_Kopia_Danych", MsgBoxStyle.Information,
         "Kopiowanie archiwizacyjnych plików z folderu zewnętrznego")
+        ' So is a list brought back from the outside folder.
+        SpisyOsob()
 
         ' Reopens the record file the same way as after the Backup restore, so LastRecord and
         ' CurrentRecord match the newly copied data.

@@ -477,4 +477,29 @@ Public Class NarzedziaTest
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A person list that Wczytanie brings back from Backup is offered in Archiwum -> Numerologia
+    ''' at once, not only after a restart.
+    ''' </summary>
+    <Fact>
+    Sub Spis_osob_wczytany_z_Backup_jest_w_archiwum()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        Dim ezo = Forms.frmEzo
+        Directory.CreateDirectory(Sciezka("Backup\Osoby"))
+        File.Copy(Sciezka("Osoby\Demo.dat"), Sciezka("Backup\Osoby\Z kopii.dat"))
+        Try
+            Assert.True(ezo.mnuBackupWczyt.Available And ezo.mnuBackupWczyt.Enabled)
+            Komunikaty(Sub() ezo.mnuBackupWczyt.PerformClick(), DialogResult.No)
+            Assert.Empty(Komunikaty(Sub() ezo.mnuNumerologia.PerformClick()))
+            Assert.Contains("Z kopii", Forms.frmArch_Numer.cboBaza.Items.Cast(Of String))
+            ezo.mnuMenu.PerformClick()
+        Finally
+            File.Delete(Sciezka("Osoby\Z kopii.dat"))
+            For Each folder In {"Backup", "Kopia"}
+                If Directory.Exists(Sciezka(folder)) Then Directory.Delete(Sciezka(folder), True)
+            Next
+        End Try
+    End Sub
+
 End Class
