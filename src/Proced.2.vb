@@ -128,7 +128,8 @@ Partial Module Proced
                                 sciezynka = sciezynka & "_wykreśl przed analizą"
                             End If
                         Else
-                            If pdf Then
+                            ' A screen copy is named as the print, as before the analysis.
+                            If pdf Or kopiaakt > 0 Then
                                 sciezynka = sciezynka & "_po analizie"
                             Else
                                 sciezynka = sciezynka & "_wykreśl po analizie"

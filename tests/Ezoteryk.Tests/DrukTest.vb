@@ -362,4 +362,31 @@ Public Class DrukTest
         End Try
     End Sub
 
+    <Fact>
+    Sub Kopia_wykresu_Yi_Jing_po_analizie_nazwana_jak_wydruk()
+        Dim ezo = Menu()
+        Dim okno As Form = Nothing
+        Try
+            Assert.Empty(Komunikaty(Sub()
+                                        WykresYiJing()
+                                        Czekaj(Function() Not wloz, 20)
+                                        ezo.mnuPowrot.PerformClick()
+                                        ezo.mnuAnaliza.PerformClick()
+                                        ezo.mnuWykresl.PerformClick()
+                                        Czekaj(Function() Not wloz, 20)
+                                    End Sub))
+            Assert.True(ezo.mnuKopia.Visible And ezo.mnuKopia.Enabled)
+            Assert.Empty(Komunikaty(Sub() ezo.mnuKopia.PerformClick()))
+            okno = Application.OpenForms.OfType(Of frmMala).Single(Function(f) f.Text.StartsWith(kopia & "   "))
+            ' As before the analysis, the copy has the print's name, without "wykreśl".
+            Assert.StartsWith(Sciezka("Kopie ekranowe").Replace("\", "/") & "/Yi Jing_Rzuty monetami komputerowe_po analizie_", kopiaHor(kopia))
+        Finally
+            If okno IsNot Nothing Then okno.Close()
+            Komunikaty(Sub() ezo.mnuMenu.PerformClick())
+            For n = 1 To kopia
+                File.Delete(Sciezka("druk" & n & ".prn"))
+            Next
+        End Try
+    End Sub
+
 End Class
