@@ -117,13 +117,16 @@ Partial Module Proced
 
         If horoskop = "runy" Then
             horost = "R U N Y      " & UCase(układ)
-        ElseIf forma = "Tarot" Then
+        ' A reading restored from the archive is drawn from its spread's form (forma "Uklad2" and
+        ' the like): it keeps the tarot's title.
+        ElseIf forma = "Tarot" Or horoskop = "tarot" Then
             Dim nazwatalii As String = UCase(układTarota)
             ' The default text is written back into the global question, not only into the title.
             If pytanko = vbNullString Then pytanko = "nie zadano"
             horost = "T A R O T      " & nazwatalii & "   Pytanie: " & pytanko & "   Data: " & datadew
             If wlasny Or los = "W" Then horost = horost & " - KARTY WŁASNE"
-        ElseIf forma = "Iching" Then
+        ' The analysis (frmIcing) has the title of its throws.
+        ElseIf forma = "Iching" Or forma = "Icing" Then
             If aw = "ze" Then
                 horost = "Z E G A R"
             ElseIf aw = "zg" Then

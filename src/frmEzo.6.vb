@@ -507,6 +507,9 @@ Partial Public Class frmEzo
     Private Sub mnuAnalizuj_Click(sender As Object, e As EventArgs) Handles mnuAnaliza.Click
 
         Me.Hide()
+        ' An MDI child before it is shown: made one in its Load, under Mono a stray black window
+        ' was left, which covered the chart of a later Wykreśl and its Obraz.
+        frmIcing.MdiParent = Me
         ' This form is shown before frmIcing: Mono leaves hidden a child shown again while its
         ' parent is hidden.
         If wyrazik = "frm1" Then

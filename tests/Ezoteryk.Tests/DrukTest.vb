@@ -378,6 +378,8 @@ Public Class DrukTest
             Assert.True(ezo.mnuKopia.Visible And ezo.mnuKopia.Enabled)
             Assert.Empty(Komunikaty(Sub() ezo.mnuKopia.PerformClick()))
             okno = Application.OpenForms.OfType(Of frmMala).Single(Function(f) f.Text.StartsWith(kopia & "   "))
+            ' The copy's window is titled with the reading, as the analysis is.
+            Assert.Equal(kopia & "   EZOTERYK 2.0 DEMO      R Z U T Y   T R Z E M A   M O N E T A M I", okno.Text)
             ' As before the analysis, the copy has the print's name, without "wykreśl".
             Assert.StartsWith(Sciezka("Kopie ekranowe").Replace("\", "/") & "/Yi Jing_Rzuty monetami komputerowe_po analizie_", kopiaHor(kopia))
         Finally
@@ -386,6 +388,73 @@ Public Class DrukTest
             For n = 1 To kopia
                 File.Delete(Sciezka("druk" & n & ".prn"))
             Next
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Obraz_wykresu_Yi_Jing_z_analizy_nie_jest_czarny()
+        Dim ezo = Menu()
+        Try
+            Assert.Empty(Komunikaty(Sub()
+                                        WykresYiJing()
+                                        Czekaj(Function() Not wloz, 20)
+                                        ezo.mnuPowrot.PerformClick()
+                                        ezo.mnuAnaliza.PerformClick()
+                                        ezo.mnuWykresl.PerformClick()
+                                        Czekaj(Function() Not wloz, 20)
+                                    End Sub))
+            Assert.True(ezo.mnuObraz.Visible And ezo.mnuObraz.Enabled)
+            Const komunikat = "Obraz zapisano w pliku "
+            Dim teksty = Komunikaty(Sub() ezo.mnuObraz.PerformClick())
+            Assert.Equal(1, teksty.Count)
+            Using obraz As New Bitmap(teksty(0).Substring(komunikat.Length))
+                ' The chart, on white, where frm1 shows within the main window: no black window over it.
+                Dim czarne = 0, wszystkie = 0
+                For x As Integer = 0 To 770 Step 7
+                    For y As Integer = 40 To 560 Step 7
+                        Dim barwa = obraz.GetPixel(x, y)
+                        wszystkie += 1
+                        If barwa.R < 10 And barwa.G < 10 And barwa.B < 10 Then czarne += 1
+                    Next
+                Next
+                Assert.True(czarne < wszystkie \ 10, czarne & " of " & wszystkie & " black")
+            End Using
+        Finally
+            Komunikaty(Sub() ezo.mnuMenu.PerformClick())
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Kopia_wykresu_odtworzonego_rozkladu_Tarota_nosi_jego_tytul()
+        Dim ezo = Menu()
+        Dim plik = Sciezka("Archiwum\Tarot.dat")
+        Dim dawny = If(File.Exists(plik), File.ReadAllBytes(plik), Nothing)
+        File.WriteAllBytes(plik, {})
+        Dim nr = FreeFile()
+        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(New TarotInfo))
+        FilePut(nr, New TarotInfo("   1", "Czy zdam egzamin?" & Space(47), "01.02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P"), 1)
+        FileClose(nr)
+        Dim okno As Form = Nothing
+        Try
+            Assert.Empty(Komunikaty(Sub()
+                                        ezo.mnuArch_Tarot.PerformClick()
+                                        ezo.mnuOdtwórz.PerformClick()
+                                        ezo.mnuWykresl.PerformClick()
+                                        Czekaj(Function() Not wloz, 20)
+                                    End Sub))
+            ' The chart keeps the reading's title, which its copy's window takes.
+            Assert.StartsWith("EZOTERYK 2.0 DEMO      T A R O T      CZTERY KARTY   Pytanie: Czy zdam egzamin?", ezo.Text)
+            Assert.True(ezo.mnuKopia.Visible And ezo.mnuKopia.Enabled)
+            Assert.Empty(Komunikaty(Sub() ezo.mnuKopia.PerformClick()))
+            okno = Application.OpenForms.OfType(Of frmMala).Single(Function(f) f.Text.StartsWith(kopia & "   "))
+            Assert.Equal(kopia & "   " & ezo.Text, okno.Text)
+        Finally
+            If okno IsNot Nothing Then okno.Close()
+            Komunikaty(Sub() ezo.mnuMenu.PerformClick())
+            For n = 1 To kopia
+                File.Delete(Sciezka("druk" & n & ".prn"))
+            Next
+            If dawny Is Nothing Then File.Delete(plik) Else File.WriteAllBytes(plik, dawny)
         End Try
     End Sub
 
