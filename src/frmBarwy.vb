@@ -16,9 +16,11 @@ Public Class frmBarwy
     ' Wczytywanie zmiennych kart z zapamietanej listy
     '****************************************************
     Private Sub wczytajBarwyLocal()
-        ' The order here sets the slot: control i is kept at index i + 15 of the shared karta
+        ' The order here sets the slot: control i is kept at index i + 16 of the shared karta
         ' arrays. Indices 12 to 35 must stay the 24 small card pictures, and frmBarwy_Resize must
         ' list the same 38 controls in the same order.
+        ' From 16, past slots 0 to 15 of frmUstawienia, which stays open behind this window: at
+        ' 15 picKolor1 took the place of its cmdAkceptuj, which its next Resize moved there.
         Dim tablica() As Control = New Control() _
         {Me.picKolor1, Me.picKolor2, Me.picKolor3, Me.picKolor4, Me.picKolor5, Me.picKolor6, _
          Me.cmdKolor1, Me.cmdKolor2, Me.cmdKolor3, Me.cmdKolor4, Me.cmdKolor5, Me.cmdKolor6, _
@@ -31,11 +33,11 @@ Public Class frmBarwy
         If blokuj Then
             Dim i As Short
             For i = 0 To 37
-                kartaL(i + 15) = tablica(i).Left
-                kartaT(i + 15) = tablica(i).Top
-                kartaW(i + 15) = tablica(i).Width
-                kartaH(i + 15) = tablica(i).Height
-                kartaF(i + 15) = tablica(i).Font.Size
+                kartaL(i + 16) = tablica(i).Left
+                kartaT(i + 16) = tablica(i).Top
+                kartaW(i + 16) = tablica(i).Width
+                kartaH(i + 16) = tablica(i).Height
+                kartaF(i + 16) = tablica(i).Font.Size
             Next
             blokuj = False
         End If
@@ -187,18 +189,18 @@ Public Class frmBarwy
                 If Not blokuj Then
                     Dim i As Short
                     For i = 0 To 37
-                        tablica(i).Left = CInt(kartaL(i + 15) * skalaX)
-                        tablica(i).Top = CInt(kartaT(i + 15) * skalaY)
+                        tablica(i).Left = CInt(kartaL(i + 16) * skalaX)
+                        tablica(i).Top = CInt(kartaT(i + 16) * skalaY)
                         ' skalowanie z wykładnikiem "w"
                         If i > 11 And i < 36 Then
-                            tablica(i).Width = CInt(kartaW(i + 15) * skalaY)
+                            tablica(i).Width = CInt(kartaW(i + 16) * skalaY)
                         Else
-                            tablica(i).Width = CInt(kartaW(i + 15) * skalaX)
+                            tablica(i).Width = CInt(kartaW(i + 16) * skalaX)
                         End If
-                        tablica(i).Height = CInt(kartaH(i + 15) * skalaY)
+                        tablica(i).Height = CInt(kartaH(i + 16) * skalaY)
                         ' The font is rebuilt from the stored size, so 15.75 at skalaY 1.5 gives
                         ' 23.625 points.
-                        tablica(i).Font = New Font(tablica(i).Font.Name, CSng(kartaF(i + 15) * skalaY), _
+                        tablica(i).Font = New Font(tablica(i).Font.Name, CSng(kartaF(i + 16) * skalaY), _
                           tablica(i).Font.Style, tablica(i).Font.Unit)
                     Next
                 End If

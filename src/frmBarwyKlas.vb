@@ -13,15 +13,16 @@ Public Class frmBarwyKlas
 
         'wczytanie standardowych wymiarów kontrolek
         If blokuj Then
-            ' Record each control's design geometry once, at slots 15 to 52 of the shared arrays
+            ' Record each control's design geometry once, at slots 16 to 53 of the shared arrays
             ' (38 controls). The order of kartaTab must match the list in frmBarwyKlas_Resize,
-            ' which reads the same slots back.
+            ' which reads the same slots back. Slots 0 to 15 are frmUstawienia's, open behind
+            ' this window (at 15 its cmdAkceptuj took picKolor1's place at its next Resize).
             For i As Int16 = 0 To kartaTab.Length - 1
-                kartaL(i + 15) = kartaTab(i).Left
-                kartaT(i + 15) = kartaTab(i).Top
-                kartaW(i + 15) = kartaTab(i).Width
-                kartaH(i + 15) = kartaTab(i).Height
-                kartaF(i + 15) = kartaTab(i).Font.Size
+                kartaL(i + 16) = kartaTab(i).Left
+                kartaT(i + 16) = kartaTab(i).Top
+                kartaW(i + 16) = kartaTab(i).Width
+                kartaH(i + 16) = kartaTab(i).Height
+                kartaF(i + 16) = kartaTab(i).Font.Size
             Next
             ' Clearing the flag stops later activations from overwriting the design values with
             ' already scaled sizes.
@@ -190,18 +191,18 @@ Public Class frmBarwyKlas
             ' not yet filled for this form then.
             If Not blokuj Then
                 For i As Int16 = 0 To kartaTab.Length - 1
-                    kartaTab(i).Left = kartaL(i + 15) * skalaX
-                    kartaTab(i).Top = kartaT(i + 15) * skalaY
+                    kartaTab(i).Left = kartaL(i + 16) * skalaX
+                    kartaTab(i).Top = kartaT(i + 16) * skalaY
                     ' Indices 12 to 35 are the 24 card images pic11 to pic64. Their width uses the
                     ' vertical scale so cards keep their proportions; the other controls stretch
                     ' horizontally.
                     If i > 11 And i < 36 Then
-                        kartaTab(i).Width = kartaW(i + 15) * skalaY
+                        kartaTab(i).Width = kartaW(i + 16) * skalaY
                     Else
-                        kartaTab(i).Width = kartaW(i + 15) * skalaX
+                        kartaTab(i).Width = kartaW(i + 16) * skalaX
                     End If
-                    kartaTab(i).Height = kartaH(i + 15) * skalaY
-                    kartaTab(i).Font = New Font(kartaTab(i).Font.Name, kartaF(i + 15) * skalaY,
+                    kartaTab(i).Height = kartaH(i + 16) * skalaY
+                    kartaTab(i).Font = New Font(kartaTab(i).Font.Name, kartaF(i + 16) * skalaY,
                         kartaTab(i).Font.Style, kartaTab(i).Font.Unit)
                 Next
             End If

@@ -37,9 +37,9 @@ Partial Public Class frmUstawienia
             frmEzo.Text = "EZOTERYK 2.0 DEMO      U S T A W I E N I A   S T A N D A R D O W E"
         Else
             frmEzo.Text = "EZOTERYK 2.0 DEMO      U S T A W I E N I A   U Ż Y T K O W N I K A"
-            ' In user mode every activation re-applies the saved colours and office format from
-            ' iDruk. Any choice changed on screen but not yet saved is replaced when the window is
-            ' reactivated. Codes "1" to "6" must stay in step with the same mapping in Load.
+            ' In user mode every activation re-applies the saved colours from iDruk, which frmBarwy
+            ' and frmBarwyKlas have just saved. Codes "1" to "6" must stay in step with the same
+            ' mapping in Load.
             If iDruk(7) = "1" Then
                 cmdTarotKolor.BackColor = Color.DarkGreen
                 cmdTarotKolor.Text = "Wybór koloru tła rozkładów Tarota: 1"
@@ -78,12 +78,9 @@ Partial Public Class frmUstawienia
                 cmdKartyKolor.BackColor = Color.Black
                 cmdKartyKolor.Text = "Wybór koloru tła rozkładów Kart: 6"
             End If
-            ' Any value other than "T" selects optOpen, including an empty entry.
-            If iDruk(23) = "T" Then
-                optWord.Checked = True
-            Else
-                optOpen.Checked = True
-            End If
+            ' The office format is not read again here: Load sets it from iDruk(23), and read at
+            ' each activation it undid the user's choice, not yet accepted, on the way back from
+            ' the colour windows.
         End If
         ' Runs after the colour buttons are updated, so the geometry capture sees the form in its
         ' final state for this activation.

@@ -74,6 +74,9 @@ Partial Public Class frmUstawienia
         ' The slot takes the last character of the button caption, so the caption must end with
         ' the colour code. An empty caption gives an empty string.
         iDruk(7) = Microsoft.VisualBasic.Right(cmdTarotKolor.Text, 1)
+        ' The readings take the accepted background at once, as after frmBarwy's Akceptuj: the
+        ' standard settings' colour was saved, but the user's stayed on till the next start.
+        tlo = CByte(iDruk(7)) : WczytajTlo()
 
         If optAD.Checked = True Then
             ' talia is overwritten by the card deck choice below whenever one of opt24, opt32 or
@@ -104,6 +107,7 @@ Partial Public Class frmUstawienia
         End If
 
         iDruk(10) = Microsoft.VisualBasic.Right(cmdKartyKolor.Text, 1)
+        tloK = CByte(iDruk(10)) : WczytajTloK()
 
         If opt24.Checked = True Then
             talkar = "2"
@@ -242,16 +246,15 @@ Partial Public Class frmUstawienia
         '** Zapis ustawień do txt
         ZapiszUstawienia()
 
-        ' The main window and its menu are shown again after this form closes.
+        ' The main window and its menu are shown again after this form closes, by wczytajMenu:
+        ' shown alone, the menu kept the settings' title and forma "Ustaw".
         Me.Close()
-        frmEzo.MenuEzo1.Show()
-        frmEzo.Show()
+        Call wczytajMenu()
     End Sub
 
     Private Sub cmdAnuluj_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdAnuluj.Click
         Me.Close()
-        frmEzo.MenuEzo1.Show()
-        frmEzo.Show()
+        Call wczytajMenu()
     End Sub
 
     ''' <summary>

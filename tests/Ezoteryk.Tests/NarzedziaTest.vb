@@ -390,7 +390,7 @@ Public Class NarzedziaTest
             File.WriteAllText(ustaw, bylo)
             CzytajUstawienia()
             ZaSprawdzeniem.Ustawienia()
-            ' Accepting leaves the settings' title over the menu; back to the menu proper.
+            ' Back to the menu, should the test have stopped in the settings.
             wczytajMenu()
         End Try
     End Sub
@@ -474,6 +474,94 @@ Public Class NarzedziaTest
             Assert.Equal(ustawienia, File.ReadAllText(Path.Combine(kopia, "ustaw.txt")))
         Finally
             Directory.Delete(kopia, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The colour windows keep their layout past frmUstawienia's, which waits behind them: after
+    ''' them, a resize of the main window leaves Akceptuj where it was.
+    ''' </summary>
+    <Fact>
+    Sub Po_wyborze_koloru_tla_Akceptuj_Ustawien_zostaje_na_miejscu()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        Dim ustaw = Sciezka("ustaw.txt")
+        Dim bylo = File.ReadAllText(ustaw)
+        Try
+            Forms.frmEzo.mnuWlasne.PerformClick()
+            Dim u = Forms.frmUstawienia
+            Dim miejsce = u.cmdAkceptuj.Bounds
+            u.cmdTarotKolor.PerformClick()
+            Forms.frmBarwy.cmdAkceptuj.PerformClick()
+            u.cmdKartyKolor.PerformClick()
+            Forms.frmBarwyKlas.cmdAnuluj.PerformClick()
+            Forms.frmEzo.Width += 10
+            Forms.frmEzo.Width -= 10
+            Assert.Equal(miejsce, u.cmdAkceptuj.Bounds)
+            u.cmdAnuluj.PerformClick()
+        Finally
+            File.WriteAllText(ustaw, bylo)
+            CzytajUstawienia()
+            ZaSprawdzeniem.Ustawienia()
+            wczytajMenu()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Standardowe -> Akceptuj: the readings get the standard backgrounds at once, and the main
+    ''' menu comes back with its own title.
+    ''' </summary>
+    <Fact>
+    Sub Ustawienia_standardowe_zmieniaja_tla_od_razu_i_wracaja_do_menu()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        Dim ustaw = Sciezka("ustaw.txt")
+        Dim bylo = File.ReadAllText(ustaw)
+        Try
+            ' The user's backgrounds, as frmBarwy and frmBarwyKlas leave them.
+            tlo = 5 : WczytajTlo()
+            tloK = 6 : WczytajTloK()
+            Forms.frmEzo.mnuUstawNasze.PerformClick()
+            Assert.Empty(Komunikaty(Sub() Forms.frmUstawienia.cmdAkceptuj.PerformClick()))
+            Assert.Equal(CByte(3), tlo)
+            Assert.Equal(Color.MidnightBlue, wybraneTlo)
+            Assert.Equal(CByte(1), tloK)
+            Assert.Equal(Color.DarkGreen, wybraneTloK)
+            Assert.Equal("EZOTERYK 2.0 DEMO", Forms.frmEzo.Text)
+            Assert.Equal("Menu", forma)
+        Finally
+            File.WriteAllText(ustaw, bylo)
+            CzytajUstawienia()
+            ZaSprawdzeniem.Ustawienia()
+            wczytajMenu()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A choice made in Ustawienia użytkownika, not yet accepted, stays chosen on the way back
+    ''' from a colour window.
+    ''' </summary>
+    <Fact>
+    Sub Wybor_pakietu_biurowego_zostaje_po_oknie_koloru_tla()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        Dim ustaw = Sciezka("ustaw.txt")
+        Dim bylo = File.ReadAllText(ustaw)
+        Try
+            Forms.frmEzo.mnuWlasne.PerformClick()
+            Dim u = Forms.frmUstawienia
+            Assert.True(u.optWord.Checked)
+            u.optOpen.Checked = True
+            u.cmdTarotKolor.PerformClick()
+            Forms.frmBarwy.cmdAnuluj.PerformClick()
+            Assert.True(u.Visible)
+            Assert.True(u.optOpen.Checked)
+            u.cmdAnuluj.PerformClick()
+        Finally
+            File.WriteAllText(ustaw, bylo)
+            CzytajUstawienia()
+            ZaSprawdzeniem.Ustawienia()
+            wczytajMenu()
         End Try
     End Sub
 
