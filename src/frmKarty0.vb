@@ -129,6 +129,8 @@ Public Class frmKarty0
         ' card.
         Deklar.wybierz = False
 
+        ' The preview of the clicked card is hidden too; left open it stayed over frmKarty.
+        frmKarta.Hide()
         frmEzo.Hide()
         ' Close does not end this method. Everything below still runs after the form has closed.
         Me.Close()

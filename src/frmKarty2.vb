@@ -114,6 +114,8 @@ Public Class frmKarty2
         End If
         syg = index + 1
         wybierz = False
+        ' The preview of the clicked card is hidden too; left open it stayed over frmKarty.
+        frmKarta.Hide()
         ' frmEzo is hidden while this form closes, then shown again after frmKarty.
         frmEzo.Hide()
         Me.Close()

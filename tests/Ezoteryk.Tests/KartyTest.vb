@@ -448,4 +448,30 @@ Public Class KartyTest
         End Try
     End Sub
 
+    <Fact>
+    Sub Podglad_karty_wybranej_na_sygnifikatora_znika_z_okna_talii()
+        Dim bledy = OdMenu(
+            Sub()
+                ' The pointer on a card of the chooser shows it large; the click that picks it
+                ' brings back the deck window, which the preview no longer covers.
+                Dim f = OtworzKarty()
+                f.cmdWybór.PerformClick()
+                Najedz(Forms.frmKarty0.imgKarta9)
+                Assert.True(Forms.frmKarta.Visible)
+                Klik(Forms.frmKarty0.imgKarta9)
+                Assert.Equal(6S, syg)
+                Assert.True(f.Visible)
+                Assert.False(Forms.frmKarta.Visible)
+                ' So in frmKarty2, the chooser of the 24-card deck.
+                Komunikaty(Sub() f.opt24.Checked = True)
+                f.cmdWybór.PerformClick()
+                Najedz(Forms.frmKarty2.imgKarta5)
+                Assert.True(Forms.frmKarta.Visible)
+                Klik(Forms.frmKarty2.imgKarta5)
+                Assert.Equal(21S, syg)
+                Assert.False(Forms.frmKarta.Visible)
+            End Sub)
+        Assert.Empty(bledy)
+    End Sub
+
 End Class
