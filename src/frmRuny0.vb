@@ -100,6 +100,10 @@ Public Class frmRuny0
         ToolTip1.SetToolTip(imgRuna0, runa0.Item(index + 1) & " - " & runa0a.Item(index + 1) & _
                             "     (odwr.) - " & runa0b.Item(index + 1))
     End Sub
+    ' FEHU, the first rune, was the one not shown large under the mouse: it had no MouseMove.
+    Private Sub imgRuna0_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles imgRuna0.MouseMove
+        Call wyświetlRune()
+    End Sub
     Private Sub imgRuna1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgRuna1.MouseEnter
         index = 1
         ToolTip1.SetToolTip(imgRuna1, runa0.Item(index + 1) & " - " & runa0a.Item(index + 1) & _

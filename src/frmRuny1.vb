@@ -99,7 +99,9 @@ Public Class frmRuny1
         labelL(6) = 323
         labelT(6) = 58
         labelW(6) = 342
-        labelH(6) = 23
+        ' 30, not the designer's 23: Mono draws no line of the 18-point title in a label lower
+        ' than the line, so after Resize the layout's name was gone from the screen.
+        labelH(6) = 30
         blokuj = False
 
     End Sub
@@ -258,6 +260,9 @@ Public Class frmRuny1
         menuDrukHide()
         menuRuny()
         wczytajRunyLocal()
+        ' Resize lays the slots out: Runa Odyna after Trzy Norny stood at the right edge, where
+        ' Trzy Norny had put slot 0, as Mono raises no Resize when the form comes back at its size.
+        frmRuny1_Resize(Me, EventArgs.Empty)
 
         '-----------------------------Pytanie---------
         lblPytanie.Text = "Pytanie: " & pytanko

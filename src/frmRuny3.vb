@@ -155,7 +155,9 @@ Public Class frmRuny3
         labelL(8) = 328
         labelT(8) = 32
         labelW(8) = 342
-        labelH(8) = 23
+        ' 30, not the designer's 23: Mono draws no line of the 18-point title in a label lower
+        ' than the line, so after Resize the layout's name was gone from the screen.
+        labelH(8) = 30
         labelL(9) = 340
         labelT(9) = 55
         labelW(9) = 73

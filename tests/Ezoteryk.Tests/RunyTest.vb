@@ -415,4 +415,54 @@ Public Class RunyTest
         End Try
     End Sub
 
+    <Fact>
+    Sub Runa_Odyna_po_Trzech_Nornach_stoi_w_srodku()
+        Dim f = Runy()
+        Try
+            Rzut(f, "Czy zdam egzamin?", "Trzy Norny [ 2]", 3, "Wybierz trzy runy z 24 wyłożonych, klikając w nie myszą")
+            Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick())
+            Rzut(f, "Czy wyjadę?", "Runa Odyna [ 1]", 1, "Wybierz jedną runę z 24 wyłożonych, klikając w nią myszą")
+            ' Its one rune in the middle (kartaL 393), not where Trzy Norny put its first at 736.
+            Assert.Equal(CInt(393 * skalaX), Forms.frmRuny1.imgRuna0.Left)
+            Assert.Empty(bledy)
+        Finally
+            Menu()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Futhark_starszy_pokazuje_duza_pierwsza_rune_FEHU()
+        Dim f = Runy()
+        Try
+            Krok(Sub() f.cboUkłady.SelectedIndex = f.cboUkłady.Items.IndexOf("Futhark starszy [ 0]"))
+            Krok(Sub() f.cmdRozloz.PerformClick())
+            Krok(Sub() Najedz(Forms.frmRuny0.imgRuna0))
+            Assert.True(Forms.frmKamien.Visible)
+            Assert.Equal(runa0(1), Forms.frmKamien.lblNazwa.Text)
+            Krok(Sub() Wejdz(Forms.frmRuny0))
+            Assert.Empty(bledy)
+        Finally
+            Menu()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Tytul_ukladu_miesci_sie_w_swoim_polu()
+        Dim f = Runy()
+        Try
+            Rzut(f, "Czy wygram?", "Pięć run [ 7]", 5, "Wybierz pięć run z 24 wyłożonych, klikając w nie myszą")
+            ' Mono draws no text in a label lower than one line of its font: PIĘĆ RUN was not shown.
+            Dim tytul = Forms.frmRuny3.lblUkład
+            Assert.Equal("PIĘĆ RUN", tytul.Text)
+            Assert.True(tytul.Font.GetHeight() <= tytul.Height, tytul.Font.GetHeight().ToString & " > " & tytul.Height.ToString)
+            Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick())
+            Rzut(f, "Czy wyjadę?", "Runa Odyna [ 1]", 1, "Wybierz jedną runę z 24 wyłożonych, klikając w nią myszą")
+            tytul = Forms.frmRuny1.lblUkład
+            Assert.True(tytul.Font.GetHeight() <= tytul.Height, tytul.Font.GetHeight().ToString & " > " & tytul.Height.ToString)
+            Assert.Empty(bledy)
+        Finally
+            Menu()
+        End Try
+    End Sub
+
 End Class
