@@ -248,6 +248,10 @@ Public Class frmSygni0a
         ElseIf taliaTarota = "Z" Then
             lblCartamundi.Text = "Talia ""Złoty Tarot"" autorstwa tarocistki Oli i wróżbity Lumen, Copyright Studio Astropsychologii, Białystok 2015, www.studioastro.pl"
         End If
+        ' The cards are laid out here with the sizes just set: Resize came before Load (from the
+        ' designer's size and frmEzo's), with the shared karta arrays as another form or none left
+        ' them, and under Mono none comes after it (the first choice showed no cards at all).
+        frmSygni0a_Resize(Me, EventArgs.Empty)
 
     End Sub
     ''' <summary>

@@ -387,4 +387,28 @@ Public Class TarotTest
         End Try
     End Sub
 
+    <Fact>
+    Sub Okreslony_Arkan_pokazuje_wszystkie_karty_do_wyboru_od_pierwszego_razu()
+        WTarocie("Z",
+            Sub(t)
+                NowaSesja(t)
+                t.cboRozkład.SelectedItem = "Rozkłady ogólne [ 1]"
+                t.cboUkład.SelectedItem = "Cztery karty [ 2]"
+                ' The card places shared by the tarot's windows as at the program's start, before
+                ' any of them was opened.
+                Array.Clear(kartaL, 0, kartaL.Length) : Array.Clear(kartaT, 0, kartaT.Length)
+                Array.Clear(kartaW, 0, kartaW.Length) : Array.Clear(kartaH, 0, kartaH.Length)
+                t.optSygnifikator.Checked = True
+                t.cmdWybór0.PerformClick()
+                Dim g = Forms.frmSygni0a
+                Assert.True(NaEkranie(g))
+                ' The 22 major arcana, each in a place of its own.
+                Dim miejsca = Enumerable.Range(0, 22).Select(Function(n) CType(g.Controls.Find("ImgTarot" & n, True)(0), PictureBox).Bounds).ToList()
+                Assert.All(miejsca, Sub(m) Assert.True(m.Width > 40 And m.Height > 40 And miejsca.Where(Function(c) c.IntersectsWith(m)).Count() = 1, m.ToString()))
+                Kliknij(g.ImgTarot5)
+                Assert.Equal(6, Math.Abs(sygn))
+                t.cmdExit.PerformClick()
+            End Sub)
+    End Sub
+
 End Class
