@@ -131,8 +131,9 @@ Public Class FrmUklad1
         ' VB treats True as -1, so each comparison adds its number for a matching deck: "L" gives
         ' 272+8=280, "Z" gives 272+61=333, and any other deck keeps 272.
         kartaW(0) = 272 - 8 * (taliaTarota = "L") - 61 * (taliaTarota = "Z") : kartaH(0) = 475
-        ' For deck "L" the left edge becomes 88+4+30=122; other decks stay at 88.
-        kartaL(0) = 88 + 4 * (taliaTarota = "L") + 30 * (taliaTarota = "L") : kartaT(0) = 47
+        ' The wider card keeps its middle at 224, as the "P" card (88+272/2): "L" gives 88-4=84 and
+        ' "Z" gives 88-30=58 (30 was given to "L" as well, and the "Z" card reached the description).
+        kartaL(0) = 88 + 4 * (taliaTarota = "L") + 30 * (taliaTarota = "Z") : kartaT(0) = 47
         kartaW(1) = 479 : kartaH(1) = 44 : kartaL(1) = 430 : kartaT(1) = 59 'opis[1]
         kartaW(2) = 483 : kartaH(2) = 412 : kartaL(2) = 426 : kartaT(2) = 122
         rozkład() '--------------------------------- wczytanie definicji rozrzucenia do zmiennych pomocniczych

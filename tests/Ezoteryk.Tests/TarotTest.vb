@@ -411,4 +411,18 @@ Public Class TarotTest
             End Sub)
     End Sub
 
+    <Fact>
+    Sub Wrozba_z_jednej_karty_kladzie_karte_kazdej_talii_na_srodku_jej_miejsca()
+        For Each talia In {"L", "Z"}
+            WTarocie(talia,
+                Sub(t)
+                    JednaKarta(t)
+                    ' The card's middle at 224 design points, as the "P" card's (88 + 272 / 2).
+                    Assert.True(Forms.FrmUklad1.Visible)
+                    Assert.Equal(88 + 272 \ 2, kartaL(0) + kartaW(0) \ 2)
+                    Forms.frmEzo.mnuMenu.PerformClick()
+                End Sub)
+        Next
+    End Sub
+
 End Class
