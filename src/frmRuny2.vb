@@ -63,7 +63,9 @@ Public Class frmRuny2
         labelL(6) = 290
         labelT(6) = 45
         labelW(6) = 342
-        labelH(6) = 23
+        ' 30, not the designer's 23, as in frmRuny1: Mono draws no line of the 18-point title in a
+        ' lower label.
+        labelH(6) = 30
     End Sub
 
     Private Sub wstawRune()
@@ -193,6 +195,9 @@ Public Class frmRuny2
 
         ' Positions must be loaded before the loops below read the controls.
         wczytajRunyLocal()
+        ' Resize lays the form out from them, as in frmRuny1 and frmRuny3: Mono raises none after
+        ' this (the spread was wider than the window and the date cut off).
+        frmRuny2_Resize(Me, EventArgs.Empty)
         If wlasny = True Then
             For i As Short = 0 To k - 1
                 imgRuna(i).BorderStyle = BorderStyle.FixedSingle

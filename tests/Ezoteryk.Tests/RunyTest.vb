@@ -459,6 +459,12 @@ Public Class RunyTest
             Rzut(f, "Czy wyjadę?", "Runa Odyna [ 1]", 1, "Wybierz jedną runę z 24 wyłożonych, klikając w nią myszą")
             tytul = Forms.frmRuny1.lblUkład
             Assert.True(tytul.Font.GetHeight() <= tytul.Height, tytul.Font.GetHeight().ToString & " > " & tytul.Height.ToString)
+            ' Chusta Eddy's title too, laid out from its own places (290), not frmRuny1's (323).
+            Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick())
+            Rzut(f, "Czy wyjadę?", "Chusta Eddy [ 5]", 4, "Wybierz cztery runy z 24 wyłożonych, klikając w nie myszą")
+            tytul = Forms.frmRuny2.lblUkład
+            Assert.True(tytul.Font.GetHeight() <= tytul.Height, tytul.Font.GetHeight().ToString & " > " & tytul.Height.ToString)
+            Assert.Equal(CInt(290 * skalaX), tytul.Left)
             Assert.Empty(bledy)
         Finally
             Menu()
