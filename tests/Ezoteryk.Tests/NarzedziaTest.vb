@@ -503,33 +503,49 @@ Public Class NarzedziaTest
     End Sub
 
     ''' <summary>
-    ''' The colour windows keep their layout past frmUstawienia's, which waits behind them: after
-    ''' them, a resize of the main window leaves Akceptuj where it was.
+    ''' Runs a step of Ustawienia from the main menu and gives ustaw.txt and the settings in memory
+    ''' back afterwards.
     ''' </summary>
-    <Fact>
-    Sub Po_wyborze_koloru_tla_Akceptuj_Ustawien_zostaje_na_miejscu()
+    Private Shared Sub WUstawieniach(krok As Action)
         ZaSprawdzeniem.Start()
         Assert.True(MenuGotowe())
         Dim ustaw = Sciezka("ustaw.txt")
         Dim bylo = File.ReadAllText(ustaw)
         Try
-            Forms.frmEzo.mnuWlasne.PerformClick()
-            Dim u = Forms.frmUstawienia
-            Dim miejsce = u.cmdAkceptuj.Bounds
-            u.cmdTarotKolor.PerformClick()
-            Forms.frmBarwy.cmdAkceptuj.PerformClick()
-            u.cmdKartyKolor.PerformClick()
-            Forms.frmBarwyKlas.cmdAnuluj.PerformClick()
-            Forms.frmEzo.Width += 10
-            Forms.frmEzo.Width -= 10
-            Assert.Equal(miejsce, u.cmdAkceptuj.Bounds)
-            u.cmdAnuluj.PerformClick()
+            krok()
         Finally
             File.WriteAllText(ustaw, bylo)
             CzytajUstawienia()
             ZaSprawdzeniem.Ustawienia()
             wczytajMenu()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Ustawienia użytkownika and back from the colour windows: the colour windows keep their
+    ''' layout past frmUstawienia's, which waits behind them (after them, a resize of the main
+    ''' window leaves Akceptuj where it was), and a choice not yet accepted stays chosen.
+    ''' </summary>
+    <Fact>
+    Sub Po_oknach_koloru_tla_Ustawienia_zostaja_jak_byly()
+        WUstawieniach(
+            Sub()
+                Forms.frmEzo.mnuWlasne.PerformClick()
+                Dim u = Forms.frmUstawienia
+                Dim miejsce = u.cmdAkceptuj.Bounds
+                Assert.True(u.optWord.Checked)
+                u.optOpen.Checked = True
+                u.cmdTarotKolor.PerformClick()
+                Forms.frmBarwy.cmdAkceptuj.PerformClick()
+                Assert.True(u.Visible)
+                Assert.True(u.optOpen.Checked)
+                u.cmdKartyKolor.PerformClick()
+                Forms.frmBarwyKlas.cmdAnuluj.PerformClick()
+                Forms.frmEzo.Width += 10
+                Forms.frmEzo.Width -= 10
+                Assert.Equal(miejsce, u.cmdAkceptuj.Bounds)
+                u.cmdAnuluj.PerformClick()
+            End Sub)
     End Sub
 
     ''' <summary>
@@ -538,56 +554,20 @@ Public Class NarzedziaTest
     ''' </summary>
     <Fact>
     Sub Ustawienia_standardowe_zmieniaja_tla_od_razu_i_wracaja_do_menu()
-        ZaSprawdzeniem.Start()
-        Assert.True(MenuGotowe())
-        Dim ustaw = Sciezka("ustaw.txt")
-        Dim bylo = File.ReadAllText(ustaw)
-        Try
-            ' The user's backgrounds, as frmBarwy and frmBarwyKlas leave them.
-            tlo = 5 : WczytajTlo()
-            tloK = 6 : WczytajTloK()
-            Forms.frmEzo.mnuUstawNasze.PerformClick()
-            Assert.Empty(Komunikaty(Sub() Forms.frmUstawienia.cmdAkceptuj.PerformClick()))
-            Assert.Equal(CByte(3), tlo)
-            Assert.Equal(Color.MidnightBlue, wybraneTlo)
-            Assert.Equal(CByte(1), tloK)
-            Assert.Equal(Color.DarkGreen, wybraneTloK)
-            Assert.Equal("EZOTERYK 2.0 DEMO", Forms.frmEzo.Text)
-            Assert.Equal("Menu", forma)
-        Finally
-            File.WriteAllText(ustaw, bylo)
-            CzytajUstawienia()
-            ZaSprawdzeniem.Ustawienia()
-            wczytajMenu()
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' A choice made in Ustawienia użytkownika, not yet accepted, stays chosen on the way back
-    ''' from a colour window.
-    ''' </summary>
-    <Fact>
-    Sub Wybor_pakietu_biurowego_zostaje_po_oknie_koloru_tla()
-        ZaSprawdzeniem.Start()
-        Assert.True(MenuGotowe())
-        Dim ustaw = Sciezka("ustaw.txt")
-        Dim bylo = File.ReadAllText(ustaw)
-        Try
-            Forms.frmEzo.mnuWlasne.PerformClick()
-            Dim u = Forms.frmUstawienia
-            Assert.True(u.optWord.Checked)
-            u.optOpen.Checked = True
-            u.cmdTarotKolor.PerformClick()
-            Forms.frmBarwy.cmdAnuluj.PerformClick()
-            Assert.True(u.Visible)
-            Assert.True(u.optOpen.Checked)
-            u.cmdAnuluj.PerformClick()
-        Finally
-            File.WriteAllText(ustaw, bylo)
-            CzytajUstawienia()
-            ZaSprawdzeniem.Ustawienia()
-            wczytajMenu()
-        End Try
+        WUstawieniach(
+            Sub()
+                ' The user's backgrounds, as frmBarwy and frmBarwyKlas leave them.
+                tlo = 5 : WczytajTlo()
+                tloK = 6 : WczytajTloK()
+                Forms.frmEzo.mnuUstawNasze.PerformClick()
+                Assert.Empty(Komunikaty(Sub() Forms.frmUstawienia.cmdAkceptuj.PerformClick()))
+                Assert.Equal(CByte(3), tlo)
+                Assert.Equal(Color.MidnightBlue, wybraneTlo)
+                Assert.Equal(CByte(1), tloK)
+                Assert.Equal(Color.DarkGreen, wybraneTloK)
+                Assert.Equal("EZOTERYK 2.0 DEMO", Forms.frmEzo.Text)
+                Assert.Equal("Menu", forma)
+            End Sub)
     End Sub
 
 End Class

@@ -416,21 +416,6 @@ Public Class RunyTest
     End Sub
 
     <Fact>
-    Sub Runa_Odyna_po_Trzech_Nornach_stoi_w_srodku()
-        Dim f = Runy()
-        Try
-            Rzut(f, "Czy zdam egzamin?", "Trzy Norny [ 2]", 3, "Wybierz trzy runy z 24 wyłożonych, klikając w nie myszą")
-            Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick())
-            Rzut(f, "Czy wyjadę?", "Runa Odyna [ 1]", 1, "Wybierz jedną runę z 24 wyłożonych, klikając w nią myszą")
-            ' Its one rune in the middle (kartaL 393), not where Trzy Norny put its first at 736.
-            Assert.Equal(CInt(393 * skalaX), Forms.frmRuny1.imgRuna0.Left)
-            Assert.Empty(bledy)
-        Finally
-            Menu()
-        End Try
-    End Sub
-
-    <Fact>
     Sub Futhark_starszy_pokazuje_duza_pierwsza_rune_FEHU()
         Dim f = Runy()
         Try
@@ -446,25 +431,30 @@ Public Class RunyTest
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Casting after casting, each layout's form is laid out from its own places and its title fits
+    ''' its label (Mono draws no text in a label lower than one line of its font).
+    ''' </summary>
     <Fact>
-    Sub Tytul_ukladu_miesci_sie_w_swoim_polu()
+    Sub Kolejne_uklady_stoja_na_swoich_miejscach_z_tytulami()
         Dim f = Runy()
         Try
-            Rzut(f, "Czy wygram?", "Pięć run [ 7]", 5, "Wybierz pięć run z 24 wyłożonych, klikając w nie myszą")
-            ' Mono draws no text in a label lower than one line of its font: PIĘĆ RUN was not shown.
-            Dim tytul = Forms.frmRuny3.lblUkład
-            Assert.Equal("PIĘĆ RUN", tytul.Text)
-            Assert.True(tytul.Font.GetHeight() <= tytul.Height, tytul.Font.GetHeight().ToString & " > " & tytul.Height.ToString)
+            Dim miesci = Sub(tytul As Label) Assert.True(tytul.Font.GetHeight() <= tytul.Height, tytul.Font.GetHeight().ToString & " > " & tytul.Height.ToString)
+            Rzut(f, "Czy zdam egzamin?", "Trzy Norny [ 2]", 3, "Wybierz trzy runy z 24 wyłożonych, klikając w nie myszą")
             Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick())
             Rzut(f, "Czy wyjadę?", "Runa Odyna [ 1]", 1, "Wybierz jedną runę z 24 wyłożonych, klikając w nią myszą")
-            tytul = Forms.frmRuny1.lblUkład
-            Assert.True(tytul.Font.GetHeight() <= tytul.Height, tytul.Font.GetHeight().ToString & " > " & tytul.Height.ToString)
-            ' Chusta Eddy's title too, laid out from its own places (290), not frmRuny1's (323).
+            ' Its one rune in the middle (kartaL 393), not where Trzy Norny put its first at 736.
+            Assert.Equal(CInt(393 * skalaX), Forms.frmRuny1.imgRuna0.Left)
+            miesci(Forms.frmRuny1.lblUkład)
+            Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick())
+            Rzut(f, "Czy wygram?", "Pięć run [ 7]", 5, "Wybierz pięć run z 24 wyłożonych, klikając w nie myszą")
+            Assert.Equal("PIĘĆ RUN", Forms.frmRuny3.lblUkład.Text)
+            miesci(Forms.frmRuny3.lblUkład)
+            ' Chusta Eddy's title from its own places (290), not frmRuny1's (323).
             Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick())
             Rzut(f, "Czy wyjadę?", "Chusta Eddy [ 5]", 4, "Wybierz cztery runy z 24 wyłożonych, klikając w nie myszą")
-            tytul = Forms.frmRuny2.lblUkład
-            Assert.True(tytul.Font.GetHeight() <= tytul.Height, tytul.Font.GetHeight().ToString & " > " & tytul.Height.ToString)
-            Assert.Equal(CInt(290 * skalaX), tytul.Left)
+            miesci(Forms.frmRuny2.lblUkład)
+            Assert.Equal(CInt(290 * skalaX), Forms.frmRuny2.lblUkład.Left)
             Assert.Empty(bledy)
         Finally
             Menu()
