@@ -363,37 +363,9 @@ Public Class DrukTest
     End Sub
 
     <Fact>
-    Sub Kopia_wykresu_Yi_Jing_po_analizie_nazwana_jak_wydruk()
+    Sub Wykres_Yi_Jing_z_analizy_Obraz_nie_jest_czarny_a_Kopia_nazwana_jak_wydruk()
         Dim ezo = Menu()
         Dim okno As Form = Nothing
-        Try
-            Assert.Empty(Komunikaty(Sub()
-                                        WykresYiJing()
-                                        Czekaj(Function() Not wloz, 20)
-                                        ezo.mnuPowrot.PerformClick()
-                                        ezo.mnuAnaliza.PerformClick()
-                                        ezo.mnuWykresl.PerformClick()
-                                        Czekaj(Function() Not wloz, 20)
-                                    End Sub))
-            Assert.True(ezo.mnuKopia.Visible And ezo.mnuKopia.Enabled)
-            Assert.Empty(Komunikaty(Sub() ezo.mnuKopia.PerformClick()))
-            okno = Application.OpenForms.OfType(Of frmMala).Single(Function(f) f.Text.StartsWith(kopia & "   "))
-            ' The copy's window is titled with the reading, as the analysis is.
-            Assert.Equal(kopia & "   EZOTERYK 2.0 DEMO      R Z U T Y   T R Z E M A   M O N E T A M I", okno.Text)
-            ' As before the analysis, the copy has the print's name, without "wykreśl".
-            Assert.StartsWith(Sciezka("Kopie ekranowe").Replace("\", "/") & "/Yi Jing_Rzuty monetami komputerowe_po analizie_", kopiaHor(kopia))
-        Finally
-            If okno IsNot Nothing Then okno.Close()
-            Komunikaty(Sub() ezo.mnuMenu.PerformClick())
-            For n = 1 To kopia
-                File.Delete(Sciezka("druk" & n & ".prn"))
-            Next
-        End Try
-    End Sub
-
-    <Fact>
-    Sub Obraz_wykresu_Yi_Jing_z_analizy_nie_jest_czarny()
-        Dim ezo = Menu()
         Try
             Assert.Empty(Komunikaty(Sub()
                                         WykresYiJing()
@@ -419,8 +391,20 @@ Public Class DrukTest
                 Next
                 Assert.True(czarne < wszystkie \ 10, czarne & " of " & wszystkie & " black")
             End Using
+
+            Assert.True(ezo.mnuKopia.Visible And ezo.mnuKopia.Enabled)
+            Assert.Empty(Komunikaty(Sub() ezo.mnuKopia.PerformClick()))
+            okno = Application.OpenForms.OfType(Of frmMala).Single(Function(f) f.Text.StartsWith(kopia & "   "))
+            ' The copy's window is titled with the reading, as the analysis is.
+            Assert.Equal(kopia & "   EZOTERYK 2.0 DEMO      R Z U T Y   T R Z E M A   M O N E T A M I", okno.Text)
+            ' As before the analysis, the copy has the print's name, without "wykreśl".
+            Assert.StartsWith(Sciezka("Kopie ekranowe").Replace("\", "/") & "/Yi Jing_Rzuty monetami komputerowe_po analizie_", kopiaHor(kopia))
         Finally
+            If okno IsNot Nothing Then okno.Close()
             Komunikaty(Sub() ezo.mnuMenu.PerformClick())
+            For n = 1 To kopia
+                File.Delete(Sciezka("druk" & n & ".prn"))
+            Next
         End Try
     End Sub
 
