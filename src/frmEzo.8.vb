@@ -21,9 +21,11 @@ Partial Public Class frmEzo
             menuDrukHide()
             If horoskop = "icing" Then
                 menuIcing()
-                ' Shown after this form: Mono leaves hidden a child shown while its parent is hidden.
+                ' The throws or the analysis are shown after this form: Mono leaves hidden a child
+                ' shown while its parent is hidden.
+                Me.Show()
                 If forma = "Iching" Then
-                    Me.Show() : frmIching.Show()
+                    frmIching.Show()
                     ' Analysis is hidden for aw = "ze". mnuPo and mnuPrzed are shown only for aw =
                     ' "zg", and przemiana selects which one, so at most one of them appears.
                     mnuAnaliza.Visible = (aw <> "ze")
@@ -35,7 +37,7 @@ Partial Public Class frmEzo
                 ElseIf forma = "Icing" Then
                     ' Mono raises no Activated for the analysis, which stayed the active child behind
                     ' the chart, so its handler, which gives it its menu (Powrót), is called here.
-                    Me.Show() : frmIcing.Show() : frmIcing.frmIcing_Activated(Nothing, Nothing)
+                    frmIcing.Show() : frmIcing.frmIcing_Activated(Nothing, Nothing)
                 End If
                 mnuInterpretuj.Visible = opisicing
                 mnuInterpretuj.Enabled = (aw <> "ze")
