@@ -834,7 +834,7 @@ korespondencja. Niedalekie podróże, rodzeństwo, krewni, sąsiedzi, " &
         ' text. The same house text occurs at 4, 16 and 27, so an edit to one copy has to be
         ' repeated in the other two.
         alch(14, 23, 4) =
-        "Teraźniejszość: dom 4 - dom 4 - Bliższa rodzina, przede wszystkim rodzice, dziadkowie, dom rodzinny " &
+        "Teraźniejszość: dom 4 - Bliższa rodzina, przede wszystkim rodzice, dziadkowie, dom rodzinny " &
         "i dom założony. Poczucie ciągłości i przyna-
 leżności rodowej, majątek rodzinny, nieruchomości, " &
         "legaty. Choroby żołądka i płuc, bronchit."
@@ -897,7 +897,7 @@ korespondencja. Niedalekie podróże, rodzeństwo, krewni, sąsiedzi, " &
         "znajomi. Choroby ramion, rąk, pleców, klatki " &
         "piersiowej."
         alch(14, 23, 16) =
-        "Przyczyny obecnej sytuacji: dom 4 - dom 4 - Bliższa rodzina, przede wszystkim rodzice, dziadkowie, " &
+        "Przyczyny obecnej sytuacji: dom 4 - Bliższa rodzina, przede wszystkim rodzice, dziadkowie, " &
         "dom rodzinny i dom założony. Poczucie " &
         "ciągłości i przyna-
 leżności rodowej, majątek rodzinny, nieruchomości, legaty. " &
@@ -960,7 +960,7 @@ uzależnienia, zdrada, więzienie, szpital. Choroby stóp, psychiczne, będące 
 korespondencja. Niedalekie podróże, rodzeństwo, krewni, " &
         "sąsiedzi, znajomi. Choroby ramion, rąk, pleców, klatki piersiowej."
         alch(14, 23, 27) =
-        "Przyszłość: dom 4 - dom 4 - Bliższa rodzina, przede wszystkim rodzice, dziadkowie, dom rodzinny i dom " &
+        "Przyszłość: dom 4 - Bliższa rodzina, przede wszystkim rodzice, dziadkowie, dom rodzinny i dom " &
         "założony. Poczucie ciągłości i przyna-
 leżności " &
         "rodowej, majątek rodzinny, nieruchomości, legaty. Choroby żołądka i płuc, bronchit."
@@ -979,7 +979,7 @@ cnicy. " &
         "Przyszłość: dom 7 - Przyjaźń, małżeństwo, wspólnicy. Jawni wrogowie, procesy sądowe. Choroby nerek, " &
         "narządów płciowych, pęcherza, jelit."
         alch(14, 23, 31) =
-        "Przyszłość: om 8 - Spadki, darowizny, pożyczki i długi, podatki. Śmierć - jej rodzaj, warunki i termin, " &
+        "Przyszłość: dom 8 - Spadki, darowizny, pożyczki i długi, podatki. Śmierć - jej rodzaj, warunki i termin, " &
         "śmiertelne choroby i wydarzenia 
 niebezpieczne dla " &
         "życia. Okultyzm, życiowe tajemnice. Choroby kręgosłupa odbytnicy, narządów płciowych zewnętrznych."
