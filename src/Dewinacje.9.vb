@@ -409,7 +409,7 @@ Partial Module Dewinacje
                                 Alch(8, 6, 5) = "kontakty koleżeńskie"
                                 Alch(8, 6, 6) = "sprawy uczuciowe"
                                 Alch(8, 6, 7) = ""
-                                Alch(8, 6, 9) = ""
+                                Alch(8, 6, 8) = ""
                                 Alch(8, 6, 9) = "dalsza przyszłość"
 
                                 'kochankowie
