@@ -8,8 +8,10 @@ Partial Public Class frmKarty
             opt52.BackgroundImage = Nothing
             ' "ezo.jpg" is resolved against the current directory, unlike the Archiwum paths,
             ' which use StartupPath.
+            If opt32.BackgroundImage IsNot Nothing Then opt32.BackgroundImage.Dispose()
             opt32.BackgroundImage = New Bitmap("ezo.jpg")
             opt32.ForeColor = Color.White
+            If opt24.BackgroundImage IsNot Nothing Then opt24.BackgroundImage.Dispose()
             opt24.BackgroundImage = New Bitmap("ezo.jpg")
             opt24.ForeColor = Color.White
             lk = 52
@@ -182,7 +184,7 @@ Partial Public Class frmKarty
         cboUkład.Sorted = chkSort.Checked
         ' Re-sorting reorders the items, so the first item is selected again to keep the text in
         ' the list.
-        cboUkład.Text = cboUkład.Items(0).ToString
+        If cboUkład.Items.Count > 0 Then cboUkład.Text = cboUkład.Items(0).ToString
     End Sub
 
     Private Sub frmKarty_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
