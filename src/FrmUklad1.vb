@@ -65,6 +65,8 @@ Public Class FrmUklad1
                 End If
             Next
         Else ' ----------------------------------------------- usunięcie karty, gdy chcemy ją podmienić na inną
+            ' A card taken out of a full spread takes the cards it wrote to kartki off again.
+            If ile + lz = CShort(Strings.Left(ku(lj, li), ls + 2)) And Len(kartki) >= 3 * ile Then kartki = Strings.Left(kartki, Len(kartki) - 3 * ile)
             For m As Short = 1 + lz To Strings.Left(ku(lj, li), 2 + ls) '-------- m - miejsce umieszczenia karty
                 ' The <> 0 test stops an empty slot from matching, since tarup(index) is 0 for an
                 ' empty slot too.
