@@ -291,8 +291,8 @@ Module Icing1
                 hex_tekst = hex_tekst + vbCrLf + "Dodany osąd dla linii zmiennych:" + vbCrLf + s
             End If
         End If
-        ' Equal lists that are not "0" are printed once under a combined header; anything else
-        ' goes to the separate branch. Each character is one line number passed to linos.
+        ' Equal lists that are not "0" are printed once under a combined header; differing lists
+        ' go to the separate branch. Each character is one line number passed to linos.
         If wus(hex) = wrz(hex) And Not wus(hex) = "0" Then
             Dim s As String = ""
             Dim z As Byte = CByte(Len(wus(hex)))
@@ -308,7 +308,7 @@ Module Icing1
                 hex_tekst = hex_tekst + vbCrLf + vbCrLf + "Władca ustanawiający prawa i rządzący heksagramem:" + vbCrLf + s
             End If
 
-        Else
+        ElseIf Not wus(hex) = wrz(hex) Then
             Dim s As String = ""
             Dim x As Byte = CByte(Len(wus(hex)))
             For i As Byte = 1 To x
@@ -576,6 +576,7 @@ Module Icing1
                     hprint("PO PRZEMIANIE", graph)
                     hlocate(14, 49)
                     hprint("Heksagram " + Trim(heks(tgz, tdz).ToString) + " " + hexa(heks(tgz, tdz)), graph)
+                    ih = False
                     hex = heks(tgz, tdz)
                     heksagramy()
                     hlocate(18, 49)
