@@ -1155,8 +1155,8 @@ Module Numerspis
         opis1(ileOpisow) = 15
         opis3(ileOpisow) = 0
         opis4(ileOpisow) = 0
-        ' Full lines are reported as a (0, 2) marker followed by (1, line index) for each line.
-        ' X(i) − 20 turns 24 back into 4, which matches the kwadrat rows keyed (1, 1)–(1, 8).
+        ' Full lines are reported as a (0, 2) marker followed by (2, line index) for each line.
+        ' X(i) − 20 turns 24 back into 4, which matches the kwadrat rows keyed (2, 1)–(2, 8).
         If X1 > 0 Then
             ileOpisow = ileOpisow + 1
             opis1(ileOpisow) = 15
@@ -1166,7 +1166,7 @@ Module Numerspis
                 If X(i) > 20 Then
                     ileOpisow = ileOpisow + 1
                     opis1(ileOpisow) = 15
-                    opis3(ileOpisow) = 1
+                    opis3(ileOpisow) = 2
                     opis4(ileOpisow) = X(i) - 20
                 End If
             Next i
@@ -1178,7 +1178,7 @@ Module Numerspis
             opis4(ileOpisow) = 3
             For i = 1 To 9
                 ' Two-cell lines carry 11–18, and the upper bound of 20 keeps full lines (21–28)
-                ' out. Subtracting 10 yields the same (1, 1)–(1, 8) keys that full lines use.
+                ' out. Subtracting 10 yields the (1, 1)–(1, 8) keys.
                 If X(i) > 10 And X(i) < 20 Then
                     ileOpisow = ileOpisow + 1
                     opis1(ileOpisow) = 15
@@ -1206,7 +1206,7 @@ Module Numerspis
                 If X(i) > 20 Then
                     ileOpisow = ileOpisow + 1
                     opis1(ileOpisow) = 15
-                    opis3(ileOpisow) = 1
+                    opis3(ileOpisow) = 2
                     opis4(ileOpisow) = X(i) - 20
                 End If
             Next i
@@ -1227,7 +1227,7 @@ Module Numerspis
         End If
         '---------------------------------------------------------Wibracja mistrzowska------*
         For n = 1 To Len(mistr) / 3
-            If Val(Mid(mistr, 2 * n - 1, 2)) <> DrogaŻycia Or DrogaŻycia > 33 Then
+            If Val(Mid(mistr, 3 * n - 2, 3)) <> DrogaŻycia Or DrogaŻycia > 33 Then
                 ileOpisow = ileOpisow + 1
                 opis1(ileOpisow) = 16
                 ' mistr, karmi and szcze are read as runs of 3-character fields, so their length
