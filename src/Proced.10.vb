@@ -137,7 +137,7 @@ Partial Module Proced
                 If j <> 1 Then
                     hprint(" - " & runukł(j, b + 1), graph)
                 Else
-                    hprint(runa0(tar(b + 1)), graph)
+                    hprint(runa0(Math.Abs(tar(b + 1))), graph) : If tar(b + 1) < 0 Then hprint(" (odwr.) ", graph)
                 End If
             ElseIf j = 1 Then
                 ' In spread 1 a position without a meaning prints the description of tar(0),
