@@ -212,7 +212,7 @@ Partial Module Proced
                 If tar(i2) < 0 Then
                     wyraz1 &= "   " & runa0(Abs(tar(i2))) & " (odwr.) - " & runa0b(Abs(tar(i2)))
                 Else
-                    wyraz1 &= "   " & runa0(tar(i2)) & " - " & runa0b(tar(i2))
+                    wyraz1 &= "   " & runa0(tar(i2)) & " - " & runa0a(tar(i2))
                 End If
                 hprint(wyraz1, graph)
                 hprint("", graph)
