@@ -425,11 +425,12 @@ Wyjdz:
     End Sub
 
     Public Sub zegdata()
-        d = Microsoft.VisualBasic.DateAndTime.Now.Day
-        m = Microsoft.VisualBasic.DateAndTime.Now.Month
-        y = Microsoft.VisualBasic.DateAndTime.Now.Year
-        g = Microsoft.VisualBasic.DateAndTime.Now.Hour
-        f = Microsoft.VisualBasic.DateAndTime.Now.Minute
+        Dim teraz As Date = Microsoft.VisualBasic.DateAndTime.Now
+        d = teraz.Day
+        m = teraz.Month
+        y = teraz.Year
+        g = teraz.Hour
+        f = teraz.Minute
     End Sub
 
 End Module
