@@ -167,7 +167,7 @@ Partial Module Proced
         pisak.DashStyle = Drawing2D.DashStyle.Dot
         graph.DrawLine(pisak, CInt(m1), CInt(n1), CInt(m2), CInt(n2))
 
-        If druknum1 > 0 And drukuj = False And horoskop <> "pomoc" Then _
+        If druknum1 > 0 And drukuj = False And (horoskop = "pomoc" Or lupka) = False Then _
         Print(druknum1, "lindot," & Str(m1 - bmtx * (orient And Not drukuj)) & "," & Str(n1 - bmty * (orient And Not drukuj)) & "," & _
         Str(m2 - bmtx * (orient And Not drukuj)) & "," & Str(n2 - bmty * (orient And Not drukuj)) & "," & _
         Str(barwa.R) & "," & Str(barwa.G) & "," & Str(barwa.B) & "," & Str(grubosc) & vbCrLf)
@@ -241,7 +241,9 @@ Partial Module Proced
                 End If
             End If
         Else
-            graph.DrawImage(New Bitmap(sciezka), fnhpos, fnhcsrlin, New Bitmap(sciezka).Width * zz, New Bitmap(sciezka).Height * zz)
+            Using bm As New Bitmap(sciezka)
+                graph.DrawImage(bm, fnhpos, fnhcsrlin, bm.Width * zz, bm.Height * zz)
+            End Using
         End If
 
         ' In the tarot branch the recorded path has the "o" suffix already removed.
