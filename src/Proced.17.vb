@@ -8,18 +8,19 @@ Partial Module Proced
 
         tt = tekst
         Dim fontopisu As New Font(fontName, fontSize, fontStyl, GraphicsUnit.Point)
+        Dim pedzel As New SolidBrush(barwa)
 
         If Len(tekst) > 0 And Left(fontName, 8) = "Astrolog" Then
             ' With the symbol font only one character is drawn per call; longer text is cut to its
             ' first character.
             If Len(tekst) > 1 Then
                 tekst = Left(tekst, 1)
-                System.Diagnostics.Debugger.Break()
+                If System.Diagnostics.Debugger.IsAttached Then System.Diagnostics.Debugger.Break()
             End If
             For p = 1 To CByte(Len(tekst))
                 tt = Mid(tekst, p, 1)
                 If tt = "" Or tt = vbCr Or tt = vbCrLf Then
-                    graph.DrawString(vbCrLf, New Font(fontName, fontSize, fontStyl), New SolidBrush(barwa), New PointF(fnhpos, fnhcsrlin))
+                    graph.DrawString(vbCrLf, fontopisu, pedzel, New PointF(fnhpos, fnhcsrlin))
                     ' Line height is 15 units for fonts above 8 points, otherwise 13, times
                     ' skalaY; with skalaY = 1.5 that is 22.5.
                     If fontSize > 8 Then
@@ -29,8 +30,8 @@ Partial Module Proced
                     End If
                     fnhpos = 7
                 Else
-                    graph.DrawString(tt, New Font(fontName, fontSize, fontStyl), New SolidBrush(barwa), New PointF(fnhpos, fnhcsrlin))
-                    Dim rozmiar As SizeF = graph.MeasureString(tekst, New Font(fontName, fontSize, fontStyl))
+                    graph.DrawString(tt, fontopisu, pedzel, New PointF(fnhpos, fnhcsrlin))
+                    Dim rozmiar As SizeF = graph.MeasureString(tekst, fontopisu)
                     Dim gg As String
                     ' Record fields are comma-separated, so a comma, quote or space is written as
                     ' a token to keep the line parseable.
@@ -55,7 +56,7 @@ Partial Module Proced
 
         ElseIf Len(tekst) = 0 Then
             ' Empty text acts as a line break and returns to the left margin of 7.
-            graph.DrawString(vbCrLf, New Font(fontName, fontSize, fontStyl), New SolidBrush(barwa), New PointF(fnhpos, fnhcsrlin))
+            graph.DrawString(vbCrLf, fontopisu, pedzel, New PointF(fnhpos, fnhcsrlin))
             If fontSize > 8 Then
                 fnhcsrlin = fnhcsrlin + 15 * skalaY
             Else
@@ -63,7 +64,7 @@ Partial Module Proced
             End If
             fnhpos = 7
         Else
-            graph.DrawString(tekst, New Font(fontName, fontSize, fontStyl), New SolidBrush(barwa), New PointF(fnhpos, fnhcsrlin))
+            graph.DrawString(tekst, fontopisu, pedzel, New PointF(fnhpos, fnhcsrlin))
             Dim gg As String = ""
             ' The text is drawn in one call above; this loop only builds the records. Commas
             ' become ` and spaces ~, line feeds are dropped, and each carriage return writes the
@@ -96,7 +97,7 @@ Partial Module Proced
             If druknum1 > 0 And Not (drukuj) And Not (lupa) And Not (horoskop = "pomoc" Or lupka) And Len(gg) > 0 Then
                 Print(druknum1, "print," + gg + "," + fontName + "," + Str(fontSize) + "," + Str(fontStyl) + "," + Str(barwa.R) + "," + Str(barwa.G) + "," + Str(barwa.B) + "," + Str(fnhpos - bmtx * (przesun Or (orient And Not (drukuj)) Or przesun)) + "," + Str(fnhcsrlin - bmty * (przesun Or (orient And Not (drukuj)))) + vbCrLf)
             End If
-            Dim rozmiar As SizeF = graph.MeasureString(tekst, New Font(fontName, fontSize, fontStyl))
+            Dim rozmiar As SizeF = graph.MeasureString(tekst, fontopisu)
             fnhpos = fnhpos + rozmiar.Width
         End If
 
@@ -104,6 +105,8 @@ Partial Module Proced
         kolumna = fnhpos / 7 / skalaX
         wiersz = fnhcsrlin / 5.5 / skalaY - 1
         If AktForm = 2 Then wiersz -= 84
+        pedzel.Dispose()
+        fontopisu.Dispose()
     End Sub
 
 
@@ -159,7 +162,7 @@ Partial Module Proced
         Dim prostokat As New Rectangle(m1, n1, Math.Abs(m2 - m1), Math.Abs(n2 - n1))
         graph.DrawRectangle(pisak, prostokat)
 
-        If druknum1 > 0 And Not (drukuj) And Not (horoskop = "pomoc") Then
+        If druknum1 > 0 And Not (drukuj) And Not (horoskop = "pomoc" Or lupka) Then
             Print(druknum1, "prostokatpusty," + Str(m1 - bmtx * (orient And Not (drukuj))) + "," + Str(n1 - bmty * (orient And Not (drukuj))) + "," + Str(m2 - bmtx * (orient And Not (drukuj))) + "," + Str(n2 - bmty * (orient And Not (drukuj))) + "," + Str(barwa.R) + "," + Str(barwa.G) + "," + Str(barwa.B) + "," + Str(grubosc) + vbCrLf)
         End If
     End Sub
