@@ -68,7 +68,9 @@ Partial Module Proced
                     Else barwa = Color.FromArgb(cr, cg, cb)
                     ' Abs keeps the size positive, but the corner stays at x1, y1, so the first
                     ' point must be the top-left one.
-                    graph.FillRectangle(New SolidBrush(barwa), New Rectangle(x1, y1, Abs(x2 - x1), Abs(y2 - y1)))
+                    Using pedzelp As New SolidBrush(barwa)
+                        graph.FillRectangle(pedzelp, New Rectangle(x1, y1, Abs(x2 - x1), Abs(y2 - y1)))
+                    End Using
                 Case "prostokatpusty"
                     Input(druknum1, x1) : Input(druknum1, y1) : Input(druknum1, x2) : Input(druknum1, y2)
                     Input(druknum1, cr) : Input(druknum1, cg) : Input(druknum1, cb) : Input(druknum1, grub)
@@ -86,7 +88,7 @@ Partial Module Proced
                     ' cleared disc.
                     If x2 = 11 Then
                         Dim rectt As Rectangle
-                        rectt = New Rectangle(x1, y1, 2 * x2, 2 * x2)
+                        rectt = New Rectangle(CInt(x1 - 600 * CType((y2 = 3), Short) - x2 * (skalaX - skalaY)), CInt(y1 - 462 * CType((y2 = 2), Short)), 2 * x2, 2 * x2)
                         graph.FillPie(Brushes.White, rectt, 0, 360)
                     End If
                     ' CType of True to Short is -1, so y2 = 3 moves the circle 600 right and y2 =
@@ -111,6 +113,7 @@ Partial Module Proced
                         Dim bitma As Bitmap
                         bitma = New Bitmap(sciezka)
                         graph.DrawImage(bitma, x1, y1, bitma.Width * x2, bitma.Height * x2)
+                        bitma.Dispose()
                     End If
                 Case "rotuj"
                     Input(druknum1, x1)
@@ -147,7 +150,9 @@ Partial Module Proced
                     s3 = g
                     If drukuj And (Color.FromArgb(cr, cg, cb) = Color.FromArgb(255, 255, 255) Or tlo = 0) Then barwa = Color.Black _
                     Else barwa = Color.FromArgb(cr, cg, cb)
-                    graph.DrawString(s3, New Font(fontName, fontSize, fontStyl), New SolidBrush(barwa), New PointF(fnhpos, fnhcsrlin))
+                    Using fnt As New Font(fontName, fontSize, fontStyl), pedzel As New SolidBrush(barwa)
+                        graph.DrawString(s3, fnt, pedzel, New PointF(fnhpos, fnhcsrlin))
+                    End Using
             End Select
             If EOF(druknum1) Then Exit While
         End While
