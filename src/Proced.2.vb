@@ -396,8 +396,10 @@ Partial Module Proced
         ElseIf AktForm = 2 Then
             n1 = n1 + 462.5 + 11 : n2 = n2 + 462.5 + 11
         End If
+        pisak.Dispose()
         pisak = New Pen(barwa, CSng(grubosc))
         graph.DrawLine(pisak, m1, n1, m2, n2)
+        pisak.Dispose()
     End Sub
 
 
