@@ -262,11 +262,11 @@ Partial Module Proced
             lp = k
             If układ = Nothing Then
                 If talia = "duże" Then
-                    MsgBox("Niezidentyfikowany rozkład kart Tarota", MsgBoxStyle.Exclamation, "Talia Tarota")
+                    MsgBox("Niezidentyfikowany rozkład kart Tarota", MsgBoxStyle.Exclamation, "Arkana Duże")
                 ElseIf talia = "małe" Then
-                    MsgBox("Niezidentyfikowany rozkład kart Tarotah", MsgBoxStyle.Exclamation, "Arkana Duże")
-                Else
                     MsgBox("Niezidentyfikowany rozkład kart Tarotah", MsgBoxStyle.Exclamation, "Arkana Małe")
+                Else
+                    MsgBox("Niezidentyfikowany rozkład kart Tarotah", MsgBoxStyle.Exclamation, "Talia Tarota")
                 End If
                 frmArch_Tarot.Show()
                 Exit Sub
@@ -311,7 +311,9 @@ Partial Module Proced
             ' axes use 2*o*skalaY, so the circle stays round.
             m = m * skalaX + o * skalaX - o * skalaY : n = n * skalaY
         End If
-        graph.DrawEllipse(New Pen(barwa), m, n, 2 * o * skalaY, 2 * o * skalaY) ' rysuj okrąg
+        Using pioro As New Pen(barwa)
+            graph.DrawEllipse(pioro, m, n, 2 * o * skalaY, 2 * o * skalaY) ' rysuj okrąg
+        End Using
         ' Logging is skipped while printing, under lupka and for "pomoc". An o=1 circle logs
         ' thickness 2, matching hgruba(2). The thickness and AktForm are separated only by the
         ' leading space Str puts before a non-negative number.
