@@ -31,9 +31,9 @@ Partial Module Proced
             If par = 1 Then
                 If m = 1 Then
                     ' Each year moves the 60-day count by 5 (365 = 6 * 60 + 5), plus one every
-                    ' four years for leap days. Example: m = 1, yp = 1950 gives 7 + 30 + 1 = 38.
-                    ' February counts from 1945 and the other months from 1944.
-                    pustkax = (7) + ((yp - (1944)) * (5)) + Int((yp - (1944)) / (4))
+                    ' four years for leap days. Example: m = 1, yp = 1950 gives 7 + 25 + 1 = 33.
+                    ' January and February count from 1945 and the other months from 1944.
+                    pustkax = (7) + ((yp - (1945)) * (5)) + Int((yp - (1945)) / (4))
                 ElseIf m = 2 Then
                     pustkax = (38) + ((yp - (1945)) * (5)) + Int((yp - (1945)) / (4))
                 ElseIf m = 3 Then
