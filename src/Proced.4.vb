@@ -546,7 +546,7 @@ Partial Module Proced
             spistem = i
             ' Spisy.txt stores the name of the list in use. A missing or empty file leaves
             ' spistemat(0) unset.
-            If IO.File.Exists(Application.StartupPath + "\Osoby\Spisy.txt") And FileSystem.FileLen(Application.StartupPath + "\Osoby\Spisy.txt") > 0 Then
+            If IO.File.Exists(Application.StartupPath + "\Osoby\Spisy.txt") AndAlso FileSystem.FileLen(Application.StartupPath + "\Osoby\Spisy.txt") > 0 Then
                 FileNum = FreeFile()
                 FileSystem.FileOpen(FileNum, Application.StartupPath + "\Osoby\Spisy.txt", OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
                 FileSystem.Input(FileNum, spistemat(0))
