@@ -55,7 +55,7 @@ Partial Friend Module Proced
             If syg > 0 Or (Math.Abs(syg) > 2 And Math.Abs(syg) <> 4 And Math.Abs(syg) <> 21 And Math.Abs(syg) <> 22 And Math.Abs(syg) <> 24 And Math.Abs(syg) < 29) Then
                 ' Str$ pads positives with a space, so Right 2 keeps two characters: syg = 12
                 ' gives "Cassino_11.bmp", syg = -12 gives "Cassino_11o.bmp".
-                nazwaObr = "Cassino_" & VB.Right(Str$(syg - 1), 2) & ".bmp"
+                nazwaObr = "Cassino_" & VB.Right(Str$(Math.Abs(syg) - 1), 2) & ".bmp"
             ElseIf syg < 0 Then
                 nazwaObr = "Cassino_" & VB.Right(Str$(Math.Abs(syg) - 1), 2) & "o.bmp"
             End If
