@@ -158,6 +158,7 @@ Partial Module Proced
                     FrmUklad3.ToolTip1.SetToolTip(pic(nrObr), tipObr)
                 Else
                     pic(nrObr).Image = Nothing
+                    FrmUklad3.ToolTip1.SetToolTip(pic(nrObr), Nothing)
                 End If
 
                 pic(nrObr).Left = kartaL(nrObr) * skalaX
@@ -186,6 +187,7 @@ Partial Module Proced
                     FrmUklad4.ToolTip1.SetToolTip(pic(nrObr), tipObr)
                 Else
                     pic(nrObr).Image = Nothing
+                    FrmUklad4.ToolTip1.SetToolTip(pic(nrObr), Nothing)
                 End If
 
                 pic(nrObr).Left = kartaL(nrObr) * skalaX
