@@ -17,6 +17,10 @@ Partial Module Proced
     Public Function GetWindowDC(ByVal hwnd As IntPtr) As IntPtr
     End Function
 
+    <DllImport("user32", EntryPoint:="ReleaseDC", SetLastError:=True)>
+    Private Function ReleaseDC(ByVal hwnd As IntPtr, ByVal hdc As IntPtr) As Integer
+    End Function
+
     ''' <summary>
     ''' Both loops repeat until d lies between 1 and wd, so an offset of several months is handled.
     ''' verdat runs after every month change, before wd is used again.
@@ -383,6 +387,9 @@ bagg:
         BitBlt(dc1, 0, 0, frm.Width, frm.Height, dc2, 0, 0, SRCCOPY)
         ' The HDC must be released before the bitmap is used again through GDI+.
         memoryGraphics.ReleaseHdc(dc1)
+        ReleaseDC(frm.Handle, dc2)
+        memoryGraphics.Dispose()
+        frmGraphics.Dispose()
         Return bmp
     End Function
 
