@@ -13,11 +13,11 @@ Partial Module Proced
 		' odkryj is empty and archiwum is False.
 		If wyraz <> "B" Then
 			If wyraz = "K" Then
-				' On a "K" mismatch the error is shown but the routine goes on, and syg keeps
-				' whatever value it already had.
+				' On a "K" mismatch the error is shown and the routine ends.
 				If tar(lt) <> sygk And odkryj = vbNullString And archiwum = False Then
 					Beep()
 					frmTarot.txtUwagi.Text = "Błąd tasowania"
+					Exit Sub
 				Else
 					syg = sygk
 				End If
@@ -32,7 +32,7 @@ Partial Module Proced
 				End If 
 				syg = sygn
 			ElseIf wyraz = "S" Then 
-				If tar(lt) <> sygn And odkryj <> odkryj And archiwum = False Then
+				If tar(lt) <> sygn And odkryj = vbNullString And archiwum = False Then
 					Beep()
 					frmTarot.Show()
 					frmTarot.txtUwagi.Text = "Błąd tasowania"
