@@ -104,7 +104,7 @@ Public Class frm1
         ' A right-click opens the help batch file only while the editor is hidden.
         If frmEdytor.Visible = False Then
             If (e.Button = Windows.Forms.MouseButtons.Right) Then
-                Shell(Application.StartupPath & "\pomoc.bat")
+                Shell("""" & Application.StartupPath & "\pomoc.bat""")
             End If
         End If
     End Sub
@@ -181,6 +181,10 @@ Public Class frm1
             WczytajTlo()
         End If
         glowka(e.Graphics)
+        If wydruk_mono Then
+            tlo = tloakt
+            WczytajTlo()
+        End If
 
         ' The chart always prints on a single page.
         e.HasMorePages = False
