@@ -86,6 +86,7 @@ Partial Public Class frmArch_Projekt
         ' Significator fields are cleared first so that a record without one does not keep the
         ' previous record's picture or name.
         wyrazS = Nothing
+        If imgSygnif.Image IsNot Nothing Then imgSygnif.Image.Dispose()
         imgSygnif.Image = Nothing
         lblSygUkł.Text = Nothing
         lblRecord.Text = Str(ij)
@@ -339,7 +340,7 @@ Partial Public Class frmArch_Projekt
             rozmiarkart = ProjektTarotM.rozmiarkartInfo
             lblRozmiar.Text = Microsoft.VisualBasic.Left(rozmiarkart, 3) & " x " & Microsoft.VisualBasic.Right(rozmiarkart, 3)
             sygnifik = ProjektTarotM.sygnifikInfo
-            sygnifi = ProjektTarotD.sygnifiInfo
+            sygnifi = ProjektTarotM.sygnifiInfo
 
             imgSygnif.Width = 40
 
@@ -381,8 +382,9 @@ Partial Public Class frmArch_Projekt
                 toolcik(i) = Trim(Mid(ProjektTarotT.znaczeniekartInfo, 64 * i - 63, 64))
             Next
             rozmiarkart = ProjektTarotT.rozmiarkartInfo
+            lblRozmiar.Text = Microsoft.VisualBasic.Left(rozmiarkart, 3) & " x " & Microsoft.VisualBasic.Right(rozmiarkart, 3)
             sygnifik = ProjektTarotT.sygnifikInfo
-            sygnifi = ProjektTarotD.sygnifiInfo
+            sygnifi = ProjektTarotT.sygnifiInfo
 
             imgSygnif.Width = 40
 
