@@ -155,7 +155,7 @@ Partial Public Class frmArch_Projekt
 
     Private Sub BindingNavigatorCurrentIndex_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorCurrentIndex.LostFocus
         'wyjście z textbox - przekazanie wprowadzonego numeru karty
-        If Val(BindingNavigatorCurrentIndex.Text) > 0 And Val(BindingNavigatorCurrentIndex.Text) < Deklar.LastRecord Then
+        If Val(BindingNavigatorCurrentIndex.Text) > 0 And Val(BindingNavigatorCurrentIndex.Text) <= Deklar.LastRecord Then
             Deklar.CurrentRecord = BindingNavigatorCurrentIndex.Text
             For n = 1 To Deklar.LastRecord
                 If Deklar.CurrentRecord = dgvArchiwum.Item(0, n - 1).Value Then
@@ -215,14 +215,39 @@ Partial Public Class frmArch_Projekt
             ' Surviving records are copied one by one into a working file, and the archive is then
             ' replaced with that file.
             FileOpen(I1, Application.StartupPath & "\roboczy.dat", OpenMode.Random,
-             OpenAccess.ReadWrite, OpenShare.Shared, Len(Deklar.wyraz))
+             OpenAccess.ReadWrite, OpenShare.Shared, DlugoscRekordu())
             j = 0
-            Deklar.LastRecord = FileLen(Application.StartupPath & "\Archiwum\" & Deklar.wyraz & ".dat") / Len(Deklar.wyraz)
+            Deklar.LastRecord = FileLen(Application.StartupPath & "\Archiwum\" & Deklar.wyraz & ".dat") / DlugoscRekordu()
             ' Records are skipped by position, so this relies on each idInfo equalling its
             ' position in the file. Renumbering below keeps ids 1..N in order after every delete.
             For i As Short = 1 To Deklar.LastRecord
                 If i <> i0 Then
                     j = j + 1
+                    If Deklar.wyraz = "ProjektKarty24" Then
+                        FileGet(Deklar.projektNum, Deklar.objPK24, i)
+                        Deklar.objPK24.idInfo = Space(3 - Len(Trim(j.ToString))) & Trim(j.ToString)
+                        FilePut(I1, Deklar.objPK24, j)
+                    ElseIf Deklar.wyraz = "ProjektKarty52" Then
+                        FileGet(Deklar.projektNum, Deklar.objPK52, i)
+                        Deklar.objPK52.idInfo = Space(3 - Len(Trim(j.ToString))) & Trim(j.ToString)
+                        FilePut(I1, Deklar.objPK52, j)
+                    ElseIf Deklar.wyraz = "ProjektRuny" Then
+                        FileGet(Deklar.projektNum, Deklar.objPR, i)
+                        Deklar.objPR.idInfo = Space(3 - Len(Trim(j.ToString))) & Trim(j.ToString)
+                        FilePut(I1, Deklar.objPR, j)
+                    ElseIf Deklar.wyraz = "ProjektTarotD" Then
+                        FileGet(Deklar.projektNum, Deklar.objPTD, i)
+                        Deklar.objPTD.idInfo = Space(3 - Len(Trim(j.ToString))) & Trim(j.ToString)
+                        FilePut(I1, Deklar.objPTD, j)
+                    ElseIf Deklar.wyraz = "ProjektTarotM" Then
+                        FileGet(Deklar.projektNum, Deklar.objPTM, i)
+                        Deklar.objPTM.idInfo = Space(3 - Len(Trim(j.ToString))) & Trim(j.ToString)
+                        FilePut(I1, Deklar.objPTM, j)
+                    ElseIf Deklar.wyraz = "ProjektTarotT" Then
+                        FileGet(Deklar.projektNum, Deklar.objPTT, i)
+                        Deklar.objPTT.idInfo = Space(3 - Len(Trim(j.ToString))) & Trim(j.ToString)
+                        FilePut(I1, Deklar.objPTT, j)
+                    Else
                     FileGet(Deklar.projektNum, Deklar.objPK32, i)
                     Deklar.ProjektKarty32 = Deklar.objPK32
                     ' Right-aligns the new id to three characters, for example j = 7 gives "  7".
@@ -238,6 +263,7 @@ Partial Public Class frmArch_Projekt
                     obPK32.sygnifikInfo = Deklar.ProjektKarty32.sygnifikInfo
                     obPK32.sygnifiInfo = Deklar.ProjektKarty32.sygnifiInfo
                     FilePut(I1, obPK32, j)
+                    End If
                 End If
             Next
             dgvArchiwum.Rows.Clear()
@@ -247,7 +273,7 @@ Partial Public Class frmArch_Projekt
             Deklar.projektNum = 0
             FileClose(I1)
             I1 = 0
-            Kill(Application.StartupPath & "\" & Deklar.wyraz & ".dat")
+            Kill(Application.StartupPath & "\Archiwum\" & Deklar.wyraz & ".dat")
             ' When nothing survives, the form closes here, before the rename.
             If j = 0 Then
                 MsgBox("Archiwum dywinacji jest puste", MsgBoxStyle.Exclamation, "Archiwum dywinacji")
@@ -255,13 +281,13 @@ Partial Public Class frmArch_Projekt
                 Me.Close()
                 Exit Sub
             End If
-            Rename(Application.StartupPath & "\roboczy.dat", Application.StartupPath & "\" & Deklar.wyraz & ".dat")
-            Deklar.LastRecord = FileLen(Application.StartupPath & "\Archiwum\" & Deklar.wyraz & ".dat") / Len(Deklar.wyraz)
+            Rename(Application.StartupPath & "\roboczy.dat", Application.StartupPath & "\Archiwum\" & Deklar.wyraz & ".dat")
+            Deklar.LastRecord = FileLen(Application.StartupPath & "\Archiwum\" & Deklar.wyraz & ".dat") / DlugoscRekordu()
             ' The handle is reopened on the new file, so later FileGet calls read the renumbered
             ' records.
             Deklar.projektNum = FreeFile()
             FileOpen(Deklar.projektNum, Application.StartupPath & "\Archiwum\" & Deklar.wyraz & ".dat", OpenMode.Random,
-                     OpenAccess.ReadWrite, OpenShare.Shared, Len(Deklar.wyraz))
+                     OpenAccess.ReadWrite, OpenShare.Shared, DlugoscRekordu())
             '** aktualizacja dgrid
             For i As Short = 1 To Deklar.LastRecord
                 If Deklar.wyraz = "ProjektKarty24" Then
@@ -394,5 +420,15 @@ Partial Public Class frmArch_Projekt
             txtZnaczenie.ReadOnly = True
         End If
     End Sub
+
+    Private Function DlugoscRekordu() As Integer
+        If Deklar.wyraz = "ProjektKarty24" Then Return Len(Deklar.ProjektKarty24)
+        If Deklar.wyraz = "ProjektKarty52" Then Return Len(Deklar.ProjektKarty52)
+        If Deklar.wyraz = "ProjektRuny" Then Return Len(Deklar.ProjektRuny)
+        If Deklar.wyraz = "ProjektTarotD" Then Return Len(Deklar.ProjektTarotD)
+        If Deklar.wyraz = "ProjektTarotM" Then Return Len(Deklar.ProjektTarotM)
+        If Deklar.wyraz = "ProjektTarotT" Then Return Len(Deklar.ProjektTarotT)
+        Return Len(Deklar.ProjektKarty32)
+    End Function
 
 End Class
