@@ -6,6 +6,7 @@ Partial Public Class frmArch_Projekt
     ''' cboBaza holds any other text, nothing is checked.
     ''' </summary>
     Private Sub txtUklad_Leave(sender As Object, e As EventArgs) Handles txtUklad.Leave
+        If Trim(txtUklad.Text) = vbNullString Then Exit Sub
 
         If cboBaza.Text = "Karty klasyczne 24" Then
             ' Every deck's list is scanned from slot 1 up to its own max, so slot 0 is never
