@@ -156,7 +156,7 @@ Public Class frmBackup
                                                                     Kill(plik)
                                                                     jplik = jplik + 1
                                                                 End If
-                                                            ElseIf LCase(Path.GetExtension(plik)) = ".doc" Or LCase(Path.GetExtension(plik)) = ".docx" Or LCase(Path.GetExtension(plik)) = ".odt" Then
+                                                            ElseIf (LCase(Path.GetExtension(plik)) = ".doc" Or LCase(Path.GetExtension(plik)) = ".docx" Or LCase(Path.GetExtension(plik)) = ".odt") And sciezka <> sciezkaImiona Then
                                                                 ' Document files found outside their own folder
                                                                 ' always go to Imiona_Word, including ones found in
                                                                 ' Opisy_Word. No message is shown for a .doc or
@@ -456,7 +456,7 @@ Public Class frmBackup
                 folder1 = "Imiona_Word"
             End If
         End If
-        If Not Dir(sciezkaZapisu + "\Numerologia\*.*") = Nothing And chkImiona.Checked Then
+        If Not Dir(sciezkaZapisu + "\Numerologia\*.*") = Nothing And chkSpisImion.Checked Then
             If folder1 <> "" Then
                 folder1 = folder1 + ", Numerologia"
             Else
@@ -509,9 +509,9 @@ Public Class frmBackup
         End If
         If chkObrazy.Checked = True Then
             sciezka = sciezkaZapisu + "\Obrazy"
-            My.Computer.FileSystem.CopyDirectory(sciezkaObrazy, sciezka, True)
             lblKopia.Text = "Kopiowanie map bitowych bmp i png z folderu Obrazy"
             lblKopia.Refresh()
+            My.Computer.FileSystem.CopyDirectory(sciezkaObrazy, sciezka, True)
         End If
         If chkPdf.Checked = True Then
             sciezka = sciezkaZapisu + "\Obrazy_Pdf"
