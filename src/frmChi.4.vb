@@ -320,7 +320,7 @@ Partial Public Class frmChi
 
         y = 2025
         m = Now.Month
-        d = Now.Day
+        d = Min(Now.Day, DateTime.DaysInMonth(y, m))
         ' The transit date is set before wczytajChiLocal runs, with the year held at 2025.
         txtDataTranzytu.Value = New DateTime(y, m, d)
         wczytajChiLocal()
@@ -477,7 +477,7 @@ Partial Public Class frmChi
             yold = y
         End If
         ' The transit year is always written back as 2025, even though y is read from the picker.
-        txtDataTranzytu.Value = New DateTime(2025, m, d)
+        txtDataTranzytu.Value = New DateTime(2025, m, Min(d, DateTime.DaysInMonth(2025, m)))
         obliczChi()
     End Sub
     ''' <summary>
