@@ -295,7 +295,7 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
                 Numerol.Imie2 = Numerol38.Imie2
                 Numerol.Imie3 = Numerol38.Imie3
                 If Asc(Numerol38.Podpis) = 0 Or Trim(Numerol38.Podpis) = Nothing Then
-                    wyraz = Trim(Numerol38.Imie1 & " " & Numerol38.Nazwisko1)
+                    wyraz = Microsoft.VisualBasic.Left(Trim(Numerol38.Imie1 & " " & Numerol38.Nazwisko1), 41)
                     Numerol.Podpis = wyraz & Space(41 - Len(wyraz))
                 Else
                     Numerol.Podpis = Numerol38.Podpis
@@ -483,7 +483,7 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
                             n7 = True
                         End If
                         If Asc(Numerol.Podpis) = 0 Or Trim(Numerol.Podpis) = Nothing Then
-                            wyraz = Trim(Numerol.Imie1 & " " & Numerol.Nazwisko1)
+                            wyraz = Microsoft.VisualBasic.Left(Trim(Numerol.Imie1 & " " & Numerol.Nazwisko1), 41)
                             Numerol.Podpis = wyraz & Space(41 - Len(wyraz))
                             n7 = True
                         End If
@@ -492,6 +492,7 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
                            Asc(Numerol.Dzien1) = 0 Or Trim(Numerol.Dzien1) = Nothing Then
                             MsgBox("Błędna data urodzenia rekordu " & lol.ToString, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, " Sprawdzanie i korekta bazy numerologicznej")
                             n7 = True
+                            liczKor = liczKor + 1
                         Else
                             d = CInt(Numerol.Dzien1)
                             Numerol.Dzien1 = Mid(ng, 2 * d + 1, 2)
@@ -528,8 +529,8 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
                                 Numerol.Rok3 = y.ToString
                             End If
                             ' Only records with a valid birth date reach this test. A record with
-                            ' a bad birth date is neither written nor counted in liczKor, so the
-                            ' reported number of corrected records leaves it out.
+                            ' a bad birth date is not written, but it is counted in liczKor where
+                            ' its message is shown.
                             If n7 Then
                                 liczKor = liczKor + 1
                             Else
