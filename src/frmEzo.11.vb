@@ -38,6 +38,9 @@ Partial Public Class frmEzo
         A = "EZOTERYK 2.0 DEMO"
         Me.Text = A & "      Korekta starych wersji baz dywinacyjnych"
 
+        ' A work file left by an aborted earlier run goes first: each branch writes roboczy.dat in
+        ' Random mode, which does not truncate it, and it must not be in the list scanned below.
+        If File.Exists(MyPath & "\roboczy.dat") Then Kill(MyPath & "\roboczy.dat")
         ' GetFiles throws if Archiwum does not exist. Sorting makes the files process in name
         ' order, so the message sequence is predictable.
         Dim filenames As String() = IO.Directory.GetFiles(MyPath)
@@ -80,6 +83,10 @@ Partial Public Class frmEzo
                         ' in place.
                         If (Asc(YiJingOld.datanew) = 0 Or Trim(YiJingOld.datanew) = vbNullString) Then
                             Me.Text = "EZOTERYK 2.0 DEMO"
+                            FileClose(i)
+                            FileClose(j)
+                            MenuEzo1.Enabled = True
+                            Me.Cursor = Cursors.Default()
                             MsgBox("Błędna data dywinacji " & TekstR.ToString, MsgBoxStyle.Information, " Sprawdzanie i korekta bazy dewincyjnej")
                             Me.Refresh()
                             Exit Sub
@@ -135,7 +142,11 @@ Partial Public Class frmEzo
                                 Runy.pytanieInfo = Space(64)
                             End If
                             If (Asc(RunyOld.datanew) = 0 Or Trim(RunyOld.datanew) = vbNullString) Then
+                                FileClose(i)
+                                FileClose(j)
+                                Me.Text = "EZOTERYK 2.0 DEMO"
                                 MenuEzo1.Enabled = True
+                                Me.Cursor = Cursors.Default()
                                 MsgBox("Błędna data dywinacji " & TekstR.ToString, MsgBoxStyle.Information, " Sprawdzanie i korekta bazy dewincyjnej")
                                 Me.Refresh()
                                 Exit Sub
@@ -214,7 +225,11 @@ Partial Public Class frmEzo
                                     Runy.pytanieInfo = Space(64)
                                 End If
                                 If (Asc(RunyEzo.datanewInfo) = 0 Or Trim(RunyEzo.datanewInfo) = vbNullString) Then
+                                    FileClose(i)
+                                    FileClose(j)
+                                    Me.Text = "EZOTERYK 2.0 DEMO"
                                     MenuEzo1.Enabled = True
+                                    Me.Cursor = Cursors.Default()
                                     MsgBox("Błędna data dywinacji " & TekstR.ToString, MsgBoxStyle.Information, " Sprawdzanie i korekta bazy dewincyjnej")
                                     Me.Refresh()
                                     Exit Sub
@@ -264,6 +279,11 @@ Partial Public Class frmEzo
                                         Tarot.pytanieInfo = Space(64)
                                     End If
                                     If (Asc(TarotOld.datanew) = 0 Or Trim(TarotOld.datanew) = vbNullString) Then
+                                        FileClose(i)
+                                        FileClose(j)
+                                        Me.Text = "EZOTERYK 2.0 DEMO"
+                                        MenuEzo1.Enabled = True
+                                        Me.Cursor = Cursors.Default()
                                         MsgBox("Błędna data dywinacji " & TekstR.ToString, MsgBoxStyle.Information, " Sprawdzanie i korekta bazy dewincyjnej")
                                         Me.Refresh()
                                         Exit Sub
@@ -363,6 +383,11 @@ Partial Public Class frmEzo
                                             Tarot.pytanieInfo = Space(64)
                                         End If
                                         If (Asc(TarotNew.datanew) = 0 Or Trim(TarotNew.datanew) = vbNullString) Then
+                                            FileClose(i)
+                                            FileClose(j)
+                                            Me.Text = "EZOTERYK 2.0 DEMO"
+                                            MenuEzo1.Enabled = True
+                                            Me.Cursor = Cursors.Default()
                                             MsgBox("Błędna data dywinacji " & TekstR.ToString, MsgBoxStyle.Information, " Sprawdzanie i korekta bazy dewincyjnej")
                                             Me.Refresh()
                                             Exit Sub
