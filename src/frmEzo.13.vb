@@ -298,6 +298,7 @@ Partial Public Class frmEzo
                 End If
             End If
         End If
+        bmp.Dispose()
     End Sub
 
     'MENU KONIEC
@@ -337,6 +338,7 @@ Partial Public Class frmEzo
         Dim TabRecord(,) As String, TabX, TabY As Integer
         Dim xlapp, xlBook, xlStt As Object, xlObszar As Excel.Range
         Cursor = Cursors.WaitCursor
+        Try
         KatProg = Application.StartupPath
         KatProg = Application.StartupPath & "\Archiwum\"
         KatOsoby = Application.StartupPath & "\Osoby\"
@@ -454,6 +456,7 @@ Partial Public Class frmEzo
             wyraz0 = spistemat(0)
         ElseIf forma = "Arch_Projekt" Then
             TytulXls = "Archiwum Rozkładów Projektowanych"
+            wyraz0 = "Projekt"
         End If
         ' The file name is the archive name set above, or for Arch_Numer the first entry of
         ' spistemat. It goes in the Archiwum_Excel folder under the program directory.
@@ -494,14 +497,16 @@ Partial Public Class frmEzo
                 End If
             End If
         End If
+        Finally
         ' Excel is quit on every path, including when the user answers No. The instance was
         ' created before the question was asked.
-        xlapp.Quit()
+        If xlapp IsNot Nothing Then xlapp.Quit()
         xlObszar = Nothing
         xlStt = Nothing
         xlBook = Nothing
         xlapp = Nothing
         Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub mnuWlasne_Click(sender As Object, e As EventArgs) Handles mnuWlasne.Click
