@@ -162,7 +162,7 @@ L0:
                 skalaX = wMax / 1262
                 ' The -42 * (condition) term makes the reference height 582 instead of 540 for the
                 ' same chart kinds that get the taller window.
-                skalaY = hMax / (540 - 42 * (horoskop = "numer" And l0 <> 3 And l0 <> 6 Or horoskop = "runy"))
+                skalaY = hMax / (540 - 42 * (horoskop = "numer" And l0 <> 3 And l0 <> 9 Or horoskop = "runy"))
 
                 ' skalaF keeps the smaller of the two ratios so the chart fits both ways. For
                 ' example, a wMax of 1900 gives skalaX ≈ 1.51; with a skalaY of 1.8, skalaF is
@@ -179,7 +179,7 @@ L0:
         Else 'normal
             ' The form is hidden here while the normal size is rebuilt, and resi makes sure it is
             ' shown again below once wOld and hOld are stored.
-            If acti And forma <> "Projekt" And (frm1.Visible And wOld = 1000 Or Not frm1.Visible And wOld <> 1000) Then
+            If acti And WindowState = FormWindowState.Normal And forma <> "Projekt" And (frm1.Visible And wOld = 1000 Or Not frm1.Visible And wOld <> 1000) Then
                 Hide()
                 resi = True
             End If
@@ -199,7 +199,7 @@ L0:
                     Height = 1010 - 3 * (Val(WinVers) < 6) + 3 * (Val(WinVers) = 6) + (Val(WinVers) = 6.1)
                 Else
                     Width = 1290
-                    Height = 610 - 42 * (horoskop = "numer" And l0 <> 3 And l0 <> 4 And l0 <> 9 Or horoskop = "runy") - 3 * (Val(WinVers) < 6) + 3 * (Val(WinVers) = 6) + (Val(WinVers) = 6.1)
+                    Height = 610 - 42 * (horoskop = "numer" And l0 <> 3 And l0 <> 9 Or horoskop = "runy") - 3 * (Val(WinVers) < 6) + 3 * (Val(WinVers) = 6) + (Val(WinVers) = 6.1)
                 End If
 
             ElseIf horoskop = "tarot" Or horoskop = "projekttarot" Then
