@@ -70,6 +70,8 @@ Partial Public Class frmEzo
         frmIching.txtInfo.Visible = False
         frmIching.panLodygi.Visible = True
         frmIching.panMonety.Visible = False
+        frmIching.txtLodygi1.Visible = False
+        frmIching.txtLodygi2.Visible = False
         frmIching.txtPytanie.Visible = True
         frmIching.cmdOK.Visible = True
         frmIching.lblPytanie.Visible = True
@@ -177,9 +179,9 @@ Partial Public Class frmEzo
             frm1.PrintDocument1 = New System.Drawing.Printing.PrintDocument
             With frm1.PrintDocument1
 
+                .PrinterSettings = frm1.PrintDialog1.PrinterSettings
                 .PrinterSettings.PrinterName = PDFPrinter
                 .PrinterSettings.DefaultPageSettings.Landscape = drukujPoziom
-                .PrinterSettings = frm1.PrintDialog1.PrinterSettings
                 If pdf And zapisPDF = True Then
                     .PrinterSettings.PrintToFile = True
                     .DocumentName = sciezynka
@@ -214,12 +216,16 @@ Partial Public Class frmEzo
                     If pdf = True Then
                         .PrintController = New System.Drawing.Printing.StandardPrintController
                         .PrinterSettings = frmDruk.PrintDialog1.PrinterSettings
+                        .PrinterSettings.PrinterName = PDFPrinter
+                        .PrinterSettings.DefaultPageSettings.Landscape = drukujPoziom
                         frmDruk.SaveFileDialog1.Filter = "plik pdf (*.pdf)|*.pdf"
                         frmDruk.SaveFileDialog1.InitialDirectory = Application.StartupPath & "\Obrazy_Pdf\"
                         .Print()
                     Else
                         .PrintController = New System.Drawing.Printing.StandardPrintController
-                        .PrinterSettings = frm1.PrintDialog1.PrinterSettings
+                        .PrinterSettings = frmDruk.PrintDialog1.PrinterSettings
+                        .PrinterSettings.PrinterName = PDFPrinter
+                        .PrinterSettings.DefaultPageSettings.Landscape = drukujPoziom
                         .Print()
                     End If
                 End If
@@ -243,18 +249,19 @@ Partial Public Class frmEzo
         atrament = Color.Black
         kopiaakt = 0
         pdf = False
-        ' The PDF check here uses the printer name read before the dialog opens, and sciezkaPDF is
-        ' called once for each "pdf" match, since the loop does not exit on a match.
-        For d As Int16 = 1 To Len(nazwa) - 2
-            wyraz = Mid(nazwa, d, 3)
-            If LCase(wyraz) = "pdf" Then
-                pdf = True
-                If zapisPDF = True Then
-                    Call sciezkaPDF()
-                End If
-            End If
-        Next d
         If frm1.PrintDialog1.ShowDialog = DialogResult.OK Then
+            nazwa = frm1.PrintDialog1.PrinterSettings.PrinterName
+            ' The PDF check here uses the printer name chosen in the dialog, and sciezkaPDF is
+            ' called once for each "pdf" match, since the loop does not exit on a match.
+            For d As Int16 = 1 To Len(nazwa) - 2
+                wyraz = Mid(nazwa, d, 3)
+                If LCase(wyraz) = "pdf" Then
+                    pdf = True
+                    If zapisPDF = True Then
+                        Call sciezkaPDF()
+                    End If
+                End If
+            Next d
             If aktywna Then
                 ' A maximized window prints in landscape through drukujPoziom; any other state
                 ' sets drukuj instead.
@@ -286,7 +293,7 @@ Partial Public Class frmEzo
                 End With
             Else
                 With frmDruk.PrintDocument1
-                    .PrinterSettings = frmDruk.PrintDialog1.PrinterSettings
+                    .PrinterSettings = frm1.PrintDialog1.PrinterSettings
                     .PrinterSettings.PrinterName = nazwa
                     ' Orientation is always landscape on this branch, whatever the window state.
                     .PrinterSettings.DefaultPageSettings.Landscape = True
@@ -331,6 +338,7 @@ Partial Public Class frmEzo
             Call sciezkaPDF()
             image.Save(sciezynka, System.Drawing.Imaging.ImageFormat.Png)
             MsgBox("Obraz zapisano w pliku " & sciezynka, MsgBoxStyle.Information, "Zapis obrazu")
+            image.Dispose()
             Exit Sub
         End If
 
@@ -375,6 +383,7 @@ Partial Public Class frmEzo
                 End If
             End If
         End With
+        image.Dispose()
     End Sub
     Private Sub mnuNowy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNowy.Click
 
@@ -470,17 +479,17 @@ Partial Public Class frmEzo
                 frmKopia.Text = kopia & "   " & Me.Text
                 frmKopia.Show()
             End If
+            ' These lines run only when a copy window is opened, so at the limit kopiaHor slot 255
+            ' keeps its path.
+            kopiaakt = kopia
+
+            Call sciezkaPDF()
+            kopiaHor(kopiaakt) = sciezynka
             Me.Cursor = Cursors.Default
         Else
             mnuKopia.Enabled = False
             MsgBox("Można wykonać maksymalnie 255 kopii ekranu", MsgBoxStyle.Exclamation, "Kopia ekranu")
         End If
-        ' These lines run on both branches, so at the limit kopia stays 255 and kopiaHor slot 255
-        ' is written again.
-        kopiaakt = kopia
-
-        Call sciezkaPDF()
-        kopiaHor(kopiaakt) = sciezynka
         blokResize = False
 
     End Sub
