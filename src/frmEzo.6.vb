@@ -13,7 +13,6 @@ Partial Public Class frmEzo
     Private Sub mnuMenu_Click(sender As Object, e As EventArgs) Handles mnuMenu.Click
 
         wyrazik = "menu"
-        archiwum = False
         ' forma names the open child form, and each branch closes that one. The card, rune, tarot
         ' and YiJing archive branches also clear zapis.
         If forma = "Numer" Then
@@ -108,6 +107,7 @@ Partial Public Class frmEzo
             archiwum = False
             mnuArch.Visible = False
         End If
+        archiwum = False
         Me.Hide() : MenuForm.Hide()
         frm1.Close() : aktywna = False
         If frmEdytor.Visible = True Then frmEdytor.Close()
@@ -537,6 +537,7 @@ Partial Public Class frmEzo
         If wyraz = "start" And Me.Opacity < 1 Then
             Me.Opacity = 1
             Timer1.Stop()
+            MenuEzo1.Enabled = True
         End If
         ' sprawdz makes porownaj() run once, from either this handler or the end of the fade-in,
         ' whichever comes first.
