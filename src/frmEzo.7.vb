@@ -127,8 +127,8 @@ Partial Public Class frmEzo
             ElseIf horoskop = "karty" Or horoskop = "projektkarty" Then
                 frmArch_Karty.Close()
 
-            ElseIf horoskop = "projekruny" Then
-                frmArch_Karty.Close()
+            ElseIf horoskop = "projektruny" Then
+                frmArch_Runy.Close()
 
                 If archiwum Then
                     ' Copies the 24 stored positions back into tar.
@@ -382,7 +382,7 @@ Partial Public Class frmEzo
                 ' With "S" the first triple is the significator, and it is also kept at index lt.
                 sygn = tas(1)
                 syg = sygn
-                tas(lt) = sygn
+                tar(lt) = sygn
 
                 lz = 1
             ElseIf UCase(Tarot.sygnifikInfo) = "P" Then
@@ -411,7 +411,7 @@ Partial Public Class frmEzo
             End If
             ' True is -1 here too, so for "S" or "K" the loop runs to k - 1, because one leading
             ' triple holds the significator and is skipped through lz.
-            For a As Short = 1 To k + ((Tarot.sygnifikInfo = "S") Or (Tarot.sygnifikInfo = "K")) - (2 * (Tarot.sygnifikInfo = "P"))
+            For a As Short = 1 To k + ((Tarot.sygnifikInfo = "S") Or (Tarot.sygnifikInfo = "K")) + (2 * (Tarot.sygnifikInfo = "P"))
                 ' Copies the cards past the lz significators so that tar starts at the first real
                 ' card.
                 tar(a) = tas(a + lz)
