@@ -18,6 +18,7 @@ Partial Public Class frmEzo
         Dim pliki() As String
         Dim plik As String
         Dim licz As Byte
+        Dim usunieta As Boolean
 
         spis2 = Trim(frmArch_Numer.cboBaza.Text)
 
@@ -30,7 +31,7 @@ Partial Public Class frmEzo
         If MsgBox("Czy na pewno chcesz usunąć bazę " & spis2 & " ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Usuwanie bazy numerologicznej") = MsgBoxResult.Yes Then
 
             'usuniecie pliku
-            If File.Exists(Application.StartupPath & "\Osoby\" & spis2 & ".dat") Then FileClose(numerNum) : numerNum = 0 : Kill(Application.StartupPath & "\Osoby\" & spis2 & ".dat")
+            If File.Exists(Application.StartupPath & "\Osoby\" & spis2 & ".dat") Then usunieta = True : FileClose(numerNum) : numerNum = 0 : Kill(Application.StartupPath & "\Osoby\" & spis2 & ".dat")
             If File.Exists(Application.StartupPath & "\Osoby\" & spis2 & ".old") Then Kill(Application.StartupPath & "\Osoby\" & spis2 & ".old")
 
             'likwidacja starego spisu baz
@@ -46,7 +47,7 @@ Partial Public Class frmEzo
             'schowanie rekordu z danymi
             frmArch_Numer.schowajRecord()
 
-            MsgBox("Baza numerologiczna " & spis2 & " została usunięta", MsgBoxStyle.Information, "Usuwanie bazy numerologicznej")
+            If usunieta Then MsgBox("Baza numerologiczna " & spis2 & " została usunięta", MsgBoxStyle.Information, "Usuwanie bazy numerologicznej")
 
             For Each plik In pliki
                 ' The length must be a whole multiple of 238 bytes: 476 bytes gives 2 and is
@@ -67,7 +68,7 @@ Partial Public Class frmEzo
             spistem = licz
 
             'ZABEZPIECZENIE PRZED USUNIECIEM BAZY: PRZESUNIECIE W SPISY.TXT
-            If spis2 = spistemat(0) Then
+            If LCase(spis2) = LCase(spistemat(0)) Then
                 ' The deleted base was the default, so the first remaining one takes its place.
                 spistemat(0) = spistemat(1)
                 'pliki spisy.txt
