@@ -43,7 +43,7 @@ Partial Public Class frmIching
             If zet1 = 0 Then
                 zet1 = 1
             Else
-                For j As Byte = 1 To zet1
+                For j As Integer = 1 To zet1
                     zet0 = zet0 + Asc(Mid$(txtPytanie.Text, j, 1))
                 Next
                 zet1 = Int(zet0 / zet1)
@@ -290,6 +290,7 @@ Partial Public Class frmIching
                             Exit Sub
                         End If
                     End If
+                    If lp = 1 Then lp += k1
                     txtLodygi1.Text = vbNullString
                     wyraz1 = ""
                     txtBox2.Text = ""
@@ -372,6 +373,7 @@ Partial Public Class frmIching
                         Next
                         ' The removed stalks leave the bundle here, before lp is turned into a 2
                         ' or 3.
+                        If lp = 1 + k1 Then lp += k2
                         lk -= lp
                         ' lp holds 1 plus both remainders. The first counting removes 5 or 9
                         ' stalks, and True = -1 takes one off to give 4 or 8. The later countings
