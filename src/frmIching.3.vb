@@ -22,7 +22,7 @@ Partial Public Class frmIching
         '   monetami.                                                           '
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
 
-        Dim hod As Byte
+        Dim hod As Integer
         If cmdOK.Text = "Zatwierdź pytanie" Then 'sprawdzenie czy pytanie ustalone
             ' In VB, = treats Nothing as an empty string, so this catches an empty box.
             If txtPytanie.Text = Nothing Then
