@@ -40,8 +40,9 @@ Public Class frmKarty1
                 ' CShort(True) is -1, so the second index is 0 for upright and 1 for reversed.
                 txtOpis.Text = opisKar(Math.Abs(frmWłasny.vscTalia.Value) - 1, 1 + CShort(odwrócenie = False))
                 If odwrócenie = True Then
-                    If rozrozniaj = False And Math.Abs(tas(k)) > 2 And Math.Abs(tas(k)) <> 4 And Math.Abs(tas(k)) <> 21 And Math.Abs(tas(k)) <> 22 And Math.Abs(tas(k)) <> 24 And Math.Abs(tas(k)) < 29 Then
+                    If rozrozniaj = False And Math.Abs(tas(img)) > 2 And Math.Abs(tas(img)) <> 4 And Math.Abs(tas(img)) <> 21 And Math.Abs(tas(img)) <> 22 And Math.Abs(tas(img)) <> 24 And Math.Abs(tas(img)) < 29 Then
                         MsgBox("Zostało wybrane nierozróżnianie kart identycznych po odwróceniu. Karta zostanie wstawiona w pozycji nieodwróconej", MsgBoxStyle.Exclamation, "Układ własny kart klasycznych")
+                        tas(img) = Math.Abs(tas(img))
                         wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " [" & Str(img) & " ] - " & alc(lj, img)
                         ' Str puts a leading space before positive numbers, so card 5 gives
                         ' "Cassino_ 4.bmp" and card 15 gives "Cassino_14.bmp"; reversed pictures
