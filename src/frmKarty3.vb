@@ -68,7 +68,7 @@ Public Class frmKarty3
      imgKarta20, imgKarta21, imgKarta22, imgKarta23}
         Dim pozycja As Short
 
-        ' Clicks do nothing outside an own spread or once the spread is full, because completion
+        ' Clicks do nothing outside an own spread or before its empty slots are laid out, which
         ' makes mnuWykresl visible.
         If wlasny = False Or frmEzo.mnuWykresl.Visible = False Then Exit Sub
         If imgKarta(index).Image Is Nothing Then
@@ -103,11 +103,12 @@ Public Class frmKarty3
                 ' When odwrócenie is set and rozrozniaj is off, card numbers above 2 and below 29,
                 ' other than 4, 21, 22 and 24, are put in upright with a warning. All other cards
                 ' are stored reversed.
-                If Not rozrozniaj And Math.Abs(tas(k)) > 2 And Math.Abs(tas(k)) <> 4 And Math.Abs(tas(k)) <> 21 And Math.Abs(tas(k)) <> 22 And Math.Abs(tas(k)) <> 24 And Math.Abs(tas(k)) < 29 Then
+                If Not rozrozniaj And Math.Abs(tas(pozycja + lz)) > 2 And Math.Abs(tas(pozycja + lz)) <> 4 And Math.Abs(tas(pozycja + lz)) <> 21 And Math.Abs(tas(pozycja + lz)) <> 22 And Math.Abs(tas(pozycja + lz)) <> 24 And Math.Abs(tas(pozycja + lz)) < 29 Then
                     MsgBox("Zostało wybrane nierozróżnianie kart identycznych po odwróceniu. Karta zostanie wstawiona w pozycji nieodwróconej", MsgBoxStyle.Exclamation, "Układ własny kart klasycznych")
+                    tas(pozycja + lz) = Math.Abs(tas(pozycja + lz))
                     wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " [" & Str(pozycja) & " ] - " & alc(lj, pozycja)
                     sciezkaTarot(pozycja + lz) = Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
-                    imgKarta(index).Image = New Bitmap(sciezkaTarot(pozycja))
+                    imgKarta(index).Image = New Bitmap(sciezkaTarot(pozycja + lz))
                 Else
                     wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " (odwr.) [" & Str(pozycja) & " ] - " & alc(lj, pozycja)
                     sciezkaTarot(pozycja + lz) = Application.StartupPath & "/Karty/Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.bmp"
