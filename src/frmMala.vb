@@ -19,6 +19,10 @@ Partial Public Class frmMala
     Public Shared Function GetWindowDC(ByVal hwnd As IntPtr) As IntPtr
     End Function
 
+    <DllImport("user32", EntryPoint:="ReleaseDC", SetLastError:=True)>
+    Private Shared Function ReleaseDC(ByVal hwnd As IntPtr, ByVal hdc As IntPtr) As Integer
+    End Function
+
     Public Shared Function DefaultPrintername() As String
         '******************************************************************
         Dim aset = New PrinterSettings
@@ -35,6 +39,7 @@ Partial Public Class frmMala
     Private Function GetDecoratedFormImage() As Bitmap
         Dim g = CreateGraphics()
         Dim bm3 As New Bitmap(Me.Width - 20, Me.Height - 43, g)
+        g.Dispose()
         Dim g2 As Graphics = Graphics.FromImage(bm3)
         Dim hdc = g2.GetHdc()
         Dim srcHdc = GetWindowDC(Me.Handle)
@@ -42,7 +47,9 @@ Partial Public Class frmMala
         ' bitmap is 20 by 43 pixels smaller than the window to match. &HCC0020 is SRCCOPY.
         BitBlt(hdc, 0, 0, Me.Width, Me.Height,
                srcHdc, 10, 33, &HCC0020)
+        ReleaseDC(Me.Handle, srcHdc)
         g2.ReleaseHdc(hdc)
+        g2.Dispose()
         Return bm3
     End Function
     Private Sub zapiszObraz()
@@ -53,6 +60,7 @@ Partial Public Class frmMala
         pdf = False
         bm = GetDecoratedFormImage()
         bm.Save(sciezynka, ImageFormat.Png)
+        bm.Dispose()
         MsgBox("Obraz kopii zapisano w pliku " & sciezynka, MsgBoxStyle.Information, "Zapis bitmapy w formacie Png")
         Exit Sub
 blad:   MsgBox("Błąd nr " & Err.Number & "   " & Err.Description)
@@ -67,7 +75,7 @@ blad:   MsgBox("Błąd nr " & Err.Number & "   " & Err.Description)
         On Error GoTo blad
         nazwa = DefaultPrintername()
         ' Ink and lupka are saved here, and ink is forced to black for printing. Both are restored
-        ' only on the normal exit path.
+        ' on the normal exit path and after an error.
         kolor = atrament : lupa = lupka
         pdf = False
         drukuj = False
@@ -113,6 +121,11 @@ blad:   MsgBox("Błąd nr " & Err.Number & "   " & Err.Description)
         atrament = kolor
         Exit Sub
 blad:   MsgBox("Błąd nr " & Err.Number & "   " & Err.Description)
+        drukuj = False
+        pdf = False
+        drukujPoziom = False
+        lupka = lupa
+        atrament = kolor
     End Sub
 
     Private Sub frmMala_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -163,7 +176,7 @@ blad:   MsgBox("Błąd nr " & Err.Number & "   " & Err.Description)
         kopiaOrient = orient
         If orient Then zapiszObraz() Else ZapiszPDF()
         ' This is set even when saving failed, because both save routines handle their own errors.
-        kopiaDruk(kopia) = True
+        kopiaDruk(kopiaakt) = True
 
     End Sub
 
