@@ -379,7 +379,7 @@ Partial Public Class frmNumer
         If chkBłogo.Checked Or chkŚwięci.Checked Then
             If optPrzeglądBazy.Checked Then
                 PrzeglądBazy()
-            ElseIf chkBłogo.Checked Then
+            Else
                 DobierzBierzmo()
             End If
         Else
