@@ -54,7 +54,7 @@ Partial Public Class frmNumer
                     chkDataUr.Top = CInt(60 * skalaY)
                     chkDataUr.Width = CInt(86 * skalaX)
                     chkDataUr.Height = CInt(37 * skalaY)
-                    chkDataUr.Font = New Font(chkDataUr.Font.Name, CSng(9 * skalaX), chkDataUr.Font.Style, chkDataUr.Font.Unit)
+                    chkDataUr.Font = New Font(chkDataUr.Font.Name, CSng(9 * skalaY), chkDataUr.Font.Style, chkDataUr.Font.Unit)
                     chkNazw1.Left = CInt(394 * skalaX)
                     chkNazw1.Top = CInt(210 * skalaY)
                     chkNazw1.Width = CInt(132 * skalaX)
