@@ -32,12 +32,14 @@ Partial Public Class frmNumer
   ''' Entry i here pairs with entry i of lblCyfra: nine entries, indexed 0 to 8. Keep both lists in
   ''' the same order.
   ''' </summary>
-  Dim txtWibra() As TextBox = {txtWibra0, txtWibra1, txtWibra2, txtWibra3, txtWibra4, txtWibra5, txtWibra6, txtWibra7, txtWibra8}
-  Dim lblCyfra() As Label = {lblCyfra0, lblCyfra1, lblCyfra2, lblCyfra3, lblCyfra4, lblCyfra5, lblCyfra6, lblCyfra7, lblCyfra8}
+  Dim txtWibra() As TextBox
+  Dim lblCyfra() As Label
 
   Public Sub New()
     MyBase.New()
     InitializeComponent()
+    txtWibra = New TextBox() {txtWibra0, txtWibra1, txtWibra2, txtWibra3, txtWibra4, txtWibra5, txtWibra6, txtWibra7, txtWibra8}
+    lblCyfra = New Label() {lblCyfra0, lblCyfra1, lblCyfra2, lblCyfra3, lblCyfra4, lblCyfra5, lblCyfra6, lblCyfra7, lblCyfra8}
     ' The parent is set before the window exists: under Mono, setting it in Load makes the window
     ' anew and leaves the first one on screen, which still sends messages after the form is closed.
     ' Load's own assignment then changes nothing.
