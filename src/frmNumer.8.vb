@@ -9,7 +9,7 @@ Partial Public Class frmNumer
 
         ' Comparing Text to Nothing also matches an empty string, so a blank field counts as
         ' missing. Or evaluates every operand.
-        If txtImię1.Text = Nothing Or txtNazwisko.Text = Nothing Or txtObecnyPodpis.Text = Nothing Or txtPłeć.Text = Nothing Then
+        If txtImię1.Text = Nothing Or txtNazwisko.Text = Nothing Or txtPodpis.Text = Nothing Or txtPłeć.Text = Nothing Then
             txtInfo.Text = "Wprowadź pełne dane osoby, dla której chcesz sporzadzić partnerską kartę numerologiczną"
             Beep()
             ' Focus moves to the first empty field in this order, then the handler exits without
@@ -71,7 +71,7 @@ Partial Public Class frmNumer
                 osoba1num(5) = txtNazwisko2.Text : osoba1num(6) = txtNazwisko3.Text
                 osoba1num(7) = txtPodpis.Text
 
-                If txtOsoba1.Text = Nothing Then txtInfo.Text = "Wprowadź dane drugiej osoby, dla której chcesz sporządzić partnerska kartę numer."
+                If txtOsoba2.Text = Nothing Then txtInfo.Text = "Wprowadź dane drugiej osoby, dla której chcesz sporządzić partnerska kartę numer."
             Else
                 'data urodzin drugiej osoby
                 Deklar.osoba2bior = Deklar.osobabior
@@ -103,7 +103,7 @@ Partial Public Class frmNumer
 
                 End If
 
-                If txtOsoba1.Text = Nothing Then txtInfo.Text = "Wprowadź dane drugiej osoby, dla której chcesz sporządzić partnerską kartę numer."
+                If txtOsoba1.Text = Nothing Then txtInfo.Text = "Wprowadź dane pierwszej osoby, dla której chcesz sporządzić partnerską kartę numer."
             End If
 
             Me.Cursor = Cursors.Default
