@@ -25,6 +25,11 @@ Partial Public Class frmPodpis
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        lblPseudo = New Label() {lblPseudo0, lblPseudo1, lblPseudo2, lblPseudo3, lblPseudo4, lblPseudo5, lblPseudo6, lblPseudo7, lblPseudo8, lblPseudo9, lblPseudo10, lblPseudo11, lblPseudo12, lblPseudo13, lblPseudo14, lblPseudo15, lblPseudo16, lblPseudo17, lblPseudo18, lblPseudo19, lblPseudo20, lblPseudo21, lblPseudo22, lblPseudo23}
+        lblPseudoA = New Label() {lblPseudoA0, lblPseudoA1, lblPseudoA2, lblPseudoA3, lblPseudoA4, lblPseudoA5, lblPseudoA6, lblPseudoA7, lblPseudoA8, lblPseudoA9, lblPseudoA10, lblPseudoA11, lblPseudoA12, lblPseudoA13, lblPseudoA14, lblPseudoA15, lblPseudoA16, lblPseudoA17, lblPseudoA18, lblPseudoA19, lblPseudoA20, lblPseudoA21, lblPseudoA22, lblPseudoA23}
+        lblPseudoB = New Label() {lblPseudoB0, lblPseudoB1, lblPseudoB2, lblPseudoB3, lblPseudoB4, lblPseudoB5, lblPseudoB6, lblPseudoB7, lblPseudoB8, lblPseudoB9, lblPseudoB10, lblPseudoB11, lblPseudoB12, lblPseudoB13, lblPseudoB14, lblPseudoB15, lblPseudoB16, lblPseudoB17, lblPseudoB18, lblPseudoB19, lblPseudoB20, lblPseudoB21, lblPseudoB22, lblPseudoB23}
+        lblPseudoC = New Label() {lblPseudoC0, lblPseudoC1, lblPseudoC2, lblPseudoC3, lblPseudoC4, lblPseudoC5, lblPseudoC6, lblPseudoC7, lblPseudoC8, lblPseudoC9, lblPseudoC10, lblPseudoC11, lblPseudoC12, lblPseudoC13, lblPseudoC14, lblPseudoC15, lblPseudoC16, lblPseudoC17, lblPseudoC18, lblPseudoC19, lblPseudoC20, lblPseudoC21, lblPseudoC22, lblPseudoC23}
+        lblPseudoD = New Label() {lblPseudoD0, lblPseudoD1, lblPseudoD2, lblPseudoD3, lblPseudoD4, lblPseudoD5, lblPseudoD6, lblPseudoD7, lblPseudoD8, lblPseudoD9, lblPseudoD10, lblPseudoD11, lblPseudoD12, lblPseudoD13, lblPseudoD14, lblPseudoD15, lblPseudoD16, lblPseudoD17, lblPseudoD18, lblPseudoD19, lblPseudoD20, lblPseudoD21, lblPseudoD22, lblPseudoD23}
     End Sub
 
     ''' <summary>
