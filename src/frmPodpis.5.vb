@@ -260,8 +260,8 @@ Partial Public Class frmPodpis
                         Call ObliczNumerBis(i)
                         ' And binds tighter than Or, so the iDruk(1) = "T" test applies only to
                         ' "Y". Y counts as a vowel only then, while the other listed letters
-                        ' always go to the vowel sum. Any letter not listed, digits included, goes
-                        ' to the consonant sum here.
+                        ' always go to the vowel sum. Any other character with a code above 57
+                        ' goes to the consonant sum here, as in WycofajLiterę.
                         If zn = "A" Or zn = "E" Or zn = "I" Or zn = "O" Or zn = "U" Or zn = "Ą" Or zn = "Ę" Or zn = "Ó" Or zn = "Y" And iDruk(1) = "T" Then
                             pseudosam = pseudosam + n0
                             ' In VB a True comparison converts to -1, so this subtracts 9 once the
@@ -269,7 +269,7 @@ Partial Public Class frmPodpis
                             ' removed, so the sum returns to 1–9 only while the value before it is
                             ' at most 18.
                             pseudosam = pseudosam + 9 * CShort(pseudosam > 9)
-                        Else
+                        ElseIf zn <> vbNullString AndAlso Asc(zn) > 57 Then
                             pseudospg = pseudospg + n0
                             pseudospg = pseudospg + 9 * CShort(pseudospg > 9)
                         End If
@@ -284,7 +284,11 @@ Partial Public Class frmPodpis
                     ' since the set of letters stays the same.
                     If tabelaLabeli(k3).BackColor <> Color.Navy Then
                         tabelaLabeli(k3).Text = zn
+                        tabelaLabeli(k3).BackColor = Color.Red
+                        tabelaLabeli(k3).ForeColor = Color.White
                         tabelaLabeli(index).Text = vbNullString
+                        tabelaLabeli(index).BackColor = wybraneMiasta
+                        tabelaLabeli(index).ForeColor = wybraneMiasta_tekst
                         ' flaga and b travel with the letter, so a later WycofajLiterę on the new
                         ' slot restores the right column.
                         flaga(k3) = flaga(index)
