@@ -298,8 +298,10 @@ Partial Public Class frmPodpis
             ' value is the 2nd character.
             If CShort(n1) <> CShort(Mid(CeleEkspresji, 12, 1)) Then
                 MsgBox("Niezgodność wibracji celów", MsgBoxStyle.Exclamation, "Błąd obliczania pseudonimu")
-                ' Leaving here skips the rest, so the combo list keeps its previous items, blokuj
-                ' is not reset and cmdAkceptuj is not shown.
+                ' Leaving here skips the rest, so cmdAkceptuj is not shown; the combo list is
+                ' emptied and blokuj reset first.
+                cboSamogłoski.Items.Clear()
+                blokuj = False
                 Exit Sub
             Else
 
