@@ -227,7 +227,7 @@ Partial Public Class frmPodpis
 
     Private Sub lblPodpisB8_MouseUp(sender As Object, e As MouseEventArgs) Handles lblPodpisB8.MouseUp
         If lblPodpisB8.BackColor <> Color.Gold Then
-            lblPodpisB8.BackColor = Color.Gold
+            lblPodpisB8.BackColor = wybraneDane
             lblPodpisB8.ForeColor = wybraneDane_tekst
         End If
     End Sub
@@ -393,7 +393,7 @@ Partial Public Class frmPodpis
 
     Private Sub lblPodpisC8_MouseUp(sender As Object, e As MouseEventArgs) Handles lblPodpisC8.MouseUp
         If lblPodpisC8.BackColor <> Color.Gold Then
-            lblPodpisC8.BackColor = Color.Gold
+            lblPodpisC8.BackColor = wybraneDane
             lblPodpisC8.ForeColor = wybraneDane_tekst
         End If
     End Sub
@@ -543,7 +543,7 @@ Partial Public Class frmPodpis
 
     Private Sub lblPodpisD8_MouseUp(sender As Object, e As MouseEventArgs) Handles lblPodpisD8.MouseUp
         If lblPodpisD8.BackColor <> Color.Gold Then
-            lblPodpisD8.BackColor = Color.Gold
+            lblPodpisD8.BackColor = wybraneDane
             lblPodpisD8.ForeColor = wybraneDane_tekst
         End If
     End Sub
