@@ -356,12 +356,12 @@ Partial Class frmPodpis
     Private Sub fraPodpis_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles fraPodpis.MouseMove
         Dim lblPA() As Label = {lblPodpisA0, lblPodpisA1, lblPodpisA2, lblPodpisA3, lblPodpisA4, lblPodpisA5, lblPodpisA6, lblPodpisA7, lblPodpisA8, lblPodpisA9}
         Dim lblPB() As Label = {lblPodpisB0, lblPodpisB1, lblPodpisB2, lblPodpisB3, lblPodpisB4, lblPodpisB5, lblPodpisB6, lblPodpisB7, lblPodpisB8, lblPodpisB9}
-        Dim lblPC() As Label = {lblPodpisC0, lblPodpisC1, lblPodpisC2, lblPodpisC3, lblPodpisC4, lblPodpisC5, lblPodpisC6, lblPodpisC7, lblPodpisC8}
+        Dim lblPC() As Label = {lblPodpisC0, lblPodpisC1, lblPodpisC2, lblPodpisC3, lblPodpisC4, lblPodpisC5, lblPodpisC6, lblPodpisC7, lblPodpisC8, lblPodpisC9}
         Dim lblPD() As Label = {lblPodpisD0, lblPodpisD1, lblPodpisD2, lblPodpisD3, lblPodpisD4, lblPodpisD5, lblPodpisD6, lblPodpisD7, lblPodpisD8}
-        ' Nothing marks positions with no label in rows E and F. l0 must never point at one, or
-        ' the colour assignment throws NullReferenceException.
-        Dim lblPE() As Label = {lblPodpisE0, Nothing, lblPodpisE2, Nothing, lblPodpisE4, lblPodpisE5, Nothing, lblPodpisE7}
-        Dim lblPF() As Label = {lblPodpisF0, Nothing, lblPodpisF2, Nothing, lblPodpisF4, Nothing, Nothing, lblPodpisF7}
+        ' Rows E and F are listed in key order, as their MouseDown handlers count l0: E2 gives 1,
+        ' E4 gives 2, F7 gives 3.
+        Dim lblPE() As Label = {lblPodpisE0, lblPodpisE2, lblPodpisE4, lblPodpisE5, lblPodpisE7}
+        Dim lblPF() As Label = {lblPodpisF0, lblPodpisF2, lblPodpisF4, lblPodpisF7}
 
         If zn <> Nothing Then
             zn = Nothing
