@@ -262,11 +262,11 @@ Public Class frmProgram
                         (((dtz2 = False Or (dtz2 = True And frmNumer.chkUży6.Checked = True And
                         frmNumer.chkNazw2.Checked = True)) And
                         (yz1 < yl + x Or (yz1 = yl + x And (mz1 < m Or
-                        (mz1 = m And dz1 < d))))) Or
+                        (mz1 = m And dz1 <= d))))) Or
                         (dtz2 = True And frmNumer.chkUży6.Checked = True And
                         frmNumer.chkNazw2.Checked = False And
                         (yz1 < yl + x Or (yz1 = yl + x And (mz1 < m Or
-                        (mz1 = m And dz1 < d)))) And
+                        (mz1 = m And dz1 <= d)))) And
                         (yz2 > yl + x Or (yz2 = yl + x And (mz2 > m Or
                         (mz2 = m And dz2 > d)))))) Then
                         nk = 0
@@ -286,9 +286,9 @@ Public Class frmProgram
                         Next z
                     End If
 
-                    ' The third surname is used only after DataZm2.
+                    ' The third surname is used from DataZm2 on.
                     If frmNumer.chkUży6.Checked = True And dtz2 = True And (yz2 < yl + x Or
-                        (yz2 = yl + x And (mz2 < m Or (mz2 = m And dz2 < d)))) Then
+                        (yz2 = yl + x And (mz2 < m Or (mz2 = m And dz2 <= d)))) Then
                         nk = 0
                         wyraz = UCase(Trim(frmNumer.txtNazwisko3.Text))
                         For z = 1 To Len(wyraz)
@@ -408,8 +408,10 @@ Public Class frmProgram
             dgvTabela.Width = 966 * skalaX
             dgvTabela.Top = 36 * skalaY
             dgvTabela.Height = 545 * skalaY
+            Dim stare As List(Of Font) = czcionki
+            czcionki = New List(Of Font)
             ' Font sizes follow only the vertical scale.
-            dgvTabela.Font = New Font(dgvTabela.Font.Name, 9.75 * skalaY, dgvTabela.Font.Style, dgvTabela.Font.Unit)
+            dgvTabela.Font = nowaCzcionka(dgvTabela.Font, 9.75 * skalaY)
             colOkres.Width = 160 * skalaX
             colLata.Width = 80 * skalaX
             colCyklM.Width = 80 * skalaX
@@ -429,28 +431,40 @@ Public Class frmProgram
             lblProgram.Left = 70 * skalaX
             lblProgram.Top = 6 * skalaY
             ' Every label font is built from lblData's family and style.
-            lblProgram.Font = New Font(lblData.Font.Name, 15.75 * skalaY, lblData.Font.Style, lblData.Font.Unit)
+            lblProgram.Font = nowaCzcionka(lblData.Font, 15.75 * skalaY)
 
             lblOsoba.Left = 477 * skalaX
             lblOsoba.Top = 10 * skalaY
-            lblOsoba.Font = New Font(lblData.Font.Name, 12 * skalaY, lblData.Font.Style, lblData.Font.Unit)
+            lblOsoba.Font = nowaCzcionka(lblData.Font, 12 * skalaY)
 
             lblGwiazdka.Left = 854 * skalaX
             lblGwiazdka.Top = 15 * skalaY
-            lblGwiazdka.Font = New Font(lblData.Font.Name, 12 * skalaY, lblData.Font.Style, lblData.Font.Unit)
+            lblGwiazdka.Font = nowaCzcionka(lblData.Font, 12 * skalaY)
 
             lblData.Left = 867 * skalaX
             lblData.Top = 10 * skalaY
-            lblData.Font = New Font(lblData.Font.Name, 12 * skalaY, lblData.Font.Style, lblData.Font.Unit)
+            lblData.Font = nowaCzcionka(lblData.Font, 12 * skalaY)
 
             lblCopy.Left = 12 * skalaX
             lblCopy.Top = 590 * skalaY
-            lblCopy.Font = New Font(lblData.Font.Name, 9 * skalaY, lblData.Font.Style, lblData.Font.Unit)
+            lblCopy.Font = nowaCzcionka(lblData.Font, 9 * skalaY)
+
+            For Each f As Font In stare
+                f.Dispose()
+            Next
 
             ' Setting the size from frmEzo raises Resize again.
             Me.Width = frmEzo.Width - 20
             Me.Height = frmEzo.Height - 70
         End If
     End Sub
+
+    Private czcionki As New List(Of Font)
+
+    Private Function nowaCzcionka(ByVal wzór As Font, ByVal rozmiar As Single) As Font
+        Dim f As New Font(wzór.Name, rozmiar, wzór.Style, wzór.Unit)
+        czcionki.Add(f)
+        Return f
+    End Function
 
 End Class
