@@ -62,7 +62,7 @@ Partial Public Class frmProjekt
                     ' 56.
                     imgKarta0.Width = 32 - (Deklar.taliaTarota = "L") - 7 * (Deklar.taliaTarota = "Z")
                     imgKarta0.Height = 56
-                    txtWidth.Text = "32"
+                    txtWidth.Text = imgKarta0.Width
                     txtHeight.Text = "56"
                 End If
                 numKarta.Value = 2
@@ -285,15 +285,15 @@ Partial Public Class frmProjekt
     End Sub
 
     Private Sub numKarta_ValueChanged(sender As Object, e As EventArgs) Handles numKarta.ValueChanged
-        If Deklar.horoskop = "projektuny" And Deklar.index = 13 Then
+        If Deklar.horoskop = "projektruny" And Deklar.index = 13 Then
             MsgBox("Projekty rozkładów run dopuszczają maksymalnie 12 run", vbInformation, "Projektowanie własnego rozkładu run")
         ElseIf Deklar.horoskop = "projekttarot" And Deklar.index = 46 Then
             MsgBox("Projekty rozkładów kart tarota dopuszczają maksymalnie 45 kart", MsgBoxStyle.Information, "Projektowanie własnego rozkładu kart tarota")
             ' Once the position index reaches 46, the counter is held at 45.
             numKarta.Value = 45
-        ElseIf Deklar.horoskop = "projektkaarty" And Deklar.index = 33 Then
+        ElseIf Deklar.horoskop = "projektkarty" And Deklar.index = 33 Then
             MsgBox("Projekty rozkładów kart klasycznych dopuszczają maksymalnie 32 karty", vbInformation, "Projektowanie własnego rozkładu kart klasycznych")
-            numKarta.Value = 12
+            numKarta.Value = 32
         End If
     End Sub
 
