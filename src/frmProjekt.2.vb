@@ -6,10 +6,13 @@ Partial Public Class frmProjekt
     ''' Nie buttons again.
     ''' </summary>
     Private Sub czyscFormularz()
-        ' This array holds only imgKarta0 to imgKarta31, so the loop below clears at most 32
-        ' boxes, and numKarta.Value - 1 must not exceed 32.
+        ' This array holds imgKarta0 to imgKarta77, so the loop below clears at most 78
+        ' boxes, and numKarta.Value - 1 must not exceed 78.
         Dim imgKartyX = {imgKarta0, imgKarta1, imgKarta2, imgKarta3, imgKarta4, imgKarta5, imgKarta6, imgKarta7, imgKarta8, imgKarta9, imgKarta10, imgKarta11, imgKarta12, imgKarta13, imgKarta14, imgKarta15, imgKarta16, imgKarta17, imgKarta18,
-            imgKarta19, imgKarta20, imgKarta21, imgKarta22, imgKarta23, imgKarta24, imgKarta25, imgKarta26, imgKarta27, imgKarta28, imgKarta29, imgKarta30, imgKarta31}
+            imgKarta19, imgKarta20, imgKarta21, imgKarta22, imgKarta23, imgKarta24, imgKarta25, imgKarta26, imgKarta27, imgKarta28, imgKarta29, imgKarta30, imgKarta31, imgKarta32, imgKarta33, imgKarta34, imgKarta35, imgKarta36, imgKarta37,
+            imgKarta38, imgKarta39, imgKarta40, imgKarta41, imgKarta42, imgKarta43, imgKarta44, imgKarta45, imgKarta46, imgKarta47, imgKarta48, imgKarta49, imgKarta50, imgKarta51, imgKarta52, imgKarta53, imgKarta54, imgKarta55,
+            imgKarta56, imgKarta57, imgKarta58, imgKarta59, imgKarta60, imgKarta61, imgKarta62, imgKarta63, imgKarta64, imgKarta65, imgKarta66, imgKarta67, imgKarta68, imgKarta69, imgKarta70, imgKarta71, imgKarta72,
+            imgKarta73, imgKarta74, imgKarta75, imgKarta76, imgKarta77}
 
         txtNazwa.Text = vbNullString
         lblSygnifikator.Visible = True
