@@ -3,7 +3,7 @@ Partial Public Class frmProjekt
 
     Private Sub rozkładProjektowany()
         Dim ctrlArray() As PictureBox = New PictureBox() {imgKarta0, imgKarta1, imgKarta2, imgKarta3, imgKarta4, imgKarta5, imgKarta6, imgKarta7, imgKarta8, imgKarta9, imgKarta10, imgKarta11, imgKarta12, imgKarta13, imgKarta14, imgKarta15, imgKarta16, imgKarta17, imgKarta18, imgKarta19, imgKarta20, imgKarta21, imgKarta22, imgKarta23, imgKarta24, imgKarta25, imgKarta26, imgKarta27, imgKarta28, imgKarta29, imgKarta30, imgKarta31, imgKarta32, imgKarta33, imgKarta34, imgKarta35, imgKarta36, imgKarta37, imgKarta38, imgKarta39, imgKarta40, imgKarta41, imgKarta42, imgKarta43, imgKarta44, imgKarta45, imgKarta46, imgKarta47, imgKarta48, imgKarta49, imgKarta50, imgKarta51, imgKarta52, imgKarta53, imgKarta54, imgKarta55, imgKarta56, imgKarta57, imgKarta58, imgKarta59, imgKarta60, imgKarta61, imgKarta62, imgKarta63, imgKarta64, imgKarta65, imgKarta66, imgKarta67, imgKarta68, imgKarta69, imgKarta70, imgKarta71, imgKarta72, imgKarta73, imgKarta74, imgKarta75, imgKarta76, imgKarta77}
-        ' Closes the handle left open by an earlier call before the number is reused. FreeFile
+        ' Closes any handle still open under this number before it is reused. FreeFile
         ' then hands out the next unused file number.
         If kartynum > 0 Then FileClose(kartynum)
         kartynum = FreeFile()
@@ -118,6 +118,8 @@ Partial Public Class frmProjekt
             lz = 0
             lt = 24
         End If
+        FileClose(kartynum)
+        kartynum = 0
         ' rozmiarkart holds width then height as three digits each. "120180" gives width 120 and
         ' height 180.
         rozmiarY = Microsoft.VisualBasic.Right(rozmiarkart, 3)
