@@ -95,7 +95,7 @@ Partial Public Class frmProjekt
                         Next k
                     End If
                 End If
-                If odwrócenie Then
+                If tas(index + 1) < 0 Then
                     If horoskop = "projektkarty" Then
                         wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " (odwr.) [" & Str(wk) & " ] - " & toolcik(index + 1)
                         sciezkaTarot(CShort(wk + lz)) = Application.StartupPath & "/Karty/Cassino_" & Microsoft.VisualBasic.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.bmp"
@@ -165,6 +165,7 @@ Partial Public Class frmProjekt
                     End If
                 End If
             Else
+                If ile + lz = ilekart And Len(kartki) >= 3 * (ilekart - lz) Then kartki = Microsoft.VisualBasic.Left(kartki, Len(kartki) - 3 * (ilekart - lz))
                 If horoskop = "projektruny" Then
                     For i As Short = 1 + lz To ilekart
                         ' The match is on the signed number, so a slot's tarup and its tas entry
@@ -226,7 +227,7 @@ Partial Public Class frmProjekt
                                     End If
                                     frmWłasny.chkOdwrót.Checked = True
                                 End If
-                                frmWłasny.lblKarta.Text = Str(Math.Abs(tas(i))) & "  " & kar(Math.Abs(tas(i)) - 1)
+                                frmWłasny.lblKarta.Text = Str(Math.Abs(tas(i))) & "  " & If(horoskop = "projekttarot", ark(Math.Abs(tas(i)) - 1), kar(Math.Abs(tas(i)) - 1))
                                 liczbaPaska = Math.Abs(tas(i))
                                 frmWłasny.vscTalia.Value = liczbaPaska
                             End If
@@ -245,7 +246,8 @@ Partial Public Class frmProjekt
                 For i As Short = 1 + lz To ilekart
                     ' Each number is right-aligned in 3 characters, so 5 and -12 give "  5-12". A
                     ' value longer than 3 characters would make Space throw. kartki is only
-                    ' appended to here and is never cleared.
+                    ' appended to here; clicking a filled slot of a full spread takes these
+                    ' entries off again.
                     kartki = kartki & Space(3 - Len(tas(i).ToString)) & tas(i).ToString
                 Next i
                 frmEzo.mnuKolejne.Visible = False : frmEzo.mnuLosuj.Visible = False : frmEzo.mnuCiagnij.Visible = False
