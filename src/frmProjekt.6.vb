@@ -40,6 +40,8 @@ Partial Public Class frmProjekt
                 x1 = 8 * vscRozmiar.Value
             ElseIf taliaTarota = "L" Then
                 x1 = 8.24 * vscRozmiar.Value
+            ElseIf taliaTarota = "Z" Then
+                x1 = 9.76 * vscRozmiar.Value
             End If
             y1 = 14 * vscRozmiar.Value
         Else
