@@ -23,6 +23,7 @@ Partial Public Class frmPseudonim
             End If
 
             n1 = DrogaŻ + podpisik : numereczek() : Przeznaczenie = n1
+            Me.txtJakość.Text = ocena(ij)
 
             ' Only signatures with a positive score are collected, and only while tworz is set.
             If tworz = True And ocenka(ij) > 0 Then
@@ -41,7 +42,6 @@ Partial Public Class frmPseudonim
                     ilepis(ocenka(ij)) += 1 : ij += 1
                 End If
             End If
-            Me.txtJakość.Text = ocena(ij)
         End If
     End Sub
 
@@ -111,7 +111,7 @@ Partial Public Class frmPseudonim
             ElseIf DrogaŻycia = 8 Or DrogaŻycia = 44 Then
                 If cboCele.Text = " 1    3    4" Or cboCele.Text = " 1    8    9" Or cboCele.Text = " 1    9    1" Then
                     Me.txtLiczby.Text = "doskonały"
-                ElseIf cboCele.Text = " 1    2    3" Or cboCele.Text = " 1    7    8" Or cboCele.Text = " 3    1    4" Or cboCele.Text = " 3    6    9" Or cboCele.Text = " 9    1    9" Or cboCele.Text = " 9    2    2" Or cboCele.Text = " 9    9    9" Then
+                ElseIf cboCele.Text = " 1    2    3" Or cboCele.Text = " 1    7    8" Or cboCele.Text = " 3    1    4" Or cboCele.Text = " 3    6    9" Or cboCele.Text = " 9    1    1" Or cboCele.Text = " 9    2    2" Or cboCele.Text = " 9    9    9" Then
                     Me.txtLiczby.Text = "ewentualny"
                 Else
                     Me.txtLiczby.Text = "zły"
@@ -188,7 +188,7 @@ Partial Public Class frmPseudonim
                 ' d-1.
                 If n0 > 0 Then
                     txtZawPseudo(n0 - 1).Text = (Val(txtZawPseudo(n0 - 1).Text) + 1).ToString
-                    ToolTip1.SetToolTip(txtZawPseudo(n0 - 1), ToolTip1.GetToolTip(txtZawPseudo(n0 - 1)))
+                    ToolTip1.SetToolTip(txtZawPseudo(n0 - 1), ToolTip1.GetToolTip(txtZawPseudo(n0 - 1)) & zn & " ")
                 End If
             Next i
             For i As Short = 0 To 8
