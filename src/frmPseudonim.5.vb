@@ -127,6 +127,7 @@ Partial Public Class frmPseudonim
                     Next
                     SprawdźDuszę()
                     If ok = 1 Then
+                        m2 = ok
                         If iks1 = 0 Then cboPseudonim.Items.Add(wyraz + wyraz2) : iks2 = 1 Else iks3 = 1 : Exit For
                     End If
                     ij += 1
