@@ -25,7 +25,7 @@ Partial Public Class frmPseudonim
                 numereczek()
                 DrogaŻ = n1
             End If
-            If podpisik > 9 Then
+            If ObecnyPodpis > 9 Then
                 ' Adds the first and last digit of ObecnyPodpis, so 27 gives 9 and 38 gives 11.
                 ' This sum is not reduced on its own; only its total with DrogaŻ goes through
                 ' numereczek below.
@@ -425,7 +425,7 @@ Partial Public Class frmPseudonim
             txtLiczby.Text = vbNullString
             For l = 0 To 8
                 LTexte(l).Text = "0"
-                LTexto(l) = LTexti(l)
+                LTexto(l).Text = LTexti(l).Text
             Next
         End If
         cmdKorygujPseudo.Enabled = True
@@ -568,6 +568,8 @@ Partial Public Class frmPseudonim
             LTextie(l).Text = vbNullString
             LTexto(l).Text = vbNullString
         Next
+        ij = 0
+        Array.Clear(ilepis, 0, ilepis.Length)
         For i = 0 To 51
             podpisy(i) = vbNullString
             pis(i) = vbNullString
