@@ -287,7 +287,7 @@ Partial Public Class frmPseudonim
             wyraz1 = vbNullString
             wyraz2 = vbNullString
             wyraz3 = Trim(txtImię3.Text)
-            wyraz5 = "030"
+            wyraz5 = "003"
         ElseIf k = 5 Then
             wyraz1 = Trim(txtImię1.Text)
             wyraz2 = vbNullString
