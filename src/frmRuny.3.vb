@@ -1,6 +1,8 @@
 Partial Public Class frmRuny
     Inherits System.Windows.Forms.Form
 
+    Private nowyOdczyt As Boolean = True
+
     Private Sub frmRuny_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.Top = 0 : Me.Left = 0
         forma = "Runy"
@@ -22,14 +24,21 @@ Partial Public Class frmRuny
         Me.Height = frmEzo.Height - 43
         If Me.Width < 1000 And centruj Then frmEzo.Top = MeY : frmEzo.Left = MeX
 
-        ' odkryj is cleared first so that ZerujRuny takes the fresh-reading branch.
-        odkryj = Nothing
-        ' Activated runs each time the form regains focus, so every activation clears the picks
-        ' made so far.
-        ZerujRuny()
+        If nowyOdczyt Then
+            nowyOdczyt = False
+            ' odkryj is cleared first so that ZerujRuny takes the fresh-reading branch.
+            odkryj = Nothing
+            ' Activated runs each time the form regains focus, so the picks are cleared only on
+            ' the first activation after the form is shown.
+            ZerujRuny()
+        End If
         optRozkład.Visible = True
         optZapis.Visible = True
         wlasny = False
+    End Sub
+
+    Private Sub frmRuny_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Me.Visible Then nowyOdczyt = True
     End Sub
 
     Private Sub frmRuny_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -137,7 +146,7 @@ Partial Public Class frmRuny
         If li = 1 Then j = 20
         ' An own layout is not offered for Futhark starszy, so that choice falls back to a random
         ' layout.
-        If optZapis.Checked And cboUkłady.Text = "Futhark starszy" Then optRozkład.Checked = True
+        If optZapis.Checked And Mid(cboUkłady.Text, 1, 15) = "Futhark starszy" Then optRozkład.Checked = True
 
         If optRozkład.Checked Then
             txtUwagi.Text = "Naciskając przycisk ""Rozłóż runy"" dokonasz losowego rozłożenia run"
