@@ -269,7 +269,7 @@ Partial Public Class frmRuny
             cboUkłady.Text = cboUkłady.Items(0).ToString
             txtUwagi.Text = "Wybierz układ run z rozwijalnego okienka tekstowego"
             cboUkłady.Focus()
-            Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
+            Me.Cursor = System.Windows.Forms.Cursors.Default
             Exit Sub
         End If
 
@@ -784,6 +784,7 @@ Partial Public Class frmRuny
         ' Enter locks the box only when a question has been typed, so an empty box stays editable.
         If Key = 13 And txtPytanie.Text <> vbNullString Then
             Key = 0 'Rozkładaj tylko jeśli pytanie jest nie puste
+            e.Handled = True
             txtPytanie.Enabled = False
         End If
 	End Sub
