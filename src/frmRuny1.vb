@@ -93,7 +93,7 @@ Public Class frmRuny1
         labelL(5) = 732
         labelT(5) = 16
         labelW(5) = 48
-        labelH(6) = 21
+        labelH(5) = 21
         '-----------------------------Układ-----------
         lblUkład.Text = UCase$(układ)
         labelL(6) = 323
@@ -139,7 +139,7 @@ Public Class frmRuny1
             End If
             If tar(index + 1) > 0 Then
                 toolcik(index + 1) = runa0(tar(index + 1)) & " - " & runa0a(tar(index + 1))
-            ElseIf tarup(index) < 0 Then
+            ElseIf tar(index + 1) < 0 Then
                 toolcik(index + 1) = runa0(Math.Abs(tar(index + 1))) & "  (odwr.) - " & runa0b(Math.Abs(tar(index + 1)))
             End If
 
@@ -289,7 +289,9 @@ Public Class frmRuny1
             For i = 0 To k - 1
                 ' Outside custom mode every slot up to k must have an image file at runka(i).
                 ' Otherwise the Bitmap constructor throws.
+                Dim staryObraz As Image = imgRuna(i).Image
                 imgRuna(i).Image = New Bitmap(runka(i))
+                If staryObraz IsNot Nothing Then staryObraz.Dispose()
                 xObr(i) = imgRuna(i).Left / 10
                 yObr(i) = (imgRuna(i).Top - 5.5) / 5.5
             Next i
@@ -480,7 +482,9 @@ Public Class frmRuny1
                 Next i
             Else
                 For i As Short = 0 To k - 1
+                    Dim staryObraz As Image = imgRuna(i).Image
                     imgRuna(i).Image = New Bitmap(runka(i))
+                    If staryObraz IsNot Nothing Then staryObraz.Dispose()
                     xObr(i) = imgRuna(i).Left / 10 / skalaX
                     yObr(i) = (imgRuna(i).Top - 11) / 5.5 / skalaY
                 Next i
