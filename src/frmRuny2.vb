@@ -57,7 +57,7 @@ Public Class frmRuny2
         labelL(5) = 732
         labelT(5) = 16
         labelW(5) = 48
-        labelH(6) = 21
+        labelH(5) = 21
 
         lblUkład.Text = UCase(układ)
         labelL(6) = 290
@@ -101,7 +101,7 @@ Public Class frmRuny2
             'Definiowanie Tooltip
             If tar(index + 1) > 0 Then
                 toolcik(index + 1) = runa0(tar(index + 1)) + " - " + runa0a(tar(index + 1))
-            ElseIf (tarup(index) < 0) Then
+            ElseIf (tar(index + 1) < 0) Then
                 toolcik(index + 1) = runa0(Math.Abs(tar(index + 1))) + "  (odwr.) - " + runa0b(Math.Abs(tar(index + 1)))
             End If
             'Zliczanie run i sprawdzenie, czy kompletny rozkład
@@ -207,7 +207,9 @@ Public Class frmRuny2
         Else
             For i As Short = 0 To k - 1
                 ' runka must hold a valid file path for every one of the k slots.
+                Dim stare As Image = imgRuna(i).Image
                 imgRuna(i).Image = New Bitmap(runka(i))
+                If stare IsNot Nothing Then stare.Dispose()
                 xObr(i) = imgRuna(i).Left / 10 / skalaX
                 yObr(i) = (imgRuna(i).Top - 11) / 5.5 / skalaY
             Next i
@@ -413,7 +415,9 @@ Public Class frmRuny2
             Next i
         Else
             For i As Short = 0 To k - 1
+                Dim stare As Image = imgRuna(i).Image
                 imgRuna(i).Image = New Bitmap(runka(i))
+                If stare IsNot Nothing Then stare.Dispose()
                 xObr(i) = imgRuna(i).Left / 10 / skalaX
                 yObr(i) = (imgRuna(i).Top - 11) / 5.5 / skalaY
             Next i
