@@ -203,7 +203,7 @@ Public Class frmRuny3
                 End If
                 If tar(index + 1) > 0 Then
                     toolcik(index + 1) = runa0(tar(index + 1)) & " - " & runa0a(tar(index + 1))
-                ElseIf tarup(index) < 0 Then
+                ElseIf tar(index + 1) < 0 Then
                     toolcik(index + 1) = runa0(Math.Abs(tar(index + 1))) & "  (odwr.) - " & runa0b(Math.Abs(tar(index + 1)))
                 End If
                 ' ile counts the filled slots, and tarwla marks a rune number as placed. Both must
@@ -565,7 +565,9 @@ Public Class frmRuny3
                     For nr = 0 To k - 1
                         ' Each call reloads the rune images from the runka paths, so runka(0..k-1)
                         ' must hold existing files.
+                        Dim stary As Drawing.Image = imgRuna(nr).Image
                         imgRuna(nr).Image = New Bitmap(runka(nr))
+                        If stary IsNot Nothing Then stary.Dispose()
                         xObr(nr) = (imgRuna(nr).Left / 10) / skalaX
                         yObr(nr) = ((imgRuna(nr).Top - 11) / 5.5) / skalaY
                     Next
