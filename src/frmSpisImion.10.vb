@@ -49,11 +49,11 @@ Partial Public Class frmSpisImion
 
 
                 ' If iDruk(23) is "T" the .docx file name is used, and any other value gives the
-                ' .odt name. Both branches pass the same FileFormat.
+                ' .odt name. Each branch passes the FileFormat that matches its extension.
                 If iDruk(23) = "T" Then
                     wordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Numerologia\ALFABETYCZNA LISTA ŻEŃSKICH IMION.docx", FileFormat:=12)
                 Else
-                    wordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Numerologia\ALFABETYCZNA LISTA ŻEŃSKICH IMION.odt", FileFormat:=12)
+                    wordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Numerologia\ALFABETYCZNA LISTA ŻEŃSKICH IMION.odt", FileFormat:=23)
                 End If
 
             Else
@@ -61,7 +61,7 @@ Partial Public Class frmSpisImion
                 If iDruk(23) = "T" Then
                     wordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Numerologia\ALFABETYCZNA LISTA MĘSKICH IMION.docx", FileFormat:=12)
                 Else
-                    wordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Numerologia\ALFABETYCZNA LISTA MĘSKICH IMION.odt", FileFormat:=12)
+                    wordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Numerologia\ALFABETYCZNA LISTA MĘSKICH IMION.odt", FileFormat:=23)
                 End If
 
             End If
@@ -219,7 +219,7 @@ Partial Public Class frmSpisImion
                 If iDruk(23) = "T" Then
                     wordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Numerologia\SORT KOBIECYCH IMION WG WIBRACJI.docx", FileFormat:=12)
                 Else
-                    wordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Numerologia\SORT KOBIECYCH IMION WG WIBRACJI.odt", FileFormat:=12)
+                    wordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Numerologia\SORT KOBIECYCH IMION WG WIBRACJI.odt", FileFormat:=23)
                 End If
 
                 wordDoc.range.Text = "LISTA POSORTOWANYCH IMION KOBIECYCH WG WIBRACJI" & vbCrLf
@@ -229,7 +229,7 @@ Partial Public Class frmSpisImion
                 If iDruk(23) = "T" Then
                     wordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Numerologia\SORT MĘSKICH IMION WG WIBRACJI.docx", FileFormat:=12)
                 Else
-                    wordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Numerologia\SORT MĘSKICH IMION WG WIBRACJI.odt", FileFormat:=12)
+                    wordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Numerologia\SORT MĘSKICH IMION WG WIBRACJI.odt", FileFormat:=23)
                 End If
 
                 wordDoc.range.Text = "LISTA POSORTOWANYCH IMION MĘSKICH WG WIBRACJI" & vbCrLf
