@@ -216,7 +216,7 @@ Partial Public Class frmSpisImion
 
         ' Val yields 0 for non-numeric text, so that case counts as below the last position.
         If Val(txtRecord.Text) < l Then
-            ij = CInt(txtRecord.Text) + 1
+            ij = CInt(Val(txtRecord.Text)) + 1
             ' The combo items are assumed to follow the grid order. Position ij counts from 1 and
             ' Items counts from 0.
             cboImiona.Text = cboImiona.Items(ij - 1).ToString
