@@ -119,7 +119,7 @@ Partial Public Class frmSpisImion
                 wyraz3 = wyraz3 & " = " & sam.ToString
                 sam = 2 ' kiedy sam - 10 
                 If ksiazka = 1 And chkTabele.Checked = False Then
-                    ksiega(1) = ksiega(1) & " = " & sam.ToString
+                    ksiega(1) = ksiega(1) & " = " & Strings.Right(wyraz3, 1)
                 End If
             End If
         End If
@@ -142,7 +142,7 @@ Partial Public Class frmSpisImion
                 wyraz4 = wyraz4 & " = " & spg.ToString
                 spg = 2
                 If ksiazka = 1 And chkTabele.Checked = False Then
-                    ksiega(3) = ksiega(3) & " = " & spg.ToString
+                    ksiega(3) = ksiega(3) & " = " & Strings.Right(wyraz4, 1)
                 End If
             End If
         End If
@@ -166,7 +166,7 @@ Partial Public Class frmSpisImion
                 wyraz5 = wyraz5 & " = " & j.ToString
                 j = 2
                 If ksiazka = 1 And chkTabele.Checked = False Then
-                    ksiega(2) = ksiega(2) & " = " & j.ToString
+                    ksiega(2) = ksiega(2) & " = " & Strings.Right(wyraz5, 1)
                 End If
             End If
         End If
