@@ -269,7 +269,7 @@ Partial Public Class frmSpisImion
         If wiersz > 156 And ksiazka = 0 Then
             hlocate(167, 0) : hprint(copy, graph)
             frmEzo.mnuKontynuacja.Visible = True
-            partra = "powtórka2"
+            partra = "powtórka1"
             Exit Sub
         End If
 powt1:
