@@ -57,21 +57,21 @@ Partial Public Class frmSpisImion
                     If iDruk(23) = "T" Then
                         WordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Imiona_Word\" & "Analiza imienia " & imie(l) & ".docx", FileFormat:=12)
                     Else
-                        WordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Imiona_Word\" & "Analiza imienia " & imie(l) & ".odt", FileFormat:=12)
+                        WordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Imiona_Word\" & "Analiza imienia " & imie(l) & ".odt", FileFormat:=23)
                     End If
                 Else
                     If optAnalizaK.Checked = True Then
                         If iDruk(23) = "T" Then
                             WordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Imiona_Word\Słownik imion kobiecych.docx", FileFormat:=12)
                         Else
-                            WordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Imiona_Word\Słownik imion kobiecych.odt", FileFormat:=12)
+                            WordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Imiona_Word\Słownik imion kobiecych.odt", FileFormat:=23)
                         End If
 
                     Else
                         If iDruk(23) = "T" Then
                             WordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Imiona_Word\Słownik imion męskich.docx", FileFormat:=12)
                         Else
-                            WordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Imiona_Word\Słownik imion męskich.odt", FileFormat:=12)
+                            WordApp.ActiveDocument.SaveAs(FileName:=Application.StartupPath + "\Imiona_Word\Słownik imion męskich.odt", FileFormat:=23)
                         End If
                     End If
                 End If
@@ -152,6 +152,8 @@ Partial Public Class frmSpisImion
                             .Cell(2, kol + 3).Range.Text = "="
                             .Cell(3, kol + 1).Range.Text = "="
                             If sumsam > 9 Or sumspg > 9 Then
+                                j1 = 0
+                                j2 = 0
                                 If sumsam > 9 Then
                                     ' Mid on the number works on its decimal text, and only the
                                     ' first two digits are added, so this reduction holds for sums
