@@ -8,6 +8,7 @@ Public Class frmSygni1
     End Sub
 
     Dim x, k, i As Int16
+    Private czcionkaEtykiety As Font
 
     Private Sub KliknijSygnifikator()
         Dim PicTreść(), PicSyg() As PictureBox
@@ -189,7 +190,12 @@ frmTarot.imgTasuj76, frmTarot.imgTasuj77}
         lblCartamundi.Top = 621 * skalaY
         lblCartamundi.Width = 532 * skalaX
         lblCartamundi.Height = 12 * skalaY
-        lblCartamundi.Font = New Font(lblCartamundi.Font.Name, 6.75 * skalaY, lblCartamundi.Font.Style, lblCartamundi.Font.Unit)
+        Dim staraCzcionka As Font = czcionkaEtykiety
+        czcionkaEtykiety = New Font(lblCartamundi.Font.Name, 6.75 * skalaY, lblCartamundi.Font.Style, lblCartamundi.Font.Unit)
+        lblCartamundi.Font = czcionkaEtykiety
+        ' A font equal to the label's is not taken, so the label may still hold the old one.
+        czcionkaEtykiety = lblCartamundi.Font
+        If staraCzcionka IsNot Nothing AndAlso staraCzcionka IsNot czcionkaEtykiety Then staraCzcionka.Dispose()
         ' Setting the size raises Resize again. The rerun rescales from the new size and stops
         ' once the size no longer changes.
         Me.Width = frmEzo.Width - 20
