@@ -89,7 +89,7 @@ Partial Public Class frmTarot
                 ' and tasup(m) - 1. Each card sits 4*skalaX right of the previous one.
                 For j = ij - 1 To tasup(m) - 1
                     imgTasuj(j).Left = l1
-                    If tar(j) > 0 Then
+                    If tar(j + 1) > 0 Then
                         imgTasuj(j).Image = bitmapT
                         graphics.DrawImage(bitmapT, l1, 0, CInt(szerokosckart * skalaY), CInt(175 * skalaY))
                     ElseIf taliaTarota = "P" Then
@@ -170,6 +170,7 @@ Partial Public Class frmTarot
             End If
             Me.Cursor = Cursors.Default
         End If
+        graphics.Dispose()
     End Sub
 
     Private Sub cmdWybór0_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdWybór0.Click
