@@ -117,7 +117,7 @@ Partial Public Class frmTarot
                         ' arrays, indexed from 0.
                         imgSygnifik(i - 1).Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Math.Abs(tar(l)) - 1), 2) & ".jpg")
                     Else
-                        imgSygnifik(i - 1).Image = bitmapR(tar(l) - 1)
+                        imgSygnifik(i - 1).Image = bitmapR(Math.Abs(tar(l)) - 1)
                     End If
                 Else
                     If taliaTarota = "P" Then
@@ -233,7 +233,7 @@ Partial Public Class frmTarot
         imgSel(76) = imgTasuj76
         imgSel(77) = imgTasuj77
 
-        panKarty.CreateGraphics()
+        panKarty.CreateGraphics().Dispose()
         If frmEzo.Opacity < 1 Then Exit Sub
 
         złóżKarty()
@@ -311,6 +311,7 @@ Partial Public Class frmTarot
 
         optDuże.BackColor = System.Windows.Forms.Control.DefaultBackColor
         optDuże.ForeColor = System.Windows.Forms.Control.DefaultForeColor
+        If optDuże.BackgroundImage IsNot Nothing Then optDuże.BackgroundImage.Dispose()
         optDuże.BackgroundImage = Nothing
         ' lk is the deck size: 22 here, 56 for the minor arcana, 78 for the whole deck.
         lk = 22
@@ -378,9 +379,12 @@ Partial Public Class frmTarot
 
         optMałe.BackColor = System.Windows.Forms.Control.DefaultBackColor
         optMałe.ForeColor = System.Windows.Forms.Control.DefaultForeColor
+        If optMałe.BackgroundImage IsNot Nothing Then optMałe.BackgroundImage.Dispose()
         optMałe.BackgroundImage = Nothing
+        If optDuże.BackgroundImage IsNot Nothing Then optDuże.BackgroundImage.Dispose()
         optDuże.BackgroundImage = New System.Drawing.Bitmap("ezo.jpg")
         optDuże.ForeColor = System.Drawing.Color.White
+        If optTalia.BackgroundImage IsNot Nothing Then optTalia.BackgroundImage.Dispose()
         optTalia.BackgroundImage = New System.Drawing.Bitmap("ezo.jpg")
         optTalia.ForeColor = System.Drawing.Color.White
 
@@ -453,9 +457,12 @@ Partial Public Class frmTarot
 
         optTalia.BackColor = System.Windows.Forms.Control.DefaultBackColor
         optTalia.ForeColor = System.Windows.Forms.Control.DefaultForeColor
+        If optTalia.BackgroundImage IsNot Nothing Then optTalia.BackgroundImage.Dispose()
         optTalia.BackgroundImage = Nothing
+        If optDuże.BackgroundImage IsNot Nothing Then optDuże.BackgroundImage.Dispose()
         optDuże.BackgroundImage = New System.Drawing.Bitmap("ezo.jpg")
         optDuże.ForeColor = System.Drawing.Color.White
+        If optMałe.BackgroundImage IsNot Nothing Then optMałe.BackgroundImage.Dispose()
         optMałe.BackgroundImage = New System.Drawing.Bitmap("ezo.jpg")
         optMałe.ForeColor = System.Drawing.Color.White
 
