@@ -1,6 +1,8 @@
 Partial Public Class frmTarot
     Inherits System.Windows.Forms.Form
 
+    Private bitmapArkanP As Bitmap
+
     ''' <summary>
     ''' Hides every one of the 78 shuffle pictures, clears tarocik and resets lr to 0.
     ''' </summary>
@@ -454,7 +456,7 @@ Partial Public Class frmTarot
             End If
 
             lz = lz + 1
-            If (optDuże.Checked And sygp > 22) Or (optMałe.Checked And sygp < 23) Then lt = lt + 1
+            If (optDuże.Checked And Math.Abs(sygp) > 22) Or (optMałe.Checked And Math.Abs(sygp) < 23) Then lt = lt + 1
         End If
 
         ' The hint counts 21 following Minor cards when the own significator is a Major card
@@ -865,10 +867,10 @@ Partial Public Class frmTarot
         End If
 
         If sygp <> 0 Then
-            ' When the own or layout significator is set, the partner goes one slot after it. For
-            ' example, with sygn set, tar(lt) = sygn and tar(lt + 1) = sygp. Otherwise the partner
+            ' When the own or layout significator is set, the partner goes one slot before it. For
+            ' example, with sygn set, tar(lt) = sygn and tar(lt - 1) = sygp. Otherwise the partner
             ' takes tar(lt).
-            tar(lt + (-CShort(sygn <> 0 Or sygk <> 0))) = sygp
+            tar(lt - (-CShort(sygn <> 0 Or sygk <> 0))) = sygp
         End If
 
         'Przesuwanie kart
@@ -891,6 +893,8 @@ Partial Public Class frmTarot
             End If
             imgTasuj(l - 1).Refresh()
         Next
+
+        d77.Dispose()
 
         panKarty.Refresh()
 
@@ -929,7 +933,10 @@ Partial Public Class frmTarot
             If taliaTarota = "P" Then
                 Dim d As String =
                         (Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(sygk) - 1), 2) & ".jpg")
-                frmArkan.imgArkan.Image = New Bitmap(d)
+                Dim poprzedni As Bitmap = bitmapArkanP
+                bitmapArkanP = New Bitmap(d)
+                frmArkan.imgArkan.Image = bitmapArkanP
+                If poprzedni IsNot Nothing Then poprzedni.Dispose()
             Else
                 frmArkan.imgArkan.Image = bitmapR(sygk - 1)
             End If
@@ -939,7 +946,10 @@ Partial Public Class frmTarot
                 ' Reversed cards use the same file name with an "o" before the extension.
                 Dim dr As String =
                         (Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(sygk) - 1), 2) & "o.jpg")
-                frmArkan.imgArkan.Image = New Bitmap(dr)
+                Dim poprzedni As Bitmap = bitmapArkanP
+                bitmapArkanP = New Bitmap(dr)
+                frmArkan.imgArkan.Image = bitmapArkanP
+                If poprzedni IsNot Nothing Then poprzedni.Dispose()
             Else
                 ' bitmapR and bitmapRo are indexed from 0, one below the card number.
                 frmArkan.imgArkan.Image = bitmapRo(Math.Abs(sygk) - 1)
