@@ -378,7 +378,7 @@ Partial Public Class frmTarot
                     imgPartner.Image = New System.Drawing.Bitmap(System.Windows.Forms.Application.StartupPath() & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygp) - 1), 2) & ".jpg")
                 Else
                     'partner uzupełnia własny a nie ogólnego sygnifikatora
-                    imgSygnifikator.Image = bitmapR(sygp - 1)
+                    imgPartner.Image = bitmapR(sygp - 1)
                 End If
             Else
                 If taliaTarota = "P" Then     'gdy karta odwrócona (rewers)
@@ -386,7 +386,7 @@ Partial Public Class frmTarot
                     'tu konieczne odjęcie o 1 także dla wartości ujemnych bezwzględnych
                 Else
                     'partner uzupełnia własny a nie ogólnego sygnifikatora
-                    imgSygnifikator.Image = bitmapRo(Abs(sygp) - 1)
+                    imgPartner.Image = bitmapRo(Abs(sygp) - 1)
                 End If
             End If
 
