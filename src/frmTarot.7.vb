@@ -187,7 +187,7 @@ Partial Public Class frmTarot
         Dim ImgTasuj() As PictureBox = {imgTasuj0, imgTasuj1, imgTasuj2, imgTasuj3, imgTasuj4, imgTasuj5, imgTasuj6, imgTasuj7, imgTasuj8, imgTasuj9, imgTasuj10, imgTasuj11, imgTasuj12, imgTasuj13, imgTasuj14, imgTasuj15, imgTasuj16, imgTasuj17, imgTasuj18, imgTasuj19, imgTasuj20, imgTasuj21, imgTasuj22, imgTasuj23, imgTasuj24, imgTasuj25, imgTasuj26, imgTasuj27, imgTasuj28, imgTasuj29, imgTasuj30, imgTasuj31, imgTasuj32, imgTasuj33, imgTasuj34, imgTasuj35, imgTasuj36, imgTasuj37, imgTasuj38, imgTasuj39, imgTasuj40, imgTasuj41, imgTasuj42, imgTasuj43, imgTasuj44, imgTasuj45, imgTasuj46, imgTasuj47, imgTasuj48, imgTasuj49, imgTasuj50, imgTasuj51, imgTasuj52, imgTasuj53, imgTasuj54, imgTasuj55, imgTasuj56, imgTasuj57, imgTasuj58, imgTasuj59, imgtasuj60, imgTasuj61, imgTasuj62, imgTasuj63, imgTasuj64, imgTasuj65, imgTasuj66, imgTasuj67, imgTasuj68, imgTasuj69, imgTasuj70, imgTasuj71, imgTasuj72, imgTasuj73, imgTasuj74, imgTasuj75, imgTasuj76, imgTasuj77}
         Dim litera As String = Nothing
         ' Nothing is done while the main form is not fully opaque.
-        If frmEzo.Opacity < 1.0# Then Exit Sub
+        If frmEzo.Opacity < 1.0# Then graf.Dispose() : Exit Sub
         Me.Cursor = Cursors.WaitCursor
         zloz = False
         wyraz = " "
@@ -317,6 +317,7 @@ Partial Public Class frmTarot
         ElseIf lj > 0 And txtPytanie.Text = vbNullString Then
             txtUwagi.Text = txtUwagi.Text & " - zadaj pytanie, na które oczekujesz odpowiedzi"
         End If
+        graf.Dispose()
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -332,7 +333,7 @@ Partial Public Class frmTarot
         Dim graf As Graphics = panKarty.CreateGraphics()
         Dim ImgTasuj() As PictureBox = {imgTasuj0, imgTasuj1, imgTasuj2, imgTasuj3, imgTasuj4, imgTasuj5, imgTasuj6, imgTasuj7, imgTasuj8, imgTasuj9, imgTasuj10, imgTasuj11, imgTasuj12, imgTasuj13, imgTasuj14, imgTasuj15, imgTasuj16, imgTasuj17, imgTasuj18, imgTasuj19, imgTasuj20, imgTasuj21, imgTasuj22, imgTasuj23, imgTasuj24, imgTasuj25, imgTasuj26, imgTasuj27, imgTasuj28, imgTasuj29, imgTasuj30, imgTasuj31, imgTasuj32, imgTasuj33, imgTasuj34, imgTasuj35, imgTasuj36, imgTasuj37, imgTasuj38, imgTasuj39, imgTasuj40, imgTasuj41, imgTasuj42, imgTasuj43, imgTasuj44, imgTasuj45, imgTasuj46, imgTasuj47, imgTasuj48, imgTasuj49, imgTasuj50, imgTasuj51, imgTasuj52, imgTasuj53, imgTasuj54, imgTasuj55, imgTasuj56, imgTasuj57, imgTasuj58, imgTasuj59, imgtasuj60, imgTasuj61, imgTasuj62, imgTasuj63, imgTasuj64, imgTasuj65, imgTasuj66, imgTasuj67, imgTasuj68, imgTasuj69, imgTasuj70, imgTasuj71, imgTasuj72, imgTasuj73, imgTasuj74, imgTasuj75, imgTasuj76, imgTasuj77}
         Dim generator As New Random()
-        If frmEzo.Opacity < 1.0# Then Exit Sub
+        If frmEzo.Opacity < 1.0# Then graf.Dispose() : Exit Sub
         Me.Cursor = Cursors.WaitCursor
         zloz = False
 
@@ -357,7 +358,7 @@ Partial Public Class frmTarot
         ' Przesunięcie do karty odwróconej i rysowanie do niej
         l1 = 0
         ' The picture boxes are zero-based while tar is one-based, so box i shows card i + 1.
-        For i = 0 To tas(1) - 1
+        For i = 0 To tas(1) - 2
             ImgTasuj(i).Left = l1
 
             If tar(i + 1) > 0 Then
@@ -375,7 +376,7 @@ Partial Public Class frmTarot
         ' the cut from the flipped ones.
         l1 = l1 + 55
         ' Przesunięcie od karty odwróconej i rysowanie do niej
-        For i = tas(1) To lt - lz - 1
+        For i = tas(1) - 1 To lt - lz - 1
             ImgTasuj(i).Left = l1
             If tar(i + 1) > 0 Then
                 graf.DrawImage(bitmapT, CInt(l1), 0, CInt(szerokosckart * skalaY), CInt(175 * skalaY))
@@ -399,6 +400,7 @@ Partial Public Class frmTarot
         If chkTest.Checked Then UkładKart()
         lo = True
         txtUwagi.Text = " Karty zostały odwrócone"
+        graf.Dispose()
         Me.Cursor = Cursors.Default
     End Sub
 End Class
