@@ -19,7 +19,7 @@ Partial Public Class frmTarot
         ' The Finally block makes sure the base form is disposed even when disposing the component
         ' list throws, so the window handle and child controls are always released.
         Try
-            If disposing AndAlso components IsNot "" Then
+            If disposing AndAlso components IsNot Nothing Then
                 ' The components container belongs to this form and is disposed only when
                 ' disposing is True, so nothing is touched during finalization.
                 components.Dispose()
