@@ -1,8 +1,8 @@
 /*
- * Stand-in for the Windows calls gdi32 GetDeviceCaps and user32 GetWindowDC (frmEzo.odczytajSkale,
- * Proced.GetDecoratedFormImage, frmMala). Mono has no user32, and gdi32 goes to libgdiplus, which has
- * BitBlt but no GetDeviceCaps. The program's .config (src/App.config) sends these two entry points
- * here; BitBlt stays libgdiplus's own, which copies the cairo surface of one Graphics handle (what
+ * Stand-in for the Windows calls gdi32 GetDeviceCaps and user32 GetWindowDC and ReleaseDC
+ * (frmEzo.odczytajSkale, Proced.GetDecoratedFormImage, frmMala). Mono has no user32, and gdi32 goes to
+ * libgdiplus, which has BitBlt but no GetDeviceCaps. The program's .config (src/App.config) sends these
+ * entry points here; BitBlt stays libgdiplus's own, which copies the cairo surface of one Graphics handle (what
  * Mono's Graphics.GetHdc returns) into another.
  * Built by stubs/Stubs.targets: gcc -shared -fPIC win32.c -lX11 -l:libgdiplus.so.0 (needs libx11-dev).
  */
@@ -44,7 +44,7 @@ GetDeviceCaps (void *hdc, int nIndex)
  * drawing on the window's whole X window, or on the window manager's frame around a top-level one
  * (a frame's parent is the root), so the libgdiplus BitBlt reads the whole window from it, title
  * bar and borders included; an MDI child is read from its own window, not from its parent's. One
- * such Graphics is kept; the next call frees it, as the program never releases it.
+ * such Graphics is kept until ReleaseDC frees it, or the next call does.
  */
 void *
 GetWindowDC (void *hwnd)
@@ -78,4 +78,15 @@ GetWindowDC (void *hwnd)
 	XSync (d, False);
 	GdipCreateFromXDrawable_linux (w, d, &okno);
 	return okno;
+}
+
+/* Frees the Graphics that GetWindowDC returned; 1 if hdc was it, else 0. */
+int
+ReleaseDC (void *hwnd, void *hdc)
+{
+	if (!hdc || hdc != okno)
+		return 0;
+	GdipDeleteGraphics (okno);
+	okno = NULL;
+	return 1;
 }
