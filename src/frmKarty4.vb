@@ -118,17 +118,18 @@ Public Class frmKarty4
                     ' With reversal on and rozrozniaj off, card numbers 3, 5–20, 23 and 25–28 are
                     ' placed upright with a warning. Numbers 1, 2, 4, 21, 22, 24 and 29 or more
                     ' take the reversed branch.
-                    If Not rozrozniaj And Math.Abs(tas(k)) > 2 And Math.Abs(tas(k)) <> 4 And
-                      Math.Abs(tas(k)) <> 21 And Math.Abs(tas(k)) <> 22 And Math.Abs(tas(k)) <> 24 And
-                      Math.Abs(tas(k)) < 29 Then
+                    If Not rozrozniaj And Math.Abs(tas(i + lz)) > 2 And Math.Abs(tas(i + lz)) <> 4 And
+                      Math.Abs(tas(i + lz)) <> 21 And Math.Abs(tas(i + lz)) <> 22 And Math.Abs(tas(i + lz)) <> 24 And
+                      Math.Abs(tas(i + lz)) < 29 Then
                         MsgBox("Zostało wybrane nierozróżnianie kart identycznych po odwróceniu. " &
                                "Karta zostanie wstawiona w pozycji nieodwróconej", MsgBoxStyle.Exclamation,
                                "Układ własny kart klasycznych")
+                        tas(i + lz) = Math.Abs(tas(i + lz))
                         wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " [" & Str(i) & " ] - " & alc(lj, i)
                         ' sciezkaTarot and toolcik are indexed by the absolute position i + lz,
                         ' while alc and the displayed number use i.
                         sciezkaTarot(i + lz) = Application.StartupPath & "/Karty/" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & ".bmp"
-                        p(index).Image = New System.Drawing.Bitmap(sciezkaTarot(i))
+                        p(index).Image = New System.Drawing.Bitmap(sciezkaTarot(i + lz))
                     Else
                         wyrObr(index) = kar(Math.Abs(tarup(index)) - 1) & " (odwr.) [" & Str(i) & " ] - " & alc(lj, i)
                         sciezkaTarot(i + lz) = Application.StartupPath & "/Karty/" & "Cassino_" & Strings.Right(Str(Math.Abs(tarup(index)) - 1), 2) & "o.bmp"
@@ -171,6 +172,7 @@ Public Class frmKarty4
                     frmWłasny.lblKarta.Text = vbNullString
                 End If
             Else                          'klikający obrazek pełny - ściągnąć kartę
+                If ile + lz = CShort(Strings.Left(kau(lj), ls + 2)) And Len(kartki) >= 3 * ile Then kartki = Strings.Left(kartki, Len(kartki) - 3 * ile)
                 For m As Short = 1 + lz To Strings.Left(kau(lj), 2 + ls)
                     ' Matching is on the signed value, so orientation must agree. Once a match
                     ' clears tarup(index) to 0, the tas(m) <> 0 test stops later empty positions
