@@ -77,6 +77,7 @@ Public Class frmKarty1
                 ' The nonzero test keeps empty slots from matching a cleared picture. The card
                 ' goes back to the side panel, with its orientation, only when that panel shows no
                 ' picture.
+                If ile + lz = CShort(Microsoft.VisualBasic.Left$(kau$(lj), ls + 2)) And Len(kartki$) >= 3 * ile Then kartki$ = Microsoft.VisualBasic.Left$(kartki$, Len(kartki$) - 3 * ile)
                 For j As Short = 1 + lz To Microsoft.VisualBasic.Left$(kau$(lj), 2 + ls)
                     If tas(j) = tarup(index) And tas(j) <> 0 Then
                         imgo(index).Image = Nothing : ToolTip1.SetToolTip(imgo(index), "Wstaw wybraną w prawym panelu kartę klasyczną klikając" & vbCrLf & "pustą kartę Układu, powtórne kliknięcie usunie kartę")
