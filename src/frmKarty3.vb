@@ -154,6 +154,7 @@ Public Class frmKarty3
         Else
             ' Removal matches the signed value, so the tas entry must have both the same card and
             ' the same orientation as the slot. A zero entry never matches.
+            If ile + lz = CShort(Strings.Left(kau(lj), ls + 2)) And Len(kartki) >= 3 * ile Then kartki = Strings.Left(kartki, Len(kartki) - 3 * ile)
             For i As Short = 1 + lz To Strings.Left(kau(lj), 2 + ls)
                 If tas(i) = tarup(index) And tas(i) <> 0 Then
                     imgKarta(index).Image = Nothing
