@@ -98,8 +98,10 @@ Partial Public Class frmKarty
             opt24.BackColor = DefaultBackColor
             opt24.ForeColor = DefaultForeColor
             opt24.BackgroundImage = Nothing
+            If opt32.BackgroundImage IsNot Nothing Then opt32.BackgroundImage.Dispose()
             opt32.BackgroundImage = New Bitmap("ezo.jpg")
             opt32.ForeColor = Color.White
+            If opt52.BackgroundImage IsNot Nothing Then opt52.BackgroundImage.Dispose()
             opt52.BackgroundImage = New Bitmap("ezo.jpg")
             opt52.ForeColor = Color.White
             ' Switching deck clears the significator and the shuffled and reversed flags, so the
