@@ -441,4 +441,72 @@ Public Class ProjektTest
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Rozkłady projektowane shows a spread of the whole tarot deck whose significator is the
+    ''' spread's own card (U) with that card and the record's card size.
+    ''' </summary>
+    <Fact>
+    Sub Archiwum_projektow_talii_tarota_pokazuje_sygnifikator_ukladu_i_rozmiar()
+        Otworz()
+        Dim plik = Sciezka("Archiwum\ProjektTarotT.dat")
+        Dim dawny = If(IO.File.Exists(plik), IO.File.ReadAllBytes(plik), Nothing)
+        Try
+            Dim nr = Rekordy("ProjektTarotT.dat", 3200) + 1
+            Dim uklad = Nazwa("Gwiazda")
+            Dim znaczenia = String.Concat({"Sygnifikator Układu", "Droga", "Cel"}.Select(Function(z) Space(64 - Len(z)) & z))
+            Dim numer = FreeFile()
+            FileOpen(numer, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 3200)
+            FilePut(numer, New ProjektTarotTInfo(Right("  " & nr, 3), "2025.02.01", " 3", Space(24 - Len(uklad)) & uklad, "c", Polozenia(3, 0), " 40 70", znaczenia, "U", "  5"), nr)
+            FileClose(numer)
+
+            Assert.Empty(Krok(Sub() Menu("BazaProjektówToolStripMenuItem_Click")))
+            Dim a = Forms.frmArch_Projekt
+            Krok(Sub() a.cboBaza.Text = "Tarot Talia Tarota")
+            Krok(Sub() a.BindingNavigatorMoveLastIndex.PerformClick())
+            Assert.Equal(uklad, a.txtUklad.Text)
+            Assert.Equal(" 40 x  70", a.lblRozmiar.Text)
+            Assert.Equal(ark(4), a.lblSygUkł.Text)
+        Finally
+            If dawny Is Nothing Then IO.File.Delete(plik) Else IO.File.WriteAllBytes(plik, dawny)
+            Zamknij()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The archive's own delete button takes the shown spread out of Archiwum\ProjektKarty24.dat;
+    ''' the others stay, renumbered, with all their fields.
+    ''' </summary>
+    <Fact>
+    Sub Archiwum_projektow_usuwa_rozklad_przyciskiem_nawigatora()
+        Otworz()
+        Try
+            Dim plik = Sciezka("Archiwum\ProjektKarty24.dat")
+            Dim nazwy = {Nazwa("Pierwszy"), Nazwa("Drugi"), Nazwa("Trzeci")}
+            IO.File.WriteAllBytes(plik, {})
+            Dim numer = FreeFile()
+            FileOpen(numer, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 3200)
+            For n = 1 To 3
+                Dim nr = n
+                FilePut(numer, New ProjektKarty24Info("  " & nr, "2025.02.0" & nr, " 3", Space(24 - Len(nazwy(nr - 1))) & nazwy(nr - 1), "2", Polozenia(3, nr), " 36 56",
+                                                      String.Concat({"Sprawa", "Droga", "Cel"}.Select(Function(z) Space(63 - Len(z)) & z & nr)), "R", "  0"), nr)
+            Next
+            FileClose(numer)
+            Dim trzy = IO.File.ReadAllBytes(plik)
+
+            Assert.Empty(Krok(Sub() Menu("BazaProjektówToolStripMenuItem_Click")))
+            Dim a = Forms.frmArch_Projekt
+            Krok(Sub() a.cboBaza.Text = "Karty klasyczne 24")
+            Assert.Equal(nazwy(0), a.txtUklad.Text)
+            Assert.StartsWith("Czy na pewno chcesz usunąć dywinację 1", Assert.Single(Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)))
+            Dim dwa = IO.File.ReadAllBytes(plik)
+            Assert.Equal(2 * 3200, dwa.Length)
+            For n = 1 To 2
+                Assert.Equal("  " & n, Text.Encoding.ASCII.GetString(dwa, 3200 * (n - 1), 3))
+                Assert.Equal(trzy.Skip(3200 * n + 3).Take(3197), dwa.Skip(3200 * (n - 1) + 3).Take(3197))
+            Next
+        Finally
+            Zamknij()
+        End Try
+    End Sub
+
 End Class
