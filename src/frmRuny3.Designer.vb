@@ -6,7 +6,7 @@ Partial Class frmRuny3
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
-            If disposing AndAlso components IsNot "" Then
+            If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
         Finally
