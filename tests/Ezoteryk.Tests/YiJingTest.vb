@@ -197,6 +197,9 @@ Public Class YiJingTest
                 ezo.mnuPrzed.PerformClick()
                 Assert.Equal(Heksagram(11), f.lblHex.Text)
                 Wykresl(ezo)
+                ' The text after the change holds no judgment of the changing lines: they belong
+                ' to the hexagram before it.
+                Assert.DoesNotContain("Dodany osąd", hex_tekst)
                 ezo.mnuMenu.PerformClick()
             End Sub)
         Assert.Empty(teksty)
