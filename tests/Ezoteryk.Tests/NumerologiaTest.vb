@@ -118,6 +118,28 @@ Public Class NumerologiaTest
     End Sub
 
     <Fact>
+    Sub Program_zycia_nazwisko_zmienione_w_urodziny_liczy_sie_od_roku_zmiany()
+        Dim numer = Otworz()
+        Try
+            WybierzSpis(numer, "Demo")
+            numer.optProgramZycia.Checked = True
+            numer.cboNumer.SelectedIndex = 0
+            ' Klaudiusz Kowalski (14.04.1985) took the surname Nowak on his 15th birthday.
+            numer.txtNazwisko2.Text = "Nowak"
+            GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(numer.txtNazwisko2, {EventArgs.Empty})
+            numer.chkUży5.Checked = True
+            numer.DataZm1.Value = New Date(2000, 4, 14)
+            Assert.Empty(Komunikaty(Sub() numer.cmdWykreślKartęNum.PerformClick()))
+            Dim tabela = Forms.frmProgram.dgvTabela
+            ' Two rows a year; the first holds the letters of the names used that year.
+            Assert.Equal("15", tabela.Rows(30).Cells("colLata").Value)
+            Assert.EndsWith(" N", CStr(tabela.Rows(30).Cells("colLitery").Value))
+        Finally
+            Forms.frmEzo.mnuMenu.PerformClick()
+        End Try
+    End Sub
+
+    <Fact>
     Sub Nastepny_i_Menu_z_programu_zycia_pokazuja_dane_osoby()
         Dim numer = Otworz()
         Try
