@@ -83,6 +83,7 @@ Public Class NumerologiaTest
             numer.cboNumer.SelectedIndex = 1
             numer.optOsobaA.Checked = True
             numer.cmdWprowadzDane.PerformClick()
+            Assert.Equal("Wprowadź dane drugiej osoby, dla której chcesz sporządzić partnerska kartę numer.", numer.txtInfo.Text)
             numer.cboNumer.SelectedIndex = 0
             numer.optOsobaB.Checked = True
             numer.cmdWprowadzDane.PerformClick()
