@@ -12,7 +12,8 @@ Partial Module Proced
         ' Builds the time stamp as year, month, day, "_", hour, minute, second. The year keeps its
         ' last two digits (2024 gives "24"). Every other part takes the two characters of ng
         ' starting at 2*n+1, so month 3 reads characters 7 and 8.
-        Dim dat As String = Right(Now.Year, 2) & Mid(ng, 2 * Now.Month + 1, 2) & Mid(ng, 2 * Now.Day + 1, 2) & "_" & Mid(ng, 2 * Now.Hour + 1, 2) & Mid(ng, 2 * Now.Minute + 1, 2) & Mid(ng, 2 * Now.Second + 1, 2)
+        Dim teraz As Date = Now
+        Dim dat As String = Right(teraz.Year, 2) & Mid(ng, 2 * teraz.Month + 1, 2) & Mid(ng, 2 * teraz.Day + 1, 2) & "_" & Mid(ng, 2 * teraz.Hour + 1, 2) & Mid(ng, 2 * teraz.Minute + 1, 2) & Mid(ng, 2 * teraz.Second + 1, 2)
         ' The question goes into the file name without its "?", which a file name can't hold.
         Dim pytanie As String = Replace(pytanko, "?", "")
         ' Folder priority: a Word save wins over a screen copy, which wins over PDF. Anything else
