@@ -191,8 +191,9 @@ Partial Public Class frmEzo
             pytanie = Trim(pytanko) & Space(64 - Len(Trim(pytanko)))
             ' Each date part n is taken as the two-character slice of ng starting at position
             ' 2n+1. For example, day 5 reads characters 11 and 12.
-            datadew = Mid(ng, (2 * Now.Day) + 1, 2) & "." & Mid(ng, (2 * Now.Month) + 1, 2) & "." & Trim(Now.Year.ToString) & "  " &
-                                       Mid(ng, (2 * Now.Hour) + 1, 2) & ":" & Mid(ng, (2 * Now.Minute) + 1, 2)
+            Dim teraz As Date = Now
+            datadew = Mid(ng, (2 * teraz.Day) + 1, 2) & "." & Mid(ng, (2 * teraz.Month) + 1, 2) & "." & Trim(teraz.Year.ToString) & "  " &
+                                       Mid(ng, (2 * teraz.Hour) + 1, 2) & ":" & Mid(ng, (2 * teraz.Minute) + 1, 2)
             ' A reused handle is not freed. FileClose() with no argument closes every file opened
             ' with FileOpen before reopening.
             If file_num = 0 Then file_num = FreeFile() Else : FileClose()
