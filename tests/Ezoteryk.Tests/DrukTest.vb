@@ -132,12 +132,20 @@ Public Class DrukTest
     <Fact>
     Sub Druk_karty_numerologicznej_na_drukarce_PDF()
         Dim ezo = Menu()
+        ' Printed in black and white (Ustawienia: wydruk monochromatyczny, iDruk(16) = "M"), the
+        ' chart keeps the screen's background afterwards.
+        Dim tloEkranu = tlo
+        wydruk_mono = True
         Try
             KartaNumerologiczna(ezo)
             Assert.True(ezo.mnuDruk.Visible)
             Dim plik = Wydruk(Sub() ezo.mnuDruk.PerformClick(), "Obraz formularza zapisano w pliku ")
             Assert.EndsWith("/Numerologia_Karta indywidualna_Albert Einstein_" & DrogaŻycia.ToString & ".pdf", plik)
+            Assert.Equal(tloEkranu, tlo)
+            Assert.Equal(tloEkranu.ToString, iDruk(7))
         Finally
+            wydruk_mono = False
+            tlo = tloEkranu : WczytajTlo()
             Komunikaty(Sub() ezo.mnuMenu.PerformClick())
         End Try
     End Sub

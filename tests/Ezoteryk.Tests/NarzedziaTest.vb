@@ -257,6 +257,31 @@ Public Class NarzedziaTest
     End Sub
 
     <Fact>
+    Sub Sprawdz_zostawia_w_Imiona_Word_dokument_drugiego_formatu()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        ' With the doc/docx format (iDruk(23) = "T") an odt in Imiona_Word, say written before the
+        ' format was switched, is in its own folder and is the only copy of it.
+        Assert.Equal("T", iDruk(23))
+        Dim plik = Sciezka("Imiona_Word/Kopia testowa.odt")
+        Dim nowyFolder = Not Directory.Exists(Path.GetDirectoryName(plik))
+        Directory.CreateDirectory(Path.GetDirectoryName(plik))
+        File.WriteAllText(plik, "Kopia testowa")
+        Try
+            Forms.frmEzo.mnuBackupZapis.PerformClick()
+            Dim b = Forms.frmBackup
+            Dim teksty = Komunikaty(Sub() b.cmdSprawdz.PerformClick())
+            Assert.Equal({"Pliki w folderach Ezoteryka są poprawne"}, teksty)
+            Assert.Equal("Kopia testowa", File.ReadAllText(plik))
+            b.cmdExit.PerformClick()
+            Assert.True(MenuGotowe())
+        Finally
+            File.Delete(plik)
+            If nowyFolder Then Directory.Delete(Path.GetDirectoryName(plik))
+        End Try
+    End Sub
+
+    <Fact>
     Sub Edytor_pisze_zamienia_zapisuje_otwiera_i_wysyla_do_Worda()
         ZaSprawdzeniem.Start()
         Assert.True(MenuGotowe())
