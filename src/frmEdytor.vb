@@ -1042,7 +1042,7 @@ Public Class frmEdytor
                     ' FileFormat 12 is Word's XML document format (.docx).
                     ap.ActiveDocument.SaveAs(FileName:=Application.StartupPath & "\Opisy_Word\" & osobabior & ".docx", FileFormat:=12)
                 Else
-                    ap.ActiveDocument.SaveAs(FileName:=Application.StartupPath & "\Opisy_Word\" & osobabior & ".odt", FileFormat:=12)
+                    ap.ActiveDocument.SaveAs(FileName:=Application.StartupPath & "\Opisy_Word\" & osobabior & ".odt", FileFormat:=23)
                 End If
 
 
