@@ -170,6 +170,6 @@ Partial Public Class frmEzo
         frmOProgramie.Show()
     End Sub
     Private Sub mnuInstrukcja_Click(sender As Object, e As EventArgs) Handles mnuInstrukcja.Click
-        Shell(System.Windows.Forms.Application.StartupPath & "\pomoc.bat")
+        Shell("""" & System.Windows.Forms.Application.StartupPath & "\pomoc.bat""")
     End Sub
 End Class
