@@ -550,7 +550,7 @@ Partial Public Class frmNumer
     Private Sub frmNumer_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ' A right click anywhere on the form runs pomoc.bat from the program folder, minimized and
         ' with focus.
-        If e.Button = MouseButtons.Right Then Shell(Application.StartupPath + "\pomoc.bat", AppWinStyle.MinimizedFocus)
+        If e.Button = MouseButtons.Right Then Shell("""" & Application.StartupPath + "\pomoc.bat""", AppWinStyle.MinimizedFocus)
     End Sub
 
     Private Sub optMarsylianski_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optMarsylianski.CheckedChanged
