@@ -163,6 +163,7 @@ Public Class FrmUklad2
                     End If
                 Next pk
             Else
+                If CShort(ile) + lz = CShort(Strings.Left(ku(lj, li), ls + 2)) And Len(kartki) >= 3 * ile Then kartki = Strings.Left(kartki, Len(kartki) - 3 * ile)
                 ' The removal matches tas against tarup including the sign. The card goes back to
                 ' the right panel only when that panel is empty.
                 For pk As Short = 1 + lz To Strings.Left(ku(lj, li), 2 + ls)
