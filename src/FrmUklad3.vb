@@ -155,6 +155,7 @@ Public Class FrmUklad3
                 If Not ok Then frmWłasny.imgKarta.Image = Nothing : frmWłasny.lblKarta.Text = Nothing
 
             Else
+                If ile + lz = CShort(Strings.Left(ku(lj, li), ls + 2)) And Len(kartki) >= 3 * ile Then kartki = Strings.Left(kartki, Len(kartki) - 3 * ile)
 
                 For i = 1 + lz To CShort(Strings.Left(ku(lj, li), 2 + ls))
 
