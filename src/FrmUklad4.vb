@@ -166,6 +166,7 @@ Public Class FrmUklad4
                     frmWłasny.lblKarta.Text = Nothing
                 End If
             Else
+                If ile + lz = CShort(Strings.Left(ku(lj, li), ls + 2)) And Len(kartki) >= 3 * ile Then kartki = Strings.Left(kartki, Len(kartki) - 3 * ile)
                 ' Finds the tas entry holding this slot's signed value. The nonzero test keeps
                 ' empty entries from matching.
                 For m As Int16 = 1 + lz To Strings.Left(ku(lj, li), 2 + ls)
