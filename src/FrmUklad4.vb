@@ -89,7 +89,7 @@ Public Class FrmUklad4
                 ' fields of the same width; the last two characters are cut off before reading.
                 ' With ls = 0, field m starts at character 2m+1, so m = 1 reads characters 3 and
                 ' 4.
-                For m As Int16 = 1 To CShort(Strings.Left(ku(lj, li), 2 + ls)) - sygk
+                For m As Int16 = 1 To CShort(Strings.Left(ku(lj, li), 2 + ls)) - CShort(sygk <> 0)
                     ' When sygk is set, field 2 is skipped, and j moves every later tas position
                     ' back by one.
                     If sygk And m = 2 Then
