@@ -189,7 +189,7 @@ Partial Public Class frmTarot
 							imgSygnifikator.Image = New Bitmap(Application.StartupPath & _
 							  "/Tarot/" & "Arkan" & VB.Right(Str(Math.Abs(sygn) - 1), 2) & ".jpg")
 						Else
-							imgSygnifikator.Image = bitmapR(sygn - 1)
+							imgSygnifikator.Image = bitmapR(Math.Abs(sygn) - 1)
 						End If
 					Else
 						'wróżka odwrócona, karta z walorem ujemnym:narysuj kartę odwróconą.
@@ -217,7 +217,7 @@ Partial Public Class frmTarot
 							imgPartner.Image = New Bitmap(Application.StartupPath & _
 							  "/Tarot/" & "Arkan" & VB.Right(Str(Math.Abs(sygp) - 1), 2) & ".jpg")
 						Else
-							imgPartner.Image = bitmapR(sygp - 1)
+							imgPartner.Image = bitmapR(Math.Abs(sygp) - 1)
 						End If
 					Else
 						'wróżka odwrócona, karta z walorem ujemnym:narysuj kartę odwróconą.
@@ -256,7 +256,7 @@ Partial Public Class frmTarot
 						sygnif(j - 1).Image = New Bitmap(Application.StartupPath & _
 						  "/Tarot/" & "Arkan" & VB.Right(Str(Math.Abs(tar(l)) - 1), 2) & ".jpg")
 					Else
-						sygnif(j - 1).Image = bitmapR(tar(l) - 1)
+						sygnif(j - 1).Image = bitmapR(Math.Abs(tar(l)) - 1)
 					End If
 				Else
 					'wróżka odwrócona, karta z walorem ujemnym:narysuj kartę odwróconą.
