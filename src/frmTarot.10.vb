@@ -322,7 +322,7 @@ Partial Public Class frmTarot
                             If taliaTarota = "P" Then
                                 imgSygnifikator.Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygn) - 1), 2) & ".jpg")
                             Else
-                                imgSygnifikator.Image = bitmapR(sygn - 1)
+                                imgSygnifikator.Image = bitmapR(Abs(sygn) - 1)
                             End If
                         Else
                             If taliaTarota = "P" Then
@@ -343,7 +343,7 @@ Partial Public Class frmTarot
                             If taliaTarota = "P" Then
                                 imgPartner.Image = New Drawing.Bitmap(System.Windows.Forms.Application.StartupPath & "/Tarot/Arkan" & Microsoft.VisualBasic.Right(Str(Abs(sygp) - 1), 2) & ".jpg")
                             Else
-                                imgPartner.Image = bitmapR(sygp - 1)
+                                imgPartner.Image = bitmapR(Abs(sygp) - 1)
                             End If
                         Else
                             If taliaTarota = "P" Then
