@@ -1,6 +1,71 @@
 Partial Class frmArch_Tarot
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents dgvArchiwum As DataGridView
+    Friend WithEvents lblData As Label
+    Friend WithEvents lblPytanie As Label
+    Friend WithEvents lblRozkład As Label
+    Friend WithEvents lblDatanew As Label
+    Friend WithEvents txtPytanie As Label
+    Friend WithEvents lblRozklad As Label
+    Friend WithEvents BindingNavigator1 As BindingNavigator
+    Friend WithEvents BindingNavigatorLastIndex As ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteIndex As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstIndex As ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousIndex As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As ToolStripSeparator
+    Friend WithEvents BindingNavigatorCurrentIndex As ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextIndex As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastIndex As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As ToolStripSeparator
+    Friend WithEvents ToolStripArchiwum As ToolStripComboBox
+    Friend WithEvents lblUkład As Label
+    Friend WithEvents lblUklad As Label
+    Friend WithEvents lblWybór As Label
+    Friend WithEvents lblWybor As Label
+    Friend WithEvents lblTar0 As Label
+    Friend WithEvents lblTar1 As Label
+    Friend WithEvents lblTar2 As Label
+    Friend WithEvents lblTar3 As Label
+    Friend WithEvents lblTar4 As Label
+    Friend WithEvents lblTar5 As Label
+    Friend WithEvents lblTar6 As Label
+    Friend WithEvents lblTar7 As Label
+    Friend WithEvents lblTar8 As Label
+    Friend WithEvents lblTar9 As Label
+    Friend WithEvents lblTar10 As Label
+    Friend WithEvents lblTar11 As Label
+    Friend WithEvents lblTar20 As Label
+    Friend WithEvents lblTar22 As Label
+    Friend WithEvents lblTar19 As Label
+    Friend WithEvents lblTar12 As Label
+    Friend WithEvents lblTar13 As Label
+    Friend WithEvents lblTar14 As Label
+    Friend WithEvents lblTar16 As Label
+    Friend WithEvents lblTar17 As Label
+    Friend WithEvents lblTar18 As Label
+    Friend WithEvents lblTar21 As Label
+    Friend WithEvents lblTar23 As Label
+    Friend WithEvents imgTar0 As PictureBox
+    Friend WithEvents imgTar3 As PictureBox
+    Friend WithEvents imgTar2 As PictureBox
+    Friend WithEvents imgTar1 As PictureBox
+    Friend WithEvents Panel24 As Panel
+    Friend WithEvents imgTar14 As PictureBox
+    Friend WithEvents imgTar17 As PictureBox
+    Friend WithEvents imgTar12 As PictureBox
+    Friend WithEvents imgTar11 As PictureBox
+    Friend WithEvents imgTar10 As PictureBox
+    Friend WithEvents imgTar18 As PictureBox
+    Friend WithEvents imgTar13 As PictureBox
+    Friend WithEvents imgTar8 As PictureBox
+    Friend WithEvents imgTar9 As PictureBox
+    Friend WithEvents imgTar7 As PictureBox
+    Friend WithEvents imgTar6 As PictureBox
+    Friend WithEvents imgTar5 As PictureBox
+    Friend WithEvents imgTar4 As PictureBox
+    Friend WithEvents imgTar16 As PictureBox
     Friend WithEvents imgTar15 As System.Windows.Forms.PictureBox
     Friend WithEvents lblTar15 As System.Windows.Forms.Label
     Friend WithEvents imgTar23 As System.Windows.Forms.PictureBox
