@@ -596,8 +596,8 @@ Module Deklar
     ''' </summary>
     Public a(8), b(23), c(6) As Short
     ''' <summary>
-    ''' The broken lines of the hexagram before (dic) and after (diz) the change; frmIching.2 uses
-    ''' 0 to 5, frmIching.3 1 to 6.
+    ''' The broken lines of the hexagram before (dic) and after (diz) the change; frmIching.Krwawnik uses
+    ''' 0 to 5, frmIching.Rzut 1 to 6.
     ''' </summary>
     Public dic(6), diz(6) As Boolean
     ''' <summary>

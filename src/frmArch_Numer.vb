@@ -4,7 +4,7 @@ Imports System.IO
 ''' Numerologiczna Baza Osób: lists the people of one person list (Osoby\name.dat, 238-byte
 ''' NumerolInfo records) in a grid, shows the chosen person below it, and switches between the
 ''' lists named in cboBaza. Deleting a person, adding and deleting a list are frmEzo's menus
-''' (frmEzo.9 mnuUsunDew, frmEzoteryk mnuNowaBaza and mnuUsunBaze), which work on this form.
+''' (frmEzo.UsunDew mnuUsunDew, frmEzoteryk mnuNowaBaza and mnuUsunBaze), which work on this form.
 ''' </summary>
 Public Class frmArch_Numer
 
@@ -21,7 +21,7 @@ Public Class frmArch_Numer
 
     ''' <summary>
     ''' Opens the list spistemat(0) on numerNum and fills the grid and the combo with its people.
-    ''' The rows follow the layout frmEzo.9 uses after deleting a person.
+    ''' The rows follow the layout frmEzo.UsunDew uses after deleting a person.
     ''' </summary>
     Private Sub wczytajBaze()
         Dim n_informacja, data_ur As String
@@ -106,7 +106,7 @@ Public Class frmArch_Numer
             Numerol.LM & vbCrLf & Numerol.OP & vbCrLf & Numerol.PR
         panArchiwum.Visible = True
 
-        ' frmEzo.9 takes a non-empty text as a loaded person.
+        ' frmEzo.UsunDew takes a non-empty text as a loaded person.
         ToolStripArchiwum.Text = dgvArchiwum.Item(2, ij - 1).Value & " " & dgvArchiwum.Item(3, ij - 1).Value & " " & dgvArchiwum.Item(4, ij - 1).Value & " " & _
             dgvArchiwum.Item(6, ij - 1).Value & "  [" & Trim(CurrentRecord.ToString) & "]"
     End Sub

@@ -303,7 +303,7 @@ Partial Public Class frmNumer
 		l0 = 1
 		optKartaIndywidualna.Checked = True
 		ustawFormę()
-		' Opened by Odtwórz of the archive (frmEzo.7 marks it with odkryj): the person chosen there,
+		' Opened by Odtwórz of the archive (frmEzo.Odtworz marks it with odkryj): the person chosen there,
 		' record CurrentRecord of the current list, is chosen from cboNumer as a user would choose it.
 		If odkryj = "archiwum" Then
 			odkryj = Nothing

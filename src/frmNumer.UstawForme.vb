@@ -345,7 +345,7 @@ Partial Public Class frmNumer
     End Sub
 
     ''' <summary>
-    ''' The person's numbers, worked out as the conversion of the person lists does (frmEzo.10):
+    ''' The person's numbers, worked out as the conversion of the person lists does (frmEzo.Konwersja):
     ''' life path from the birth date, soul number from the vowels, realisation number from the
     ''' consonants and expression goals from all letters of the names and surnames, power number
     ''' from life path and goals, current signature from the signature's letters and destiny from

@@ -146,7 +146,7 @@ Partial Public Class frmNumer
     ''' <summary>
     ''' Saves the person of the data form in the current list spistemat(0), in record ObecnyRecord:
     ''' a person chosen from cboNumer in its place, a new person at the end of the list. The record
-    ''' is filled as the list conversion (frmEzo.10) fills it. Without sex, first name or surname
+    ''' is filled as the list conversion (frmEzo.Konwersja) fills it. Without sex, first name or surname
     ''' nothing is saved.
     ''' </summary>
     Private Sub cmdZapiszDane_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdZapiszDane.Click
@@ -179,7 +179,7 @@ Partial Public Class frmNumer
         End If
         Numerol.Plec = LCase(txtPłeć.Text)
         ' An empty name goes in as spaces: FilePut writes an empty string as Chr(0)s, which the list
-        ' checks (frmEzo.10) take for a field never written.
+        ' checks (frmEzo.Konwersja) take for a field never written.
         Numerol.Imie1 = Trim(txtImię1.Text) : Numerol.Imie2 = LSet(Trim(txtImię2.Text), 25) : Numerol.Imie3 = LSet(Trim(txtImię3.Text), 25)
         Numerol.Nazwisko1 = Trim(txtNazwisko.Text) : Numerol.Nazwisko2 = LSet(Trim(txtNazwisko2.Text), 24) : Numerol.Nazwisko3 = LSet(Trim(txtNazwisko3.Text), 24)
         Numerol.Podpis = Trim(txtPodpis.Text)

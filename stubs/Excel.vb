@@ -1,6 +1,6 @@
 ' Stand-in for Microsoft Excel (ProgId "Excel.Application", types Microsoft.Office.Interop.Excel),
 ' which this machine can't have. CreateObject("Excel.Application") finds Application by its ProgId.
-' It has only the members that frmEzo.13.vb (Archiwum -> Excel) calls, and the types that
+' It has only the members that frmEzo.ArchiwumExcel.vb (Archiwum -> Excel) calls, and the types that
 ' frmArch_Karty.vb declares. A workbook has one sheet, which keeps the cells and bold set on it;
 ' SaveAs writes the sheet into the file named, as plain text (a row is one line, its cells split by
 ' tabs).

@@ -1,6 +1,6 @@
 ' Stand-in for Microsoft Word (ProgId "Word.Application", types Microsoft.Office.Interop.Word), which
 ' this machine can't have. CreateObject("Word.Application") finds Application by its ProgId. It has
-' only the members that frmSpisImion.9.vb, frmSpisImion.10.vb and frmEdytor.vb call. A document keeps
+' only the members that frmSpisImion.Analiza.vb, frmSpisImion.ListyImion.vb and frmEdytor.vb call. A document keeps
 ' the text written into it, each piece with the font it was written in, and its tables; SaveAs and
 ' Close write it into the file named, as plain text (a table row is one line, its cells split by tabs).
 Imports System.IO
