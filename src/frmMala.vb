@@ -44,9 +44,9 @@ Partial Public Class frmMala
         Dim hdc = g2.GetHdc()
         Dim srcHdc = GetWindowDC(Me.Handle)
         ' Copying from the window DC at offset 10,33 leaves out the frame and title bar. The
-        ' bitmap is 20 by 43 pixels smaller than the window to match. &HCC0020 is SRCCOPY.
+        ' bitmap is 20 by 43 pixels smaller than the window to match.
         BitBlt(hdc, 0, 0, Me.Width, Me.Height,
-               srcHdc, 10, 33, &HCC0020)
+               srcHdc, 10, 33, SRCCOPY)
         ReleaseDC(Me.Handle, srcHdc)
         g2.ReleaseHdc(hdc)
         g2.Dispose()
