@@ -325,6 +325,13 @@ Public Class KartyTest
                 Assert.Equal(8, w.vscTalia.Value)
                 Assert.Equal("  1  2  3  4  5  6  7", kartki)
                 Assert.True(Forms.frmEzo.mnuZapisz.Enabled)
+                ' A card taken out of the full layout and another put in its place: the layout is
+                ' written once, with the new card.
+                index = 14
+                Klik(Karta(Forms.frmKarty3, "imgKarta14"))
+                Assert.Null(Karta(Forms.frmKarty3, "imgKarta14").Image)
+                Klik(Karta(Forms.frmKarty3, "imgKarta14"))
+                Assert.Equal("  1  2  3  4  5  6  8", kartki)
             End Sub)
         Assert.Empty(bledy)
         ' Menu closes the panel with the reading.
