@@ -70,8 +70,11 @@ Partial Public Class frmEzo
                         ' StandardPrintController prints without the progress dialog.
                         .PrintController = New System.Drawing.Printing.StandardPrintController
                         ' Assigning a whole PrinterSettings object replaces the PrinterName,
-                        ' Landscape and PrintToFile values set just above.
+                        ' Landscape and PrintToFile values set just above; the PDF printer and
+                        ' the orientation are set again.
                         .PrinterSettings = frm1.PrintDialog1.PrinterSettings
+                        .PrinterSettings.PrinterName = pdfname
+                        .PrinterSettings.DefaultPageSettings.Landscape = lupka
                         .Print()
                     End If
                 End With
@@ -98,6 +101,8 @@ Partial Public Class frmEzo
                     Else
                         .PrintController = New System.Drawing.Printing.StandardPrintController
                         .PrinterSettings = frmDruk.PrintDialog1.PrinterSettings
+                        .PrinterSettings.PrinterName = pdfname
+                        .PrinterSettings.DefaultPageSettings.Landscape = lupka
                         .Print()
                     End If
                 End With
