@@ -43,7 +43,7 @@ Public Class ProjektTest
         AddHandler Application.ThreadException, AddressOf Blad
         kultura = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pl-PL")
-        For Each plik In {"ProjektTarotD.dat", "ProjektRuny.dat", "ProjektKarty24.dat", "Runy.dat"}
+        For Each plik In {"ProjektTarotD.dat", "ProjektTarotT.dat", "ProjektRuny.dat", "ProjektKarty24.dat", "Runy.dat"}
             pliki(plik) = If(IO.File.Exists(Sciezka("Archiwum\" & plik)), IO.File.ReadAllBytes(Sciezka("Archiwum\" & plik)), Nothing)
         Next
         listy = {projektTD, projektTDmax, projektR, projektRmax, projektK24, projektK24max}
@@ -449,7 +449,6 @@ Public Class ProjektTest
     Sub Archiwum_projektow_talii_tarota_pokazuje_sygnifikator_ukladu_i_rozmiar()
         Otworz()
         Dim plik = Sciezka("Archiwum\ProjektTarotT.dat")
-        Dim dawny = If(IO.File.Exists(plik), IO.File.ReadAllBytes(plik), Nothing)
         Try
             Dim nr = Rekordy("ProjektTarotT.dat", 3200) + 1
             Dim uklad = Nazwa("Gwiazda")
@@ -467,7 +466,6 @@ Public Class ProjektTest
             Assert.Equal(" 40 x  70", a.lblRozmiar.Text)
             Assert.Equal(ark(4), a.lblSygUkł.Text)
         Finally
-            If dawny Is Nothing Then IO.File.Delete(plik) Else IO.File.WriteAllBytes(plik, dawny)
             Zamknij()
         End Try
     End Sub
