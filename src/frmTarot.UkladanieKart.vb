@@ -4,6 +4,16 @@ Partial Public Class frmTarot
     Private bitmapArkanP As Bitmap
 
     ''' <summary>
+    ''' Shows the P deck's picture from the file sciezka in frmArkan, releasing the one shown before.
+    ''' </summary>
+    Private Sub pokazArkanP(ByVal sciezka As String)
+        Dim poprzedni As Bitmap = bitmapArkanP
+        bitmapArkanP = New Bitmap(sciezka)
+        frmArkan.imgArkan.Image = bitmapArkanP
+        If poprzedni IsNot Nothing Then poprzedni.Dispose()
+    End Sub
+
+    ''' <summary>
     ''' Hides every one of the 78 shuffle pictures, clears tarocik and resets lr to 0.
     ''' </summary>
     Public Sub UkryjKart78()
@@ -933,10 +943,7 @@ Partial Public Class frmTarot
             If taliaTarota = "P" Then
                 Dim d As String =
                         (Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(sygk) - 1), 2) & ".jpg")
-                Dim poprzedni As Bitmap = bitmapArkanP
-                bitmapArkanP = New Bitmap(d)
-                frmArkan.imgArkan.Image = bitmapArkanP
-                If poprzedni IsNot Nothing Then poprzedni.Dispose()
+                pokazArkanP(d)
             Else
                 frmArkan.imgArkan.Image = bitmapR(sygk - 1)
             End If
@@ -946,10 +953,7 @@ Partial Public Class frmTarot
                 ' Reversed cards use the same file name with an "o" before the extension.
                 Dim dr As String =
                         (Application.StartupPath & "/Tarot/Arkan" & Strings.Right(Str(Math.Abs(sygk) - 1), 2) & "o.jpg")
-                Dim poprzedni As Bitmap = bitmapArkanP
-                bitmapArkanP = New Bitmap(dr)
-                frmArkan.imgArkan.Image = bitmapArkanP
-                If poprzedni IsNot Nothing Then poprzedni.Dispose()
+                pokazArkanP(dr)
             Else
                 ' bitmapR and bitmapRo are indexed from 0, one below the card number.
                 frmArkan.imgArkan.Image = bitmapRo(Math.Abs(sygk) - 1)
