@@ -292,9 +292,10 @@ Partial Public Class frmSpisImion
             Do While Strings.Left(wyraz, 1) <> "["
                 wyraz = Strings.Right(wyraz, Len(wyraz) - 1)
             Loop
-            ' The comparison reads CurrentRecord before it is reassigned. When the old value is 0,
-            ' (0 = 0) is -1, so subtracting it adds 1 to the parsed id.
-            CurrentRecord = CShort(Strings.Right(wyraz, Len(wyraz) - 1)) - (CurrentRecord = 0)
+            CurrentRecord = CShort(Strings.Right(wyraz, Len(wyraz) - 1))
+            ' VB converts True to -1, so subtracting the comparison turns a parsed id of 0 into 1
+            ' and leaves any other id unchanged. For example, "[0" gives 1 and "[12" gives 12.
+            CurrentRecord = CurrentRecord - (CurrentRecord = 0)
 
             ' The grid searched must be the one currently shown, chosen by gender and by birth or
             ' confirmation, so that ij matches what wyswietlImiona or wyswietlBierzmo display.
