@@ -162,6 +162,23 @@ Partial Public Class frmSpisImion
                     k1 = k1 + 1
                     k = k + 1
                 Loop
+                ' A name that sorts after every stored one, or the first name of an empty file, is
+                ' still unplaced here and goes after the last copied record.
+                If k2 = 0 Then
+                    If optUrodzenie.Checked Then
+                        iminfo.imie = wyraz2
+                        iminfo.liczba = " " + Trim(txtWibracja.Text)
+                        FilePut(p, iminfo, k1)
+                    Else
+                        bierzmo.imie = wyraz2
+                        If chkŚwięci.Checked Then sb = "s" Else sb = " "
+                        If chkBłogosławieni.Checked Then sb += "b" Else sb += " "
+                        bierzmo.liczba = " " + Trim(txtWibracja.Text)
+                        bierzmo.ranga = sb
+                        FilePut(t, bierzmo, k1)
+                    End If
+                    k0 = k - 1
+                End If
                 'koniec petli
                 'wymiana plików w operacjach
                 If optAnalizaM.Checked Then
