@@ -77,6 +77,25 @@ Public Class ImionaTest
     End Sub
 
     <Fact>
+    Sub SpisImion_imie_z_listy_nawigatora_zanim_wybrano_rekord()
+        Dim f = Otworz()
+        Try
+            f.optAnalizaK.PerformClick()
+            ' No record chosen yet: only the name chosen is shown, with its own record number.
+            ' (Under Mono the list raises its change again once the program has set its text, so
+            ' a wrong name shows only on the way.)
+            CurrentRecord = 0
+            Dim pokazane As New List(Of String)
+            AddHandler f.cboImiona.TextChanged, Sub() pokazane.Add(f.cboImiona.Text)
+            Wybierz(f, "Marcelina")
+            Assert.Equal({"Marcelina"}, pokazane.Distinct())
+            Assert.Equal((Imiona("Imiona_k.dat", 14).IndexOf("Marcelina") + 1).ToString, f.txtRecord.Text)
+        Finally
+            Zamknij()
+        End Try
+    End Sub
+
+    <Fact>
     Sub AnalizujImie_pokazuje_analize_Marceliny_i_wraca_do_spisu()
         Dim f = Otworz()
         Try
@@ -180,6 +199,31 @@ Public Class ImionaTest
             Assert.DoesNotContain("Beata", f.cboImiona.Items.Cast(Of String)())
         Finally
             Zamknij()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub DodajImie_po_wszystkich_imionach_zapisuje_je_na_koncu()
+        Dim f = Otworz()
+        Dim przed = IO.File.ReadAllBytes(Sciezka("Numerologia\Imiona_k.dat"))
+        Dim stary = Sciezka("Numerologia\Imiona_k.old")
+        Dim przedStary = If(IO.File.Exists(stary), IO.File.ReadAllBytes(stary), Nothing)
+        Try
+            f.optAnalizaK.PerformClick()
+            Dim zenskie = Imiona("Imiona_k.dat", 14)
+            Komunikaty(Sub() f.BindingNavigatorAddNewIndex.PerformClick())
+            f.cboImiona.Text = "Zuzanna"
+            ' Potwierdź is off in the demo; its Click is raised as a full version's button raises it.
+            Assert.Equal({"Imię Zuzanna zostało dopisane do bazy imion żeńskich"},
+                         Komunikaty(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.cmdOK, {EventArgs.Empty})))
+            zenskie.Add("Zuzanna")
+            Assert.Equal(zenskie, Imiona("Imiona_k.dat", 14))
+            Assert.Equal("Zuzanna", f.cboImiona.Text)
+            Assert.Equal(zenskie.Count.ToString, f.txtRecord.Text)
+        Finally
+            Zamknij()
+            IO.File.WriteAllBytes(Sciezka("Numerologia\Imiona_k.dat"), przed)
+            If przedStary Is Nothing Then IO.File.Delete(stary) Else IO.File.WriteAllBytes(stary, przedStary)
         End Try
     End Sub
 
