@@ -297,13 +297,19 @@ Partial Public Class frmArch_Tarot
     Private Sub dgvArchiwum_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvArchiwum.CellContentClick
         If LastRecord > 0 Then
             CurrentRecord = dgvArchiwum.CurrentRow.Cells("lp").Value
-            ' The shortcut assumes the record number equals the row position. Otherwise the rows
-            ' are searched, and ij stays unchanged when none matches.
+            ' ij is the 1-based grid row, not the id: the rows may be sorted. The row at ij is
+            ' checked first; otherwise the rows are searched, and ij stays unchanged when none
+            ' matches.
             If CurrentRecord = dgvArchiwum.Item(0, (ij - 1)).Value Then
-                ij = CurrentRecord
+                ij = dgvArchiwum.CurrentRow.Index + 1
             Else
                 Dim i As Short
-                WypelnijArchiwum()
+                For i = 1 To LastRecord
+                    If CurrentRecord = dgvArchiwum.Item(0, (i - 1)).Value Then
+                        ij = i
+                        Exit For
+                    End If
+                Next i
             End If
             WyswietlKarty()
         End If
