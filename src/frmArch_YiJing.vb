@@ -246,10 +246,10 @@ Public Class frmArch_YiJing
         If LastRecord > 0 Then
             CurrentRecord = dgvArchiwum.CurrentRow.Cells("lp").Value
 
-            ' Sets the row index to the id. This relies on ids running 1..n in row order, as the
-            ' delete rewrite produces.
+            ' ij is the 1-based grid row, not the id: the rows may be sorted. The row at ij is
+            ' checked first, and otherwise the grid is searched for the matching lp.
             If CurrentRecord = dgvArchiwum.Item(0, ij - 1).Value Then
-                ij = CurrentRecord
+                ij = dgvArchiwum.CurrentRow.Index + 1
             Else
 
                 For i As Short = 1 To LastRecord Step 1
