@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The reading archives as frmEzo's Archiwum menu opens them: an empty archive (as shipped, or
 ''' after its last reading is deleted) gives the program's message and leaves frmEzo on screen with
-''' its menu; the Yi Jing archive shows each reading with its own changing lines.
+''' its menu; the Yi Jing archive shows each reading with its own changing lines; a click on a row
+''' of an archive's grid shows that row's reading, also when the grid is sorted.
 ''' </summary>
 Public Class ArchiwaTest
 
@@ -38,6 +39,15 @@ Public Class ArchiwaTest
         End Try
     End Function
 
+    ''' <summary>
+    ''' A click on row n (from 0) of an archive's grid, as the user's click makes the row current
+    ''' and raises CellContentClick.
+    ''' </summary>
+    Friend Shared Sub KlikWiersz(g As DataGridView, n As Integer)
+        g.CurrentCell = g.Item(0, n)
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, n)})
+    End Sub
+
     <Fact>
     Sub Puste_archiwum_Tarota_mowi_to_i_wraca_do_menu()
         Assert.Equal({"Baza rozkładów Tarota jest pusta"}, Puste("Archiwum\Tarot.dat", Function(ezo) ezo.mnuArch_Tarot))
@@ -58,6 +68,48 @@ Public Class ArchiwaTest
     <Fact>
     Sub Puste_archiwum_Yi_Jing_mowi_to_i_wraca_do_menu()
         Assert.Equal({"Baza dywinacji I Ching jest pusta"}, Puste("Archiwum\Iching.dat", Function(ezo) ezo.mnuArch_Icing))
+    End Sub
+
+    <Fact>
+    Sub Archiwum_Tarota_pokazuje_rozklad_kliknietego_wiersza_takze_po_sortowaniu()
+        ZaSprawdzeniem.Start()
+        Dim ezo = Forms.frmEzo
+        Assert.True(Czekaj(Function() ezo.MenuEzo1.Enabled AndAlso ezo.MenuEzo1.Visible, 30))
+        Dim plikDat = Sciezka("Archiwum\Tarot.dat")
+        Dim dawny = IO.File.ReadAllBytes(plikDat)
+        ' Three readings as Zapisz writes them.
+        IO.File.WriteAllBytes(plikDat, {})
+        Dim nr = FreeFile()
+        FileOpen(nr, plikDat, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Tarot))
+        For Each n In {1, 2, 3}
+            FilePut(nr, New TarotInfo("   " & n, "Pytanie " & n & Space(55), "0" & n & ".02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P"), n)
+        Next
+        FileClose(nr)
+        Try
+            Dim teksty = Komunikaty(
+                Sub()
+                    ezo.mnuArchiwum.PerformClick()
+                    ezo.mnuArch_Tarot.PerformClick()
+                    Dim a = Forms.frmArch_Tarot
+                    Assert.Equal("Pytanie 1", a.txtPytanie.Text)
+                    ' A click on another row shows its reading, and the grid keeps its three rows.
+                    KlikWiersz(a.dgvArchiwum, 1)
+                    Assert.Equal("Pytanie 2", a.txtPytanie.Text)
+                    Assert.Equal(3, a.dgvArchiwum.Rows.Count)
+                    ' Sorted by lp from the last (a click on its header), the first row holds reading 3;
+                    ' a click on that row, the one shown, keeps it.
+                    a.dgvArchiwum.Sort(a.dgvArchiwum.Columns(0), ComponentModel.ListSortDirection.Descending)
+                    a.BindingNavigatorMoveFirstIndex.PerformClick()
+                    Assert.Equal("Pytanie 3", a.txtPytanie.Text)
+                    KlikWiersz(a.dgvArchiwum, 0)
+                    Assert.Equal("Pytanie 3", a.txtPytanie.Text)
+                    Assert.Equal("3", a.BindingNavigatorCurrentIndex.Text)
+                End Sub)
+            Assert.Empty(teksty)
+        Finally
+            ezo.mnuMenu.PerformClick()
+            IO.File.WriteAllBytes(plikDat, dawny)
+        End Try
     End Sub
 
     <Fact>
@@ -92,6 +144,14 @@ Public Class ArchiwaTest
                     wybierz(1)
                     Assert.Equal("Pierwsze pytanie", a.txtPytanie.Text)
                     Assert.Contains(linia(11, 1), a.txtHeksagram.Text)
+                    ' Sorted by lp from the last (a click on its header), the first row holds reading 2;
+                    ' a click on that row, the one shown, keeps it.
+                    a.dgvArchiwum.Sort(a.dgvArchiwum.Columns(0), ComponentModel.ListSortDirection.Descending)
+                    a.BindingNavigatorMoveFirstIndex.PerformClick()
+                    Assert.Equal("Drugie pytanie", a.txtPytanie.Text)
+                    KlikWiersz(a.dgvArchiwum, 0)
+                    Assert.Equal("Drugie pytanie", a.txtPytanie.Text)
+                    Assert.Contains(linia(33, 5), a.txtHeksagram.Text)
                 End Sub)
             Assert.Empty(teksty)
         Finally
