@@ -203,7 +203,7 @@ Partial Public Class frmArch_Karty
             ' ij is the 1-based grid row, not the id. The row at ij is checked first, and
             ' otherwise the grid is searched for the matching lp.
             If CurrentRecord = CShort(dgvArchiwum.Item(0, (ij - 1)).Value) Then
-                ij = CurrentRecord
+                ij = dgvArchiwum.CurrentRow.Index + 1
             Else
                 For z As Int16 = 1 To LastRecord
                     If CurrentRecord = CShort(dgvArchiwum.Item(0, z - 1).Value) Then ij = z : Exit For

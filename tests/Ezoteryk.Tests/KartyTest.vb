@@ -262,6 +262,14 @@ Public Class KartyTest
                     ' The list above the cards picks a reading too.
                     a.ToolStripArchiwum.SelectedItem = a.ToolStripArchiwum.Items.Cast(Of String).Single(Function(t) t.EndsWith("  [" & (przed + 1) & "]"))
                     Assert.Equal("Pierwsze pytanie", a.txtPytanie.Text)
+                    ' Sorted by lp from the last (a click on its header), the first row holds the last
+                    ' reading; a click on that row, the one shown, keeps it.
+                    a.dgvArchiwum.Sort(a.dgvArchiwum.Columns(0), ComponentModel.ListSortDirection.Descending)
+                    a.BindingNavigatorMoveFirstIndex.PerformClick()
+                    Assert.Equal("Drugie pytanie", a.txtPytanie.Text)
+                    ArchiwaTest.KlikWiersz(a.dgvArchiwum, 0)
+                    Assert.Equal("Drugie pytanie", a.txtPytanie.Text)
+                    Assert.Equal((przed + 2).ToString, a.BindingNavigatorCurrentIndex.Text)
                 End Sub)
             Assert.Empty(bledy)
         Finally
