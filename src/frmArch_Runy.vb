@@ -133,7 +133,7 @@ Public Class frmArch_Runy
                 ' others index projektR, where only 1 to projektRmax is accepted.
                 If Runy.sygnifikInfo = "E" Then     'runa encyklopedii
                     układyRun()
-                ElseIf projektRmax < CShort(aw) Or aw = vbNullString Or CShort(aw) = 0 Then
+                ElseIf aw = vbNullString OrElse projektRmax < CShort(aw) OrElse CShort(aw) = 0 Then
                     MsgBox("Błąd indexu rozkładu projektowanego - rekord " & a.ToString, vbExclamation, "Runy")
                     układ = vbNullString
                 Else
@@ -231,7 +231,7 @@ Public Class frmArch_Runy
             ' ij is a grid row position, not a record number. Sorting the lp column reorders the
             ' rows, so the record number is looked up in the rows.
             If CurrentRecord = CShort(dgvArchiwum.Item(0, ij - 1).Value) Then
-                ij = CurrentRecord
+                ij = dgvArchiwum.CurrentRow.Index + 1
             Else
                 For a As Short = 1 To LastRecord
                     If CurrentRecord = CShort(dgvArchiwum.Item(0, a - 1).Value) Then

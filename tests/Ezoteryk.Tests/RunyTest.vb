@@ -310,12 +310,43 @@ Public Class RunyTest
             ' The archive's delete button takes out reading 1; the list holds the other two, renumbered.
             Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)
             Assert.Equal(2, Rekordy())
+            ' The ids stored follow the positions, which the next delete goes by.
+            Dim dwa = IO.File.ReadAllBytes(plik)
+            Assert.Equal({"   1", "   2"}, {0, 1}.Select(Function(n) Text.Encoding.ASCII.GetString(dwa, 125 * n, 4)))
             Assert.Equal({"02.03.2025  12:13  Drugie pytanie  Pięć run    [1]", "03.04.2025  14:15  Trzecie pytanie  Runa Odyna    [2]"}, a.ToolStripArchiwum.Items.Cast(Of String).OrderBy(Function(t) t))
             ' The last delete empties the archive and brings back the main menu.
             Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)
             Assert.Contains("Archiwum dywinacji jest puste", Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes))
             Assert.True(Forms.frmEzo.MenuEzo1.Visible)
             Assert.False(Forms.frmEzo.MenuForm.Visible)
+            Assert.Empty(bledy)
+        Finally
+            Krok(Sub() Forms.frmEzo.mnuMenu.PerformClick())
+            RemoveHandler Application.ThreadException, AddressOf Blad
+            If dawny Is Nothing Then IO.File.Delete(plik) Else IO.File.WriteAllBytes(plik, dawny)
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Klik_w_posortowane_archiwum_run_pokazuje_klikniety_rzut()
+        ' Three readings written as mnuZapisz writes them, in an archive of their own.
+        Dim plik = Sciezka("Archiwum\Runy.dat")
+        Dim dawny = WlasneArchiwum(New RunyInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", " 2", "L", "E", "  1 -2  3"),
+                                   New RunyInfo("   2", "Drugie pytanie" & Space(50), "02.03.2025  12:13", " 7", "L", "E", "  4  5 -6  7  8"),
+                                   New RunyInfo("   3", "Trzecie pytanie" & Space(49), "03.04.2025  14:15", " 1", "L", "E", "  9"))
+        AddHandler Application.ThreadException, AddressOf Blad
+        Try
+            Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled, 30))
+            Krok(Sub() Forms.frmEzo.mnuArch_Runy.PerformClick())
+            Dim a = Forms.frmArch_Runy
+            ' Sorted by lp from the last (a click on its header), the first row holds reading 3; a
+            ' click on that row, the one shown, keeps it.
+            a.dgvArchiwum.Sort(a.dgvArchiwum.Columns(0), ComponentModel.ListSortDirection.Descending)
+            Krok(Sub() a.BindingNavigatorMoveFirstIndex.PerformClick())
+            Assert.Equal("Trzecie pytanie", a.txtPytanie.Text)
+            Krok(Sub() ArchiwaTest.KlikWiersz(a.dgvArchiwum, 0))
+            Assert.Equal("Trzecie pytanie", a.txtPytanie.Text)
+            Assert.Equal("Runa Odyna", a.lblDewinacja.Text)
             Assert.Empty(bledy)
         Finally
             Krok(Sub() Forms.frmEzo.mnuMenu.PerformClick())
