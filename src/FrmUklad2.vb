@@ -56,9 +56,9 @@ Public Class FrmUklad2
                 Exit Sub
             End If
 
-            ' In VB, CShort(True) is -1. So column 0 is read when tarup(k) - 1 > 0, and column 1
-            ' otherwise.
-            frmArkan.lblZnaczenie.Text = arkan(Math.Abs(tarup(k)) - 1, 1 + CShort(tarup(k) - 1 > 0))
+            ' In VB, CShort(True) is -1. So column 0 is read when tarup(k) > 0 (upright, card 0
+            ' included), and column 1 otherwise.
+            frmArkan.lblZnaczenie.Text = arkan(Math.Abs(tarup(k)) - 1, 1 + CShort(tarup(k) > 0))
             ' The preview goes on the half opposite the hovered card so that it does not cover it.
             If ImgTarot(k).Left > Me.Width / 2 Then
                 frmArkan.Left = frmEzo.Left + 20
