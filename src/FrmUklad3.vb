@@ -54,9 +54,9 @@ Public Class FrmUklad3
             Return
         End If
 
-        ' A True comparison adds -1 here, so the second index is 0 when tarup(k) is above 1 and 1
-        ' otherwise.
-        frmArkan.lblZnaczenie.Text = arkan(Math.Abs(tarup(k)) - 1, 1 + (tarup(k) - 1 > 0))
+        ' A True comparison adds -1 here, so the second index is 0 when tarup(k) is above 0
+        ' (upright, card 0 included) and 1 otherwise.
+        frmArkan.lblZnaczenie.Text = arkan(Math.Abs(tarup(k)) - 1, 1 + (tarup(k) > 0))
         ' The meaning window opens on the half opposite the card, so the card stays visible.
         If ImgTarot(k).Left > Width / 2 Then frmArkan.Left = frmEzo.Left + 20 _
         Else frmArkan.Left = frmEzo.Left + Width - frmArkan.Width - 20
