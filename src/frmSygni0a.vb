@@ -186,7 +186,7 @@ Public Class frmSygni0a
 
         'przesunąć wszystkie asterki po kliknięciu sygni.
         For i As Short = 1 To lt
-            If tar(i) = sygk Then
+            If Math.Abs(tar(i)) = sygk Then
                 For j As Short = i To lk - 1
                     tar(j) = tar(j + 1)
                 Next
