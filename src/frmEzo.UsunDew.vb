@@ -476,21 +476,21 @@ Partial Public Class frmEzo
                             ' A layout number above the count of loaded designs gives an empty
                             ' name instead of indexing past the table.
                             If projektTDmax < li Then
-                                układ = Nothing
+                                uklad = Nothing
                             Else
-                                układ = projektTD(li)
+                                uklad = projektTD(li)
                             End If
                         ElseIf taliakart = "M" Then
                             If projektTMmax < li Then
-                                układ = Nothing
+                                uklad = Nothing
                             Else
-                                układ = projektTM(li)
+                                uklad = projektTM(li)
                             End If
                         ElseIf taliakart = "C" Then
                             If projektTTmax < li Then
-                                układ = Nothing
+                                uklad = Nothing
                             Else
-                                układ = projektTT(li)
+                                uklad = projektTT(li)
                             End If
                         End If
                     End If
