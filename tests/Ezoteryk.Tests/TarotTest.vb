@@ -131,6 +131,43 @@ Public Class TarotTest
     End Sub
 
     <Fact>
+    Sub Prosta_karta_0_w_powiekszeniu_ma_znaczenie_prostej()
+        ' Card 0 upright as the significator, chosen in frmSygni0a: on its place, in the four-card
+        ' spread (FrmUklad2) and in the spread of two significators (FrmUklad3), frmArkan gives
+        ' its upright meaning.
+        For Each uklad In {"Cztery karty [ 2]", "Miłość [ 9]"}
+            WTarocie("L",
+                Sub(t)
+                    NowaSesja(t)
+                    t.cboRozkład.SelectedItem = If(uklad = "Miłość [ 9]", "Uczucia [ 3]", "Rozkłady ogólne [ 1]")
+                    t.cboUkład.SelectedItem = uklad
+                    t.txtPytanie.Text = "Czy wyjadę w tym roku?"
+                    t.optSygnifikator.Checked = True
+                    t.cmdWybór0.PerformClick()
+                    Kliknij(Forms.frmSygni0a.ImgTarot0)
+                    Assert.Equal(1, sygn)
+                    If uklad = "Miłość [ 9]" Then
+                        t.optPartner.Checked = True
+                        t.cmdWybór0.PerformClick()
+                        Kliknij(Forms.frmSygni0a.ImgTarot3)
+                    End If
+                    t.cmdMieszaj.PerformClick()
+                    t.cmdTasuj.PerformClick()
+                    t.cmdZłóż.PerformClick()
+                    Assert.Empty(Komunikaty(Sub() t.cmdRozkład.PerformClick()))
+                    Dim u As Form = If(uklad = "Miłość [ 9]", Forms.FrmUklad3, Forms.FrmUklad2)
+                    Assert.True(u.Visible)
+                    Forms.frmEzo.mnuKolejne.PerformClick()
+                    Assert.True(Czekaj(Function() ikk = If(uklad = "Miłość [ 9]", 10, 5), 30))
+                    Najedz(u.Controls.Find("ImgTarot" & CShort(Mid(ku(lj, li), 3 + ls, 2 + ls)), True)(0))
+                    Assert.Equal(" " & Str(0) & "  " & ark(0), Forms.frmArkan.Text)
+                    Assert.Equal(arkan(0, 0), Forms.frmArkan.lblZnaczenie.Text)
+                    Forms.frmEzo.mnuMenu.PerformClick()
+                End Sub)
+        Next
+    End Sub
+
+    <Fact>
     Sub Milosc_z_dwoma_sygnifikatorami_zapisana_w_archiwum_odtworzona_i_usunieta()
         Const pytanie = "ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę"
         WTarocie("P",
@@ -320,6 +357,41 @@ Public Class TarotTest
     End Sub
 
     <Fact>
+    Sub Po_usunieciu_dywinacji_rozklady_projektowane_maja_swoj_uklad()
+        ' A reading of "Cztery karty" and two of a designed spread of the major arcana, written as
+        ' mnuZapisz writes them, with the design loaded as Main loads it.
+        ZaSprawdzeniem.Start()
+        Dim plik = Sciezka("Archiwum\Tarot.dat")
+        Dim dawny = IO.File.ReadAllBytes(plik)
+        Dim projekty = projektTD, ile = projektTDmax
+        projektTD = {Nothing, "Mój krzyż"} : projektTDmax = 1
+        IO.File.WriteAllBytes(plik, {})
+        Dim nr = FreeFile()
+        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 228)
+        FilePut(nr, New TarotInfo("   1", "Pytanie 1" & Space(55), "01.02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P"), 1)
+        For Each n In {2, 3}
+            FilePut(nr, New TarotInfo("   " & n, "Pytanie " & n & Space(55), "0" & n & ".02.2025  10:11", "17", " 1", "D", "K", " ", "  1 -2  3", "P"), n)
+        Next
+        FileClose(nr)
+        Try
+            WTarocie("P",
+                Sub(t)
+                    Forms.frmEzo.mnuArch.PerformClick()
+                    Dim a = Forms.frmArch_Tarot
+                    ' Usuń Dywinację takes out reading 1: the other two show the design's name.
+                    Komunikaty(Sub() Forms.frmEzo.mnuUsunDew.PerformClick(), DialogResult.Yes)
+                    Assert.Equal(2, Zapisane())
+                    Assert.Equal({"Mój krzyż", "Mój krzyż"}, a.dgvArchiwum.Rows.Cast(Of DataGridViewRow).Select(Function(w) CStr(w.Cells(4).Value)))
+                    Assert.Equal("Mój krzyż", a.lblUklad.Text)
+                    Forms.frmEzo.mnuMenu.PerformClick()
+                End Sub)
+        Finally
+            projektTD = projekty : projektTDmax = ile
+            IO.File.WriteAllBytes(plik, dawny)
+        End Try
+    End Sub
+
+    <Fact>
     Sub Usuniecie_przyciskiem_archiwum_przenumerowuje_rozklady_i_liste()
         ' Three readings written as mnuZapisz writes them, in an archive of their own.
         ZaSprawdzeniem.Start()
@@ -409,6 +481,34 @@ Public Class TarotTest
                 Assert.Equal(6, Math.Abs(sygn))
                 t.cmdExit.PerformClick()
             End Sub)
+    End Sub
+
+    <Fact>
+    Sub Sygnifikator_ukladu_z_odwroconej_karty_zostawia_pozostale_karty_talii()
+        ' frmSygni0a with wybierz set, as the choice of a designed spread's significator leaves
+        ' it, takes the spread significator; the card lies reversed in the mixed deck. It leaves
+        ' its place and the other cards keep theirs, in order, each once.
+        Dim wybor = wybierz
+        Try
+            WTarocie("L",
+                Sub(t)
+                    NowaSesja(t)
+                    t.cboRozkład.SelectedItem = "Rozkłady ogólne [ 1]"
+                    t.cboUkład.SelectedItem = "Cztery karty [ 2]"
+                    t.cmdMieszaj.PerformClick()
+                    Dim talia = Enumerable.Range(1, lt).Select(Function(n) tar(n)).ToList()
+                    Dim odwrocona = talia.Take(lt - 1).First(Function(c) c < 0)
+                    t.optSygnifikator.Checked = True
+                    t.cmdWybór0.PerformClick()
+                    wybierz = True
+                    Komunikaty(Sub() Kliknij(Forms.frmSygni0a.Controls.Find("ImgTarot" & (-odwrocona - 1), True)(0)))
+                    Assert.Equal(-odwrocona, sygk)
+                    Assert.Equal(talia.Where(Function(c) c <> odwrocona), Enumerable.Range(1, lt - 1).Select(Function(n) tar(n)))
+                    t.cmdExit.PerformClick()
+                End Sub)
+        Finally
+            wybierz = wybor
+        End Try
     End Sub
 
     <Fact>
