@@ -193,7 +193,7 @@ Public Class frmSygni0a
                 Exit For
             End If
         Next
-        tar(lk) = syg
+        tar(lk) = sygk
         sygnifik = "U"
 
     End Sub

@@ -487,7 +487,7 @@ Public Class TarotTest
     Sub Sygnifikator_ukladu_z_odwroconej_karty_zostawia_pozostale_karty_talii()
         ' frmSygni0a with wybierz set, as the choice of a designed spread's significator leaves
         ' it, takes the spread significator; the card lies reversed in the mixed deck. It leaves
-        ' its place and the other cards keep theirs, in order, each once.
+        ' its place for the last one and the other cards keep theirs, in order, each once.
         Dim wybor = wybierz
         Try
             WTarocie("L",
@@ -504,6 +504,7 @@ Public Class TarotTest
                     Komunikaty(Sub() Kliknij(Forms.frmSygni0a.Controls.Find("ImgTarot" & (-odwrocona - 1), True)(0)))
                     Assert.Equal(-odwrocona, sygk)
                     Assert.Equal(talia.Where(Function(c) c <> odwrocona), Enumerable.Range(1, lt - 1).Select(Function(n) tar(n)))
+                    Assert.Equal(sygk, tar(lk))
                     t.cmdExit.PerformClick()
                 End Sub)
         Finally
