@@ -446,6 +446,7 @@ Partial Public Class frmEzo
                     ' 255.
                     lj = CByte(Tarot.rozkladInfo)
                     li = CByte(Tarot.ukladInfo)
+                    taliakart = Tarot.taliakartInfo
                     los = Tarot.losInfo
                     taliaLPZ = Tarot.taliaLPZInfo
                     ' Any deck code other than P, L or Z, including a blank one, is shown as "P".

@@ -358,19 +358,20 @@ Public Class TarotTest
 
     <Fact>
     Sub Po_usunieciu_dywinacji_rozklady_projektowane_maja_swoj_uklad()
-        ' A reading of "Cztery karty" and two of a designed spread of the major arcana, written as
-        ' mnuZapisz writes them, with the design loaded as Main loads it.
+        ' A reading of "Cztery karty" and two of designed spreads, of the major and of the minor
+        ' arcana, written as mnuZapisz writes them, with the designs loaded as Main loads them.
         ZaSprawdzeniem.Start()
         Dim plik = Sciezka("Archiwum\Tarot.dat")
         Dim dawny = IO.File.ReadAllBytes(plik)
-        Dim projekty = projektTD, ile = projektTDmax
+        Dim projekty = projektTD, ile = projektTDmax, projektyM = projektTM, ileM = projektTMmax
         projektTD = {Nothing, "Mój krzyż"} : projektTDmax = 1
+        projektTM = {Nothing, "Mój krąg"} : projektTMmax = 1
         IO.File.WriteAllBytes(plik, {})
         Dim nr = FreeFile()
         FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 228)
         FilePut(nr, New TarotInfo("   1", "Pytanie 1" & Space(55), "01.02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P"), 1)
         For Each n In {2, 3}
-            FilePut(nr, New TarotInfo("   " & n, "Pytanie " & n & Space(55), "0" & n & ".02.2025  10:11", "17", " 1", "D", "K", " ", "  1 -2  3", "P"), n)
+            FilePut(nr, New TarotInfo("   " & n, "Pytanie " & n & Space(55), "0" & n & ".02.2025  10:11", "17", " 1", If(n = 2, "D", "M"), "K", " ", "  1 -2  3", "P"), n)
         Next
         FileClose(nr)
         Try
@@ -378,15 +379,16 @@ Public Class TarotTest
                 Sub(t)
                     Forms.frmEzo.mnuArch.PerformClick()
                     Dim a = Forms.frmArch_Tarot
-                    ' Usuń Dywinację takes out reading 1: the other two show the design's name.
+                    ' Usuń Dywinację takes out reading 1: the other two show their designs' names.
                     Komunikaty(Sub() Forms.frmEzo.mnuUsunDew.PerformClick(), DialogResult.Yes)
                     Assert.Equal(2, Zapisane())
-                    Assert.Equal({"Mój krzyż", "Mój krzyż"}, a.dgvArchiwum.Rows.Cast(Of DataGridViewRow).Select(Function(w) CStr(w.Cells(4).Value)))
+                    Assert.Equal({"Mój krzyż", "Mój krąg"}, a.dgvArchiwum.Rows.Cast(Of DataGridViewRow).Select(Function(w) CStr(w.Cells(4).Value)))
                     Assert.Equal("Mój krzyż", a.lblUklad.Text)
                     Forms.frmEzo.mnuMenu.PerformClick()
                 End Sub)
         Finally
             projektTD = projekty : projektTDmax = ile
+            projektTM = projektyM : projektTMmax = ileM
             IO.File.WriteAllBytes(plik, dawny)
         End Try
     End Sub
