@@ -1004,6 +1004,9 @@ Partial Public Class frmEzo
                     'deklaracja wstępna bazy kart potrzebnej do usunięcia kart ewentualnie wykonanych za pomocą usuwajego projektu
                     OstatniRecord = CShort(FileLen(Application.StartupPath & "\Archiwum\Karty.dat") / Len(Karty))
                     If OstatniRecord > 0 Then
+                        frmArch_Karty.MdiParent = Me
+                        frmArch_Karty.Show()
+                        Show()
                         If file_num > 0 Then
                             FileClose(file_num)
                         Else
