@@ -857,7 +857,7 @@ Partial Public Class frmProjekt
         '
         Me.numZnaczenie.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.numZnaczenie.Location = New System.Drawing.Point(135, 424)
-        Me.numZnaczenie.Maximum = New Decimal(New Integer() {32, 0, 0, 0})
+        Me.numZnaczenie.Maximum = New Decimal(New Integer() {45, 0, 0, 0})
         Me.numZnaczenie.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numZnaczenie.Name = "numZnaczenie"
         Me.numZnaczenie.Size = New System.Drawing.Size(38, 22)
