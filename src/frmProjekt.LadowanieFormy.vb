@@ -4,7 +4,7 @@ Partial Public Class frmProjekt
     Private Sub wyswietlKarte()
 
         ' Slot i of kartki holds the designer control imgKarta{i}, and the array is rebuilt on
-        ' every call. Both index and k must stay within 0..77.
+        ' every call. index must stay within 0..77.
         Dim kartki(77) As PictureBox
 
         kartki(0) = imgKarta0
@@ -110,7 +110,7 @@ Partial Public Class frmProjekt
 
             If wlasny = True Then
                 ' Str(k) puts a leading space before the number in the tooltip.
-                ToolTip1.SetToolTip(kartki(k), Str(k) + " - " + toolcik(k))
+                ToolTip1.SetToolTip(kartki(index), Str(k) + " - " + toolcik(k))
             End If
 
             ' The sign of tas(k) gives the orientation. A positive value shows the upright picture
