@@ -208,6 +208,38 @@ Public Class ProjektTest
     End Sub
 
     ''' <summary>
+    ''' A tarot spread of the whole deck takes up to 45 cards: the 33rd is placed and given its
+    ''' meaning as the ones before it.
+    ''' </summary>
+    <Fact>
+    Sub Projekt_tarota_przyjmuje_33_karte()
+        Otworz()
+        Try
+            Assert.Empty(Krok(Sub() Menu("mnuProjektTalia_Click")))
+            Dim p = Forms.frmProjekt
+            Assert.Empty(Krok(Sub()
+                                  p.txtNazwa.Text = Nazwa("Gwiazda")
+                                  Opusc(p.txtNazwa)
+                              End Sub))
+            Assert.Empty(Krok(Sub() p.cmdNie.PerformClick()))
+            For n = 1 To 33
+                Dim nr = n
+                Assert.Empty(Krok(Sub() p.cmdKarta.PerformClick()))
+                Assert.Empty(Krok(Sub()
+                                      p.txtZnaczenie.Text = "Los " & nr
+                                      p.cmdAkceptuj.PerformClick()
+                                  End Sub))
+            Next
+            Assert.Equal("33", p.txtIndex.Text)
+            Assert.Equal(33, p.numZnaczenie.Value)
+            Assert.Equal("Los 33", toolcik(33))
+            Assert.Equal("Los 32", toolcik(32))
+        Finally
+            Zamknij()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A designed spread of 24 classic cards is offered by the card reading (Karty, 24 kart,
     ''' Rozkłady Użytkownika); the demo answers its choice with its own limit.
     ''' </summary>
@@ -442,6 +474,43 @@ Public Class ProjektTest
     End Sub
 
     ''' <summary>
+    ''' The user's own layout (Zapisz swój rozkład kart) of a designed spread of 24 cards with the
+    ''' spread's significator (the demo lays out one named as its Podkowa): the pointer on the
+    ''' significator gives its tip to that card, to no other box.
+    ''' </summary>
+    <Fact>
+    Sub Wlasny_rozklad_projektowany_daje_dymek_wskazanej_karcie()
+        Otworz()
+        Try
+            Dim uklad = Nazwa("Podkowa")
+            Dim plik = Sciezka("Archiwum\ProjektKarty24.dat")
+            IO.File.WriteAllBytes(plik, {})
+            Dim numer = FreeFile()
+            FileOpen(numer, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 3200)
+            FilePut(numer, New ProjektKarty24Info("  1", "2025.02.01", " 3", Space(24 - Len(uklad)) & uklad, "2", Polozenia(3, 0), " 36 56",
+                                                  String.Concat({"Sygnifikator Układu", "Droga", "Cel"}.Select(Function(z) Space(64 - Len(z)) & z)), "U", "  5"), 1)
+            FileClose(numer)
+
+            Assert.Empty(Krok(Sub() Forms.frmEzo.mnuKarty.PerformClick()))
+            Assert.True(Czekaj(Function() Forms.frmEzo.Opacity = 1, 30))
+            Dim k = Forms.frmKarty
+            Krok(Sub() k.opt24.Checked = True)
+            Assert.Empty(Krok(Sub() k.cboRozkład.Text = "Rozkłady Użytkownika z 24 kart"))
+            Assert.Equal(uklad & " [1]", k.cboUkład.Text)
+            k.txtPytanie.Text = "Co mnie czeka?"
+            k.optZapis.Checked = True
+            Assert.Empty(Krok(Sub() k.cmdRozkład.PerformClick()))
+            Dim p = Forms.frmProjekt
+            Assert.True(wlasny AndAlso trybOdczyt)
+            Assert.NotNull(p.imgKarta0.Image)
+            Krok(Sub() KartyTest.Najedz(p.imgKarta0))
+            Assert.Equal("", p.ToolTip1.GetToolTip(p.imgKarta24))
+        Finally
+            Zamknij()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Rozkłady projektowane shows a spread of the whole tarot deck whose significator is the
     ''' spread's own card (U) with that card and the record's card size.
     ''' </summary>
@@ -503,6 +572,58 @@ Public Class ProjektTest
                 Assert.Equal(trzy.Skip(3200 * n + 3).Take(3197), dwa.Skip(3200 * (n - 1) + 3).Take(3197))
             Next
         Finally
+            Zamknij()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Usuń deletes the last spread of 52 classic cards together with the card reading made with
+    ''' it, marked red in the card archive; the reading made with the other spread stays.
+    ''' </summary>
+    <Fact>
+    Sub Archiwum_projektow_usuwa_rozklad_52_kart_z_rozkladem_wykonanym_wedlug_niego()
+        Otworz()
+        Dim archiwa As New Dictionary(Of String, Byte())
+        For Each plik In {"ProjektKarty52.dat", "Karty.dat"}
+            archiwa(plik) = If(IO.File.Exists(Sciezka("Archiwum\" & plik)), IO.File.ReadAllBytes(Sciezka("Archiwum\" & plik)), Nothing)
+        Next
+        Dim lista = projektK52, ile = projektK52max
+        Try
+            Dim nazwy = {Nazwa("Pierwszy"), Nazwa("Drugi")}
+            IO.File.WriteAllBytes(Sciezka("Archiwum\ProjektKarty52.dat"), {})
+            Dim numer = FreeFile()
+            FileOpen(numer, Sciezka("Archiwum\ProjektKarty52.dat"), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 3200)
+            For n = 1 To 2
+                Dim nr = n
+                FilePut(numer, New ProjektKarty52Info("  " & nr, "2025.02.0" & nr, " 3", Space(24 - Len(nazwy(nr - 1))) & nazwy(nr - 1), "5", Polozenia(3, nr), " 36 56",
+                                                      String.Concat({"Sprawa", "Droga", "Cel"}.Select(Function(z) Space(63 - Len(z)) & z & nr)), "R", "  0"), nr)
+            Next
+            FileClose(numer)
+            ' The spread list as Main reads it from the file at start.
+            projektK52 = {Nothing, nazwy(0), nazwy(1)} : projektK52max = 2
+            IO.File.WriteAllBytes(Sciezka("Archiwum\Karty.dat"), {})
+            FileOpen(numer, Sciezka("Archiwum\Karty.dat"), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(New KartyInfo))
+            For n = 1 To 2
+                FilePut(numer, New KartyInfo("   " & n, "Czy zdam?" & Space(55), "01.02.2025  10:11", " " & n, "5", "W", "R", "  1 -2  3"), n)
+            Next
+            FileClose(numer)
+
+            Assert.Empty(Krok(Sub() Menu("BazaProjektówToolStripMenuItem_Click")))
+            Dim a = Forms.frmArch_Projekt
+            Krok(Sub() a.cboBaza.Text = "Karty klasyczne 52")
+            Krok(Sub() a.BindingNavigatorMoveLastIndex.PerformClick())
+            Assert.Equal(nazwy(1), a.txtUklad.Text)
+            Dim teksty = Krok(Sub() Forms.frmEzo.mnuUsunDew.PerformClick(), DialogResult.Yes)
+            Assert.Equal(2, teksty.Count)
+            Assert.Equal("Czy na pewno chcesz usunąć zapisane w archiwum, zaznaczone na czerwono rozkłady kart wykonane według usuwanego projektu ( 1 )  ?", teksty(1))
+            Assert.Equal(1, Rekordy("ProjektKarty52.dat", 3200))
+            Assert.Equal(1, Rekordy("Karty.dat", Len(New KartyInfo)))
+            Assert.Equal(" 1", Rekord(Of KartyInfo)("Karty.dat", 1).ukladInfo)
+        Finally
+            For Each plik In archiwa
+                If plik.Value Is Nothing Then IO.File.Delete(Sciezka("Archiwum\" & plik.Key)) Else IO.File.WriteAllBytes(Sciezka("Archiwum\" & plik.Key), plik.Value)
+            Next
+            projektK52 = lista : projektK52max = ile
             Zamknij()
         End Try
     End Sub
