@@ -139,7 +139,7 @@ Public Class frmSygni0a
                 If taliaTarota = "P" Then
                     frmProjekt.imgKarta0.Image = New Bitmap(Application.StartupPath + "/Tarot/Arkan" + index.ToString + ".jpg")
                 Else
-                    frmProjekt.imgKarta0.Image = bitmapRo(index)
+                    frmProjekt.imgKarta0.Image = bitmapR(index)
                 End If
             End If
             frmProjekt.lblSygnifikator.Text = "Posługując się suwakami lub także myszą zmień rozmiar wybranej karty Sygnifikatora i umieść ją we właściwym miejscu układu, poczym wprowadź kartę 2."
