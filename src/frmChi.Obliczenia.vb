@@ -18,14 +18,15 @@ Partial Public Class frmChi
         Dim rok1 As Boolean = (yb = 1941) Or (yb = 1945) Or ((yb Mod 4 = 1) And (yb >= 1977) And (yb <= 2005)) Or ((yb Mod 4 = 2) And (yb >= 2010)) Or (yb = 2011) Or (yb = 2015)
         ' rok1 and rok3 are explicit sets of years, and rok2 is every other year, so exactly one
         ' of the three is true. A birth in January or on 1 or 2 February always counts to the
-        ' previous year. On 3, 4 or 5 February it does so only when the year is in rok1, rok2 or
-        ' rok3 respectively.
+        ' previous year. The new year starts on 3, 4 or 5 February when the year is in rok1, rok2
+        ' or rok3 respectively, the same day that starts the February month in the correction
+        ' below.
         Dim rok2 As Boolean
         Dim rok3 As Boolean = ((yb Mod 4 = 0) And (yb <= 1940)) Or (yb = 1943) Or (yb = 1976) Or (yb = 1980)
         rok2 = Not (rok1 Or rok3)
 
         'odcinek miesiąca i dnia urodzin
-        chi -= CShort((mb = 1) Or ((mb = 2) And ((db < 3) Or ((db = 3) And rok1) Or ((db = 4) And rok2) Or ((db = 5) And rok3))))
+        chi -= CShort((mb = 1) Or ((mb = 2) And ((db < 2) Or ((db < 3) And rok1) Or ((db < 4) And rok2) Or ((db < 5) And rok3))))
 
         ' CShort(True) is -1 in Visual Basic. So "chi -= CShort(condition)" above adds 1 when the
         ' condition holds, "- 9 * CShort(chi < 1)" adds 9, and "+ 9 * CShort(chi > 9)" subtracts
@@ -528,7 +529,7 @@ Partial Public Class frmChi
 
             ' The transit date uses the same year boundary rule as the birth date. A date in
             ' January or early February takes the previous year's number, which is 1 higher.
-            chiT -= CShort((m = 1) Or ((m = 2) And ((d < 3) Or ((d = 3) And rok1) Or ((d = 4) And rok2) Or ((d = 5) And rok3))))
+            chiT -= CShort((m = 1) Or ((m = 2) And ((d < 2) Or ((d < 3) And rok1) Or ((d < 4) And rok2) Or ((d < 5) And rok3))))
 
             chiT = CShort(chiT - 9 * CShort(chiT < 1) + 9 * CShort(chiT > 9))
 

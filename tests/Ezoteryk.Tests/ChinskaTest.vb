@@ -79,6 +79,30 @@ Public Class ChinskaTest
     End Sub
 
     <Fact>
+    Sub TrygramIndywidualny_nowy_rok_od_dnia_ktory_zaczyna_lutowy_miesiac()
+        Otworz()
+        Try
+            Forms.frmEzo.mnuRadix.PerformClick()
+            Dim chi = Forms.frmChi
+            chi.txtPłeć.SelectedIndex = 0
+            ' In 1985 the February month starts on the 3rd, and so does the year: 2 February is
+            ' still year 7 (month 9, house 3), 3 and 4 February are year 6, month 5, house 6.
+            chi.txtDataUrodzenia.Value = New Date(1985, 2, 2)
+            Assert.Equal("Liczba Roku Urodzenia 7", chi.lblChiRok.Text)
+            Assert.Equal("Liczba Miesiąca Urodzenia 9", chi.lblChiMiesiac.Text)
+            Assert.Equal("Liczba Domu Urodzenia 3", chi.lblChiDom.Text)
+            For Each dzien In {3, 4}
+                chi.txtDataUrodzenia.Value = New Date(1985, 2, dzien)
+                Assert.Equal("Liczba Roku Urodzenia 6", chi.lblChiRok.Text)
+                Assert.Equal("Liczba Miesiąca Urodzenia 5", chi.lblChiMiesiac.Text)
+                Assert.Equal("Liczba Domu Urodzenia 6", chi.lblChiDom.Text)
+            Next
+        Finally
+            Powrot()
+        End Try
+    End Sub
+
+    <Fact>
     Sub TrygramTranzytowy_dla_daty_z_roku_2025()
         Otworz()
         Try
@@ -103,6 +127,28 @@ Public Class ChinskaTest
             Assert.StartsWith("Element: Ziemia" & vbCrLf & "Kolor: Biały", chi.txtChiMiesiac.Text)
             Assert.StartsWith("Element: Woda" & vbCrLf & "Kolor: Biały" & vbCrLf & "Kierunek: Północ", chi.txtChiDom.Text)
             Assert.NotNull(chi.picChi.Image)
+        Finally
+            Powrot()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub TrygramTranzytowy_nowy_rok_od_dnia_ktory_zaczyna_lutowy_miesiac()
+        Otworz()
+        Try
+            Forms.frmEzo.mnuTranzyty.PerformClick()
+            Dim chi = Forms.frmChi
+            chi.txtPłeć.SelectedIndex = 0
+            ' In 2025 the February month starts on the 4th, and so does the year: 2 and 3
+            ' February are still year 3 (month 6, house 2), 4 and 5 February are year 2, month 2,
+            ' house 5.
+            For Each dzien In {2, 3, 4, 5}
+                chi.txtDataTranzytu.Value = New Date(2025, 2, dzien)
+                Dim przed = dzien < 4
+                Assert.Equal("Liczba Roku Tranzytu " & If(przed, "3", "2"), chi.lblChiRok.Text)
+                Assert.Equal("Liczba Miesiąca Tranzytu " & If(przed, "6", "2"), chi.lblChiMiesiac.Text)
+                Assert.Equal("Liczba Domu Tranzytu " & If(przed, "2", "5"), chi.lblChiDom.Text)
+            Next
         Finally
             Powrot()
         End Try
