@@ -14,9 +14,10 @@ Partial Public Class frmIching
             skalaY = 1
         End If
 
-        ' A zero scale would give a font size of zero, which the Font constructor rejects. It
-        ' would also collapse every control, so nothing is laid out.
-        If skalaX = 0 Or skalaY = 0 Then Exit Sub
+        ' A zero scale would collapse every control, and a vertical scale so small that the
+        ' smallest font here (10) rounds to 0 would give a font size of zero, which the Font
+        ' constructor rejects. In both cases nothing is laid out.
+        If skalaX = 0 Or CInt(10 * skalaY) = 0 Then Exit Sub
 
 		' The clock and the hexagram description labels are laid out only in the "ze" and "zg"
 		' modes.

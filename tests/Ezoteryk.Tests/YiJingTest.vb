@@ -86,6 +86,32 @@ Public Class YiJingTest
     End Sub
 
     <Fact>
+    Sub Przy_skalowaniu_bardzo_niska_forma_rzutow_nie_przerywa_ich_ukladu()
+        Dim ezo = Menu()
+        Dim skalowanie = lupka
+        ' What the Resize handler threw, as the message loop reports it.
+        Dim bledy As New List(Of String)
+        Dim obsluga As New Threading.ThreadExceptionEventHandler(Sub(s, e) bledy.Add(e.Exception.ToString()))
+        AddHandler Application.ThreadException, obsluga
+        lupka = True
+        Try
+            ezo.mnuIcing.PerformClick()
+            ezo.mnuDewRzutyKomp.PerformClick()
+            Dim f = Forms.frmIching
+            ' 20 high gives skalaY 20 / 609: the 10- to 12-point fonts would round to 0.
+            f.Height = 20
+            ' Back at frmEzo's size, the throws are laid out at its scale.
+            f.Height = ezo.Height - 70
+            Assert.Empty(bledy)
+            Assert.Equal(CInt(kartaT(2) * f.Height / 609), f.cmdOK.Top)
+        Finally
+            RemoveHandler Application.ThreadException, obsluga
+            lupka = skalowanie
+            ezo.mnuMenu.PerformClick()
+        End Try
+    End Sub
+
+    <Fact>
     Sub Demo_zamyka_rzuty_inicjowane_i_tradycyjne_krwawnik_i_dywinacje_zegarowe()
         Dim ezo = Menu()
         Assert.True(ezo.mnuZegar.Enabled And ezo.mnuDewRzutyKomp.Enabled)
