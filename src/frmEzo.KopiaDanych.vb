@@ -293,7 +293,7 @@ Partial Public Class frmEzo
             '-----------     folder docelowy obecny w wersja 2.0   Archiwum Exe
             '                                      \FOLDER OSOBY    OSOBY   TU SA DOCELOWE KTORE KOPIUJE
             'docelowe pliki archiwum Ezoteryki w folderze Kopia na zasadzie kopiowania kopia = xxx_pliki \Kopia\folderp
-            If Not System.IO.Directory.Exists(DestinationDirKopia + "\Osoby") Then
+            If Not System.IO.Directory.Exists(Application.StartupPath + "\Osoby") Then
                 My.Computer.FileSystem.CreateDirectory(DestinationDirKopia + "\Osoby")
             Else
                 ' The window title is used as the progress line, so each step appends its own text
@@ -301,49 +301,49 @@ Partial Public Class frmEzo
                 Text = tekst + "      Kopiowanie pików folderu Osoby do folderu Kopia"
                 My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\Osoby", DestinationDirKopia + "\Osoby", True)
             End If
-            If Not System.IO.Directory.Exists(DestinationDirKopia + "\Archiwum") Then
+            If Not System.IO.Directory.Exists(Application.StartupPath + "\Archiwum") Then
                 My.Computer.FileSystem.CreateDirectory(DestinationDirKopia + "\Archiwum")
             Else
                 Text = tekst + "      Kopiowanie pików folderu Archiwum do folderu Kopia"
                 My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\Archiwum", DestinationDirKopia + "\Archiwum", True)
             End If
-            If Not System.IO.Directory.Exists(DestinationDirKopia + "\Archiwum_Excel") Then
+            If Not System.IO.Directory.Exists(Application.StartupPath + "\Archiwum_Excel") Then
                 My.Computer.FileSystem.CreateDirectory(DestinationDirKopia + "\Archiwum_Excel")
             Else
                 Text = tekst + "      Kopiowanie pików folderu Archiwum_Excel do folderu Kopia"
                 My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\Archiwum_Excel", DestinationDirKopia + "\Archiwum_Excel", True)
             End If
-            If Not System.IO.Directory.Exists(DestinationDirKopia + "\Opisy") Then
+            If Not System.IO.Directory.Exists(Application.StartupPath + "\Opisy") Then
                 My.Computer.FileSystem.CreateDirectory(DestinationDirKopia + "\Opisy")
             Else
                 Text = tekst + "      Kopiowanie pików folderu Opisy do folderu Kopia"
                 My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\Opisy", DestinationDirKopia + "\Opisy", True)
             End If
-            If Not System.IO.Directory.Exists(DestinationDirKopia + "\Opisy_Word") Then
+            If Not System.IO.Directory.Exists(Application.StartupPath + "\Opisy_Word") Then
                 My.Computer.FileSystem.CreateDirectory(DestinationDirKopia + "\Opisy_Word")
             Else
                 Text = tekst + "      Kopiowanie pików folderu Opisy_Word do folderu Kopia"
                 My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\Opisy_Word", DestinationDirKopia + "\Opisy_Word", True)
             End If
-            If Not System.IO.Directory.Exists(DestinationDirKopia + "\Obrazy") Then
+            If Not System.IO.Directory.Exists(Application.StartupPath + "\Obrazy") Then
                 My.Computer.FileSystem.CreateDirectory(DestinationDirKopia + "\Obrazy")
             Else
                 Text = tekst + "      Kopiowanie pików folderu Obrazy do folderu Kopia"
                 My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\Obrazy", DestinationDirKopia + "\Obrazy", True)
             End If
-            If Not System.IO.Directory.Exists(DestinationDirKopia + "\Obrazy_Pdf") Then
+            If Not System.IO.Directory.Exists(Application.StartupPath + "\Obrazy_Pdf") Then
                 My.Computer.FileSystem.CreateDirectory(DestinationDirKopia + "\Obrazy_Pdf")
             Else
                 Text = tekst + "      Kopiowanie pików folderu Obrazy_Pdf do folderu Kopia"
                 My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\Obrazy_Pdf", DestinationDirKopia + "\Obrazy_Pdf", True)
             End If
-            If Not System.IO.Directory.Exists(DestinationDirKopia + "\Imiona_Word") Then
+            If Not System.IO.Directory.Exists(Application.StartupPath + "\Imiona_Word") Then
                 My.Computer.FileSystem.CreateDirectory(DestinationDirKopia + "\Imiona_Word")
             Else
                 Text = tekst + "      Kopiowanie pików folderu Imiona_Word do folderu Kopia"
                 My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\Imiona_Word", DestinationDirKopia + "\Imiona_Word", True)
             End If
-            If Not System.IO.Directory.Exists(DestinationDirKopia + "\Numerologia") Then
+            If Not System.IO.Directory.Exists(Application.StartupPath + "\Numerologia") Then
                 My.Computer.FileSystem.CreateDirectory(DestinationDirKopia + "\Numerologia")
             Else
                 Text = tekst + "      Kopiowanie pików folderu Numerologia do folderu Kopia"

@@ -256,6 +256,32 @@ Public Class NarzedziaTest
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Wczytanie from the external folder keeping the current files in Kopia, when Kopia is not
+    ''' there yet: Kopia gets the current description before the external one overwrites it.
+    ''' </summary>
+    <Fact>
+    Sub Wczytanie_z_folderu_zewnetrznego_zachowuje_obecne_pliki_w_nowym_folderze_Kopia()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        Dim opis = "Opisy\Kopia testowa.txt"
+        Directory.CreateDirectory(Sciezka("C:\Ezoteryk_Kopia_Danych\Opisy"))
+        File.WriteAllText(Sciezka("C:\Ezoteryk_Kopia_Danych\" & opis), "zewnetrzny")
+        File.WriteAllText(Sciezka(opis), "obecny")
+        If Directory.Exists(Sciezka("Kopia")) Then Directory.Delete(Sciezka("Kopia"), True)
+        Try
+            Dim teksty = Komunikaty(Sub() Forms.frmEzo.mnuTransferDanych.PerformClick(), DialogResult.Yes)
+            Assert.Equal("Przekopiowano pliki archiwizacyjne z folderu C:\Ezoteryk_Kopia_Danych", teksty.Last())
+            Assert.Equal("obecny", File.ReadAllText(Sciezka("Kopia\" & opis)))
+            Assert.Equal("zewnetrzny", File.ReadAllText(Sciezka(opis)))
+        Finally
+            File.Delete(Sciezka(opis))
+            For Each folder In {"Kopia", "C:"}
+                If Directory.Exists(Sciezka(folder)) Then Directory.Delete(Sciezka(folder), True)
+            Next
+        End Try
+    End Sub
+
     <Fact>
     Sub Sprawdz_zostawia_w_Imiona_Word_dokument_drugiego_formatu()
         ZaSprawdzeniem.Start()
