@@ -4,7 +4,7 @@ Partial Public Class frmEzo
 ''' <summary>
 ''' Converts every old numerology file in the osoby folder to the current 238-byte record format,
 ''' recomputing the numbers. It then offers to check each current .dat file, and a checked file is
-''' rewritten without its defective records.
+''' rewritten with its records repaired, without those whose birth date is bad.
 ''' </summary>
 Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuKonwersja.Click
 
@@ -454,10 +454,9 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
                         n7 = False
                         FileGet(b, objN, lol)
                         Numerol = objN
-                        ' In the check pass a flagged record is dropped, not rewritten, so any
-                        ' field repaired here, including a rebuilt signature, never reaches the
-                        ' output file. Names that are merely blank are kept; only a NUL first
-                        ' character flags them.
+                        ' In the check pass a record with a field repaired here, including a
+                        ' rebuilt signature, is written repaired and counted as corrected. Names
+                        ' that are merely blank are kept; only a NUL first character flags them.
                         If Asc(Numerol.Nazwisko1) = 0 Then
                             Numerol.Nazwisko1 = Space(24)
                             n7 = True
@@ -533,10 +532,9 @@ Private Sub mnuKonwersja_Click(ByVal sender As System.Object, ByVal e As System.
                             ' its message is shown.
                             If n7 Then
                                 liczKor = liczKor + 1
-                            Else
-                                liczn = liczn + 1
-                                FilePut(a, Numerol, liczn)
                             End If
+                            liczn = liczn + 1
+                            FilePut(a, Numerol, liczn)
                         End If
                     Next lol
                     FileClose(b) : b = 0

@@ -210,6 +210,42 @@ Public Class NarzedziaTest
     End Sub
 
     ''' <summary>
+    ''' The check pass of the numerology conversion the full version's menu item runs
+    ''' (mnuKonwersja_Click): a person whose signature is blank is kept, repaired and counted.
+    ''' </summary>
+    <Fact>
+    Sub Sprawdzenie_bazy_numerologicznej_zachowuje_poprawiona_osobe()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        Dim baza = Sciezka("Osoby\SprawdzN22.dat")
+        Dim byly = Directory.GetFiles(Sciezka("Osoby")).ToDictionary(Function(p) p, Function(p) File.ReadAllBytes(p))
+        Dim spisy = CType(spistemat.Clone(), String()), ile = spistem
+        Dim osoba As New NumerolInfo With {.Nazwisko1 = "Nowak", .Imie1 = "Jan", .Podpis = "", .Plec = "m",
+            .Dzien1 = " 7", .Miesiac1 = " 3", .Rok1 = "1990", .Pseudo = "00", .Akturo = "100100", .Uzywka = "100100"}
+        Dim nr = FreeFile()
+        FileOpen(nr, baza, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 238)
+        FilePut(nr, osoba, 1)
+        FileClose(nr)
+        Try
+            Dim teksty = Komunikaty(Sub() GetType(frmEzo).GetMethod("mnuKonwersja_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.frmEzo, {Nothing, EventArgs.Empty}), DialogResult.Yes)
+            Assert.Contains("Baza numerologiczna SprawdzN22 została sprawdzona i skorygowana" & vbCrLf & "Liczba skorygowanych rekordów: 1", teksty)
+            Assert.Equal(238L, FileLen(baza))
+            nr = FreeFile()
+            FileOpen(nr, baza, OpenMode.Random, OpenAccess.Read, OpenShare.Shared, 238)
+            FileGet(nr, osoba, 1)
+            FileClose(nr)
+            Assert.Equal("Nowak", Trim(osoba.Nazwisko1))
+            Assert.StartsWith("Jan", osoba.Podpis)
+        Finally
+            File.Delete(baza)
+            For Each plik In byly
+                File.WriteAllBytes(plik.Key, plik.Value)
+            Next
+            spistemat = spisy : spistem = ile
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Archiwizacja to Backup and to the external folder (under Mono a folder "C:" in the program's
     ''' folder, cleaned up here), then Wczytanie from each: a description, a reading and a PDF picture
     ''' come back.
