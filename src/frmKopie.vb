@@ -510,8 +510,12 @@ B:
                 picObraz.Visible = False
                 If bitmapa IsNot Nothing Then
                     bitmapa.Dispose()
+                    bitmapa = Nothing
                 End If
-                kopiaDruk(ktora) = False
+                ' The session copy saved in this file, if any (kopiaHor keeps its path with "/").
+                For k As Int16 = 1 To Deklar.kopia
+                    If Replace(Deklar.kopiaHor(k), "\", "/") = Replace(nazwa, "\", "/") Then kopiaDruk(k) = False
+                Next
                 ' Kill raises an error if the file is missing or locked, and the error handler
                 ' reports it.
                 Kill(nazwa)
@@ -522,7 +526,9 @@ B:
             nazwa = Application.StartupPath + nazwaL + dgvTabela.CurrentRow.Cells(1).Value.ToString + "." + nazwa
             If MsgBox("Czy na pewno chcesz usunąć plik " + nazwa + " ?",
                  vbYesNo + vbQuestion, "Usuwanie karty nuerologicznej lub formularza") = vbYes Then
-                kopiaDruk(ktora) = False
+                For k As Int16 = 1 To Deklar.kopia
+                    If Replace(Deklar.kopiaHor(k), "\", "/") = Replace(nazwa, "\", "/") Then kopiaDruk(k) = False
+                Next
                 Kill(nazwa)
                 Call wczytajListe()
                 MsgBox("Usunieto plik " + nazwa, vbInformation, "Usuwanie karty nuerologicznej lub formularza")

@@ -346,8 +346,48 @@ Public Class DrukTest
                 Assert.True(File.Exists(drugi))
                 File.Delete(drugi)
                 Assert.DoesNotContain(k.dgvTabela.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(1).Value) = nazwa)
+                ' The form and its list are resized after the picture is gone.
+                k.Width -= 10
+                k.dgvTabela.Width -= 10
             End Sub, DialogResult.Yes)
         Assert.Equal({"Czy na pewno chcesz usunąć plik " & plik & " ?", "Usunieto plik " & plik}, teksty.Skip(teksty.Count - 2))
+    End Sub
+
+    ''' <summary>
+    ''' Two copies of this session saved in Kopie ekranowe; the one deleted from the folder's list
+    ''' is no longer marked saved in the session's list, the other still is.
+    ''' </summary>
+    <Fact>
+    Sub Lista_kopii_usuniety_plik_odznacza_swoja_kopie_sesji()
+        Dim ezo = Menu()
+        Dim nazwa = "A kopia do usunięcia " & Process.GetCurrentProcess().Id
+        Dim inna = "B kopia zostaje " & Process.GetCurrentProcess().Id
+        Dim bylo = kopia
+        For Each plik In {inna, nazwa}
+            Using obraz As New Bitmap(40, 30)
+                obraz.Save(Sciezka("Kopie ekranowe\" & plik & ".png").Replace("\", "/"), Imaging.ImageFormat.Png)
+            End Using
+            kopia += 1
+            kopiaHor(kopia) = Sciezka("Kopie ekranowe").Replace("\", "/") & "/" & plik & ".png"
+            kopiaDruk(kopia) = True
+        Next
+        Try
+            ListaKopii(ezo,
+                Sub(k)
+                    k.optKopie.Checked = True
+                    Wiersz(k, nazwa)
+                    k.cmdUsun.PerformClick()
+                End Sub, DialogResult.Yes)
+            Assert.False(File.Exists(Sciezka("Kopie ekranowe\" & nazwa & ".png")))
+            Assert.True(kopiaDruk(bylo + 1))
+            Assert.False(kopiaDruk(bylo + 2))
+        Finally
+            File.Delete(Sciezka("Kopie ekranowe\" & inna & ".png"))
+            For n = bylo + 1 To kopia
+                kopiaHor(n) = Nothing : kopiaDruk(n) = False
+            Next
+            kopia = bylo
+        End Try
     End Sub
 
     <Fact>
