@@ -338,7 +338,11 @@ Public Class frmArch_Runy
                 Runy = objR
                 ' The rows are listed as Load lists them: the layout by name, and the choice.
                 aw = Runy.ukladInfo
-                układyRun()
+                If Runy.sygnifikInfo = "E" Then
+                    układyRun()
+                ElseIf CShort(aw) <= projektRmax Then
+                    układRun = Trim(projektR(CShort(aw)))
+                End If
                 dgvArchiwum.Rows.Add(Runy.idInfo, Runy.pytanieInfo, Runy.datanewInfo, układRun, If(Runy.losInfo = "W", "własne", "losowane"))
                 DodajDoListy(a)
             Next

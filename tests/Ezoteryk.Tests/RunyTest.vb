@@ -296,11 +296,14 @@ Public Class RunyTest
 
     <Fact>
     Sub Usuniecie_przyciskiem_archiwum_run_zostawia_na_liscie_pozostale()
-        ' Three readings written as mnuZapisz writes them, in an archive of their own.
+        ' Three readings written as mnuZapisz writes them, in an archive of their own; the last of
+        ' a designed layout, loaded as Main loads the designs.
         Dim plik = Sciezka("Archiwum\Runy.dat")
         Dim dawny = WlasneArchiwum(New RunyInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", " 2", "L", "E", "  1 -2  3"),
                                    New RunyInfo("   2", "Drugie pytanie" & Space(50), "02.03.2025  12:13", " 7", "L", "E", "  4  5 -6  7  8"),
-                                   New RunyInfo("   3", "Trzecie pytanie" & Space(49), "03.04.2025  14:15", " 1", "L", "E", "  9"))
+                                   New RunyInfo("   3", "Trzecie pytanie" & Space(49), "03.04.2025  14:15", " 1", "L", " ", "  9"))
+        Dim projekty = projektR, ile = projektRmax
+        projektR = {Nothing, "Mój układ"} : projektRmax = 1
         AddHandler Application.ThreadException, AddressOf Blad
         Try
             Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Enabled, 30))
@@ -313,7 +316,7 @@ Public Class RunyTest
             ' The ids stored follow the positions, which the next delete goes by.
             Dim dwa = IO.File.ReadAllBytes(plik)
             Assert.Equal({"   1", "   2"}, {0, 1}.Select(Function(n) Text.Encoding.ASCII.GetString(dwa, 125 * n, 4)))
-            Assert.Equal({"02.03.2025  12:13  Drugie pytanie  Pięć run    [1]", "03.04.2025  14:15  Trzecie pytanie  Runa Odyna    [2]"}, a.ToolStripArchiwum.Items.Cast(Of String).OrderBy(Function(t) t))
+            Assert.Equal({"02.03.2025  12:13  Drugie pytanie  Pięć run    [1]", "03.04.2025  14:15  Trzecie pytanie  Mój układ    [2]"}, a.ToolStripArchiwum.Items.Cast(Of String).OrderBy(Function(t) t))
             ' The last delete empties the archive and brings back the main menu.
             Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)
             Assert.Contains("Archiwum dywinacji jest puste", Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes))
@@ -324,6 +327,7 @@ Public Class RunyTest
             Krok(Sub() Forms.frmEzo.mnuMenu.PerformClick())
             RemoveHandler Application.ThreadException, AddressOf Blad
             If dawny Is Nothing Then IO.File.Delete(plik) Else IO.File.WriteAllBytes(plik, dawny)
+            projektR = projekty : projektRmax = ile
         End Try
     End Sub
 
