@@ -280,9 +280,10 @@ Partial Public Class frmTarot
                 skalaY = 1
             End If
 
-            ' A zero scale would give zero sizes and zero font sizes, and Font rejects a size of
-            ' 0.
-            If skalaX = 0 Or skalaY = 0 Then Exit Sub
+            ' A zero scale would give zero sizes, and a vertical scale so small that the smallest
+            ' font here and in the frames' Resize handlers (12) rounds to 0 would give a font size
+            ' of 0, which Font rejects.
+            If skalaX = 0 Or CInt(12 * skalaY) = 0 Then Exit Sub
 
             ' Every control is hidden first and shown again only after its new bounds and font are
             ' set.
