@@ -194,8 +194,9 @@ Public Class FrmUklad1
             Else : skalaX = 1
                 skalaY = 1
             End If
-            ' A zero scale would give a font size of 0 below, and Font rejects that.
-            If skalaX = 0 Or skalaY = 0 Then Exit Sub
+            ' A zero scale, or a vertical scale so small that the smallest rounded font (12)
+            ' rounds to 0, would give a font size of 0 below, and Font rejects that.
+            If skalaX = 0 Or CInt(12 * skalaY) = 0 Then Exit Sub
             ' Widths use skalaY like the heights, so cards and text boxes keep their proportions.
             ' Only the left edges follow skalaX.
             kartki(0).Width = kartaW(0) * skalaY 'kartaW(0) --- skaluje obrazy kart.
