@@ -198,9 +198,10 @@ Partial Public Class frmKarty
                 skalaX = 1
                 skalaY = 1
             End If
-            ' A zero scale would collapse every control and give a font size of 0, which the Font
-            ' constructor rejects.
-            If skalaX = 0 Or skalaY = 0 Then Exit Sub
+            ' A zero scale would collapse every control, and a vertical scale so small that the
+            ' smallest font here and in the frames' Resize handlers (11) rounds to 0 would give a
+            ' font size of 0, which the Font constructor rejects.
+            If skalaX = 0 Or CInt(11 * skalaY) = 0 Then Exit Sub
             złóżKarty()
             fraRozkład.Left = 27 * skalaX
             fraRozkład.Width = 826 * skalaX
