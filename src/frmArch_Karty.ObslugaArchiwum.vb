@@ -366,8 +366,10 @@ Partial Public Class frmArch_Karty
                 skalaX = 1
                 skalaY = 1
             End If
-            ' Zero scale is skipped, since it would collapse every control to nothing.
-            If skalaX = 0 Or skalaY = 0 Then Exit Sub
+            ' Zero scale is skipped, since it would collapse every control to nothing. So is a
+            ' vertical scale so small that the smallest font here and in the grid's, navigator's
+            ' and panels' Resize handlers (8) rounds to 0, which the Font constructor rejects.
+            If skalaX = 0 Or CInt(8 * skalaY) = 0 Then Exit Sub
             dgvArchiwum.Left = skalaX * 12
             dgvArchiwum.Width = skalaX * 966
             dgvArchiwum.Top = skalaY * 12
