@@ -89,9 +89,9 @@ Partial Public Class frmRuny
             skalaX = 1
             skalaY = 1
         End If
-        ' With a zero scale, every control would collapse and each font size would be 0, which New
-        ' Font rejects.
-        If skalaX = 0 Or skalaY = 0 Then Exit Sub
+        ' With a zero scale, every control would collapse, and with a vertical scale so small that
+        ' the smallest font (8) rounds to 0 a font size would be 0, which New Font rejects.
+        If skalaX = 0 Or CInt(8 * skalaY) = 0 Then Exit Sub
         ' Only indices 1 to 83 are laid out here. kartaL, kartaW, kartaT and kartaH must have
         ' entries up to index 83.
         For i As Short = 1 To 83
