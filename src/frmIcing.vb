@@ -515,8 +515,10 @@ Public Class frmIcing
             skalaX = 1
             skalaY = 1
         End If
-        ' A zero scale would collapse every control to nothing, so layout is skipped in that case.
-        If (skalaX <> 0 And skalaY <> 0) Then
+        ' A zero scale would collapse every control to nothing, and a vertical scale so small that
+        ' the smallest font (12) rounds to 0 would give a font size of 0, which Font rejects, so
+        ' layout is skipped in those cases.
+        If (skalaX <> 0 And CInt(12 * skalaY) <> 0) Then
             '==============================================
 
             lblPytanie.Left = labelL(0) * skalaX
