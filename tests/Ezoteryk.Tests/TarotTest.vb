@@ -528,4 +528,30 @@ Public Class TarotTest
         Next
     End Sub
 
+    <Fact>
+    Sub Przy_skalowaniu_bardzo_niskie_okna_Tarota_nie_przerywaja_ich_ukladu()
+        Dim skalowanie = lupka
+        Try
+            WTarocie("P",
+                Sub(t)
+                    lupka = True
+                    ' 24 high gives skalaY 24 / 636: the 12-point fonts would round to 0.
+                    t.Height = 24
+                    ' Back at frmEzo's size, the form is laid out at its scale.
+                    t.Height = Forms.frmEzo.Height - 43
+                    Assert.Equal(CInt(598 * (t.Height / 636)), t.txtUwagi.Top)
+                    ' The spread of one card: 20 high gives skalaY 20 / 609, its 12-point font
+                    ' would round to 0.
+                    JednaKarta(t)
+                    Dim u = Forms.FrmUklad1
+                    u.Height = 20
+                    u.Height = Forms.frmEzo.Height - 70
+                    Assert.Equal(CInt(kartaT(2) * (u.Height / 609)), u.txtOpis.Top)
+                    Forms.frmEzo.mnuMenu.PerformClick()
+                End Sub)
+        Finally
+            lupka = skalowanie
+        End Try
+    End Sub
+
 End Class
