@@ -489,4 +489,41 @@ Public Class KartyTest
         Assert.Empty(bledy)
     End Sub
 
+    <Fact>
+    Sub Przy_skalowaniu_bardzo_niskie_okna_kart_i_archiwum_nie_przerywaja_ich_ukladu()
+        ' One reading written as mnuZapisz writes it, in an archive of its own.
+        ZaSprawdzeniem.Start()
+        Dim plik = Sciezka("Archiwum\Karty.dat")
+        Dim dawny = IO.File.ReadAllBytes(plik)
+        IO.File.WriteAllBytes(plik, {})
+        Dim nr = FreeFile()
+        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Karty))
+        FilePut(nr, New KartyInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", "12", "2", "C", "B", "  1 -2  3 -4  5 -6  7"), 1)
+        FileClose(nr)
+        Dim skalowanie = lupka
+        Try
+            Dim bledy = OdMenu(
+                Sub()
+                    lupka = True
+                    Dim f = OtworzKarty()
+                    ' 27 high gives skalaY 27 / 636: the 11-point font would round to 0.
+                    f.Height = 27
+                    ' Back at frmEzo's size, the form is laid out at its scale.
+                    f.Height = Forms.frmEzo.Height - 43
+                    Assert.Equal(CInt(590 * (f.Height / 636)), f.txtUwagi.Top)
+                    ' The archive: 35 high gives skalaY 35 / 609, its 8-point fonts would round to 0.
+                    Forms.frmEzo.mnuMenu.PerformClick()
+                    Forms.frmEzo.mnuArch_Karty.PerformClick()
+                    Dim a = Forms.frmArch_Karty
+                    a.Height = 35
+                    a.Height = Forms.frmEzo.Height - 70
+                    Assert.Equal(CInt(346 * (a.Height / 609)), a.txtPytanie.Top)
+                End Sub)
+            Assert.Empty(bledy)
+        Finally
+            lupka = skalowanie
+            IO.File.WriteAllBytes(plik, dawny)
+        End Try
+    End Sub
+
 End Class
