@@ -496,4 +496,22 @@ Public Class RunyTest
         End Try
     End Sub
 
+    <Fact>
+    Sub Przy_skalowaniu_bardzo_niskie_okno_run_nie_przerywa_ich_ukladu()
+        Dim f = Runy()
+        Dim skalowanie = lupka
+        lupka = True
+        Try
+            ' 32 high gives skalaY 32 / 636: the 8-point fonts would round to 0.
+            f.Height = 32
+            ' Back at frmEzo's size, the form is laid out at its scale.
+            f.Height = Forms.frmEzo.Height - 43
+            Assert.Empty(bledy)
+            Assert.Equal(CInt(582 * (f.Height / 636)), f.txtUwagi.Top)
+        Finally
+            lupka = skalowanie
+            Menu()
+        End Try
+    End Sub
+
 End Class
