@@ -321,4 +321,30 @@ Public Class YiJingTest
         End Try
     End Sub
 
+    <Fact>
+    Sub Przy_skalowaniu_bardzo_niska_analiza_rzutow_nie_przerywa_jej_ukladu()
+        Dim ezo = Menu()
+        Dim skalowanie = lupka
+        ' What the Resize handler threw, as the message loop reports it.
+        Dim bledy As New List(Of String)
+        Dim obsluga As New Threading.ThreadExceptionEventHandler(Sub(s, e) bledy.Add(e.Exception.ToString()))
+        AddHandler Application.ThreadException, obsluga
+        lupka = True
+        Try
+            RzutyKomputerowe(ezo, "Czy warto?")
+            ezo.mnuAnaliza.PerformClick()
+            Dim a = Forms.frmIcing
+            ' 24 high gives skalaY 24 / 609: the 12-point fonts would round to 0.
+            a.Height = 24
+            ' Back at frmEzo's size, the analysis is laid out at its scale.
+            a.Height = ezo.Height - 70
+            Assert.Empty(bledy)
+            Assert.Equal(CInt(labelT(0) * (a.Height / 609)), a.lblPytanie.Top)
+        Finally
+            RemoveHandler Application.ThreadException, obsluga
+            lupka = skalowanie
+            ezo.mnuMenu.PerformClick()
+        End Try
+    End Sub
+
 End Class
