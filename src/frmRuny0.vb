@@ -316,8 +316,10 @@ Public Class frmRuny0
             skalaX = 1
             skalaY = 1
         End If
-        ' A zero scale would collapse every control, so the layout is left as it was.
-        If skalaX = 0 Or skalaY = 0 Then Exit Sub
+        ' A zero scale would collapse every control, and with a vertical scale so small that the
+        ' font (12) rounds to 0 its size would be 0, which New Font rejects, so the layout is left
+        ' as it was.
+        If skalaX = 0 Or CInt(12 * skalaY) = 0 Then Exit Sub
 
         ' The same index selects the picture, its label and their geometry. All three orders must
         ' match the designer numbering 0 to 23.
