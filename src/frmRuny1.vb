@@ -432,8 +432,10 @@ Public Class frmRuny1
                 skalaX = 1
                 skalaY = 1
             End If
-            ' A zero scale would collapse every control, so layout is skipped.
-            If skalaX = 0 Or skalaY = 0 Then Exit Sub
+            ' A zero scale would collapse every control, and with a vertical scale so small that
+            ' the smallest font (12) rounds to 0 a font size would be 0, which New Font rejects, so
+            ' layout is skipped.
+            If skalaX = 0 Or CInt(12 * skalaY) = 0 Then Exit Sub
             For i As Short = 0 To 2
                 imgRuna(i).Left = kartaL(i) * skalaX
                 imgRuna(i).Top = kartaT(i) * skalaY
