@@ -357,8 +357,9 @@ Public Class frmRuny2
             skalaY = 1
         End If
         ' A zero scale would collapse every control, and the later divisions by skalaX and skalaY
-        ' would fail.
-        If (skalaX = 0) Or (skalaY = 0) Then Exit Sub
+        ' would fail. With a vertical scale so small that the smallest font (12) rounds to 0, a
+        ' font size would be 0, which New Font rejects.
+        If (skalaX = 0) Or (CInt(12 * skalaY) = 0) Then Exit Sub
         'Rozwijanie formy
         For t As Short = 0 To 3
             ' Image width follows skalaY rather than skalaX, so a rune keeps its 168:200 shape
