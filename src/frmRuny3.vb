@@ -502,8 +502,9 @@ Public Class frmRuny3
                 skalaY = 1
             End If
             ' Skip the layout if either scale is zero, for example when the form has zero width or
-            ' height.
-            If skalaX <> 0 And skalaY <> 0 Then
+            ' height, or if the vertical scale is so small that the smallest font (12) rounds to 0,
+            ' a size New Drawing.Font rejects.
+            If skalaX <> 0 And CInt(12 * skalaY) <> 0 Then
                 For nr = 0 To 5
                     ' Width is scaled by skalaY like the height, so the 105x125 rune images keep
                     ' their proportions when only the window width changes.
