@@ -508,6 +508,26 @@ Public Class RunyTest
             f.Height = Forms.frmEzo.Height - 43
             Assert.Empty(bledy)
             Assert.Equal(CInt(582 * (f.Height / 636)), f.txtUwagi.Top)
+            ' Each layout's form: 24 high gives skalaY 24 / 609, its 12-point fonts would round to
+            ' 0. Back at frmEzo's size, its first rune is laid out at its scale.
+            Dim niskie = Sub(r As Form, runa As PictureBox)
+                             r.Height = 24
+                             r.Height = Forms.frmEzo.Height - 70
+                             Assert.Empty(bledy)
+                             Assert.Equal(CInt(kartaT(0) * (r.Height / 609)), runa.Top)
+                         End Sub
+            Krok(Sub() f.cboUkłady.SelectedIndex = f.cboUkłady.Items.IndexOf("Futhark starszy [ 0]"))
+            Krok(Sub() f.cmdRozloz.PerformClick())
+            niskie(Forms.frmRuny0, Forms.frmRuny0.imgRuna0)
+            Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick())
+            Rzut(f, "Czy zdam egzamin?", "Trzy Norny [ 2]", 3, "Wybierz trzy runy z 24 wyłożonych, klikając w nie myszą")
+            niskie(Forms.frmRuny1, Forms.frmRuny1.imgRuna0)
+            Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick())
+            Rzut(f, "Czy wyjadę?", "Chusta Eddy [ 5]", 4, "Wybierz cztery runy z 24 wyłożonych, klikając w nie myszą")
+            niskie(Forms.frmRuny2, Forms.frmRuny2.imgRuna0)
+            Krok(Sub() Forms.frmEzo.mnuNastepny.PerformClick())
+            Rzut(f, "Czy wygram?", "Pięć run [ 7]", 5, "Wybierz pięć run z 24 wyłożonych, klikając w nie myszą")
+            niskie(Forms.frmRuny3, Forms.frmRuny3.imgRuna0)
         Finally
             lupka = skalowanie
             Menu()
