@@ -86,7 +86,7 @@ Public Class YiJingTest
     End Sub
 
     <Fact>
-    Sub Przy_skalowaniu_bardzo_niska_forma_rzutow_nie_przerywa_ich_ukladu()
+    Sub Przy_skalowaniu_bardzo_niskie_formy_rzutow_i_analizy_nie_przerywaja_ich_ukladu()
         Dim ezo = Menu()
         Dim skalowanie = lupka
         ' What the Resize handler threw, as the message loop reports it.
@@ -104,6 +104,17 @@ Public Class YiJingTest
             f.Height = ezo.Height - 70
             Assert.Empty(bledy)
             Assert.Equal(CInt(kartaT(2) * f.Height / 609), f.cmdOK.Top)
+            ' The analysis of the six throws: 24 high gives skalaY 24 / 609, where its 12-point
+            ' fonts would round to 0; back at frmEzo's size, it is laid out at its scale.
+            f.txtPytanie.Text = "Czy warto?"
+            f.cmdOK.PerformClick()
+            Assert.True(Czekaj(Function() Not f.cmdOK.Visible, 30))
+            ezo.mnuAnaliza.PerformClick()
+            Dim a = Forms.frmIcing
+            a.Height = 24
+            a.Height = ezo.Height - 70
+            Assert.Empty(bledy)
+            Assert.Equal(CInt(labelT(0) * (a.Height / 609)), a.lblPytanie.Top)
         Finally
             RemoveHandler Application.ThreadException, obsluga
             lupka = skalowanie
@@ -318,32 +329,6 @@ Public Class YiJingTest
             Assert.True(ezo.MenuEzo1.Visible)
         Finally
             IO.File.WriteAllBytes(plikDat, dawny)
-        End Try
-    End Sub
-
-    <Fact>
-    Sub Przy_skalowaniu_bardzo_niska_analiza_rzutow_nie_przerywa_jej_ukladu()
-        Dim ezo = Menu()
-        Dim skalowanie = lupka
-        ' What the Resize handler threw, as the message loop reports it.
-        Dim bledy As New List(Of String)
-        Dim obsluga As New Threading.ThreadExceptionEventHandler(Sub(s, e) bledy.Add(e.Exception.ToString()))
-        AddHandler Application.ThreadException, obsluga
-        lupka = True
-        Try
-            RzutyKomputerowe(ezo, "Czy warto?")
-            ezo.mnuAnaliza.PerformClick()
-            Dim a = Forms.frmIcing
-            ' 24 high gives skalaY 24 / 609: the 12-point fonts would round to 0.
-            a.Height = 24
-            ' Back at frmEzo's size, the analysis is laid out at its scale.
-            a.Height = ezo.Height - 70
-            Assert.Empty(bledy)
-            Assert.Equal(CInt(labelT(0) * (a.Height / 609)), a.lblPytanie.Top)
-        Finally
-            RemoveHandler Application.ThreadException, obsluga
-            lupka = skalowanie
-            ezo.mnuMenu.PerformClick()
         End Try
     End Sub
 
