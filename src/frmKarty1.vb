@@ -189,7 +189,7 @@ Public Class frmKarty1
             Else
                 skalaX = 1 : skalaY = 1
             End If
-            If skalaX <> 0 And skalaY <> 0 Then
+            If skalaX <> 0 And CInt(12 * skalaY) <> 0 Then
                 imgKarta0.Width = kartaW(0) * skalaY : imgKarta0.Height = kartaH(0) * skalaY : imgKarta0.Left = kartaL(0) * skalaX : imgKarta0.Top = kartaT(0) * skalaY
                 lblKarta.Width = kartaW(1) * skalaY : lblKarta.Height = kartaH(1) * skalaY : lblKarta.Left = kartaL(1) * skalaX : lblKarta.Top = kartaT(1) * skalaY
                 lblKarta.Font = New Font(lblKarta.Font.Name, CInt(18 * skalaY), lblKarta.Font.Style, lblKarta.Font.Unit)
