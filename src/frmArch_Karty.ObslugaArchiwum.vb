@@ -434,7 +434,7 @@ Partial Public Class frmArch_Karty
             skalaX = 1
             skalaY = 1
         End If
-        If skalaX = 0 Or skalaY = 0 Then Exit Sub
+        If skalaX = 0 Or CInt(21 * skalaY) < 4 Then Exit Sub
         dgvArchiwum.ColumnHeadersDefaultCellStyle.Font = New Drawing.Font(dgvArchiwum.ColumnHeadersDefaultCellStyle.Font.Name, CInt(9 * skalaY), dgvArchiwum.ColumnHeadersDefaultCellStyle.Font.Style, dgvArchiwum.ColumnHeadersDefaultCellStyle.Font.Unit)
         dgvArchiwum.ColumnHeadersHeight = 21 * skalaY
         dgvArchiwum.AlternatingRowsDefaultCellStyle.Font = New Drawing.Font(dgvArchiwum.AlternatingRowsDefaultCellStyle.Font.Name, CInt(9 * skalaY), dgvArchiwum.AlternatingRowsDefaultCellStyle.Font.Style, dgvArchiwum.AlternatingRowsDefaultCellStyle.Font.Unit)
