@@ -518,6 +518,26 @@ Public Class KartyTest
                     a.Height = 35
                     a.Height = Forms.frmEzo.Height - 70
                     Assert.Equal(CInt(346 * (a.Height / 609)), a.txtPytanie.Top)
+                    ' 70 high passes that, but the grid's header would be 21 * 70 / 609, about 2 high,
+                    ' below the 4 the grid takes.
+                    a.Height = 70
+                    a.Height = Forms.frmEzo.Height - 70
+                    Assert.Equal(CInt(21 * (a.Height / 609)), a.dgvArchiwum.ColumnHeadersHeight)
+
+                    ' The reading windows: "Wróżba z jednej karty" in frmKarty1, 20 high, gives skalaY
+                    ' 20 / 609: its 12-point font would round to 0.
+                    Forms.frmEzo.mnuMenu.PerformClick()
+                    Assert.True(Czekaj(Function() Forms.frmEzo.MenuEzo1.Visible AndAlso Forms.frmEzo.Opacity = 1, 30))
+                    f = OtworzKarty()
+                    f.cboUkład.SelectedIndex = f.cboUkład.Items.IndexOf("Wróżba z jednej karty [18]")
+                    f.txtPytanie.Text = "Czy zdam egzamin?"
+                    Tasuj(f)
+                    Assert.Empty(Komunikaty(Sub() f.cmdRozkład.PerformClick()))
+                    Dim jedna = Forms.frmKarty1
+                    Assert.True(jedna.Visible)
+                    jedna.Height = 20
+                    jedna.Height = Forms.frmEzo.Height - 70
+                    Assert.Equal(CInt(127 * (jedna.Height / 609)), jedna.txtOpis.Top)
                 End Sub)
             Assert.Empty(bledy)
         Finally
