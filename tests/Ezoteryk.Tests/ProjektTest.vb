@@ -43,10 +43,10 @@ Public Class ProjektTest
         AddHandler Application.ThreadException, AddressOf Blad
         kultura = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pl-PL")
-        For Each plik In {"ProjektTarotD.dat", "ProjektTarotT.dat", "ProjektRuny.dat", "ProjektKarty24.dat", "Runy.dat"}
+        For Each plik In {"ProjektTarotD.dat", "ProjektTarotT.dat", "ProjektRuny.dat", "ProjektKarty24.dat", "ProjektKarty52.dat", "Runy.dat", "Karty.dat", "Tarot.dat"}
             pliki(plik) = If(IO.File.Exists(Sciezka("Archiwum\" & plik)), IO.File.ReadAllBytes(Sciezka("Archiwum\" & plik)), Nothing)
         Next
-        listy = {projektTD, projektTDmax, projektR, projektRmax, projektK24, projektK24max}
+        listy = {projektTD, projektTDmax, projektR, projektRmax, projektK24, projektK24max, projektK52, projektK52max}
         Forms.frmEzo.Show()
         Assert.True(Czekaj(Function() Not Forms.frmEzo.Timer1.Enabled AndAlso Forms.frmEzo.MenuEzo1.Enabled, 30))
     End Sub
@@ -64,6 +64,7 @@ Public Class ProjektTest
             If plik.Value Is Nothing Then IO.File.Delete(Sciezka("Archiwum\" & plik.Key)) Else IO.File.WriteAllBytes(Sciezka("Archiwum\" & plik.Key), plik.Value)
         Next
         projektTD = listy(0) : projektTDmax = listy(1) : projektR = listy(2) : projektRmax = listy(3) : projektK24 = listy(4) : projektK24max = listy(5)
+        projektK52 = listy(6) : projektK52max = listy(7)
         Assert.Empty(bledy)
     End Sub
 
@@ -399,10 +400,6 @@ Public Class ProjektTest
     <Fact>
     Sub Odtworzone_rozklady_projektowane_i_Nastepny()
         Otworz()
-        Dim archiwa As New Dictionary(Of String, Byte())
-        For Each plik In {"Karty.dat", "Tarot.dat"}
-            archiwa(plik) = If(IO.File.Exists(Sciezka("Archiwum\" & plik)), IO.File.ReadAllBytes(Sciezka("Archiwum\" & plik)), Nothing)
-        Next
         Try
             Dim ezo = Forms.frmEzo
             Dim p = Projektuj("mnuTalia24Kart_Click", Nazwa("Wachlarz"), 3, "Sprawa")
@@ -435,9 +432,6 @@ Public Class ProjektTest
                 Assert.Equal("Menu", forma)
             Next
         Finally
-            For Each plik In archiwa
-                If plik.Value Is Nothing Then IO.File.Delete(Sciezka("Archiwum\" & plik.Key)) Else IO.File.WriteAllBytes(Sciezka("Archiwum\" & plik.Key), plik.Value)
-            Next
             Zamknij()
         End Try
     End Sub
@@ -583,11 +577,6 @@ Public Class ProjektTest
     <Fact>
     Sub Archiwum_projektow_usuwa_rozklad_52_kart_z_rozkladem_wykonanym_wedlug_niego()
         Otworz()
-        Dim archiwa As New Dictionary(Of String, Byte())
-        For Each plik In {"ProjektKarty52.dat", "Karty.dat"}
-            archiwa(plik) = If(IO.File.Exists(Sciezka("Archiwum\" & plik)), IO.File.ReadAllBytes(Sciezka("Archiwum\" & plik)), Nothing)
-        Next
-        Dim lista = projektK52, ile = projektK52max
         Try
             Dim nazwy = {Nazwa("Pierwszy"), Nazwa("Drugi")}
             IO.File.WriteAllBytes(Sciezka("Archiwum\ProjektKarty52.dat"), {})
@@ -620,10 +609,6 @@ Public Class ProjektTest
             Assert.Equal(1, Rekordy("Karty.dat", Len(New KartyInfo)))
             Assert.Equal(" 1", Rekord(Of KartyInfo)("Karty.dat", 1).ukladInfo)
         Finally
-            For Each plik In archiwa
-                If plik.Value Is Nothing Then IO.File.Delete(Sciezka("Archiwum\" & plik.Key)) Else IO.File.WriteAllBytes(Sciezka("Archiwum\" & plik.Key), plik.Value)
-            Next
-            projektK52 = lista : projektK52max = ile
             Zamknij()
         End Try
     End Sub
