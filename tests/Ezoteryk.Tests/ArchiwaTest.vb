@@ -76,15 +76,8 @@ Public Class ArchiwaTest
         Dim ezo = Forms.frmEzo
         Assert.True(Czekaj(Function() ezo.MenuEzo1.Enabled AndAlso ezo.MenuEzo1.Visible, 30))
         Dim plikDat = Sciezka("Archiwum\Tarot.dat")
-        Dim dawny = IO.File.ReadAllBytes(plikDat)
         ' Three readings as Zapisz writes them.
-        IO.File.WriteAllBytes(plikDat, {})
-        Dim nr = FreeFile()
-        FileOpen(nr, plikDat, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Tarot))
-        For Each n In {1, 2, 3}
-            FilePut(nr, New TarotInfo("   " & n, "Pytanie " & n & Space(55), "0" & n & ".02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P"), n)
-        Next
-        FileClose(nr)
+        Dim dawny = WlasneArchiwum("Tarot.dat", {1, 2, 3}.Select(Function(n) New TarotInfo("   " & n, "Pytanie " & n & Space(55), "0" & n & ".02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P")).ToArray())
         Try
             Dim teksty = Komunikaty(
                 Sub()
@@ -118,15 +111,10 @@ Public Class ArchiwaTest
         Dim ezo = Forms.frmEzo
         Assert.True(Czekaj(Function() ezo.MenuEzo1.Enabled AndAlso ezo.MenuEzo1.Visible, 30))
         Dim plikDat = Sciezka("Archiwum\Iching.dat")
-        Dim dawny = IO.File.ReadAllBytes(plikDat)
         ' Two readings as Zapisz writes them: Tai (11) whose first line changes into Sheng (46),
         ' then Dun (33) whose fifth line changes into Lü (56).
-        IO.File.WriteAllBytes(plikDat, {})
-        Dim nr = FreeFile()
-        FileOpen(nr, plikDat, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(YiJing))
-        FilePut(nr, New YiJingInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", "km", "11", "46"), 1)
-        FilePut(nr, New YiJingInfo("   2", "Drugie pytanie" & Space(50), "02.03.2025  12:13", "km", "33", "56"), 2)
-        FileClose(nr)
+        Dim dawny = WlasneArchiwum("Iching.dat", New YiJingInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", "km", "11", "46"),
+                                                 New YiJingInfo("   2", "Drugie pytanie" & Space(50), "02.03.2025  12:13", "km", "33", "56"))
         Dim linia = Function(hex As Integer, n As Integer) "Dodany osąd dla linii zmiennej:" & vbCrLf & "linia " & n.ToString & ": " & linos(hex, n)
         Try
             Dim teksty = Komunikaty(

@@ -351,17 +351,10 @@ Public Class KartyTest
         ' Three readings written as mnuZapisz writes them, in an archive of their own.
         ZaSprawdzeniem.Start()
         Dim plik = Sciezka("Archiwum\Karty.dat")
-        Dim dawny = IO.File.ReadAllBytes(plik)
         Dim zapisane = {New KartyInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", "12", "2", "C", "B", "  1 -2  3 -4  5 -6  7"),
                         New KartyInfo("   2", "Drugie pytanie" & Space(50), "02.03.2025  12:13", " 2", "3", "K", "S", "  6  9-10 11 12-13 14 15 16 17 18"),
                         New KartyInfo("   3", "Trzecie pytanie" & Space(49), "03.04.2025  14:15", "12", "3", "L", "B", " -8  7  6  5  4  3  2")}
-        IO.File.WriteAllBytes(plik, {})
-        Dim nr = FreeFile()
-        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Karty))
-        For n = 0 To 2
-            FilePut(nr, zapisane(n), n + 1)
-        Next
-        FileClose(nr)
+        Dim dawny = WlasneArchiwum("Karty.dat", zapisane)
         Dim trzy = IO.File.ReadAllBytes(plik)
         Dim d = Len(Karty)
         Try
@@ -492,14 +485,8 @@ Public Class KartyTest
     <Fact>
     Sub Przy_skalowaniu_bardzo_niskie_okna_kart_i_archiwum_nie_przerywaja_ich_ukladu()
         ' One reading written as mnuZapisz writes it, in an archive of its own.
-        ZaSprawdzeniem.Start()
         Dim plik = Sciezka("Archiwum\Karty.dat")
-        Dim dawny = IO.File.ReadAllBytes(plik)
-        IO.File.WriteAllBytes(plik, {})
-        Dim nr = FreeFile()
-        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(Karty))
-        FilePut(nr, New KartyInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", "12", "2", "C", "B", "  1 -2  3 -4  5 -6  7"), 1)
-        FileClose(nr)
+        Dim dawny = WlasneArchiwum("Karty.dat", New KartyInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", "12", "2", "C", "B", "  1 -2  3 -4  5 -6  7"))
         Dim skalowanie = lupka
         Try
             Dim bledy = OdMenu(

@@ -45,24 +45,6 @@ Public Class RunyTest
         Return "Runa" & Strings.Right(Str(Math.Abs(n)), 2) & If(n < 0, "o", "") & ".jpg"
     End Function
 
-    ''' <summary>
-    ''' Empties Archiwum\Runy.dat and writes the readings into it as mnuZapisz writes them; returns
-    ''' what it held before (Nothing: there was no file).
-    ''' </summary>
-    Private Shared Function WlasneArchiwum(ParamArray rekordy As RunyInfo()) As Byte()
-        ZaSprawdzeniem.Start()
-        Dim plik = Sciezka("Archiwum\Runy.dat")
-        Dim dawny = If(IO.File.Exists(plik), IO.File.ReadAllBytes(plik), Nothing)
-        IO.File.WriteAllBytes(plik, {})
-        Dim nr = FreeFile()
-        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 125)
-        For n = 0 To rekordy.Length - 1
-            FilePut(nr, rekordy(n), n + 1)
-        Next
-        FileClose(nr)
-        Return dawny
-    End Function
-
     Private kultura As Globalization.CultureInfo
 
     ''' <summary>
@@ -299,7 +281,7 @@ Public Class RunyTest
         ' Three readings written as mnuZapisz writes them, in an archive of their own; the last of
         ' a designed layout, loaded as Main loads the designs.
         Dim plik = Sciezka("Archiwum\Runy.dat")
-        Dim dawny = WlasneArchiwum(New RunyInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", " 2", "L", "E", "  1 -2  3"),
+        Dim dawny = WlasneArchiwum("Runy.dat", New RunyInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", " 2", "L", "E", "  1 -2  3"),
                                    New RunyInfo("   2", "Drugie pytanie" & Space(50), "02.03.2025  12:13", " 7", "L", "E", "  4  5 -6  7  8"),
                                    New RunyInfo("   3", "Trzecie pytanie" & Space(49), "03.04.2025  14:15", " 1", "L", " ", "  9"))
         Dim projekty = projektR, ile = projektRmax
@@ -335,7 +317,7 @@ Public Class RunyTest
     Sub Klik_w_posortowane_archiwum_run_pokazuje_klikniety_rzut()
         ' Three readings written as mnuZapisz writes them, in an archive of their own.
         Dim plik = Sciezka("Archiwum\Runy.dat")
-        Dim dawny = WlasneArchiwum(New RunyInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", " 2", "L", "E", "  1 -2  3"),
+        Dim dawny = WlasneArchiwum("Runy.dat", New RunyInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", " 2", "L", "E", "  1 -2  3"),
                                    New RunyInfo("   2", "Drugie pytanie" & Space(50), "02.03.2025  12:13", " 7", "L", "E", "  4  5 -6  7  8"),
                                    New RunyInfo("   3", "Trzecie pytanie" & Space(49), "03.04.2025  14:15", " 1", "L", "E", "  9"))
         AddHandler Application.ThreadException, AddressOf Blad
@@ -432,7 +414,7 @@ Public Class RunyTest
         ' One "Pięć run" reading in an archive of its own, restored while frmRuny is not (or no
         ' longer) made: the restore's first touch of it loads it.
         Dim plik = Sciezka("Archiwum\Runy.dat")
-        Dim dawny = WlasneArchiwum(New RunyInfo("   1", "ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę" & Space(50), "01.02.2025  10:11", " 7", "L", "E", "  4  5 -6  7  8"))
+        Dim dawny = WlasneArchiwum("Runy.dat", New RunyInfo("   1", "ZAŻÓŁĆ gęślą jaźń! Czy ta znajomość przetrwa lato, jesień i zimę" & Space(50), "01.02.2025  10:11", " 7", "L", "E", "  4  5 -6  7  8"))
         Forms.frmRuny = Nothing
         AddHandler Application.ThreadException, AddressOf Blad
         Try

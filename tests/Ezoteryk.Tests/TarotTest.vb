@@ -331,14 +331,7 @@ Public Class TarotTest
         ' Three readings of "Cztery karty" written as mnuZapisz writes them, in an archive of their own.
         ZaSprawdzeniem.Start()
         Dim plik = Sciezka("Archiwum\Tarot.dat")
-        Dim dawny = IO.File.ReadAllBytes(plik)
-        IO.File.WriteAllBytes(plik, {})
-        Dim nr = FreeFile()
-        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 228)
-        For Each n In {1, 2, 3}
-            FilePut(nr, New TarotInfo("   " & n, "Pytanie " & n & Space(55), "0" & n & ".02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P"), n)
-        Next
-        FileClose(nr)
+        Dim dawny = WlasneArchiwum("Tarot.dat", {1, 2, 3}.Select(Function(n) New TarotInfo("   " & n, "Pytanie " & n & Space(55), "0" & n & ".02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P")).ToArray())
         Try
             WTarocie("P",
                 Sub(t)
@@ -362,18 +355,12 @@ Public Class TarotTest
         ' arcana, written as mnuZapisz writes them, with the designs loaded as Main loads them.
         ZaSprawdzeniem.Start()
         Dim plik = Sciezka("Archiwum\Tarot.dat")
-        Dim dawny = IO.File.ReadAllBytes(plik)
         Dim projekty = projektTD, ile = projektTDmax, projektyM = projektTM, ileM = projektTMmax
         projektTD = {Nothing, "Mój krzyż"} : projektTDmax = 1
         projektTM = {Nothing, "Mój krąg"} : projektTMmax = 1
-        IO.File.WriteAllBytes(plik, {})
-        Dim nr = FreeFile()
-        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 228)
-        FilePut(nr, New TarotInfo("   1", "Pytanie 1" & Space(55), "01.02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P"), 1)
-        For Each n In {2, 3}
-            FilePut(nr, New TarotInfo("   " & n, "Pytanie " & n & Space(55), "0" & n & ".02.2025  10:11", "17", " 1", If(n = 2, "D", "M"), "K", " ", "  1 -2  3", "P"), n)
-        Next
-        FileClose(nr)
+        Dim dawny = WlasneArchiwum("Tarot.dat", New TarotInfo("   1", "Pytanie 1" & Space(55), "01.02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P"),
+                                                New TarotInfo("   2", "Pytanie 2" & Space(55), "02.02.2025  10:11", "17", " 1", "D", "K", " ", "  1 -2  3", "P"),
+                                                New TarotInfo("   3", "Pytanie 3" & Space(55), "03.02.2025  10:11", "17", " 1", "M", "K", " ", "  1 -2  3", "P"))
         Try
             WTarocie("P",
                 Sub(t)
@@ -398,17 +385,10 @@ Public Class TarotTest
         ' Three readings written as mnuZapisz writes them, in an archive of their own.
         ZaSprawdzeniem.Start()
         Dim plik = Sciezka("Archiwum\Tarot.dat")
-        Dim dawny = IO.File.ReadAllBytes(plik)
         Dim zapisane = {New TarotInfo("   1", "Pierwsze pytanie" & Space(48), "01.02.2025  10:11", " 1", " 2", "D", "K", "S", "  6  1 -2  3  4", "P"),
                         New TarotInfo("   2", "Drugie pytanie" & Space(50), "02.03.2025  12:13", " 3", " 9", "C", "C", "P", " 10 20 -3  4  5  6  7  8  9 11", "L"),
                         New TarotInfo("   3", "Trzecie pytanie" & Space(49), "03.04.2025  14:15", "16", " 1", "D", "L", " ", "-15", "P")}
-        IO.File.WriteAllBytes(plik, {})
-        Dim nr = FreeFile()
-        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 228)
-        For n = 0 To 2
-            FilePut(nr, zapisane(n), n + 1)
-        Next
-        FileClose(nr)
+        Dim dawny = WlasneArchiwum("Tarot.dat", zapisane)
         Dim trzy = IO.File.ReadAllBytes(plik)
         Try
             WTarocie("P",

@@ -247,14 +247,7 @@ Public Class YiJingTest
     Sub Archiwum_przechodzi_po_dywinacjach_i_usuwa_je_do_ostatniej()
         Dim ezo = Menu()
         Dim plikDat = Sciezka("Archiwum\Iching.dat")
-        Dim dawny = IO.File.ReadAllBytes(plikDat)
-        IO.File.WriteAllBytes(plikDat, {})
-        Dim nr = FreeFile()
-        FileOpen(nr, plikDat, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(YiJing))
-        For Each n As Integer In {1, 2, 3}
-            FilePut(nr, New YiJingInfo("   " & n.ToString, "Pytanie " & n.ToString & Space(55), "0" & n.ToString & ".02.2025  10:11", "km", "11", "46"), n)
-        Next
-        FileClose(nr)
+        Dim dawny = WlasneArchiwum("Iching.dat", {1, 2, 3}.Select(Function(n) New YiJingInfo("   " & n.ToString, "Pytanie " & n.ToString & Space(55), "0" & n.ToString & ".02.2025  10:11", "km", "11", "46")).ToArray())
         Dim lista = Function() Forms.frmArch_YiJing.ToolStripArchiwum.Items.Cast(Of String).Select(Function(w) Strings.Left(w, 28)).ToArray()
         Try
             Dim teksty = Komunikaty(

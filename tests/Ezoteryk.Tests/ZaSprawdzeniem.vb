@@ -19,6 +19,24 @@ Module ZaSprawdzeniem
         Return Application.StartupPath & "\" & plik
     End Function
 
+    ''' <summary>
+    ''' Empties Archiwum\plik and writes the readings into it as mnuZapisz writes them; returns
+    ''' what it held before (Nothing: there was no file).
+    ''' </summary>
+    Function WlasneArchiwum(Of T As Structure)(plik As String, ParamArray rekordy As T()) As Byte()
+        Start()
+        plik = Sciezka("Archiwum\" & plik)
+        Dim dawny = If(IO.File.Exists(plik), IO.File.ReadAllBytes(plik), Nothing)
+        IO.File.WriteAllBytes(plik, {})
+        Dim nr = FreeFile()
+        FileOpen(nr, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(rekordy(0)))
+        For n = 0 To rekordy.Length - 1
+            FilePut(nr, rekordy(n), n + 1)
+        Next
+        FileClose(nr)
+        Return dawny
+    End Function
+
     Sub Start()
         If uruchomiony Then Exit Sub
         uruchomiony = True
