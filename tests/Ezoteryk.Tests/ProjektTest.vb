@@ -543,15 +543,8 @@ Public Class ProjektTest
         Try
             Dim plik = Sciezka("Archiwum\ProjektKarty24.dat")
             Dim nazwy = {Nazwa("Pierwszy"), Nazwa("Drugi"), Nazwa("Trzeci")}
-            IO.File.WriteAllBytes(plik, {})
-            Dim numer = FreeFile()
-            FileOpen(numer, plik, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 3200)
-            For n = 1 To 3
-                Dim nr = n
-                FilePut(numer, New ProjektKarty24Info("  " & nr, "2025.02.0" & nr, " 3", Space(24 - Len(nazwy(nr - 1))) & nazwy(nr - 1), "2", Polozenia(3, nr), " 36 56",
-                                                      String.Concat({"Sprawa", "Droga", "Cel"}.Select(Function(z) Space(63 - Len(z)) & z & nr)), "R", "  0"), nr)
-            Next
-            FileClose(numer)
+            WlasneArchiwum("ProjektKarty24.dat", {1, 2, 3}.Select(Function(nr) New ProjektKarty24Info("  " & nr, "2025.02.0" & nr, " 3", Space(24 - Len(nazwy(nr - 1))) & nazwy(nr - 1), "2", Polozenia(3, nr), " 36 56",
+                                                      String.Concat({"Sprawa", "Droga", "Cel"}.Select(Function(z) Space(63 - Len(z)) & z & nr)), "R", "  0")).ToArray())
             Dim trzy = IO.File.ReadAllBytes(plik)
 
             Assert.Empty(Krok(Sub() Menu("BazaProjektówToolStripMenuItem_Click")))
@@ -579,23 +572,11 @@ Public Class ProjektTest
         Otworz()
         Try
             Dim nazwy = {Nazwa("Pierwszy"), Nazwa("Drugi")}
-            IO.File.WriteAllBytes(Sciezka("Archiwum\ProjektKarty52.dat"), {})
-            Dim numer = FreeFile()
-            FileOpen(numer, Sciezka("Archiwum\ProjektKarty52.dat"), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, 3200)
-            For n = 1 To 2
-                Dim nr = n
-                FilePut(numer, New ProjektKarty52Info("  " & nr, "2025.02.0" & nr, " 3", Space(24 - Len(nazwy(nr - 1))) & nazwy(nr - 1), "5", Polozenia(3, nr), " 36 56",
-                                                      String.Concat({"Sprawa", "Droga", "Cel"}.Select(Function(z) Space(63 - Len(z)) & z & nr)), "R", "  0"), nr)
-            Next
-            FileClose(numer)
+            WlasneArchiwum("ProjektKarty52.dat", {1, 2}.Select(Function(nr) New ProjektKarty52Info("  " & nr, "2025.02.0" & nr, " 3", Space(24 - Len(nazwy(nr - 1))) & nazwy(nr - 1), "5", Polozenia(3, nr), " 36 56",
+                                                      String.Concat({"Sprawa", "Droga", "Cel"}.Select(Function(z) Space(63 - Len(z)) & z & nr)), "R", "  0")).ToArray())
             ' The spread list as Main reads it from the file at start.
             projektK52 = {Nothing, nazwy(0), nazwy(1)} : projektK52max = 2
-            IO.File.WriteAllBytes(Sciezka("Archiwum\Karty.dat"), {})
-            FileOpen(numer, Sciezka("Archiwum\Karty.dat"), OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, Len(New KartyInfo))
-            For n = 1 To 2
-                FilePut(numer, New KartyInfo("   " & n, "Czy zdam?" & Space(55), "01.02.2025  10:11", " " & n, "5", "W", "R", "  1 -2  3"), n)
-            Next
-            FileClose(numer)
+            WlasneArchiwum("Karty.dat", {1, 2}.Select(Function(n) New KartyInfo("   " & n, "Czy zdam?" & Space(55), "01.02.2025  10:11", " " & n, "5", "W", "R", "  1 -2  3")).ToArray())
 
             Assert.Empty(Krok(Sub() Menu("BazaProjektówToolStripMenuItem_Click")))
             Dim a = Forms.frmArch_Projekt
