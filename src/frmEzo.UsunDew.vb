@@ -465,10 +465,14 @@ Partial Public Class frmEzo
                     ElseIf los = "W" Then
                         losik = "własne"
                     End If
-                    ' Spread numbers below 17 index the built-in table uk, where column 0 holds
-                    ' the spread name and column li holds the layout. Numbers from 17 up are
-                    ' user-designed spreads, looked up in the design tables.
+                    ' Spread numbers below 17 index the built-in table uk of the reading's deck,
+                    ' where column 0 holds the spread name and column li holds the layout. Numbers
+                    ' from 17 up are user-designed spreads, looked up in the design tables.
                     If lj < 17 Then
+                        układ = "0348453520202010202070101027232003"
+                        If taliakart = "D" Then WczytajUkłady1() Else If taliakart = "M" Then WczytajUkłady1a() Else WczytajUkłady()
+                        ' A reading saved without its deck takes the first table that has its layout.
+                        If taliakart <> "C" And taliakart <> "D" And taliakart <> "M" And uk(lj, li) = Nothing Then WczytajUkłady1() : If uk(lj, li) = Nothing Then WczytajUkłady1a()
                         rozklad = uk(lj, 0)
                         uklad = uk(lj, li)
                     Else
@@ -1271,6 +1275,7 @@ Partial Public Class frmEzo
                                 TarotInfoD.losInfo = Tarot.losInfo
                                 TarotInfoD.sygnifikInfo = Tarot.sygnifikInfo
                                 TarotInfoD.kartkiInfo = Tarot.kartkiInfo
+                                TarotInfoD.taliaLPZInfo = Tarot.taliaLPZInfo
                                 FilePut(comit_num_TD, TarotInfoD, jd)
                             Else
                                 frmArch_Tarot.dgvArchiwum.Rows(lp1 - 1).DefaultCellStyle.BackColor = Color.Red
@@ -1309,9 +1314,11 @@ Partial Public Class frmEzo
                                 Exit Sub
                             End If
                         Else
-                            Kill(Application.StartupPath & "\Archiwum\roboczy1.dat")
                             FileClose(file_num)
                             file_num = 0
+                            ' The readings of the designs after the deleted one keep their renumbering.
+                            Kill(Application.StartupPath & "\Archiwum\Tarot.dat")
+                            Rename(Application.StartupPath & "\Archiwum\roboczy1.dat", Application.StartupPath & "\Archiwum\Tarot.dat")
                             MsgBox("Nie znaleziono rozkładów kart Tarota wykonanych według usuwanego projektu. Projekt zostanie usunięty", MsgBoxStyle.Information, "Archiwum rozkładów kart Tarota")
                         End If
                         Me.Hide()
@@ -1384,6 +1391,7 @@ Partial Public Class frmEzo
                                 TarotInfoM.losInfo = Tarot.losInfo
                                 TarotInfoM.sygnifikInfo = Tarot.sygnifikInfo
                                 TarotInfoM.kartkiInfo = Tarot.kartkiInfo
+                                TarotInfoM.taliaLPZInfo = Tarot.taliaLPZInfo
                                 FilePut(comit_num_TM, TarotInfoM, jd)
                             Else
                                 frmArch_Tarot.dgvArchiwum.Rows(lp1 - 1).DefaultCellStyle.BackColor = Color.Red
@@ -1422,9 +1430,11 @@ Partial Public Class frmEzo
                                 Exit Sub
                             End If
                         Else
-                            Kill(Application.StartupPath & "\Archiwum\roboczy1.dat")
                             FileClose(file_num)
                             file_num = 0
+                            ' The readings of the designs after the deleted one keep their renumbering.
+                            Kill(Application.StartupPath & "\Archiwum\Tarot.dat")
+                            Rename(Application.StartupPath & "\Archiwum\roboczy1.dat", Application.StartupPath & "\Archiwum\Tarot.dat")
                             MsgBox("Nie znaleziono rozkładów kart Tarota wykonanych według usuwanego projektu, Projekt zostanie usunięty", MsgBoxStyle.Information, "Archiwum rozkładów kart Tarota")
                         End If
                         Me.Hide()
@@ -1497,6 +1507,7 @@ Partial Public Class frmEzo
                                 TarotInfoT.losInfo = Tarot.losInfo
                                 TarotInfoT.sygnifikInfo = Tarot.sygnifikInfo
                                 TarotInfoT.kartkiInfo = Tarot.kartkiInfo
+                                TarotInfoT.taliaLPZInfo = Tarot.taliaLPZInfo
                                 FilePut(comit_num_TT, TarotInfoT, jd)
                             Else
                                 frmArch_Tarot.dgvArchiwum.Rows(lp1 - 1).DefaultCellStyle.BackColor = Color.Red
@@ -1535,9 +1546,11 @@ Partial Public Class frmEzo
                                 Exit Sub
                             End If
                         Else
-                            Kill(Application.StartupPath & "\Archiwum\roboczy1.dat")
                             FileClose(file_num)
                             file_num = 0
+                            ' The readings of the designs after the deleted one keep their renumbering.
+                            Kill(Application.StartupPath & "\Archiwum\Tarot.dat")
+                            Rename(Application.StartupPath & "\Archiwum\roboczy1.dat", Application.StartupPath & "\Archiwum\Tarot.dat")
                             MsgBox("Nie znaleziono rozkładów kart Tarota wykonanych według usuwanego projektu. Projekt zostanie usunięty", MsgBoxStyle.Information, "Archiwum rozkładów kart Tarota")
                         End If
                         Me.Hide()

@@ -106,6 +106,41 @@ Public Class ArchiwaTest
     End Sub
 
     <Fact>
+    Sub Archiwum_Tarota_znajduje_uklady_dawnych_dywinacji_bez_talii_takze_po_usunieciu()
+        ZaSprawdzeniem.Start()
+        Dim ezo = Forms.frmEzo
+        Assert.True(Czekaj(Function() ezo.MenuEzo1.Enabled AndAlso ezo.MenuEzo1.Visible, 30))
+        Dim plikDat = Sciezka("Archiwum\Tarot.dat")
+        ' A reading of the major arcana, then two older ones saved without their deck: one of the
+        ' minor arcana (Mały kłopot) and one of the major arcana (Gwiezdny rozkład).
+        Dim dawny = WlasneArchiwum("Tarot.dat", New TarotInfo("   1", "Pytanie 1" & Space(55), "01.02.2025  10:11", " 1", " 2", "D", "K", " ", "  6  1 -2  3", "P"),
+                                                New TarotInfo("   2", "Pytanie 2" & Space(55), "02.02.2025  10:11", " 2", "14", " ", "K", " ", " 30 31 32", "P"),
+                                                New TarotInfo("   3", "Pytanie 3" & Space(55), "03.02.2025  10:11", " 1", " 5", " ", "K", " ", "  1  2  3", "P"))
+        Dim uklady = Function(a As frmArch_Tarot) a.dgvArchiwum.Rows.Cast(Of DataGridViewRow).Select(Function(w) CStr(w.Cells(4).Value))
+        Try
+            Dim teksty = Komunikaty(
+                Sub()
+                    ezo.mnuArchiwum.PerformClick()
+                    ezo.mnuArch_Tarot.PerformClick()
+                    Dim a = Forms.frmArch_Tarot
+                    Assert.Equal({"Cztery karty", "Mały kłopot", "Gwiezdny rozkład"}, uklady(a))
+                    ' The archive's delete button takes out reading 1; the others keep their spreads.
+                    a.BindingNavigatorDeleteIndex.PerformClick()
+                    Assert.Equal({"Mały kłopot", "Gwiezdny rozkład"}, uklady(a))
+                    ' Usuń Dywinację takes out the last; the one left keeps its spread.
+                    a.BindingNavigatorMoveLastIndex.PerformClick()
+                    ezo.mnuUsunDew.PerformClick()
+                    Assert.Equal({"Mały kłopot"}, uklady(a))
+                    Assert.Equal("Mały kłopot", a.lblUklad.Text)
+                End Sub, DialogResult.Yes)
+            Assert.Equal(2, teksty.Count)
+        Finally
+            ezo.mnuMenu.PerformClick()
+            IO.File.WriteAllBytes(plikDat, dawny)
+        End Try
+    End Sub
+
+    <Fact>
     Sub Archiwum_Yi_Jing_pokazuje_linie_zmienne_kazdej_dywinacji()
         ZaSprawdzeniem.Start()
         Dim ezo = Forms.frmEzo

@@ -422,6 +422,61 @@ Public Class TarotTest
     End Sub
 
     <Fact>
+    Sub Usuniecie_projektu_przenumerowuje_rozklady_dalszych_projektow_i_zostawia_im_talie()
+        ' For each tarot design archive, three designs of its deck, and readings of the second and
+        ' the third written as mnuZapisz writes them, in the Lenormand and the Zodiac deck. The
+        ' three archives' records have one layout.
+        ZaSprawdzeniem.Start()
+        Dim ezo = Forms.frmEzo
+        Assert.True(Czekaj(Function() ezo.MenuEzo1.Enabled AndAlso ezo.MenuEzo1.Visible, 30))
+        Dim listy As Object() = {projektTD, projektTDmax, projektTM, projektTMmax, projektTT, projektTTmax}
+        Dim dawne As New Dictionary(Of String, Byte())
+        Dim znaczenia = String.Concat({"Sprawa", "Droga", "Cel"}.Select(Function(z) Space(64 - Len(z)) & z))
+        Dim rozklady =
+            Function() As TarotInfo()
+                Dim nr = FreeFile()
+                Dim r As ValueType = New TarotInfo
+                FileOpen(nr, Sciezka("Archiwum\Tarot.dat"), OpenMode.Random, OpenAccess.Read, OpenShare.Shared, 228)
+                Dim wynik = Enumerable.Range(1, CInt(LOF(nr) \ 228)).Select(Function(n)
+                                                                                FileGet(nr, r, n)
+                                                                                Return CType(r, TarotInfo)
+                                                                            End Function).ToArray()
+                FileClose(nr)
+                Return wynik
+            End Function
+        Try
+            For Each talia In {"D", "M", "C"}
+                Dim plik = "ProjektTarot" & If(talia = "C", "T", talia) & ".dat"
+                dawne(plik) = WlasneArchiwum(plik, {1, 2, 3}.Select(Function(n) New ProjektTarotDInfo("  " & n, "2025.02.0" & n, " 3", Space(23) & n, talia, "118 18218 18318 18", " 40 70", znaczenia, "R", "  0")).ToArray())
+                Dim tarot = WlasneArchiwum("Tarot.dat", {2, 3}.Select(Function(n) New TarotInfo("   " & n - 1, "Pytanie " & n & Space(55), "0" & n & ".02.2025  10:11", "17", " " & n, talia, "L", "R", "  1 -2  3", If(n = 2, "L", "Z"))).ToArray())
+                If Not dawne.ContainsKey("Tarot.dat") Then dawne("Tarot.dat") = tarot
+                If talia = "D" Then projektTD = {Nothing, "1", "2", "3"} : projektTDmax = 3
+                If talia = "M" Then projektTM = {Nothing, "1", "2", "3"} : projektTMmax = 3
+                If talia = "C" Then projektTT = {Nothing, "1", "2", "3"} : projektTTmax = 3
+                GetType(frmEzo).GetMethod("BazaProjektówToolStripMenuItem_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ezo, {Nothing, EventArgs.Empty})
+                Dim a = Forms.frmArch_Projekt
+                a.cboBaza.Text = If(talia = "D", "Tarot Arkana Duże", If(talia = "M", "Tarot Arkana Małe", "Tarot Talia Tarota"))
+                ' Rozkłady projektowane: the first design, with no reading, deleted; the readings
+                ' follow their designs and keep their decks.
+                a.BindingNavigatorMoveFirstIndex.PerformClick()
+                Assert.Equal(2, Komunikaty(Sub() ezo.mnuUsunDew.PerformClick(), DialogResult.Yes).Count)
+                Assert.Equal({" 1 L", " 2 Z"}, rozklady().Select(Function(r) r.ukladInfo & " " & r.taliaLPZInfo))
+                ' The last design deleted with its reading; the other reading keeps its deck.
+                a.BindingNavigatorMoveLastIndex.PerformClick()
+                Assert.Equal(2, Komunikaty(Sub() ezo.mnuUsunDew.PerformClick(), DialogResult.Yes).Count)
+                Assert.Equal({" 1 L"}, rozklady().Select(Function(r) r.ukladInfo & " " & r.taliaLPZInfo))
+                If forma <> "Menu" Then ezo.mnuMenu.PerformClick()
+            Next
+        Finally
+            If forma <> "Menu" Then ezo.mnuMenu.PerformClick()
+            For Each plik In dawne
+                IO.File.WriteAllBytes(Sciezka("Archiwum\" & plik.Key), plik.Value)
+            Next
+            projektTD = listy(0) : projektTDmax = listy(1) : projektTM = listy(2) : projektTMmax = listy(3) : projektTT = listy(4) : projektTTmax = listy(5)
+        End Try
+    End Sub
+
+    <Fact>
     Sub Kolejne_kladzie_karty_w_tempie_ustawionym_dla_Tarota()
         ' Ustawienia: the tarot laid out fast, the playing cards slowly.
         ZaSprawdzeniem.Start()
