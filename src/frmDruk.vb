@@ -109,8 +109,9 @@ Public Class frmDruk
         bitmapa = New Bitmap(Application.StartupPath & "/Ezoteryk.ico")
         Dim tloZapas As Byte
 
-        ' In monochrome mode tlo and kolor are cleared for the whole page. They are put back only
-        ' by the block at the end of this handler, so tloZapas must keep the original until then.
+        ' In monochrome mode tlo and kolor are cleared for the whole page. They are put back by the
+        ' block at the end of this handler, or before frm1 is refreshed when it is shown, so
+        ' tloZapas must keep the original until then.
         If wydruk_mono Then
             tloZapas = tlo
             tlo = 0
@@ -153,9 +154,9 @@ Public Class frmDruk
         ' lines below are positioned against these edges.
         Dim ramka As New Rectangle(xlewo, ylewo, 1148, 703)
 
-        ' When frm1 is shown, this handler only rescales the screen layout and refreshes frm1. It
-        ' draws nothing on the page, and HasMorePages stays False, so the job ends after this
-        ' call.
+        ' When frm1 is shown, this handler only rescales the screen layout, puts back tlo and
+        ' kolor, and refreshes frm1. It draws nothing on the page, and HasMorePages stays False,
+        ' so the job ends after this call.
         If frm1.Visible Then
             wloz = True
             ' Only the landscape orientation triggers the rescale. In portrait the screen scale is
@@ -169,6 +170,10 @@ Public Class frmDruk
                 skalaY = skalaX / skalaD
             End If
 
+            If wydruk_mono Then
+                tlo = tloZapas
+                kolor = -(tlo > 0)
+            End If
             frm1.Refresh()
             Exit Sub
         End If

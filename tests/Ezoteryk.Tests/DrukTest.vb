@@ -135,6 +135,7 @@ Public Class DrukTest
         ' Printed in black and white (Ustawienia: wydruk monochromatyczny, iDruk(16) = "M"), the
         ' chart keeps the screen's background afterwards.
         Dim tloEkranu = tlo
+        Dim skalaEkranu = {skalaX, skalaY}
         wydruk_mono = True
         Try
             KartaNumerologiczna(ezo)
@@ -143,9 +144,23 @@ Public Class DrukTest
             Assert.EndsWith("/Numerologia_Karta indywidualna_Albert Einstein_" & DrogaŻycia.ToString & ".pdf", plik)
             Assert.Equal(tloEkranu, tlo)
             Assert.Equal(tloEkranu.ToString, iDruk(7))
+            ' The form printer's page, printed while the chart shows, only redraws the chart; the
+            ' background and the colours stay the screen's too.
+            Dim kolorEkranu = kolor
+            With Forms.frmDruk.PrintDocument1
+                .PrinterSettings.PrintToFile = True
+                .PrinterSettings.PrintFileName = plik & ".frmDruk"
+                .PrintController = New Printing.StandardPrintController
+                Assert.Empty(Komunikaty(Sub() .Print()))
+            End With
+            File.Delete(plik & ".frmDruk")
+            Assert.Equal(tloEkranu, tlo)
+            Assert.Equal(kolorEkranu, kolor)
         Finally
             wydruk_mono = False
             tlo = tloEkranu : WczytajTlo()
+            skalaX = skalaEkranu(0) : skalaY = skalaEkranu(1)
+            Forms.frmDruk.Close()
             Komunikaty(Sub() ezo.mnuMenu.PerformClick())
         End Try
     End Sub
