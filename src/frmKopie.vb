@@ -241,6 +241,8 @@ B:
 
     Private Sub cmdMenu_Click(sender As Object, e As EventArgs) Handles cmdMenu.Click
         Me.Close()
+        ' The picture shown holds its file open; it is released with the list.
+        If bitmapa IsNot Nothing Then bitmapa.Dispose()
         frmEzo.Hide()
         Call wczytajMenu()
     End Sub
@@ -393,7 +395,13 @@ B:
 
         If typ = "png" Or typ = "bmp" Or typ = "jpg" Or typ = "gif" Then
             typ = Application.StartupPath + folder + dgvTabela.Rows(wiersz - 1).Cells(1).Value.ToString + "." + typ
-            ' A Bitmap created from a file keeps that file open until the Bitmap is disposed.
+            ' A Bitmap created from a file keeps that file open until the Bitmap is disposed, so the
+            ' one shown before is released first, as Usuń releases it.
+            picObraz.Image = Nothing
+            If bitmapa IsNot Nothing Then
+                bitmapa.Dispose()
+                bitmapa = Nothing
+            End If
             bitmapa = New Bitmap(typ)
             picObraz.Image = bitmapa
             picObraz.Width = bitmapa.Width * skalaF / 2

@@ -350,11 +350,16 @@ Public Class DrukTest
                 k.optPng.Checked = True
                 ' Sorted by the user (a click on the header), the chosen row is what Usuń deletes.
                 k.dgvTabela.Sort(k.dgvTabela.Columns(1), System.ComponentModel.ListSortDirection.Descending)
+                ' The second picture shown first: the next one shown releases it (and its file).
+                Wiersz(k, nazwa & " drugi")
+                DwaKlikniecia(k.dgvTabela)
+                Dim pierwszy = k.picObraz.Image
                 Assert.Equal("png", Wiersz(k, nazwa).Cells(3).Value)
                 ' A double click shows the picture beside the list.
                 DwaKlikniecia(k.dgvTabela)
                 Assert.True(k.picObraz.Visible)
                 Assert.Equal(New Size(40, 30), k.picObraz.Image.Size)
+                Assert.Throws(Of ArgumentException)(Function() pierwszy.Width)
 
                 k.cmdUsun.PerformClick()
                 Assert.False(File.Exists(plik))
@@ -366,6 +371,28 @@ Public Class DrukTest
                 k.dgvTabela.Width -= 10
             End Sub, DialogResult.Yes)
         Assert.Equal({"Czy na pewno chcesz usunąć plik " & plik & " ?", "Usunieto plik " & plik}, teksty.Skip(teksty.Count - 2))
+    End Sub
+
+    <Fact>
+    Sub Lista_kopii_zamknieta_przez_Menu_zwalnia_pokazany_obraz()
+        Dim ezo = Menu()
+        Dim nazwa = "Obraz pokazany " & Process.GetCurrentProcess().Id
+        Dim plik = Sciezka("Obrazy\" & nazwa & ".png")
+        Using obraz As New Bitmap(40, 30)
+            obraz.Save(plik.Replace("\", "/"), Imaging.ImageFormat.Png)
+        End Using
+        Dim pokazany As Image = Nothing
+        ListaKopii(ezo,
+            Sub(k)
+                k.optPng.Checked = True
+                Wiersz(k, nazwa)
+                DwaKlikniecia(k.dgvTabela)
+                pokazany = k.picObraz.Image
+                Assert.Equal(New Size(40, 30), pokazany.Size)
+            End Sub, DialogResult.OK)
+        ' Back in the menu, the picture (and its file) is released: the file can be deleted.
+        Assert.Throws(Of ArgumentException)(Function() pokazany.Width)
+        File.Delete(plik)
     End Sub
 
     ''' <summary>
