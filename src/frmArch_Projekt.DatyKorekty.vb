@@ -31,8 +31,16 @@ Partial Public Class frmArch_Projekt
                 ' twice, as in "abc x abc".
                 rozmiarkart = Strings.Left(rozmiarkart, 3) & " x " & Strings.Right(rozmiarkart, 3)
                 ukladkart = Trim(ProjektKarty24.ukladkartInfo)
-                ' Classic decks have no significator, so that grid cell stays blank.
-                wyrazS = Nothing
+                ' The significator column is labelled as the archive's choice of file labels it.
+                If ProjektKarty24.sygnifikInfo = "Y" Then
+                    wyrazS = "Własny"
+                ElseIf ProjektKarty24.sygnifikInfo = "U" Then
+                    wyrazS = "Układu"
+                ElseIf ProjektKarty24.sygnifikInfo = "R" Then
+                    wyrazS = "brak"
+                Else
+                    wyrazS = Nothing
+                End If
                 With dgvArchiwum
                     ' The values go in the grid's column order. Column 2 holds the layout name,
                     ' which the save handler updates directly.
@@ -53,7 +61,17 @@ Partial Public Class frmArch_Projekt
                     rozmiarkart = ProjektKarty32.rozmiarkartInfo
                     rozmiarkart = Strings.Left(rozmiarkart, 3) & " x " & Strings.Right(rozmiarkart, 3)
                     ukladkart = Trim(ProjektKarty32.ukladkartInfo)
-                    wyrazS = Nothing
+                    If ProjektKarty32.sygnifikInfo = "Y" Then
+                        wyrazS = "Własny"
+                    ElseIf ProjektKarty32.sygnifikInfo = "A" Then
+                        wyrazS = "Własny i Partnera"
+                    ElseIf ProjektKarty32.sygnifikInfo = "U" Then
+                        wyrazS = "Układu"
+                    ElseIf ProjektKarty32.sygnifikInfo = "R" Then
+                        wyrazS = "brak"
+                    Else
+                        wyrazS = Nothing
+                    End If
                     With dgvArchiwum
                         .Rows.Add(id, dataproj, ukladkart, ilekart, rozmiarkart, wyrazS)
                     End With
@@ -72,7 +90,15 @@ Partial Public Class frmArch_Projekt
                         rozmiarkart = ProjektKarty52.rozmiarkartInfo
                         rozmiarkart = Strings.Left(rozmiarkart, 3) & " x " & Strings.Right(rozmiarkart, 3)
                         ukladkart = Trim(ProjektKarty52.ukladkartInfo)
-                        wyrazS = Nothing
+                        If ProjektKarty52.sygnifikInfo = "Y" Then
+                            wyrazS = "Własny"
+                        ElseIf ProjektKarty52.sygnifikInfo = "U" Then
+                            wyrazS = "Układu"
+                        ElseIf ProjektKarty52.sygnifikInfo = "R" Then
+                            wyrazS = "brak"
+                        Else
+                            wyrazS = Nothing
+                        End If
                         With dgvArchiwum
                             .Rows.Add(id, dataproj, ukladkart, ilekart, rozmiarkart, wyrazS)
                         End With
@@ -272,7 +298,7 @@ Partial Public Class frmArch_Projekt
                 ' The layout name is trimmed and right-aligned to 24 characters to fit its
                 ' fixed-width record field. A name over 24 characters makes Space throw.
                 ukladkart = Space(24 - Len(Trim(txtUklad.Text))) & Trim(txtUklad.Text)
-                taliakart = ProjektKarty24.kolejnekartyInfo
+                taliakart = ProjektKarty24.taliakartInfo
                 kolejnekarty = ProjektKarty24.kolejnekartyInfo
                 ' FilePut overwrites record CurrentRecord in place. CurrentRecord must still be
                 ' the record whose fields were copied above, or another reading gets these values.
@@ -281,14 +307,14 @@ Partial Public Class frmArch_Projekt
                 If cboBaza.Text = "Karty klasyczne 32" Then
                     dataproj = ProjektKarty32.dataprojInfo
                     ukladkart = Space(24 - Len(Trim(txtUklad.Text))) & Trim(txtUklad.Text)
-                    taliakart = ProjektKarty32.kolejnekartyInfo
+                    taliakart = ProjektKarty32.taliakartInfo
                     kolejnekarty = ProjektKarty32.kolejnekartyInfo
                     FilePut(projektNum, New ProjektKarty32Info(id, dataproj, ilekart, ukladkart, taliakart, kolejnekarty, rozmiarkart, znaczeniekart, sygnifik, sygnifi), CurrentRecord)
                 Else
                     If cboBaza.Text = "Karty klasyczne 52" Then
                         dataproj = ProjektKarty52.dataprojInfo
                         ukladkart = Space(24 - Len(Trim(txtUklad.Text))) & Trim(txtUklad.Text)
-                        taliakart = ProjektKarty52.kolejnekartyInfo
+                        taliakart = ProjektKarty52.taliakartInfo
                         kolejnekarty = ProjektKarty52.kolejnekartyInfo
                         FilePut(projektNum, New ProjektKarty52Info(id, dataproj, ilekart, ukladkart, taliakart, kolejnekarty, rozmiarkart, znaczeniekart, sygnifik, sygnifi), CurrentRecord)
                     Else
@@ -303,7 +329,7 @@ Partial Public Class frmArch_Projekt
                             If cboBaza.Text = "Tarot Arkana Duże" Then
                                 dataproj = ProjektTarotD.dataprojInfo
                                 ukladkart = Space(24 - Len(Trim(txtUklad.Text))) & Trim(txtUklad.Text)
-                                taliakart = ProjektTarotD.kolejnekartyInfo
+                                taliakart = ProjektTarotD.taliakartInfo
                                 kolejnekarty = ProjektTarotD.kolejnekartyInfo
                                 FilePut(projektNum, New ProjektTarotDInfo(id, dataproj, ilekart, ukladkart, taliakart, kolejnekarty, rozmiarkart, znaczeniekart, sygnifik, sygnifi), CurrentRecord)
 
@@ -311,14 +337,14 @@ Partial Public Class frmArch_Projekt
                                 If cboBaza.Text = "Tarot Arkana Małe" Then
                                     dataproj = ProjektTarotM.dataprojInfo
                                     ukladkart = Space(24 - Len(Trim(txtUklad.Text))) & Trim(txtUklad.Text)
-                                    taliakart = ProjektTarotM.kolejnekartyInfo
+                                    taliakart = ProjektTarotM.taliakartInfo
                                     kolejnekarty = ProjektTarotM.kolejnekartyInfo
                                     FilePut(projektNum, New ProjektTarotMInfo(id, dataproj, ilekart, ukladkart, taliakart, kolejnekarty, rozmiarkart, znaczeniekart, sygnifik, sygnifi), CurrentRecord)
                                 Else
                                     If cboBaza.Text = "Tarot Talia Tarota" Then
                                         dataproj = ProjektTarotT.dataprojInfo
                                         ukladkart = Space(24 - Len(Trim(txtUklad.Text))) & Trim(txtUklad.Text)
-                                        taliakart = ProjektTarotT.kolejnekartyInfo
+                                        taliakart = ProjektTarotT.taliakartInfo
                                         kolejnekarty = ProjektTarotT.kolejnekartyInfo
                                         FilePut(projektNum, (New ProjektTarotTInfo(id, dataproj, ilekart, ukladkart, taliakart, kolejnekarty, rozmiarkart, znaczeniekart, sygnifik, sygnifi)), CurrentRecord)
                                     End If

@@ -363,6 +363,8 @@ Public Class ProjektTest
                               End Sub))
             Dim t = Rekord(Of ProjektTarotDInfo)("ProjektTarotD.dat", nrTarot)
             Assert.Equal(poprawiony, Trim(t.ukladkartInfo))
+            ' The record keeps its deck.
+            Assert.Equal("d", t.taliakartInfo)
             Assert.Equal("Los 1", Sens(t.znaczeniekartInfo, 1))
             Assert.Equal("Los 3", Sens(t.znaczeniekartInfo, 3))
             Assert.Equal(poprawiony, a.dgvArchiwum.Rows(nrTarot - 1).Cells(2).Value)
@@ -551,6 +553,11 @@ Public Class ProjektTest
             Dim a = Forms.frmArch_Projekt
             Krok(Sub() a.cboBaza.Text = "Karty klasyczne 24")
             Assert.Equal(nazwy(0), a.txtUklad.Text)
+            ' Another date format changes the dates alone: the significator column keeps its labels.
+            Assert.Equal("brak", a.dgvArchiwum.Rows(0).Cells(5).Value)
+            Krok(Sub() a.cboData.Text = "DD.MM.YYYY")
+            Assert.Equal("01.02.2025", a.dgvArchiwum.Rows(0).Cells(1).Value)
+            Assert.Equal("brak", a.dgvArchiwum.Rows(0).Cells(5).Value)
             Assert.StartsWith("Czy na pewno chcesz usunąć dywinację 1", Assert.Single(Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)))
             Dim dwa = IO.File.ReadAllBytes(plik)
             Assert.Equal(2 * 3200, dwa.Length)
