@@ -290,29 +290,144 @@ Partial Public Class frmArch_Projekt
                      OpenAccess.ReadWrite, OpenShare.Shared, DlugoscRekordu())
             '** aktualizacja dgrid
             For i As Short = 1 To Deklar.LastRecord
+                ' Each row is filled from its own record, as the archive's choice of file fills it.
                 If Deklar.wyraz = "ProjektKarty24" Then
                     FileGet(Deklar.projektNum, Deklar.objPK24, i)
                     Deklar.ProjektKarty24 = Deklar.objPK24
-                    ' If sygnifik is none of these letters, wyrazS keeps the label from the
-                    ' previous record.
-                    If Deklar.sygnifik = "Y" Then
+                    Deklar.id = Space(3 - Len(Trim(Deklar.ProjektKarty24.idInfo))) & Trim(Deklar.ProjektKarty24.idInfo)
+                    Deklar.dataproj = Deklar.ProjektKarty24.dataprojInfo
+                    If cboData.Text = "DD.MM.YYYY" Then Deklar.dataproj = Mid(Deklar.ProjektKarty24.dataprojInfo, 9, 2) & "." & Mid(Deklar.ProjektKarty24.dataprojInfo, 6, 3) & Mid(Deklar.ProjektKarty24.dataprojInfo, 1, 4)
+                    Deklar.ilekart = Deklar.ProjektKarty24.ilekartInfo
+                    Deklar.rozmiarkart = Strings.Left(Deklar.ProjektKarty24.rozmiarkartInfo, 3) & " x " & Strings.Right(Deklar.ProjektKarty24.rozmiarkartInfo, 3)
+                    Deklar.ukladkart = Trim(Deklar.ProjektKarty24.ukladkartInfo)
+                    If Deklar.ProjektKarty24.sygnifikInfo = "Y" Then
                         Deklar.wyrazS = "Własny"
-                    ElseIf Deklar.sygnifik = "A" Then
-                        Deklar.wyrazS = "Własny i Partnera"
-                    ElseIf Deklar.sygnifik = "U" Then
+                    ElseIf Deklar.ProjektKarty24.sygnifikInfo = "U" Then
                         Deklar.wyrazS = "Układu"
+                    ElseIf Deklar.ProjektKarty24.sygnifikInfo = "R" Then
+                        Deklar.wyrazS = "brak"
+                    Else
+                        Deklar.wyrazS = Nothing
                     End If
                     dgvArchiwum.Rows.Add(Deklar.id, Deklar.dataproj, Deklar.ukladkart, Deklar.ilekart, Deklar.rozmiarkart, Deklar.wyrazS)
                 ElseIf Deklar.wyraz = "ProjektKarty32" Then
                     FileGet(Deklar.projektNum, Deklar.objPK32, i)
                     Deklar.ProjektKarty32 = Deklar.objPK32
+                    Deklar.id = Space(3 - Len(Trim(Deklar.ProjektKarty32.idInfo))) & Trim(Deklar.ProjektKarty32.idInfo)
+                    Deklar.dataproj = Deklar.ProjektKarty32.dataprojInfo
+                    If cboData.Text = "DD.MM.YYYY" Then Deklar.dataproj = Mid(Deklar.ProjektKarty32.dataprojInfo, 9, 2) & "." & Mid(Deklar.ProjektKarty32.dataprojInfo, 6, 3) & Mid(Deklar.ProjektKarty32.dataprojInfo, 1, 4)
+                    Deklar.ilekart = Deklar.ProjektKarty32.ilekartInfo
+                    Deklar.rozmiarkart = Strings.Left(Deklar.ProjektKarty32.rozmiarkartInfo, 3) & " x " & Strings.Right(Deklar.ProjektKarty32.rozmiarkartInfo, 3)
+                    Deklar.ukladkart = Trim(Deklar.ProjektKarty32.ukladkartInfo)
+                    If Deklar.ProjektKarty32.sygnifikInfo = "Y" Then
+                        Deklar.wyrazS = "Własny"
+                    ElseIf Deklar.ProjektKarty32.sygnifikInfo = "A" Then
+                        Deklar.wyrazS = "Własny i Partnera"
+                    ElseIf Deklar.ProjektKarty32.sygnifikInfo = "U" Then
+                        Deklar.wyrazS = "Układu"
+                    ElseIf Deklar.ProjektKarty32.sygnifikInfo = "R" Then
+                        Deklar.wyrazS = "brak"
+                    Else
+                        Deklar.wyrazS = Nothing
+                    End If
                     dgvArchiwum.Rows.Add(Deklar.id, Deklar.dataproj, Deklar.ukladkart, Deklar.ilekart, Deklar.rozmiarkart, Deklar.wyrazS)
                 ElseIf Deklar.wyraz = "ProjektKarty52" Then
                     FileGet(Deklar.projektNum, Deklar.objPK52, i)
                     Deklar.ProjektKarty52 = Deklar.objPK52
+                    Deklar.id = Space(3 - Len(Trim(Deklar.ProjektKarty52.idInfo))) & Trim(Deklar.ProjektKarty52.idInfo)
+                    Deklar.dataproj = Deklar.ProjektKarty52.dataprojInfo
+                    If cboData.Text = "DD.MM.YYYY" Then Deklar.dataproj = Mid(Deklar.ProjektKarty52.dataprojInfo, 9, 2) & "." & Mid(Deklar.ProjektKarty52.dataprojInfo, 6, 3) & Mid(Deklar.ProjektKarty52.dataprojInfo, 1, 4)
+                    Deklar.ilekart = Deklar.ProjektKarty52.ilekartInfo
+                    Deklar.rozmiarkart = Strings.Left(Deklar.ProjektKarty52.rozmiarkartInfo, 3) & " x " & Strings.Right(Deklar.ProjektKarty52.rozmiarkartInfo, 3)
+                    Deklar.ukladkart = Trim(Deklar.ProjektKarty52.ukladkartInfo)
+                    If Deklar.ProjektKarty52.sygnifikInfo = "Y" Then
+                        Deklar.wyrazS = "Własny"
+                    ElseIf Deklar.ProjektKarty52.sygnifikInfo = "U" Then
+                        Deklar.wyrazS = "Układu"
+                    ElseIf Deklar.ProjektKarty52.sygnifikInfo = "R" Then
+                        Deklar.wyrazS = "brak"
+                    Else
+                        Deklar.wyrazS = Nothing
+                    End If
+                    dgvArchiwum.Rows.Add(Deklar.id, Deklar.dataproj, Deklar.ukladkart, Deklar.ilekart, Deklar.rozmiarkart, Deklar.wyrazS)
+                ElseIf Deklar.wyraz = "ProjektRuny" Then
+                    FileGet(Deklar.projektNum, Deklar.objPR, i)
+                    Deklar.ProjektRuny = Deklar.objPR
+                    Deklar.id = Space(3 - Len(Trim(Deklar.ProjektRuny.idInfo))) & Trim(Deklar.ProjektRuny.idInfo)
+                    Deklar.dataproj = Deklar.ProjektRuny.dataprojInfo
+                    If cboData.Text = "DD.MM.YYYY" Then Deklar.dataproj = Mid(Deklar.ProjektRuny.dataprojInfo, 9, 2) & "." & Mid(Deklar.ProjektRuny.dataprojInfo, 6, 3) & Mid(Deklar.ProjektRuny.dataprojInfo, 1, 4)
+                    Deklar.ilekart = Deklar.ProjektRuny.ilekartInfo
+                    Deklar.rozmiarkart = Strings.Left(Deklar.ProjektRuny.rozmiarkartInfo, 3) & " x " & Strings.Right(Deklar.ProjektRuny.rozmiarkartInfo, 3)
+                    Deklar.ukladkart = Trim(Deklar.ProjektRuny.ukladkartInfo)
+                    Deklar.wyrazS = "nie dotyczy"
+                    dgvArchiwum.Rows.Add(Deklar.id, Deklar.dataproj, Deklar.ukladkart, Deklar.ilekart, Deklar.rozmiarkart, Deklar.wyrazS)
+                ElseIf Deklar.wyraz = "ProjektTarotD" Then
+                    FileGet(Deklar.projektNum, Deklar.objPTD, i)
+                    Deklar.ProjektTarotD = Deklar.objPTD
+                    Deklar.id = Space(3 - Len(Trim(Deklar.ProjektTarotD.idInfo))) & Trim(Deklar.ProjektTarotD.idInfo)
+                    Deklar.dataproj = Deklar.ProjektTarotD.dataprojInfo
+                    If cboData.Text = "DD.MM.YYYY" Then Deklar.dataproj = Mid(Deklar.ProjektTarotD.dataprojInfo, 9, 2) & "." & Mid(Deklar.ProjektTarotD.dataprojInfo, 6, 3) & Mid(Deklar.ProjektTarotD.dataprojInfo, 1, 4)
+                    Deklar.ilekart = Deklar.ProjektTarotD.ilekartInfo
+                    Deklar.rozmiarkart = Strings.Left(Deklar.ProjektTarotD.rozmiarkartInfo, 3) & " x " & Strings.Right(Deklar.ProjektTarotD.rozmiarkartInfo, 3)
+                    Deklar.ukladkart = Trim(Deklar.ProjektTarotD.ukladkartInfo)
+                    If Deklar.ProjektTarotD.sygnifikInfo = "Y" Then
+                        Deklar.wyrazS = "Własny"
+                    ElseIf Deklar.ProjektTarotD.sygnifikInfo = "A" Then
+                        Deklar.wyrazS = "Własny i Partnera"
+                    ElseIf Deklar.ProjektTarotD.sygnifikInfo = "U" Then
+                        Deklar.wyrazS = "Układu"
+                    ElseIf Deklar.ProjektTarotD.sygnifikInfo = "R" Then
+                        Deklar.wyrazS = "brak"
+                    Else
+                        Deklar.wyrazS = Nothing
+                    End If
+                    dgvArchiwum.Rows.Add(Deklar.id, Deklar.dataproj, Deklar.ukladkart, Deklar.ilekart, Deklar.rozmiarkart, Deklar.wyrazS)
+                ElseIf Deklar.wyraz = "ProjektTarotM" Then
+                    FileGet(Deklar.projektNum, Deklar.objPTM, i)
+                    Deklar.ProjektTarotM = Deklar.objPTM
+                    Deklar.id = Space(3 - Len(Trim(Deklar.ProjektTarotM.idInfo))) & Trim(Deklar.ProjektTarotM.idInfo)
+                    Deklar.dataproj = Deklar.ProjektTarotM.dataprojInfo
+                    If cboData.Text = "DD.MM.YYYY" Then Deklar.dataproj = Mid(Deklar.ProjektTarotM.dataprojInfo, 9, 2) & "." & Mid(Deklar.ProjektTarotM.dataprojInfo, 6, 3) & Mid(Deklar.ProjektTarotM.dataprojInfo, 1, 4)
+                    Deklar.ilekart = Deklar.ProjektTarotM.ilekartInfo
+                    Deklar.rozmiarkart = Strings.Left(Deklar.ProjektTarotM.rozmiarkartInfo, 3) & " x " & Strings.Right(Deklar.ProjektTarotM.rozmiarkartInfo, 3)
+                    Deklar.ukladkart = Trim(Deklar.ProjektTarotM.ukladkartInfo)
+                    If Deklar.ProjektTarotM.sygnifikInfo = "Y" Then
+                        Deklar.wyrazS = "Własny"
+                    ElseIf Deklar.ProjektTarotM.sygnifikInfo = "A" Then
+                        Deklar.wyrazS = "Własny i Partnera"
+                    ElseIf Deklar.ProjektTarotM.sygnifikInfo = "U" Then
+                        Deklar.wyrazS = "Układu"
+                    ElseIf Deklar.ProjektTarotM.sygnifikInfo = "R" Then
+                        Deklar.wyrazS = "brak"
+                    Else
+                        Deklar.wyrazS = Nothing
+                    End If
+                    dgvArchiwum.Rows.Add(Deklar.id, Deklar.dataproj, Deklar.ukladkart, Deklar.ilekart, Deklar.rozmiarkart, Deklar.wyrazS)
+                ElseIf Deklar.wyraz = "ProjektTarotT" Then
+                    FileGet(Deklar.projektNum, Deklar.objPTT, i)
+                    Deklar.ProjektTarotT = Deklar.objPTT
+                    Deklar.id = Space(3 - Len(Trim(Deklar.ProjektTarotT.idInfo))) & Trim(Deklar.ProjektTarotT.idInfo)
+                    Deklar.dataproj = Deklar.ProjektTarotT.dataprojInfo
+                    If cboData.Text = "DD.MM.YYYY" Then Deklar.dataproj = Mid(Deklar.ProjektTarotT.dataprojInfo, 9, 2) & "." & Mid(Deklar.ProjektTarotT.dataprojInfo, 6, 3) & Mid(Deklar.ProjektTarotT.dataprojInfo, 1, 4)
+                    Deklar.ilekart = Deklar.ProjektTarotT.ilekartInfo
+                    Deklar.rozmiarkart = Strings.Left(Deklar.ProjektTarotT.rozmiarkartInfo, 3) & " x " & Strings.Right(Deklar.ProjektTarotT.rozmiarkartInfo, 3)
+                    Deklar.ukladkart = Trim(Deklar.ProjektTarotT.ukladkartInfo)
+                    If Deklar.ProjektTarotT.sygnifikInfo = "Y" Then
+                        Deklar.wyrazS = "Własny"
+                    ElseIf Deklar.ProjektTarotT.sygnifikInfo = "A" Then
+                        Deklar.wyrazS = "Własny i Partnera"
+                    ElseIf Deklar.ProjektTarotT.sygnifikInfo = "U" Then
+                        Deklar.wyrazS = "Układu"
+                    ElseIf Deklar.ProjektTarotT.sygnifikInfo = "R" Then
+                        Deklar.wyrazS = "brak"
+                    Else
+                        Deklar.wyrazS = Nothing
+                    End If
                     dgvArchiwum.Rows.Add(Deklar.id, Deklar.dataproj, Deklar.ukladkart, Deklar.ilekart, Deklar.rozmiarkart, Deklar.wyrazS)
                 End If
             Next
+            ' After a deletion the view returns to the first design, as the menu's Usuń leaves it.
+            Deklar.ij = 1
             WyswietlKarty()
         End If
     End Sub

@@ -565,6 +565,38 @@ Public Class ProjektTest
                 Assert.Equal("  " & n, Text.Encoding.ASCII.GetString(dwa, 3200 * (n - 1), 3))
                 Assert.Equal(trzy.Skip(3200 * n + 3).Take(3197), dwa.Skip(3200 * (n - 1) + 3).Take(3197))
             Next
+            ' The grid lists the spreads left, each with its own name.
+            Assert.Equal({nazwy(1), nazwy(2)}, a.dgvArchiwum.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(2).Value)))
+        Finally
+            Zamknij()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The delete button of the rune and tarot archives: the last spread shown is taken out and the
+    ''' grid lists the spreads left, as the archive lists them when opened.
+    ''' </summary>
+    <Fact>
+    Sub Archiwum_projektow_run_i_tarota_usuwa_ostatni_rozklad_przyciskiem_nawigatora()
+        Otworz()
+        Try
+            Dim nazwy = {Nazwa("Pierwszy"), Nazwa("Drugi"), Nazwa("Trzeci")}
+            Dim znaczenia = String.Concat({"Sprawa", "Droga", "Cel"}.Select(Function(z) Space(64 - Len(z)) & z))
+            WlasneArchiwum("ProjektRuny.dat", {1, 2, 3}.Select(Function(nr) New ProjektRunyInfo("  " & nr, "2025.02.0" & nr, " 3", Space(24 - Len(nazwy(nr - 1))) & nazwy(nr - 1), Polozenia(3, nr), " 45 54", znaczenia, "P")).ToArray())
+            WlasneArchiwum("ProjektTarotD.dat", {1, 2, 3}.Select(Function(nr) New ProjektTarotDInfo("  " & nr, "2025.02.0" & nr, " 3", Space(24 - Len(nazwy(nr - 1))) & nazwy(nr - 1), "d", Polozenia(3, nr), " 32 56", znaczenia, "R", "  0")).ToArray())
+
+            Assert.Empty(Krok(Sub() Menu("BazaProjektówToolStripMenuItem_Click")))
+            Dim a = Forms.frmArch_Projekt
+            For Each baza In {"Runy", "Tarot Arkana Duże"}
+                Krok(Sub() a.cboBaza.Text = baza)
+                Krok(Sub() a.BindingNavigatorMoveLastIndex.PerformClick())
+                Assert.Equal(nazwy(2), a.txtUklad.Text)
+                Assert.StartsWith("Czy na pewno chcesz usunąć dywinację 3", Assert.Single(Krok(Sub() a.BindingNavigatorDeleteIndex.PerformClick(), DialogResult.Yes)))
+                Assert.Equal({"  1", "  2"}, a.dgvArchiwum.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
+                Assert.Equal({nazwy(0), nazwy(1)}, a.dgvArchiwum.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(2).Value)))
+                Assert.Equal(If(baza = "Runy", "nie dotyczy", "brak"), a.dgvArchiwum.Rows(1).Cells(5).Value)
+                Assert.Equal(nazwy(0), a.txtUklad.Text)
+            Next
         Finally
             Zamknij()
         End Try
