@@ -3,7 +3,7 @@ Partial Public Class frmProjekt
 
     ''' <summary>
     ''' Resets the designer for a new spread and shows the significator question with its Tak and
-    ''' Nie buttons again.
+    ''' Nie buttons again, or for runes the opening instructions without them.
     ''' </summary>
     Private Sub czyscFormularz()
         ' This array holds imgKarta0 to imgKarta77, so the loop below clears at most 78
@@ -16,9 +16,9 @@ Partial Public Class frmProjekt
 
         txtNazwa.Text = vbNullString
         lblSygnifikator.Visible = True
-        lblSygnifikator.Text = "Czy w układzie jest Sygnifikator?"
-        cmdTak.Visible = True
-        cmdNie.Visible = True
+        lblSygnifikator.Text = If(horoskop = "projektruny", "Wpisz nazwę układu i wprowadź pierwszą runę, posługując się suwakami lub także myszą zmień jej rozmiar i umieść we właściwym miejscu układu.", "Czy w układzie jest Sygnifikator?")
+        cmdTak.Visible = If(horoskop = "projektruny", False, True)
+        cmdNie.Visible = If(horoskop = "projektruny", False, True)
         syg = 0
         ilekart = Nothing
         ukladkart = Nothing

@@ -197,6 +197,10 @@ Public Class ProjektTest
             Assert.Equal(Polozenia(3, 0), Trim(r.kolejnekartyInfo))
             Assert.Equal("Droga 1", Sens(r.znaczeniekartInfo, 1))
             Assert.Equal(runy, projektR(projektRmax))
+            ' The next rune spread starts as the first did: no significator question, no Tak or Nie.
+            Assert.False(p.cmdTak.Visible)
+            Assert.False(p.cmdNie.Visible)
+            Assert.StartsWith("Wpisz nazwę układu i wprowadź pierwszą runę", p.lblSygnifikator.Text)
             Krok(Sub() p.cmdZamknij.PerformClick())
 
             ' Runy: the demo refuses the user's rune layouts.
