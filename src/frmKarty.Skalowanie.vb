@@ -17,6 +17,7 @@ Partial Public Class frmKarty
             lk = 52
             lt = lk
             lz = 0
+            syg = 0
             imgSygnifikator.Image = Nothing
             chkSygnifikator.Checked = False
             lo = False
@@ -72,7 +73,7 @@ Partial Public Class frmKarty
             lt = lk
             lz = 0
             lr = 0
-            sygn = 0
+            syg = 0
             imgSygnifikator.Image = Nothing
             chkSygnifikator.Checked = False
             ukryjKarty()
