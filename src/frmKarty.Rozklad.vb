@@ -109,6 +109,7 @@ Partial Public Class frmKarty
             lk = 24
             lt = lk
             lz = 0
+            syg = 0
             imgSygnifikator.Image = Nothing
             chkSygnifikator.Checked = False
             lo = False
@@ -324,7 +325,7 @@ Partial Public Class frmKarty
             frmProjekt.Show()
             If wlasny = True Then
                 los = "W"
-                If trybOdczyt = False Then frmWłasny.Show()
+                frmWłasny.Show()
             End If
             frmEzo.Text = "EZOTERYK 2.0 DEMO   " & talia & "  K A R T Y   K L A S Y C Z N E   " & UCase(układTarota) & "   Pytanie: " & pytanko & "   Data: " & datadew
             frmEzo.Show()
@@ -390,6 +391,7 @@ Partial Public Class frmKarty
             lk = 32
             lt = lk
             lz = 0
+            syg = 0
             imgSygnifikator.Image = Nothing
             chkSygnifikator.Checked = False
             lo = False

@@ -423,6 +423,75 @@ Public Class KartyTest
     End Sub
 
     <Fact>
+    Sub Zmiana_talii_i_nowa_sesja_zdejmuja_wybrany_sygnifikator()
+        Dim bledy = OdMenu(
+            Sub()
+                ' The significator chosen in frmKarty0 for the 32-card deck, then the 24-card deck:
+                ' the whole new deck is dealt from, and "Drzewo życia" asks for a significator again
+                ' rather than lay out the old card, no longer shown.
+                Dim f = OtworzKarty()
+                f.cmdWybór.PerformClick()
+                Klik(Forms.frmKarty0.imgKarta9)
+                Assert.Equal(6S, syg)
+                Komunikaty(Sub() f.opt24.Checked = True)
+                Assert.Equal(0S, syg)
+                Assert.Equal(Enumerable.Range(1, 24), tar.Skip(1).Take(24).Select(Function(n) CInt(n)))
+                f.cboUkład.SelectedIndex = f.cboUkład.Items.IndexOf("Drzewo życia [2]")
+                f.txtPytanie.Text = "Czy wyjade w tym roku?"
+                Tasuj(f)
+                Assert.Equal({"Nie wybrano karty Sygnifikatora"}, Komunikaty(Sub() f.cmdRozkład.PerformClick()))
+                Assert.True(f.Visible)
+                ' So do the 52- and 32-card decks and Nowa Sesja, each after the king of hearts.
+                f.optM.Checked = True
+                For Each zmiana As Action In {Sub() f.opt52.Checked = True, Sub() f.opt32.Checked = True, Sub() f.cmdNowaSesja.PerformClick()}
+                    f.cmdWybór.PerformClick()
+                    Assert.Equal(6S, syg)
+                    Komunikaty(zmiana)
+                    Assert.Equal(0S, syg)
+                Next
+                f.optWybór.Checked = True
+            End Sub)
+        Assert.Empty(bledy)
+    End Sub
+
+    <Fact>
+    Sub Wlasny_rozklad_na_ukladzie_projektowanym_otwiera_panel_kart()
+        ' A spread of 3 cards designed for the 24-card deck, without a significator and named as
+        ' the demo's Podkowa, in an archive of its own.
+        Dim uklad = "Podkowa z trzech kart"
+        Dim dawny = WlasneArchiwum("ProjektKarty24.dat", New ProjektKarty24Info("  1", "2025.02.01", " 3", Space(24 - Len(uklad)) & uklad, "2", "118 18218 18318 18", " 36 56",
+                                                                             String.Concat({"Sprawa", "Droga", "Cel"}.Select(Function(z) Space(64 - Len(z)) & z)), "R", "  0"))
+        Dim lista = projektK24, ile = projektK24max
+        Try
+            Dim bledy = OdMenu(
+                Sub()
+                    ' "Zapisz swój rozkład kart" on it: the spread's empty places and the panel of
+                    ' the deck's cards, whose card a click on a place puts in.
+                    Dim f = OtworzKarty()
+                    Komunikaty(Sub() f.opt24.Checked = True)
+                    Assert.Empty(Komunikaty(Sub() f.cboRozkład.Text = "Rozkłady Użytkownika z 24 kart"))
+                    Assert.Equal(uklad & " [1]", f.cboUkład.Text)
+                    f.txtPytanie.Text = "Co mnie czeka?"
+                    f.optZapis.Checked = True
+                    Assert.Empty(Komunikaty(Sub() f.cmdRozkład.PerformClick()))
+                    Dim p = Forms.frmProjekt
+                    Assert.True(p.Visible)
+                    Assert.True(Forms.frmWłasny.Visible)
+                    Assert.Equal("24", Forms.frmWłasny.lblKarty.Text)
+                    Klik(p.imgKarta1)
+                    Assert.NotNull(p.imgKarta1.Image)
+                    Assert.Equal(1S, tarup(1))
+                End Sub)
+            Assert.Empty(bledy)
+        Finally
+            ' Menu closes frmProjekt, the window forma names, and leaves the hidden card window open.
+            If Application.OpenForms.OfType(Of frmKarty).Any() Then Forms.frmKarty.Close()
+            projektK24 = lista : projektK24max = ile
+            IO.File.WriteAllBytes(Sciezka("Archiwum\ProjektKarty24.dat"), dawny)
+        End Try
+    End Sub
+
+    <Fact>
     Sub Powrot_z_wykresu_odtworzonego_rozkladu_daje_menu_gdy_karty_sa_juz_ulozone()
         ' "Podkowa" from the 24-card deck, written as mnuZapisz writes it.
         ZaSprawdzeniem.Start()
