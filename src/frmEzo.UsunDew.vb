@@ -770,8 +770,8 @@ Partial Public Class frmEzo
                         comit_num24 = FreeFile()
                         ' A second working file, roboczy1.dat, is needed because roboczy.dat still
                         ' holds the pending design list. Readings are copied here with their
-                        ' layout numbers shifted, and this file replaces Karty.dat only if the
-                        ' user agrees.
+                        ' layout numbers shifted, and this file replaces Karty.dat unless the
+                        ' user refuses to remove the readings made with the deleted design.
                         FileOpen(comit_num24, Application.StartupPath & "\Archiwum\roboczy1.dat", vbRandom, OpenAccess.ReadWrite, OpenShare.Shared, Len(Karty))
                         jd = 0
                         For lp1 = 1 To OstatniRecord
@@ -847,11 +847,12 @@ Partial Public Class frmEzo
                                 Exit Sub
                             End If
                         Else
-                            ' With no matching readings, roboczy1.dat is discarded and Karty.dat
-                            ' is left as it was.
-                            Kill(Application.StartupPath & "\Archiwum\roboczy1.dat")
+                            ' With no matching readings, Karty.dat is still replaced by roboczy1.dat, so
+                            ' the readings of the designs after the deleted one keep their renumbering.
                             FileClose(file_num)
                             file_num = 0
+                            Kill(Application.StartupPath & "\Archiwum\Karty.dat")
+                            Rename(Application.StartupPath & "\Archiwum\roboczy1.dat", Application.StartupPath & "\Archiwum\Karty.dat")
                             MsgBox("Nie znaleziono rozkładów kart wykonanych według usuwanego projektu. Projekt zostanie usunięty", MsgBoxStyle.Information, "Archiwum rozkładów kart klasycznych")
                         End If
                         ' The card archive is closed after the check. The design archive is shown
@@ -966,9 +967,11 @@ Partial Public Class frmEzo
                                 Exit Sub
                             End If
                         Else
-                            Kill(Application.StartupPath & "\Archiwum\roboczy1.dat")
                             FileClose(file_num)
                             file_num = 0
+                            ' The readings of the designs after the deleted one keep their renumbering.
+                            Kill(Application.StartupPath & "\Archiwum\Karty.dat")
+                            Rename(Application.StartupPath & "\Archiwum\roboczy1.dat", Application.StartupPath & "\Archiwum\Karty.dat")
                             MsgBox("Nie znaleziono rozkładów kart wykonanych według usuwanego projektu. Projekt zostanie usunięty", MsgBoxStyle.Information, "Archiwum rozkładów kart klasycznych")
                         End If
                         Me.Hide()
@@ -1080,9 +1083,11 @@ Partial Public Class frmEzo
                                 Exit Sub
                             End If
                         Else
-                            Kill(Application.StartupPath & "\Archiwum\roboczy1.dat")
                             FileClose(file_num)
                             file_num = 0
+                            ' The readings of the designs after the deleted one keep their renumbering.
+                            Kill(Application.StartupPath & "\Archiwum\Karty.dat")
+                            Rename(Application.StartupPath & "\Archiwum\roboczy1.dat", Application.StartupPath & "\Archiwum\Karty.dat")
                             MsgBox("Nie znaleziono rozkładów kart wykonanych według usuwanego projektu. Projekt zostanie usunięty", MsgBoxStyle.Information, "Archiwum rozkładów kart klasycznych")
                         End If
                         Me.Hide()
@@ -1194,9 +1199,11 @@ Partial Public Class frmEzo
                                 Exit Sub
                             End If
                         Else
-                            Kill(Application.StartupPath & "\Archiwum\roboczy1.dat")
                             FileClose(file_num)
                             file_num = 0
+                            ' The readings of the designs after the deleted one keep their renumbering.
+                            Kill(Application.StartupPath & "\Archiwum\Runy.dat")
+                            Rename(Application.StartupPath & "\Archiwum\roboczy1.dat", Application.StartupPath & "\Archiwum\Runy.dat")
                             MsgBox("Nie znaleziono rozkładów run wykonanych według usuwanego projektu. Projekt zostanie usunięty", MsgBoxStyle.Information, "Archiwum rozkładów run")
                         End If
 

@@ -637,4 +637,38 @@ Public Class ProjektTest
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Usuń deletes the first spread of 24 classic cards and the first rune spread, which no
+    ''' reading was made with: the reading made with the second spread names it by its new number.
+    ''' </summary>
+    <Fact>
+    Sub Usuniecie_projektu_bez_rozkladow_przenumerowuje_rozklady_dalszego_projektu_kart_i_run()
+        Otworz()
+        Try
+            Dim nazwy = {Nazwa("Pierwszy"), Nazwa("Drugi")}
+            Dim znaczenia = String.Concat({"Sprawa", "Droga", "Cel"}.Select(Function(z) Space(64 - Len(z)) & z))
+            WlasneArchiwum("ProjektKarty24.dat", {1, 2}.Select(Function(nr) New ProjektKarty24Info("  " & nr, "2025.02.0" & nr, " 3", Space(24 - Len(nazwy(nr - 1))) & nazwy(nr - 1), "2", Polozenia(3, nr), " 36 56", znaczenia, "R", "  0")).ToArray())
+            WlasneArchiwum("ProjektRuny.dat", {1, 2}.Select(Function(nr) New ProjektRunyInfo("  " & nr, "2025.02.0" & nr, " 3", Space(24 - Len(nazwy(nr - 1))) & nazwy(nr - 1), Polozenia(3, nr), " 45 54", znaczenia, "P")).ToArray())
+            ' The spread lists as Main reads them from the files at start.
+            projektK24 = {Nothing, nazwy(0), nazwy(1)} : projektK24max = 2
+            projektR = {Nothing, nazwy(0), nazwy(1)} : projektRmax = 2
+            WlasneArchiwum("Karty.dat", New KartyInfo("   1", "Czy zdam?" & Space(55), "01.02.2025  10:11", " 2", "2", "W", "R", "  1 -2  3"))
+            WlasneArchiwum("Runy.dat", New RunyInfo("   1", "Czy zdam?" & Space(55), "01.02.2025  10:11", " 2", "W", "P", "  1 -2  3"))
+
+            Assert.Empty(Krok(Sub() Menu("BazaProjektówToolStripMenuItem_Click")))
+            Dim a = Forms.frmArch_Projekt
+            For Each baza In {"Karty klasyczne 24", "Runy"}
+                Krok(Sub() a.cboBaza.Text = baza)
+                Krok(Sub() a.BindingNavigatorMoveFirstIndex.PerformClick())
+                Assert.Equal(nazwy(0), a.txtUklad.Text)
+                Dim teksty = Krok(Sub() Forms.frmEzo.mnuUsunDew.PerformClick(), DialogResult.Yes)
+                Assert.Equal(2, teksty.Count)
+                Assert.StartsWith("Nie znaleziono rozkładów", teksty(1))
+                Assert.Equal(" 1", If(baza = "Runy", Rekord(Of RunyInfo)("Runy.dat", 1).ukladInfo, Rekord(Of KartyInfo)("Karty.dat", 1).ukladInfo))
+            Next
+        Finally
+            Zamknij()
+        End Try
+    End Sub
+
 End Class
