@@ -220,6 +220,8 @@ Public Class frmEdytor
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         ' drukowanie strony 
         fraDruk.Visible = False
+        ' An empty text has no line to read and no page to go through.
+        If RichTextBox1.Text = "" Then Exit Sub
         ' "Całość" means pages 1 to 100. A range whose start is after its end closes the frame and
         ' prints nothing.
         If optCałość.Checked Then
@@ -244,7 +246,7 @@ Public Class frmEdytor
         ileWierszy = 0
 
         Do
-            LineInput(druknum)
+            linia = LineInput(druknum)
 
             ' A page is broken early when three or fewer lines are left and the line starts with
             ' 23 spaces.
@@ -456,6 +458,8 @@ Public Class frmEdytor
             FileClose(edytnum)
 
         End If
+        ' A sample description loaded above is the file of the text, as an opened one is.
+        CurrentFileName = nazwapliku
         mnuFile.Visible = True
         mnuNumer.Visible = False
         mnuNumerologiczne.Visible = False
@@ -502,6 +506,10 @@ Public Class frmEdytor
         RichTextBox1.Text = ""
         Me.Text = "EZOTERYK 2.0 DEMO      E D Y T O R"
         CurrentFileName = ""
+        ' The new text has no file yet: Zapisz is not offered until Zapisz jako gives it one.
+        nazwapliku = ""
+        mnuFileSave.Enabled = False
+        byłaZmiana = False
         korekta = 0
         linia1 = ""
     End Sub
@@ -552,6 +560,7 @@ Public Class frmEdytor
         edytnum = FreeFile()
         FileOpen(edytnum, OpenFileDialog1.FileName, OpenMode.Input)
         CurrentFileName = OpenFileDialog1.FileName
+        byłaZmiana = False
         linia1 = ""
         Do
             linia1 = linia1 & LineInput(edytnum) & vbCrLf
@@ -912,6 +921,8 @@ Public Class frmEdytor
     End Sub
 
     Private Sub cmdFindAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFindAll.Click
+        ' An empty search finds nothing, as in cmdFind.
+        If txtFind.Text = "" Then Exit Sub
         iloscZmian = 0
         index = 0
         RichTextBox1.SelectionLength = 0
@@ -974,6 +985,8 @@ Public Class frmEdytor
     End Sub
 
     Private Sub cmdRenameAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRenameAll.Click
+        ' An empty search changes nothing, as in cmdFind.
+        If txtFind.Text = "" Then Exit Sub
         index = 0
         iloscZmian = 0
         RichTextBox1.SelectionLength = 0
@@ -1081,20 +1094,26 @@ Public Class frmEdytor
     End Sub
 
     Private Sub mnuEditEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEditEnd.Click
-        ' Without changes the text captured in temp by the last find or replace is restored.
+        ' Without a replacement the text is set anew as it stands, which clears the red marks of
+        ' the last find and keeps any edits made since.
         If byłaZmiana = False Then
+            temp = RichTextBox1.Text
+            RichTextBox1.Text = ""
             RichTextBox1.Text = temp
         ElseIf MsgBox("Czy chcesz zapisać wprowadzone zmiany ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Zakończenie edycji opisu") = MsgBoxResult.Yes Then
+            ' A text of no file yet (a new one, a description) is first given one by Zapisz jako;
+            ' cancelled, nothing is saved and the replacement stays recorded.
+            If CurrentFileName = "" Then mnuFileSaveAs_Click(sender, e)
+            If CurrentFileName = "" Then Exit Sub
             savenum = FreeFile()
-            ' Saving goes to the file last chosen in OpenFileDialog1, and the text is then
-            ' reloaded from disk.
-            FileOpen(savenum, OpenFileDialog1.FileName, OpenMode.Output, OpenAccess.Write, OpenShare.Shared)
+            ' Saving goes to the file of the text (opened, saved or the sample description), and
+            ' the text is then reloaded from disk.
+            FileOpen(savenum, CurrentFileName, OpenMode.Output, OpenAccess.Write, OpenShare.Shared)
             Print(savenum, RichTextBox1.Text)
             FileClose(savenum)
             RichTextBox1.Text = ""
             edytnum = FreeFile()
-            FileOpen(edytnum, OpenFileDialog1.FileName, OpenMode.Input)
-            CurrentFileName = OpenFileDialog1.FileName
+            FileOpen(edytnum, CurrentFileName, OpenMode.Input)
             linia1 = ""
             Do
                 linia1 = linia1 & LineInput(edytnum) & vbCrLf
@@ -1104,6 +1123,8 @@ Public Class frmEdytor
         Else
             RichTextBox1.Text = temp
         End If
+        ' The replacement is saved or undone: a later end of editing asks only after a new one.
+        byłaZmiana = False
         index = 0
         iloscZmian = 0
     End Sub

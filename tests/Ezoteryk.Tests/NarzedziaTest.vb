@@ -58,9 +58,10 @@ Public Class NarzedziaTest
 
     ''' <summary>
     ''' Runs akcja and answers Mono's file dialog as a user does: types the file name and presses
-    ''' Open or Save once the dialog shows. Returns the texts of the message boxes meanwhile.
+    ''' Open or Save once the dialog shows. Returns the texts of the message boxes meanwhile,
+    ''' answered with odpowiedz.
     ''' </summary>
-    Shared Function WybierzPlik(okno As FileDialog, nazwa As String, akcja As Action) As List(Of String)
+    Shared Function WybierzPlik(okno As FileDialog, nazwa As String, akcja As Action, Optional odpowiedz As DialogResult = DialogResult.OK) As List(Of String)
         Dim pole = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(okno)
         Dim forma = Function() CType(GetType(CommonDialog).GetField("form", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(okno), Form)
         Dim zegar As New Timer With {.Interval = 200}
@@ -74,7 +75,7 @@ Public Class NarzedziaTest
             End Sub
         zegar.Start()
         Try
-            Return Komunikaty(akcja)
+            Return Komunikaty(akcja, odpowiedz)
         Finally
             zegar.Dispose()
         End Try
@@ -369,6 +370,13 @@ Public Class NarzedziaTest
         Assert.Equal({"Znaleziono 1 miejsce z szukanym tekstem"}, Komunikaty(Sub() e.cmdFindAll.PerformClick()))
         e.mnuEditRename.PerformClick()
         Assert.Equal({"Zakończono przeszukiwanie tekstu."}, Komunikaty(Sub() e.cmdFind.PerformClick()))
+        ' An empty search finds and changes nothing.
+        e.txtFind.Text = ""
+        Assert.Empty(Komunikaty(Sub() e.cmdRenameAll.PerformClick()))
+        e.mnuEditFind.PerformClick()
+        Assert.Empty(Komunikaty(Sub() e.cmdFindAll.PerformClick()))
+        Assert.Equal("Ala ma kota. Kot ma Ale, ma psa i ma rybki.", e.RichTextBox1.Text)
+        e.mnuEditRename.PerformClick()
         e.txtFind.Text = "ma"
         e.txtRename.Text = "lubi"
         Assert.Equal({"Dokonano 4 zmiany."}, Komunikaty(Sub() e.cmdRenameAll.PerformClick()))
@@ -402,6 +410,94 @@ Public Class NarzedziaTest
     End Sub
 
     <Fact>
+    Sub Zakonczenie_edycji_zostawia_dopisany_tekst_a_zamiane_zapisuje_w_pliku_tekstu()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        Dim otwarty = Sciezka("Opisy/Edycja otwarta.txt").Replace("\", "/")
+        Dim zapisany = Sciezka("Opisy/Edycja zapisana.txt").Replace("\", "/")
+        Dim nowy = Sciezka("Opisy/Edycja nowa.txt").Replace("\", "/")
+        File.WriteAllText(otwarty, "Ala ma kota.")
+        Forms.frmEzo.mnuEdytor.PerformClick()
+        Dim e = Forms.frmEdytor
+        Try
+            ' Words typed after a find stay when the edit ends.
+            WybierzPlik(e.OpenFileDialog1, otwarty, Sub() e.mnuFileOpen.PerformClick())
+            e.mnuEditFind.PerformClick()
+            e.txtFind.Text = "ma"
+            Komunikaty(Sub() e.cmdFindAll.PerformClick())
+            e.RichTextBox1.AppendText("I psa.")
+            Dim tekst = e.RichTextBox1.Text
+            Assert.Empty(Komunikaty(Sub() e.mnuEditEnd.PerformClick()))
+            Assert.Equal(tekst, e.RichTextBox1.Text)
+
+            ' Saved under another name, the text's replacement is saved there, not in the opened file.
+            WybierzPlik(e.SaveFileDialog1, zapisany, Sub() e.mnuFileSaveAs.PerformClick())
+            e.mnuEditRename.PerformClick()
+            e.txtRename.Text = "lubi"
+            Komunikaty(Sub() e.cmdRenameAll.PerformClick())
+            Komunikaty(Sub() e.mnuEditEnd.PerformClick(), DialogResult.Yes)
+            Assert.Equal("Ala lubi kota." & vbLf & "I psa.", File.ReadAllText(zapisany).Replace(vbCr, "").TrimEnd())
+            Assert.Equal("Ala ma kota.", File.ReadAllText(otwarty))
+            ' The saved replacement is not asked about again, and words typed since stay.
+            e.RichTextBox1.AppendText("I kota.")
+            tekst = e.RichTextBox1.Text
+            Assert.Empty(Komunikaty(Sub() e.mnuEditEnd.PerformClick()))
+            Assert.Equal(tekst, e.RichTextBox1.Text)
+
+            ' A replacement not ended is neither asked about nor put back in the next text, opened or new.
+            e.txtFind.Text = "kota"
+            e.txtRename.Text = "psa"
+            Komunikaty(Sub() e.cmdRenameAll.PerformClick())
+            WybierzPlik(e.OpenFileDialog1, otwarty, Sub() e.mnuFileOpen.PerformClick())
+            tekst = e.RichTextBox1.Text
+            Assert.Empty(Komunikaty(Sub() e.mnuEditEnd.PerformClick()))
+            Assert.Equal(tekst, e.RichTextBox1.Text)
+            Komunikaty(Sub() e.cmdRenameAll.PerformClick())
+            ' Nor is the new text saved over the opened file.
+            e.mnuFile.PerformClick()
+            e.mnuFileNew.PerformClick()
+            Assert.False(e.mnuFileSave.Enabled)
+            e.RichTextBox1.Text = "Kot ma kota."
+            e.mnuFile.PerformClick()
+            Assert.False(e.mnuFileSave.Enabled)
+            Assert.Empty(Komunikaty(Sub() e.mnuEditEnd.PerformClick()))
+            Assert.Equal("Kot ma kota.", e.RichTextBox1.Text)
+            ' A new text's own replacement is given its file by Zapisz jako.
+            Komunikaty(Sub() e.cmdRenameAll.PerformClick())
+            WybierzPlik(e.SaveFileDialog1, nowy, Sub() e.mnuEditEnd.PerformClick(), DialogResult.Yes)
+            Assert.Equal("Kot ma psa.", File.ReadAllText(nowy).TrimEnd())
+
+            e.mnuFileExit.PerformClick()
+            Assert.True(Czekaj(Function() Not e.Visible AndAlso Not Forms.frmEzo.Timer1.Enabled AndAlso Forms.frmEzo.MenuEzo1.Visible, 30))
+        Finally
+            File.Delete(otwarty) : File.Delete(zapisany) : File.Delete(nowy)
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Druk_stron_od_do_czyta_kolejne_wiersze_tekstu()
+        ZaSprawdzeniem.Start()
+        Assert.True(MenuGotowe())
+        Forms.frmEzo.mnuEdytor.PerformClick()
+        Dim e = Forms.frmEdytor
+        e.mnuFileNew.PerformClick()
+        ' An empty text has no pages.
+        e.mnuStrony.PerformClick()
+        e.cmdOK.PerformClick()
+        e.RichTextBox1.Text = "Pierwszy wiersz" & vbLf & "Drugi wiersz" & vbLf & "Trzeci wiersz"
+        ' What other work left in linia.
+        linia = "Wiersz z innej pracy"
+        e.mnuStrony.PerformClick()
+        e.txtOd.Value = 2
+        e.txtDo.Value = 2
+        e.cmdOK.PerformClick()
+        ' No page length is set, so each line is a page: page 2 ends with the second line.
+        Assert.Equal("Drugi wiersz", GetType(frmEdytor).GetField("printLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(e))
+        e.mnuFileExit.PerformClick()
+        Assert.True(Czekaj(Function() Not e.Visible AndAlso Not Forms.frmEzo.Timer1.Enabled AndAlso Forms.frmEzo.MenuEzo1.Visible, 30))
+    End Sub
+
+    <Fact>
     Sub Edytor_otwiera_opis_osoby_przykladowej_a_o_tekst_zrodlowy_odpowiada_brakiem_pliku()
         ZaSprawdzeniem.Start()
         Assert.True(MenuGotowe())
@@ -412,6 +508,20 @@ Public Class NarzedziaTest
         Assert.Equal(File.ReadAllText(Sciezka("Opisy/Kowalski Klaudiusz.txt")).Replace(vbCr, "").TrimEnd(), e.RichTextBox1.Text.Replace(vbCr, "").TrimEnd())
         Assert.True(e.optMezczyzna.Checked)
         Assert.False(e.optKobieta.Enabled)
+
+        ' The description is the text's file: a replacement saved on ending the edit goes there.
+        Dim opis = Sciezka("Opisy/Kowalski Klaudiusz.txt")
+        Dim bylo = File.ReadAllBytes(opis)
+        Try
+            e.mnuEditRename.PerformClick()
+            e.txtFind.Text = "uzupełnić"
+            e.txtRename.Text = "poprawić"
+            Komunikaty(Sub() e.cmdRenameAll.PerformClick())
+            Komunikaty(Sub() e.mnuEditEnd.PerformClick(), DialogResult.Yes)
+            Assert.Contains("można tu poprawić w Edytorze", File.ReadAllText(opis))
+        Finally
+            File.WriteAllBytes(opis, bylo)
+        End Try
 
         ' The source texts (Interpre) are not shipped: asking for one gets the code's own answer.
         e.mnuNumer.PerformClick()
