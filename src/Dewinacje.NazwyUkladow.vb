@@ -449,11 +449,11 @@ Partial Module Dewinacje
         ' Only rows 0 to 13 are cleared, so rows 14 and 15 keep whatever they held before this
         ' call.
         For i = 0 To 13
-            ' Each row's count is the two-character field at position 2*i+1 of układ (Mid is
-            ' 1-based). Row 0 reads characters 1–2, row 5 reads 11–12 and row 13 reads 27–28, so
-            ' układ must hold at least 28 characters. A field that is not a number makes CShort
-            ' throw, and a count above the row's upper bound throws IndexOutOfRangeException.
-            x = CShort(Mid(układ, 2 * i + 1, 2))
+            ' Each row's count is the two-character field at position 2*i+1 of the row counts
+            ' that frmTarot also keeps in układ (Mid is 1-based). Row 0 reads characters 1–2, row
+            ' 5 reads 11–12 and row 13 reads 27–28. They are read here, not from układ, which an
+            ' archive's reading leaves holding its layout.
+            x = CShort(Mid("0348453520202010202070101027232003", 2 * i + 1, 2))
             ' A count of 0 or a negative count skips the row without clearing anything.
             For j = 1 To x
                 ' Cleared slots hold Nothing, unlike the "" placeholders written by

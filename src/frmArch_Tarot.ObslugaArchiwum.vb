@@ -113,9 +113,6 @@ Partial Public Class frmArch_Tarot
             ' Layout numbers below 17 come from the built-in tables. Higher numbers index the
             ' designed layouts and are bounded by projektT?max.
             If lj < 17 Then                         'tylko dla zgodności wstecz z Ezoteryk_1995
-                ' WczytajUkłady1a reads each row's count from układ, where the record before left
-                ' its layout's name.
-                układ = "0348453520202010202070101027232003"
                 If taliakart = "C" Then
                     WczytajUkłady()
                 ElseIf taliakart = "D" Then
@@ -417,7 +414,6 @@ Partial Public Class frmArch_Tarot
                     lj = Tarot.rozkladInfo
                     li = Tarot.ukladInfo
                     If lj < 17 Then
-                        układ = "0348453520202010202070101027232003"
                         If Tarot.taliakartInfo = "D" Then WczytajUkłady1() Else If Tarot.taliakartInfo = "M" Then WczytajUkłady1a() Else WczytajUkłady()
                         ' A reading saved without its deck takes the first table that has its layout.
                         If Tarot.taliakartInfo <> "C" And Tarot.taliakartInfo <> "D" And Tarot.taliakartInfo <> "M" And uk(lj, li) = Nothing Then WczytajUkłady1() : If uk(lj, li) = Nothing Then WczytajUkłady1a()

@@ -469,7 +469,6 @@ Partial Public Class frmEzo
                     ' where column 0 holds the spread name and column li holds the layout. Numbers
                     ' from 17 up are user-designed spreads, looked up in the design tables.
                     If lj < 17 Then
-                        układ = "0348453520202010202070101027232003"
                         If taliakart = "D" Then WczytajUkłady1() Else If taliakart = "M" Then WczytajUkłady1a() Else WczytajUkłady()
                         ' A reading saved without its deck takes the first table that has its layout.
                         If taliakart <> "C" And taliakart <> "D" And taliakart <> "M" And uk(lj, li) = Nothing Then WczytajUkłady1() : If uk(lj, li) = Nothing Then WczytajUkłady1a()
