@@ -455,43 +455,6 @@ Public Class KartyTest
     End Sub
 
     <Fact>
-    Sub Wlasny_rozklad_na_ukladzie_projektowanym_otwiera_panel_kart()
-        ' A spread of 3 cards designed for the 24-card deck, without a significator and named as
-        ' the demo's Podkowa, in an archive of its own.
-        Dim uklad = "Podkowa z trzech kart"
-        Dim dawny = WlasneArchiwum("ProjektKarty24.dat", New ProjektKarty24Info("  1", "2025.02.01", " 3", Space(24 - Len(uklad)) & uklad, "2", "118 18218 18318 18", " 36 56",
-                                                                             String.Concat({"Sprawa", "Droga", "Cel"}.Select(Function(z) Space(64 - Len(z)) & z)), "R", "  0"))
-        Dim lista = projektK24, ile = projektK24max
-        Try
-            Dim bledy = OdMenu(
-                Sub()
-                    ' "Zapisz swój rozkład kart" on it: the spread's empty places and the panel of
-                    ' the deck's cards, whose card a click on a place puts in.
-                    Dim f = OtworzKarty()
-                    Komunikaty(Sub() f.opt24.Checked = True)
-                    Assert.Empty(Komunikaty(Sub() f.cboRozkład.Text = "Rozkłady Użytkownika z 24 kart"))
-                    Assert.Equal(uklad & " [1]", f.cboUkład.Text)
-                    f.txtPytanie.Text = "Co mnie czeka?"
-                    f.optZapis.Checked = True
-                    Assert.Empty(Komunikaty(Sub() f.cmdRozkład.PerformClick()))
-                    Dim p = Forms.frmProjekt
-                    Assert.True(p.Visible)
-                    Assert.True(Forms.frmWłasny.Visible)
-                    Assert.Equal("24", Forms.frmWłasny.lblKarty.Text)
-                    Klik(p.imgKarta1)
-                    Assert.NotNull(p.imgKarta1.Image)
-                    Assert.Equal(1S, tarup(1))
-                End Sub)
-            Assert.Empty(bledy)
-        Finally
-            ' Menu closes frmProjekt, the window forma names, and leaves the hidden card window open.
-            If Application.OpenForms.OfType(Of frmKarty).Any() Then Forms.frmKarty.Close()
-            projektK24 = lista : projektK24max = ile
-            IO.File.WriteAllBytes(Sciezka("Archiwum\ProjektKarty24.dat"), dawny)
-        End Try
-    End Sub
-
-    <Fact>
     Sub Powrot_z_wykresu_odtworzonego_rozkladu_daje_menu_gdy_karty_sa_juz_ulozone()
         ' "Podkowa" from the 24-card deck, written as mnuZapisz writes it.
         ZaSprawdzeniem.Start()

@@ -476,7 +476,8 @@ Public Class ProjektTest
     ''' <summary>
     ''' The user's own layout (Zapisz swój rozkład kart) of a designed spread of 24 cards with the
     ''' spread's significator (the demo lays out one named as its Podkowa): the pointer on the
-    ''' significator gives its tip to that card, to no other box.
+    ''' significator gives its tip to that card, to no other box, and the panel of the deck's cards
+    ''' lays the user's cards.
     ''' </summary>
     <Fact>
     Sub Wlasny_rozklad_projektowany_daje_dymek_wskazanej_karcie()
@@ -505,6 +506,11 @@ Public Class ProjektTest
             Assert.NotNull(p.imgKarta0.Image)
             Krok(Sub() KartyTest.Najedz(p.imgKarta0))
             Assert.Equal("", p.ToolTip1.GetToolTip(p.imgKarta24))
+            ' The panel of the deck's cards is open, and a click on a place puts its card there.
+            Assert.True(Forms.frmWłasny.Visible)
+            Assert.Equal("24", Forms.frmWłasny.lblKarty.Text)
+            Krok(Sub() KartyTest.Klik(p.imgKarta1))
+            Assert.NotNull(p.imgKarta1.Image)
         Finally
             Zamknij()
         End Try
